@@ -1,0 +1,7 @@
+Partial Class frmMainWindow
+    Inherits System.Windows.Forms.Form
+
+#Region "Vom Windows Form Designer generierter Code"
+
+#End Region
+End Class

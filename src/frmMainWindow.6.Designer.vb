@@ -1,0 +1,67 @@
+Partial Class frmMainWindow
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Friend WithEvents GroupBoxBattleSim As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonBCVars As System.Windows.Forms.Button
+    Friend WithEvents ButtonBCReset As System.Windows.Forms.Button
+    Friend WithEvents ButtonBCCalc As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxBCResult As System.Windows.Forms.GroupBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxBCHero2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents ButtonBCSetHero2 As System.Windows.Forms.Button
+    Friend WithEvents LabelBCHero2DPS As System.Windows.Forms.Label
+    Friend WithEvents LabelBCHero2HP As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxBCHero1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents ButtonBCSetHero1 As System.Windows.Forms.Button
+    Friend WithEvents LabelBCHero1DPS As System.Windows.Forms.Label
+    Friend WithEvents LabelBCHero1HP As System.Windows.Forms.Label
+    Friend WithEvents Button27 As System.Windows.Forms.Button
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents cboxLivePreview As System.Windows.Forms.CheckBox
+    Friend WithEvents tssbRefresh As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tsbRefreshPreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cboxAskForSave As System.Windows.Forms.CheckBox
+    Friend WithEvents LinkLabelConfigFacebookPage As System.Windows.Forms.LinkLabel
+    Friend WithEvents linkLabelCantWrite As System.Windows.Forms.LinkLabel
+
+    Friend WithEvents cmsSavedItems As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents LoadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBoxW3X1NewProject As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelW3X1NewProjectName As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxW3X1Project As System.Windows.Forms.GroupBox
+    Friend WithEvents lblMapLoaded As System.Windows.Forms.Label
+    Friend WithEvents LabelW3x1MapDetails As System.Windows.Forms.Label
+    Friend WithEvents LabelW3X1MapName As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxW3x14Manage As System.Windows.Forms.GroupBox
+    Friend WithEvents btnCloseProject As System.Windows.Forms.Button
+    Friend WithEvents btnSaveProject As System.Windows.Forms.Button
+    Friend WithEvents GroupBoxW3x14Map As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxW3X1OpenProject As System.Windows.Forms.GroupBox
+    Friend WithEvents ListView6 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader32 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnExportMap As System.Windows.Forms.Button
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbVisitForum As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents GroupBoxConfig21BuyString As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents LabelVarItemname As System.Windows.Forms.Label
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxGradientTextGen As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBoxTextBuilder As System.Windows.Forms.GroupBox
+    Friend WithEvents btnClearTB As System.Windows.Forms.Button
+    Friend WithEvents btnCopyTB As System.Windows.Forms.Button
+    Friend WithEvents WebBrowser2 As System.Windows.Forms.WebBrowser
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+End Class
