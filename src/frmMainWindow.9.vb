@@ -7,24 +7,6 @@ Partial Public Class frmMainWindow
 #Region "Initialize Objects needed Classes, Strings. Form Load and Close Events"
     'XXX WC3 W3T Stuff
     'XXX WC3 W3S Stuff
-    Public Const HTML_Header As String = _
-        "<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">" & _
-        "<html xmlns=""http://www.w3.org/1999/xhtml"">" & _
-        "<head>" & _
-        "<meta http-equiv=""Content-Type"" content=""text/html; charset=utf-8"" />" & _
-        "<title>wc3 item designer</title>" & _
-        "<style type=""text/css"">" & _
-        "body,td,th {" & _
-        "font-family: Arial, Helvetica, sans-serif;" & _
-        "font-size: 10px;" & _
-        "color: #FFF;" & _
-        "}" & _
-        "body {" & _
-        "background-color: #000;" & _
-        "}" & _
-        "</style>" & _
-        "</head>" & _
-    "<body>"
     'XXX Trigger String
     'XXX MultiLanguage Stuff
 

@@ -1,0 +1,110 @@
+Imports System.Reflection
+Imports WC3_Item_Skill_Designer.My
+
+''' <summary>
+''' Gives every test run a fresh AppData and starts the server stand-in that http_proxy points at.
+''' </summary>
+<SetUpFixture>
+Public Class Harness
+    Public Shared AppData As String
+    Public Shared Server As Process
+
+    <OneTimeSetUp>
+    Public Sub Start()
+        AppData = Path.Combine(Path.GetTempPath(), "wc3isd-tests-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(AppData)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", AppData)
+        Dim proxy As String = Environment.GetEnvironmentVariable("http_proxy")
+        If proxy IsNot Nothing Then
+            Dim exe As String = Path.Combine(TestContext.CurrentContext.TestDirectory, "UpdateServer.exe")
+            Server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & New Uri(proxy).Port) With {.UseShellExecute = False})
+            Threading.Thread.Sleep(1500)
+        End If
+    End Sub
+
+    <OneTimeTearDown>
+    Public Sub [Stop]()
+        If Server IsNot Nothing AndAlso Not Server.HasExited Then Server.Kill()
+    End Sub
+
+    Public Shared ReadOnly Property Data As String
+        Get
+            Return Path.Combine(AppData, "eltera", "wc3itemdesigner")
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The main window's default instance, shown behind the validity check: Form1_Load's handler is
+    ''' detached, and what Load does after the check runs here.
+    ''' </summary>
+    Public Shared Function MainWindow() As frmMainWindow
+        Dim f As frmMainWindow = MyProject.Forms.frmMainWindow
+        If f.Visible Then Return f
+        Dim load As MethodInfo = GetType(frmMainWindow).GetMethod("Form1_Load", BindingFlags.NonPublic Or BindingFlags.Instance)
+        RemoveHandler f.Load, DirectCast([Delegate].CreateDelegate(GetType(EventHandler), f, load), EventHandler)
+        InstallLanguage("English")
+        Invoke(f, "ApplyLanguage", "English")
+        f.hw_cpu_id = modUniqueIDs.getCPUID()
+        f.hw_mac_adress = modUniqueIDs.getMacAddress()
+        f.hw_mainboard_id = modUniqueIDs.getMotherboardID()
+        f.hw_machineid = modCrypt.MD5StringHash(f.hw_cpu_id & f.hw_mac_adress & f.hw_mainboard_id)
+        f.cboxLanguage.SelectedIndex = 0
+        Try
+            modXML.LoadSettings("default")
+        Catch ex As FileNotFoundException
+        End Try
+        Invoke(f, "UpdateStatistics")
+        f.objTooltip = New cToolTipGenerator(f.txtItemTextLayout.Text)
+        Invoke(f, "RefreshProjectlist", f, Nothing)
+        modXML.ComboboxRefresh()
+        Invoke(f, "ResetAllFiels", "All")
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Public Shared Function Invoke(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Dim m As MethodInfo = target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+        Return m.Invoke(target, args)
+    End Function
+
+    ''' <summary>Clicks a control's handler by raising its event the way a user's click does.</summary>
+    Public Shared Sub Click(ByVal c As Object)
+        c.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    Public Shared Sub InstallLanguage(ByVal name As String)
+        Directory.CreateDirectory(Path.Combine(Data, "lang"))
+        File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "lang", name), Path.Combine(Data, "lang", name), True)
+    End Sub
+End Class
+
+''' <summary>
+''' Answers the message boxes a job raises: each box's text is kept, and the box is closed with the
+''' next answer given (OK when none is left).
+''' </summary>
+Public Class Answers
+    Implements IDisposable
+    Public ReadOnly Texts As New List(Of String)
+    Private ReadOnly _answers As Queue(Of DialogResult)
+    Private WithEvents _timer As New Timer With {.Interval = 100}
+
+    Public Sub New(ByVal ParamArray answers() As DialogResult)
+        _answers = New Queue(Of DialogResult)(answers)
+        _timer.Start()
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                Texts.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).ToString)
+                f.DialogResult = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Stop()
+    End Sub
+End Class
