@@ -324,6 +324,7 @@ Partial Public Class frmMainWindow
 
         If MsgBox("Do you really want to start with a new database?" & vbNewLine & "All saved colors, items and skill etc. will be deleted." & vbNewLine & "Are you sure?", MsgBoxStyle.YesNo, "Reset DB?") = vbYes Then
             bolSkipSave = True
+            bolDeleteConfig = True
             MsgBox("Please restart the application")
         Else
 

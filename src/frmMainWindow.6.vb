@@ -208,12 +208,12 @@ Partial Public Class frmMainWindow
                                 TextBox13.Enabled = True
                                 trigstr_2 = moddata.modificationValue
                             ElseIf moddata.modificationId = "utub" Then
-                                TextBox17.Text = w3s.GetString(moddata.modificationValue)
-                                TextBox17.Enabled = True
-                                trigstr_3 = moddata.modificationValue
-                            ElseIf moddata.modificationId = "ides" Then
                                 TextBox18.Text = w3s.GetString(moddata.modificationValue)
                                 TextBox18.Enabled = True
+                                trigstr_3 = moddata.modificationValue
+                            ElseIf moddata.modificationId = "ides" Then
+                                TextBox17.Text = w3s.GetString(moddata.modificationValue)
+                                TextBox17.Enabled = True
                                 trigstr_4 = moddata.modificationValue
                             ElseIf moddata.modificationId = "ibuy" Then
                                 TextBox19.Text = w3s.GetString(moddata.modificationValue)

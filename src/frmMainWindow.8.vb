@@ -259,7 +259,18 @@ Partial Public Class frmMainWindow
     End Sub
 
     Private Sub Button72_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConverter1Convert.Click
-
+        ' Runs the plugin on each listed file, as Button50 does on one: each gets its .TGA beside it.
+        Dim strBlpConv As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\plugins\BLPconv.exe")
+        If IO.File.Exists(strBlpConv) = False Then
+            MsgBox(myLanguage.GetText("NeedToDownloadPlugin"))
+            Exit Sub
+        End If
+        For Each itmFile As ListViewItem In ListView18.Items
+            Dim process_blpConv As Process = Process.Start(New ProcessStartInfo(strBlpConv, """" + itmFile.Text + """") With {.CreateNoWindow = True, .UseShellExecute = False})
+            Do While Not process_blpConv.HasExited
+                System.Windows.Forms.Application.DoEvents()
+            Loop
+        Next
     End Sub
 
     Private Sub TextBox51_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox51.TextChanged

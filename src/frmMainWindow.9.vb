@@ -53,12 +53,12 @@ Partial Public Class frmMainWindow
                     TextBox13.Enabled = True
                     trigstr_2 = xModStru.modificationValue
                 ElseIf xModStru.modificationId = "utub" Then
-                    TextBox17.Text = w3s.GetString(xModStru.modificationValue)
-                    TextBox17.Enabled = True
-                    trigstr_3 = xModStru.modificationValue
-                ElseIf xModStru.modificationId = "ides" Then
                     TextBox18.Text = w3s.GetString(xModStru.modificationValue)
                     TextBox18.Enabled = True
+                    trigstr_3 = xModStru.modificationValue
+                ElseIf xModStru.modificationId = "ides" Then
+                    TextBox17.Text = w3s.GetString(xModStru.modificationValue)
+                    TextBox17.Enabled = True
                     trigstr_4 = xModStru.modificationValue
                     'XXX W3t Reading Buy Tips
                 ElseIf xModStru.modificationId = "ibuy" Then

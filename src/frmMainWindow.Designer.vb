@@ -1217,7 +1217,7 @@ Partial Class frmMainWindow
         Me.GroupBoxItemInput.Controls.Add(Me.Button12)
         Me.GroupBoxItemInput.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxItemInput.Name = "GroupBoxItemInput"
-        Me.GroupBoxItemInput.Size = New System.Drawing.Size(495, 388)
+        Me.GroupBoxItemInput.Size = New System.Drawing.Size(588, 388)
         Me.GroupBoxItemInput.TabIndex = 2
         Me.GroupBoxItemInput.TabStop = False
         Me.GroupBoxItemInput.Text = "Item Input"
@@ -1308,7 +1308,7 @@ Partial Class frmMainWindow
         '
         Me.GroupBoxItemPreview.Controls.Add(Me.WebBrowser1)
         Me.GroupBoxItemPreview.Controls.Add(Me.lstBoost)
-        Me.GroupBoxItemPreview.Location = New System.Drawing.Point(507, 6)
+        Me.GroupBoxItemPreview.Location = New System.Drawing.Point(600, 6)
         Me.GroupBoxItemPreview.Name = "GroupBoxItemPreview"
         Me.GroupBoxItemPreview.Size = New System.Drawing.Size(440, 330)
         Me.GroupBoxItemPreview.TabIndex = 12
@@ -1321,7 +1321,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigItemQuality.Controls.Add(Me.GroupBoxConfig1Add)
         Me.GroupBoxConfigItemQuality.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfigItemQuality.Name = "GroupBoxConfigItemQuality"
-        Me.GroupBoxConfigItemQuality.Size = New System.Drawing.Size(492, 194)
+        Me.GroupBoxConfigItemQuality.Size = New System.Drawing.Size(516, 194)
         Me.GroupBoxConfigItemQuality.TabIndex = 13
         Me.GroupBoxConfigItemQuality.TabStop = False
         Me.GroupBoxConfigItemQuality.Text = "Item Quality"
@@ -1335,7 +1335,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig1Add.Controls.Add(Me.btnSaveQuality)
         Me.GroupBoxConfig1Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig1Add.Name = "GroupBoxConfig1Add"
-        Me.GroupBoxConfig1Add.Size = New System.Drawing.Size(264, 111)
+        Me.GroupBoxConfig1Add.Size = New System.Drawing.Size(288, 111)
         Me.GroupBoxConfig1Add.TabIndex = 14
         Me.GroupBoxConfig1Add.TabStop = False
         Me.GroupBoxConfig1Add.Text = "Add new quality"
@@ -1352,7 +1352,7 @@ Partial Class frmMainWindow
         '
         Me.pbChooseColor1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.pbChooseColor1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pbChooseColor1.Location = New System.Drawing.Point(57, 48)
+        Me.pbChooseColor1.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor1.Name = "pbChooseColor1"
         Me.pbChooseColor1.Size = New System.Drawing.Size(40, 20)
         Me.pbChooseColor1.TabIndex = 16
@@ -1361,13 +1361,13 @@ Partial Class frmMainWindow
         '
         Me.lblColor.Location = New System.Drawing.Point(8, 48)
         Me.lblColor.Name = "lblColor"
-        Me.lblColor.Size = New System.Drawing.Size(43, 20)
+        Me.lblColor.Size = New System.Drawing.Size(60, 20)
         Me.lblColor.TabIndex = 17
         Me.lblColor.Text = "Color"
         '
         'txtQualityName
         '
-        Me.txtQualityName.Location = New System.Drawing.Point(50, 22)
+        Me.txtQualityName.Location = New System.Drawing.Point(74, 22)
         Me.txtQualityName.Name = "txtQualityName"
         Me.txtQualityName.Size = New System.Drawing.Size(200, 20)
         Me.txtQualityName.TabIndex = 18
@@ -1376,7 +1376,7 @@ Partial Class frmMainWindow
         '
         Me.Label7.Location = New System.Drawing.Point(8, 22)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(36, 20)
+        Me.Label7.Size = New System.Drawing.Size(60, 20)
         Me.Label7.TabIndex = 19
         Me.Label7.Text = "Name"
         '
@@ -1385,6 +1385,8 @@ Partial Class frmMainWindow
         Me.lstQuality.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1})
         Me.lstQuality.FullRowSelect = True
         Me.lstQuality.HideSelection = False
+        Me.lstQuality.UseCompatibleStateImageBehavior = False
+        Me.lstQuality.View = System.Windows.Forms.View.Details
         Me.lstQuality.AllowDrop = True
         Me.lstQuality.Location = New System.Drawing.Point(8, 22)
         Me.lstQuality.Name = "lstQuality"
@@ -1401,9 +1403,9 @@ Partial Class frmMainWindow
         '
         Me.GroupBoxConfigItemTyp.Controls.Add(Me.lstTyp)
         Me.GroupBoxConfigItemTyp.Controls.Add(Me.GroupBoxConfig2Add)
-        Me.GroupBoxConfigItemTyp.Location = New System.Drawing.Point(504, 6)
+        Me.GroupBoxConfigItemTyp.Location = New System.Drawing.Point(528, 6)
         Me.GroupBoxConfigItemTyp.Name = "GroupBoxConfigItemTyp"
-        Me.GroupBoxConfigItemTyp.Size = New System.Drawing.Size(492, 194)
+        Me.GroupBoxConfigItemTyp.Size = New System.Drawing.Size(516, 194)
         Me.GroupBoxConfigItemTyp.TabIndex = 21
         Me.GroupBoxConfigItemTyp.TabStop = False
         Me.GroupBoxConfigItemTyp.Text = "Item Typ"
@@ -1417,7 +1419,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig2Add.Controls.Add(Me.btnSaveTyp)
         Me.GroupBoxConfig2Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig2Add.Name = "GroupBoxConfig2Add"
-        Me.GroupBoxConfig2Add.Size = New System.Drawing.Size(264, 111)
+        Me.GroupBoxConfig2Add.Size = New System.Drawing.Size(288, 111)
         Me.GroupBoxConfig2Add.TabIndex = 22
         Me.GroupBoxConfig2Add.TabStop = False
         Me.GroupBoxConfig2Add.Text = "Add new typ"
@@ -1434,7 +1436,7 @@ Partial Class frmMainWindow
         '
         Me.pbChooseColor2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.pbChooseColor2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pbChooseColor2.Location = New System.Drawing.Point(57, 48)
+        Me.pbChooseColor2.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor2.Name = "pbChooseColor2"
         Me.pbChooseColor2.Size = New System.Drawing.Size(40, 20)
         Me.pbChooseColor2.TabIndex = 24
@@ -1443,13 +1445,13 @@ Partial Class frmMainWindow
         '
         Me.lvlBolor1.Location = New System.Drawing.Point(8, 48)
         Me.lvlBolor1.Name = "lvlBolor1"
-        Me.lvlBolor1.Size = New System.Drawing.Size(43, 20)
+        Me.lvlBolor1.Size = New System.Drawing.Size(60, 20)
         Me.lvlBolor1.TabIndex = 25
         Me.lvlBolor1.Text = "Color"
         '
         'txtTypName
         '
-        Me.txtTypName.Location = New System.Drawing.Point(50, 22)
+        Me.txtTypName.Location = New System.Drawing.Point(74, 22)
         Me.txtTypName.Name = "txtTypName"
         Me.txtTypName.Size = New System.Drawing.Size(200, 20)
         Me.txtTypName.TabIndex = 26
@@ -1458,7 +1460,7 @@ Partial Class frmMainWindow
         '
         Me.Label10.Location = New System.Drawing.Point(8, 22)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(36, 20)
+        Me.Label10.Size = New System.Drawing.Size(60, 20)
         Me.Label10.TabIndex = 27
         Me.Label10.Text = "Name"
         '
@@ -1467,6 +1469,8 @@ Partial Class frmMainWindow
         Me.lstTyp.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader2})
         Me.lstTyp.FullRowSelect = True
         Me.lstTyp.HideSelection = False
+        Me.lstTyp.UseCompatibleStateImageBehavior = False
+        Me.lstTyp.View = System.Windows.Forms.View.Details
         Me.lstTyp.AllowDrop = True
         Me.lstTyp.Location = New System.Drawing.Point(8, 22)
         Me.lstTyp.Name = "lstTyp"
@@ -1576,16 +1580,16 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigItemClass.Controls.Add(Me.GroupBoxConfig3Add)
         Me.GroupBoxConfigItemClass.Location = New System.Drawing.Point(6, 206)
         Me.GroupBoxConfigItemClass.Name = "GroupBoxConfigItemClass"
-        Me.GroupBoxConfigItemClass.Size = New System.Drawing.Size(492, 194)
+        Me.GroupBoxConfigItemClass.Size = New System.Drawing.Size(516, 194)
         Me.GroupBoxConfigItemClass.TabIndex = 29
         Me.GroupBoxConfigItemClass.TabStop = False
         Me.GroupBoxConfigItemClass.Text = "Item Class"
         '
         'lblAgi
         '
-        Me.lblAgi.Location = New System.Drawing.Point(245, 244)
+        Me.lblAgi.Location = New System.Drawing.Point(276, 244)
         Me.lblAgi.Name = "lblAgi"
-        Me.lblAgi.Size = New System.Drawing.Size(29, 20)
+        Me.lblAgi.Size = New System.Drawing.Size(60, 20)
         Me.lblAgi.TabIndex = 30
         Me.lblAgi.Text = "Agi"
         '
@@ -1593,14 +1597,14 @@ Partial Class frmMainWindow
         '
         Me.lblStr.Location = New System.Drawing.Point(124, 244)
         Me.lblStr.Name = "lblStr"
-        Me.lblStr.Size = New System.Drawing.Size(29, 20)
+        Me.lblStr.Size = New System.Drawing.Size(60, 20)
         Me.lblStr.TabIndex = 31
         Me.lblStr.Text = "Str"
         '
         'numAgi
         '
         Me.numAgi.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.numAgi.Location = New System.Drawing.Point(280, 244)
+        Me.numAgi.Location = New System.Drawing.Point(342, 244)
         Me.numAgi.Name = "numAgi"
         Me.numAgi.Size = New System.Drawing.Size(80, 20)
         Me.numAgi.TabIndex = 32
@@ -1608,7 +1612,7 @@ Partial Class frmMainWindow
         'numStr
         '
         Me.numStr.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.numStr.Location = New System.Drawing.Point(159, 244)
+        Me.numStr.Location = New System.Drawing.Point(190, 244)
         Me.numStr.Name = "numStr"
         Me.numStr.Size = New System.Drawing.Size(80, 20)
         Me.numStr.TabIndex = 33
@@ -1768,15 +1772,15 @@ Partial Class frmMainWindow
         '
         Me.Label8.Location = New System.Drawing.Point(8, 48)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(15, 20)
+        Me.Label8.Size = New System.Drawing.Size(60, 20)
         Me.Label8.TabIndex = 51
         Me.Label8.Text = "-"
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(71, 22)
+        Me.Label6.Location = New System.Drawing.Point(74, 22)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(15, 20)
+        Me.Label6.Size = New System.Drawing.Size(60, 20)
         Me.Label6.TabIndex = 52
         Me.Label6.Text = "-"
         '
@@ -1784,7 +1788,7 @@ Partial Class frmMainWindow
         '
         Me.Label5.Location = New System.Drawing.Point(8, 22)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(57, 20)
+        Me.Label5.Size = New System.Drawing.Size(60, 20)
         Me.Label5.TabIndex = 53
         Me.Label5.Text = "Status:"
         '
@@ -1866,6 +1870,8 @@ Partial Class frmMainWindow
         Me.ListView4.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader4})
         Me.ListView4.FullRowSelect = True
         Me.ListView4.HideSelection = False
+        Me.ListView4.UseCompatibleStateImageBehavior = False
+        Me.ListView4.View = System.Windows.Forms.View.Details
         ListViewItemColor0.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         ListViewItemColor1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         ListViewItemColor2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -1890,16 +1896,16 @@ Partial Class frmMainWindow
         '
         'lblInt
         '
-        Me.lblInt.Location = New System.Drawing.Point(366, 244)
+        Me.lblInt.Location = New System.Drawing.Point(428, 244)
         Me.lblInt.Name = "lblInt"
-        Me.lblInt.Size = New System.Drawing.Size(29, 20)
+        Me.lblInt.Size = New System.Drawing.Size(60, 20)
         Me.lblInt.TabIndex = 63
         Me.lblInt.Text = "Int"
         '
         'numInt
         '
         Me.numInt.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.numInt.Location = New System.Drawing.Point(401, 244)
+        Me.numInt.Location = New System.Drawing.Point(494, 244)
         Me.numInt.Name = "numInt"
         Me.numInt.Size = New System.Drawing.Size(80, 20)
         Me.numInt.TabIndex = 64
@@ -2003,7 +2009,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig5Add.Controls.Add(Me.btnSaveColor)
         Me.GroupBoxConfig5Add.Location = New System.Drawing.Point(334, 124)
         Me.GroupBoxConfig5Add.Name = "GroupBoxConfig5Add"
-        Me.GroupBoxConfig5Add.Size = New System.Drawing.Size(112, 111)
+        Me.GroupBoxConfig5Add.Size = New System.Drawing.Size(128, 111)
         Me.GroupBoxConfig5Add.TabIndex = 75
         Me.GroupBoxConfig5Add.TabStop = False
         Me.GroupBoxConfig5Add.Text = "Edit color"
@@ -2020,7 +2026,7 @@ Partial Class frmMainWindow
         '
         Me.pbChooseColor4.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.pbChooseColor4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pbChooseColor4.Location = New System.Drawing.Point(57, 48)
+        Me.pbChooseColor4.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor4.Name = "pbChooseColor4"
         Me.pbChooseColor4.Size = New System.Drawing.Size(40, 20)
         Me.pbChooseColor4.TabIndex = 77
@@ -2029,7 +2035,7 @@ Partial Class frmMainWindow
         '
         Me.lvlBolor3.Location = New System.Drawing.Point(8, 48)
         Me.lvlBolor3.Name = "lvlBolor3"
-        Me.lvlBolor3.Size = New System.Drawing.Size(43, 20)
+        Me.lvlBolor3.Size = New System.Drawing.Size(60, 20)
         Me.lvlBolor3.TabIndex = 78
         Me.lvlBolor3.Text = "Color"
         '
@@ -2037,7 +2043,7 @@ Partial Class frmMainWindow
         '
         Me.lblDefColorName.Location = New System.Drawing.Point(8, 22)
         Me.lblDefColorName.Name = "lblDefColorName"
-        Me.lblDefColorName.Size = New System.Drawing.Size(15, 20)
+        Me.lblDefColorName.Size = New System.Drawing.Size(60, 20)
         Me.lblDefColorName.TabIndex = 79
         Me.lblDefColorName.Text = "-"
         '
@@ -2120,6 +2126,8 @@ Partial Class frmMainWindow
         Me.lstSaveItems.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeaderItemName, Me.ColumnHeaderItemDesc, Me.ColumnHeader7, Me.ColumnHeader8, Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader11, Me.ColumnHeader12, Me.ColumnHeader13, Me.ColumnHeader14, Me.ColumnHeader15})
         Me.lstSaveItems.FullRowSelect = True
         Me.lstSaveItems.HideSelection = False
+        Me.lstSaveItems.UseCompatibleStateImageBehavior = False
+        Me.lstSaveItems.View = System.Windows.Forms.View.Details
         Me.lstSaveItems.ContextMenuStrip = Me.cmsSavedItems
         Me.lstSaveItems.Location = New System.Drawing.Point(8, 22)
         Me.lstSaveItems.Name = "lstSaveItems"
@@ -2231,6 +2239,8 @@ Partial Class frmMainWindow
         Me.lstSavedSkills.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader16, Me.ColumnHeader17, Me.ColumnHeader18, Me.ColumnHeader20, Me.ColumnHeader24})
         Me.lstSavedSkills.FullRowSelect = True
         Me.lstSavedSkills.HideSelection = False
+        Me.lstSavedSkills.UseCompatibleStateImageBehavior = False
+        Me.lstSavedSkills.View = System.Windows.Forms.View.Details
         Me.lstSavedSkills.Location = New System.Drawing.Point(8, 22)
         Me.lstSavedSkills.Name = "lstSavedSkills"
         Me.lstSavedSkills.Size = New System.Drawing.Size(960, 180)
@@ -2263,7 +2273,7 @@ Partial Class frmMainWindow
         'GroupBoxSkillPreview
         '
         Me.GroupBoxSkillPreview.Controls.Add(Me.WebBrowser3)
-        Me.GroupBoxSkillPreview.Location = New System.Drawing.Point(518, 6)
+        Me.GroupBoxSkillPreview.Location = New System.Drawing.Point(470, 6)
         Me.GroupBoxSkillPreview.Name = "GroupBoxSkillPreview"
         Me.GroupBoxSkillPreview.Size = New System.Drawing.Size(440, 330)
         Me.GroupBoxSkillPreview.TabIndex = 88
@@ -2278,7 +2288,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig7VersionInfo.Controls.Add(Me.Label20)
         Me.GroupBoxConfig7VersionInfo.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig7VersionInfo.Name = "GroupBoxConfig7VersionInfo"
-        Me.GroupBoxConfig7VersionInfo.Size = New System.Drawing.Size(149, 80)
+        Me.GroupBoxConfig7VersionInfo.Size = New System.Drawing.Size(159, 80)
         Me.GroupBoxConfig7VersionInfo.TabIndex = 89
         Me.GroupBoxConfig7VersionInfo.TabStop = False
         Me.GroupBoxConfig7VersionInfo.Text = "Version Info"
@@ -2308,7 +2318,7 @@ Partial Class frmMainWindow
         Me.GroupBoxSkillInput.Controls.Add(Me.btnSkillAdvSettings)
         Me.GroupBoxSkillInput.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxSkillInput.Name = "GroupBoxSkillInput"
-        Me.GroupBoxSkillInput.Size = New System.Drawing.Size(506, 356)
+        Me.GroupBoxSkillInput.Size = New System.Drawing.Size(458, 356)
         Me.GroupBoxSkillInput.TabIndex = 90
         Me.GroupBoxSkillInput.TabStop = False
         Me.GroupBoxSkillInput.Text = "Skill Input"
@@ -2349,7 +2359,7 @@ Partial Class frmMainWindow
         '
         Me.Label147.Location = New System.Drawing.Point(127, 178)
         Me.Label147.Name = "Label147"
-        Me.Label147.Size = New System.Drawing.Size(15, 20)
+        Me.Label147.Size = New System.Drawing.Size(60, 20)
         Me.Label147.TabIndex = 93
         Me.Label147.Text = "0"
         '
@@ -2399,14 +2409,14 @@ Partial Class frmMainWindow
         '
         Me.SavedUnits.Location = New System.Drawing.Point(99, 204)
         Me.SavedUnits.Name = "SavedUnits"
-        Me.SavedUnits.Size = New System.Drawing.Size(15, 20)
+        Me.SavedUnits.Size = New System.Drawing.Size(60, 20)
         Me.SavedUnits.TabIndex = 99
         Me.SavedUnits.Text = "0"
         '
         'GroupBoxW3X1Readme
         '
         Me.GroupBoxW3X1Readme.Controls.Add(Me.TextBox45)
-        Me.GroupBoxW3X1Readme.Location = New System.Drawing.Point(471, 593)
+        Me.GroupBoxW3X1Readme.Location = New System.Drawing.Point(6, 784)
         Me.GroupBoxW3X1Readme.Name = "GroupBoxW3X1Readme"
         Me.GroupBoxW3X1Readme.Size = New System.Drawing.Size(322, 134)
         Me.GroupBoxW3X1Readme.TabIndex = 100
@@ -2449,10 +2459,10 @@ Partial Class frmMainWindow
         '
         Me.linkLabelHowToCopyToWE.Location = New System.Drawing.Point(6, 118)
         Me.linkLabelHowToCopyToWE.Name = "linkLabelHowToCopyToWE"
-        Me.linkLabelHowToCopyToWE.Size = New System.Drawing.Size(204, 20)
+        Me.linkLabelHowToCopyToWE.Size = New System.Drawing.Size(127, 20)
         Me.linkLabelHowToCopyToWE.TabIndex = 104
         Me.linkLabelHowToCopyToWE.TabStop = True
-        Me.linkLabelHowToCopyToWE.Text = "link Label How To Copy To WE"
+        Me.linkLabelHowToCopyToWE.Text = "How To Copy To WE"
         '
         'tsbWatchHowTos
         '
@@ -2499,7 +2509,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig1SupportThisTool.Controls.Add(Me.linkLabelCantWrite)
         Me.GroupBoxConfig1SupportThisTool.Location = New System.Drawing.Point(344, 404)
         Me.GroupBoxConfig1SupportThisTool.Name = "GroupBoxConfig1SupportThisTool"
-        Me.GroupBoxConfig1SupportThisTool.Size = New System.Drawing.Size(177, 132)
+        Me.GroupBoxConfig1SupportThisTool.Size = New System.Drawing.Size(135, 132)
         Me.GroupBoxConfig1SupportThisTool.TabIndex = 108
         Me.GroupBoxConfig1SupportThisTool.TabStop = False
         Me.GroupBoxConfig1SupportThisTool.Text = "Support This Tool"
@@ -2512,7 +2522,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig1AutoSave.Controls.Add(Me.btnSwitchAutosave)
         Me.GroupBoxConfig1AutoSave.Location = New System.Drawing.Point(239, 6)
         Me.GroupBoxConfig1AutoSave.Name = "GroupBoxConfig1AutoSave"
-        Me.GroupBoxConfig1AutoSave.Size = New System.Drawing.Size(214, 85)
+        Me.GroupBoxConfig1AutoSave.Size = New System.Drawing.Size(234, 85)
         Me.GroupBoxConfig1AutoSave.TabIndex = 109
         Me.GroupBoxConfig1AutoSave.TabStop = False
         Me.GroupBoxConfig1AutoSave.Text = "Auto Save"
@@ -2636,7 +2646,7 @@ Partial Class frmMainWindow
         'GroupBoxConfig3ColorSkillName
         '
         Me.GroupBoxConfig3ColorSkillName.Controls.Add(Me.LabelConfig22SkillName)
-        Me.GroupBoxConfig3ColorSkillName.Location = New System.Drawing.Point(504, 6)
+        Me.GroupBoxConfig3ColorSkillName.Location = New System.Drawing.Point(528, 6)
         Me.GroupBoxConfig3ColorSkillName.Name = "GroupBoxConfig3ColorSkillName"
         Me.GroupBoxConfig3ColorSkillName.Size = New System.Drawing.Size(100, 54)
         Me.GroupBoxConfig3ColorSkillName.TabIndex = 119
@@ -2755,7 +2765,7 @@ Partial Class frmMainWindow
         'NumericUpDown9
         '
         Me.NumericUpDown9.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.NumericUpDown9.Location = New System.Drawing.Point(43, 102)
+        Me.NumericUpDown9.Location = New System.Drawing.Point(74, 102)
         Me.NumericUpDown9.Name = "NumericUpDown9"
         Me.NumericUpDown9.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown9.TabIndex = 128
@@ -2763,7 +2773,7 @@ Partial Class frmMainWindow
         'NumericUpDown8
         '
         Me.NumericUpDown8.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.NumericUpDown8.Location = New System.Drawing.Point(43, 76)
+        Me.NumericUpDown8.Location = New System.Drawing.Point(74, 76)
         Me.NumericUpDown8.Name = "NumericUpDown8"
         Me.NumericUpDown8.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown8.TabIndex = 129
@@ -2771,7 +2781,7 @@ Partial Class frmMainWindow
         'NumericUpDown7
         '
         Me.NumericUpDown7.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.NumericUpDown7.Location = New System.Drawing.Point(43, 50)
+        Me.NumericUpDown7.Location = New System.Drawing.Point(74, 50)
         Me.NumericUpDown7.Name = "NumericUpDown7"
         Me.NumericUpDown7.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown7.TabIndex = 130
@@ -2780,7 +2790,7 @@ Partial Class frmMainWindow
         '
         Me.lblStrUnitStats.Location = New System.Drawing.Point(8, 50)
         Me.lblStrUnitStats.Name = "lblStrUnitStats"
-        Me.lblStrUnitStats.Size = New System.Drawing.Size(29, 20)
+        Me.lblStrUnitStats.Size = New System.Drawing.Size(60, 20)
         Me.lblStrUnitStats.TabIndex = 131
         Me.lblStrUnitStats.Text = "Str"
         '
@@ -2788,7 +2798,7 @@ Partial Class frmMainWindow
         '
         Me.lblAgiUnitStats.Location = New System.Drawing.Point(8, 76)
         Me.lblAgiUnitStats.Name = "lblAgiUnitStats"
-        Me.lblAgiUnitStats.Size = New System.Drawing.Size(29, 20)
+        Me.lblAgiUnitStats.Size = New System.Drawing.Size(60, 20)
         Me.lblAgiUnitStats.TabIndex = 132
         Me.lblAgiUnitStats.Text = "Agi"
         '
@@ -2796,7 +2806,7 @@ Partial Class frmMainWindow
         '
         Me.lblIntUnitStats.Location = New System.Drawing.Point(8, 102)
         Me.lblIntUnitStats.Name = "lblIntUnitStats"
-        Me.lblIntUnitStats.Size = New System.Drawing.Size(29, 20)
+        Me.lblIntUnitStats.Size = New System.Drawing.Size(60, 20)
         Me.lblIntUnitStats.TabIndex = 133
         Me.lblIntUnitStats.Text = "Int"
         '
@@ -3022,7 +3032,7 @@ Partial Class frmMainWindow
         Me.TabControl4.Location = New System.Drawing.Point(6, 6)
         Me.TabControl4.Name = "TabControl4"
         Me.TabControl4.SelectedIndex = 0
-        Me.TabControl4.Size = New System.Drawing.Size(1016, 432)
+        Me.TabControl4.Size = New System.Drawing.Size(1064, 432)
         Me.TabControl4.TabIndex = 159
         '
         'TabPageConfig2Item
@@ -3336,6 +3346,8 @@ Partial Class frmMainWindow
         Me.ListView18.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader48, Me.ColumnHeader52})
         Me.ListView18.FullRowSelect = True
         Me.ListView18.HideSelection = False
+        Me.ListView18.UseCompatibleStateImageBehavior = False
+        Me.ListView18.View = System.Windows.Forms.View.Details
         Me.ListView18.AllowDrop = True
         Me.ListView18.Location = New System.Drawing.Point(8, 22)
         Me.ListView18.Name = "ListView18"
@@ -3372,7 +3384,7 @@ Partial Class frmMainWindow
         '
         Me.Label170.Location = New System.Drawing.Point(148, 282)
         Me.Label170.Name = "Label170"
-        Me.Label170.Size = New System.Drawing.Size(15, 20)
+        Me.Label170.Size = New System.Drawing.Size(60, 20)
         Me.Label170.TabIndex = 198
         Me.Label170.Text = "0"
         '
@@ -3380,7 +3392,7 @@ Partial Class frmMainWindow
         '
         Me.Label166.Location = New System.Drawing.Point(155, 256)
         Me.Label166.Name = "Label166"
-        Me.Label166.Size = New System.Drawing.Size(15, 20)
+        Me.Label166.Size = New System.Drawing.Size(60, 20)
         Me.Label166.TabIndex = 199
         Me.Label166.Text = "0"
         '
@@ -3396,7 +3408,7 @@ Partial Class frmMainWindow
         '
         Me.Label164.Location = New System.Drawing.Point(134, 230)
         Me.Label164.Name = "Label164"
-        Me.Label164.Size = New System.Drawing.Size(15, 20)
+        Me.Label164.Size = New System.Drawing.Size(60, 20)
         Me.Label164.TabIndex = 201
         Me.Label164.Text = "0"
         '
@@ -3445,9 +3457,9 @@ Partial Class frmMainWindow
         '
         Me.LabelSkillCooldownSeconds.Location = New System.Drawing.Point(330, 241)
         Me.LabelSkillCooldownSeconds.Name = "LabelSkillCooldownSeconds"
-        Me.LabelSkillCooldownSeconds.Size = New System.Drawing.Size(162, 20)
+        Me.LabelSkillCooldownSeconds.Size = New System.Drawing.Size(60, 20)
         Me.LabelSkillCooldownSeconds.TabIndex = 206
-        Me.LabelSkillCooldownSeconds.Text = "Skill Cooldown Seconds"
+        Me.LabelSkillCooldownSeconds.Text = "seconds"
         '
         'TextBox46
         '
@@ -3599,7 +3611,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigSkillTyp.Controls.Add(Me.GroupBoxConfig6Add)
         Me.GroupBoxConfigSkillTyp.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfigSkillTyp.Name = "GroupBoxConfigSkillTyp"
-        Me.GroupBoxConfigSkillTyp.Size = New System.Drawing.Size(492, 194)
+        Me.GroupBoxConfigSkillTyp.Size = New System.Drawing.Size(516, 194)
         Me.GroupBoxConfigSkillTyp.TabIndex = 220
         Me.GroupBoxConfigSkillTyp.TabStop = False
         Me.GroupBoxConfigSkillTyp.Text = "Skill Typ"
@@ -3790,7 +3802,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig3Item.Controls.Add(Me.txtIntLongname)
         Me.GroupBoxConfig3Item.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig3Item.Name = "GroupBoxConfig3Item"
-        Me.GroupBoxConfig3Item.Size = New System.Drawing.Size(540, 132)
+        Me.GroupBoxConfig3Item.Size = New System.Drawing.Size(560, 132)
         Me.GroupBoxConfig3Item.TabIndex = 237
         Me.GroupBoxConfig3Item.TabStop = False
         Me.GroupBoxConfig3Item.Text = "Item"
@@ -3805,7 +3817,7 @@ Partial Class frmMainWindow
         Me.TabPageColorize.AutoScroll = True
         Me.TabPageColorize.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageColorize.UseVisualStyleBackColor = True
-        Me.TabPageColorize.Text = "Colors & Text builder"
+        Me.TabPageColorize.Text = "Colors and text builder"
         '
         'LabelVarreq_stat
         '
@@ -3848,7 +3860,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig3Add.Controls.Add(Me.btnSaveClass)
         Me.GroupBoxConfig3Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig3Add.Name = "GroupBoxConfig3Add"
-        Me.GroupBoxConfig3Add.Size = New System.Drawing.Size(264, 111)
+        Me.GroupBoxConfig3Add.Size = New System.Drawing.Size(288, 111)
         Me.GroupBoxConfig3Add.TabIndex = 243
         Me.GroupBoxConfig3Add.TabStop = False
         Me.GroupBoxConfig3Add.Text = "Add new class"
@@ -3865,7 +3877,7 @@ Partial Class frmMainWindow
         '
         Me.pbChooseColor3.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.pbChooseColor3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pbChooseColor3.Location = New System.Drawing.Point(57, 48)
+        Me.pbChooseColor3.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor3.Name = "pbChooseColor3"
         Me.pbChooseColor3.Size = New System.Drawing.Size(40, 20)
         Me.pbChooseColor3.TabIndex = 245
@@ -3874,13 +3886,13 @@ Partial Class frmMainWindow
         '
         Me.lvlBolor2.Location = New System.Drawing.Point(8, 48)
         Me.lvlBolor2.Name = "lvlBolor2"
-        Me.lvlBolor2.Size = New System.Drawing.Size(43, 20)
+        Me.lvlBolor2.Size = New System.Drawing.Size(60, 20)
         Me.lvlBolor2.TabIndex = 246
         Me.lvlBolor2.Text = "Color"
         '
         'txtClassName
         '
-        Me.txtClassName.Location = New System.Drawing.Point(50, 22)
+        Me.txtClassName.Location = New System.Drawing.Point(74, 22)
         Me.txtClassName.Name = "txtClassName"
         Me.txtClassName.Size = New System.Drawing.Size(200, 20)
         Me.txtClassName.TabIndex = 247
@@ -3889,7 +3901,7 @@ Partial Class frmMainWindow
         '
         Me.Label22.Location = New System.Drawing.Point(8, 22)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(36, 20)
+        Me.Label22.Size = New System.Drawing.Size(60, 20)
         Me.Label22.TabIndex = 248
         Me.Label22.Text = "Name"
         '
@@ -3898,6 +3910,8 @@ Partial Class frmMainWindow
         Me.lstClass.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader21})
         Me.lstClass.FullRowSelect = True
         Me.lstClass.HideSelection = False
+        Me.lstClass.UseCompatibleStateImageBehavior = False
+        Me.lstClass.View = System.Windows.Forms.View.Details
         Me.lstClass.AllowDrop = True
         Me.lstClass.Location = New System.Drawing.Point(8, 22)
         Me.lstClass.Name = "lstClass"
@@ -3914,9 +3928,9 @@ Partial Class frmMainWindow
         '
         Me.GroupBoxConfigItemBoosts.Controls.Add(Me.lstBoosts)
         Me.GroupBoxConfigItemBoosts.Controls.Add(Me.GroupBoxConfig4Add)
-        Me.GroupBoxConfigItemBoosts.Location = New System.Drawing.Point(504, 206)
+        Me.GroupBoxConfigItemBoosts.Location = New System.Drawing.Point(528, 206)
         Me.GroupBoxConfigItemBoosts.Name = "GroupBoxConfigItemBoosts"
-        Me.GroupBoxConfigItemBoosts.Size = New System.Drawing.Size(492, 194)
+        Me.GroupBoxConfigItemBoosts.Size = New System.Drawing.Size(516, 194)
         Me.GroupBoxConfigItemBoosts.TabIndex = 250
         Me.GroupBoxConfigItemBoosts.TabStop = False
         Me.GroupBoxConfigItemBoosts.Text = "Item Boosts"
@@ -4079,7 +4093,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig4Add.Controls.Add(Me.btnSaveBoost)
         Me.GroupBoxConfig4Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig4Add.Name = "GroupBoxConfig4Add"
-        Me.GroupBoxConfig4Add.Size = New System.Drawing.Size(264, 111)
+        Me.GroupBoxConfig4Add.Size = New System.Drawing.Size(288, 111)
         Me.GroupBoxConfig4Add.TabIndex = 267
         Me.GroupBoxConfig4Add.TabStop = False
         Me.GroupBoxConfig4Add.Text = "Add new boost"
@@ -4096,7 +4110,7 @@ Partial Class frmMainWindow
         '
         Me.pbChooseColor5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.pbChooseColor5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pbChooseColor5.Location = New System.Drawing.Point(57, 48)
+        Me.pbChooseColor5.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor5.Name = "pbChooseColor5"
         Me.pbChooseColor5.Size = New System.Drawing.Size(40, 20)
         Me.pbChooseColor5.TabIndex = 269
@@ -4105,13 +4119,13 @@ Partial Class frmMainWindow
         '
         Me.lvlBolor4.Location = New System.Drawing.Point(8, 48)
         Me.lvlBolor4.Name = "lvlBolor4"
-        Me.lvlBolor4.Size = New System.Drawing.Size(43, 20)
+        Me.lvlBolor4.Size = New System.Drawing.Size(60, 20)
         Me.lvlBolor4.TabIndex = 270
         Me.lvlBolor4.Text = "Color"
         '
         'TextBox14
         '
-        Me.TextBox14.Location = New System.Drawing.Point(50, 22)
+        Me.TextBox14.Location = New System.Drawing.Point(74, 22)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(200, 20)
         Me.TextBox14.TabIndex = 271
@@ -4120,7 +4134,7 @@ Partial Class frmMainWindow
         '
         Me.Label59.Location = New System.Drawing.Point(8, 22)
         Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(36, 20)
+        Me.Label59.Size = New System.Drawing.Size(60, 20)
         Me.Label59.TabIndex = 272
         Me.Label59.Text = "Name"
         '
@@ -4129,6 +4143,8 @@ Partial Class frmMainWindow
         Me.lstBoosts.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader3})
         Me.lstBoosts.FullRowSelect = True
         Me.lstBoosts.HideSelection = False
+        Me.lstBoosts.UseCompatibleStateImageBehavior = False
+        Me.lstBoosts.View = System.Windows.Forms.View.Details
         Me.lstBoosts.AllowDrop = True
         Me.lstBoosts.Location = New System.Drawing.Point(8, 22)
         Me.lstBoosts.Name = "lstBoosts"
@@ -4145,10 +4161,10 @@ Partial Class frmMainWindow
         '
         Me.linkLabelResetBoosts.Location = New System.Drawing.Point(8, 297)
         Me.linkLabelResetBoosts.Name = "linkLabelResetBoosts"
-        Me.linkLabelResetBoosts.Size = New System.Drawing.Size(169, 20)
+        Me.linkLabelResetBoosts.Size = New System.Drawing.Size(92, 20)
         Me.linkLabelResetBoosts.TabIndex = 274
         Me.linkLabelResetBoosts.TabStop = True
-        Me.linkLabelResetBoosts.Text = "link Label Reset Boosts"
+        Me.linkLabelResetBoosts.Text = "Reset Boosts"
         '
         'numBoostInt
         '
@@ -4171,6 +4187,8 @@ Partial Class frmMainWindow
         Me.lstBoost.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader22, Me.ColumnHeader23})
         Me.lstBoost.FullRowSelect = True
         Me.lstBoost.HideSelection = False
+        Me.lstBoost.UseCompatibleStateImageBehavior = False
+        Me.lstBoost.View = System.Windows.Forms.View.Details
         Me.lstBoost.AllowDrop = True
         Me.lstBoost.Dock = System.Windows.Forms.DockStyle.Fill
         Me.lstBoost.Location = New System.Drawing.Point(434, 22)
@@ -4181,12 +4199,12 @@ Partial Class frmMainWindow
         '
         'linkLabelSwitchManageBoosts
         '
-        Me.linkLabelSwitchManageBoosts.Location = New System.Drawing.Point(183, 297)
+        Me.linkLabelSwitchManageBoosts.Location = New System.Drawing.Point(106, 297)
         Me.linkLabelSwitchManageBoosts.Name = "linkLabelSwitchManageBoosts"
-        Me.linkLabelSwitchManageBoosts.Size = New System.Drawing.Size(225, 20)
+        Me.linkLabelSwitchManageBoosts.Size = New System.Drawing.Size(148, 20)
         Me.linkLabelSwitchManageBoosts.TabIndex = 278
         Me.linkLabelSwitchManageBoosts.TabStop = True
-        Me.linkLabelSwitchManageBoosts.Text = "link Label Switch Manage Boosts"
+        Me.linkLabelSwitchManageBoosts.Text = "Switch Manage Boosts"
         '
         'ColumnHeader22
         '
@@ -4241,7 +4259,7 @@ Partial Class frmMainWindow
         '
         'txtIntLongname
         '
-        Me.txtIntLongname.Location = New System.Drawing.Point(326, 100)
+        Me.txtIntLongname.Location = New System.Drawing.Point(346, 100)
         Me.txtIntLongname.Name = "txtIntLongname"
         Me.txtIntLongname.Size = New System.Drawing.Size(200, 20)
         Me.txtIntLongname.TabIndex = 283
@@ -4249,7 +4267,7 @@ Partial Class frmMainWindow
         '
         'txtIntShortname
         '
-        Me.txtIntShortname.Location = New System.Drawing.Point(64, 100)
+        Me.txtIntShortname.Location = New System.Drawing.Point(74, 100)
         Me.txtIntShortname.Name = "txtIntShortname"
         Me.txtIntShortname.Size = New System.Drawing.Size(200, 20)
         Me.txtIntShortname.TabIndex = 284
@@ -4257,7 +4275,7 @@ Partial Class frmMainWindow
         '
         'txtAgiLongname
         '
-        Me.txtAgiLongname.Location = New System.Drawing.Point(326, 74)
+        Me.txtAgiLongname.Location = New System.Drawing.Point(346, 74)
         Me.txtAgiLongname.Name = "txtAgiLongname"
         Me.txtAgiLongname.Size = New System.Drawing.Size(200, 20)
         Me.txtAgiLongname.TabIndex = 285
@@ -4265,7 +4283,7 @@ Partial Class frmMainWindow
         '
         'txtAgiShortname
         '
-        Me.txtAgiShortname.Location = New System.Drawing.Point(64, 74)
+        Me.txtAgiShortname.Location = New System.Drawing.Point(74, 74)
         Me.txtAgiShortname.Name = "txtAgiShortname"
         Me.txtAgiShortname.Size = New System.Drawing.Size(200, 20)
         Me.txtAgiShortname.TabIndex = 286
@@ -4273,7 +4291,7 @@ Partial Class frmMainWindow
         '
         'txtStrLongname
         '
-        Me.txtStrLongname.Location = New System.Drawing.Point(326, 48)
+        Me.txtStrLongname.Location = New System.Drawing.Point(346, 48)
         Me.txtStrLongname.Name = "txtStrLongname"
         Me.txtStrLongname.Size = New System.Drawing.Size(200, 20)
         Me.txtStrLongname.TabIndex = 287
@@ -4281,7 +4299,7 @@ Partial Class frmMainWindow
         '
         'txtStrShortname
         '
-        Me.txtStrShortname.Location = New System.Drawing.Point(64, 48)
+        Me.txtStrShortname.Location = New System.Drawing.Point(74, 48)
         Me.txtStrShortname.Name = "txtStrShortname"
         Me.txtStrShortname.Size = New System.Drawing.Size(200, 20)
         Me.txtStrShortname.TabIndex = 288
@@ -4289,7 +4307,7 @@ Partial Class frmMainWindow
         '
         'txtLvlLongname
         '
-        Me.txtLvlLongname.Location = New System.Drawing.Point(326, 22)
+        Me.txtLvlLongname.Location = New System.Drawing.Point(346, 22)
         Me.txtLvlLongname.Name = "txtLvlLongname"
         Me.txtLvlLongname.Size = New System.Drawing.Size(200, 20)
         Me.txtLvlLongname.TabIndex = 289
@@ -4297,7 +4315,7 @@ Partial Class frmMainWindow
         '
         'txtLvlShortname
         '
-        Me.txtLvlShortname.Location = New System.Drawing.Point(64, 22)
+        Me.txtLvlShortname.Location = New System.Drawing.Point(74, 22)
         Me.txtLvlShortname.Name = "txtLvlShortname"
         Me.txtLvlShortname.Size = New System.Drawing.Size(200, 20)
         Me.txtLvlShortname.TabIndex = 290
@@ -4305,9 +4323,9 @@ Partial Class frmMainWindow
         '
         'LabelIntLn
         '
-        Me.LabelIntLn.Location = New System.Drawing.Point(270, 100)
+        Me.LabelIntLn.Location = New System.Drawing.Point(280, 100)
         Me.LabelIntLn.Name = "LabelIntLn"
-        Me.LabelIntLn.Size = New System.Drawing.Size(50, 20)
+        Me.LabelIntLn.Size = New System.Drawing.Size(60, 20)
         Me.LabelIntLn.TabIndex = 291
         Me.LabelIntLn.Text = "Int Ln"
         '
@@ -4315,15 +4333,15 @@ Partial Class frmMainWindow
         '
         Me.LabelIntSn.Location = New System.Drawing.Point(8, 100)
         Me.LabelIntSn.Name = "LabelIntSn"
-        Me.LabelIntSn.Size = New System.Drawing.Size(50, 20)
+        Me.LabelIntSn.Size = New System.Drawing.Size(60, 20)
         Me.LabelIntSn.TabIndex = 292
         Me.LabelIntSn.Text = "Int Sn"
         '
         'LabelAgiLn
         '
-        Me.LabelAgiLn.Location = New System.Drawing.Point(270, 74)
+        Me.LabelAgiLn.Location = New System.Drawing.Point(280, 74)
         Me.LabelAgiLn.Name = "LabelAgiLn"
-        Me.LabelAgiLn.Size = New System.Drawing.Size(50, 20)
+        Me.LabelAgiLn.Size = New System.Drawing.Size(60, 20)
         Me.LabelAgiLn.TabIndex = 293
         Me.LabelAgiLn.Text = "Agi Ln"
         '
@@ -4331,15 +4349,15 @@ Partial Class frmMainWindow
         '
         Me.LabelAgiSn.Location = New System.Drawing.Point(8, 74)
         Me.LabelAgiSn.Name = "LabelAgiSn"
-        Me.LabelAgiSn.Size = New System.Drawing.Size(50, 20)
+        Me.LabelAgiSn.Size = New System.Drawing.Size(60, 20)
         Me.LabelAgiSn.TabIndex = 294
         Me.LabelAgiSn.Text = "Agi Sn"
         '
         'LabelStrLn
         '
-        Me.LabelStrLn.Location = New System.Drawing.Point(270, 48)
+        Me.LabelStrLn.Location = New System.Drawing.Point(280, 48)
         Me.LabelStrLn.Name = "LabelStrLn"
-        Me.LabelStrLn.Size = New System.Drawing.Size(50, 20)
+        Me.LabelStrLn.Size = New System.Drawing.Size(60, 20)
         Me.LabelStrLn.TabIndex = 295
         Me.LabelStrLn.Text = "Str Ln"
         '
@@ -4347,15 +4365,15 @@ Partial Class frmMainWindow
         '
         Me.LabelStrSn.Location = New System.Drawing.Point(8, 48)
         Me.LabelStrSn.Name = "LabelStrSn"
-        Me.LabelStrSn.Size = New System.Drawing.Size(50, 20)
+        Me.LabelStrSn.Size = New System.Drawing.Size(60, 20)
         Me.LabelStrSn.TabIndex = 296
         Me.LabelStrSn.Text = "Str Sn"
         '
         'LabelLvlLn
         '
-        Me.LabelLvlLn.Location = New System.Drawing.Point(270, 22)
+        Me.LabelLvlLn.Location = New System.Drawing.Point(280, 22)
         Me.LabelLvlLn.Name = "LabelLvlLn"
-        Me.LabelLvlLn.Size = New System.Drawing.Size(50, 20)
+        Me.LabelLvlLn.Size = New System.Drawing.Size(60, 20)
         Me.LabelLvlLn.TabIndex = 297
         Me.LabelLvlLn.Text = "Lvl Ln"
         '
@@ -4363,7 +4381,7 @@ Partial Class frmMainWindow
         '
         Me.LabelLvlSn.Location = New System.Drawing.Point(8, 22)
         Me.LabelLvlSn.Name = "LabelLvlSn"
-        Me.LabelLvlSn.Size = New System.Drawing.Size(50, 20)
+        Me.LabelLvlSn.Size = New System.Drawing.Size(60, 20)
         Me.LabelLvlSn.TabIndex = 298
         Me.LabelLvlSn.Text = "Lvl Sn"
         '
@@ -4417,7 +4435,7 @@ Partial Class frmMainWindow
         '
         Me.Label11.Location = New System.Drawing.Point(78, 22)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(57, 20)
+        Me.Label11.Size = New System.Drawing.Size(60, 20)
         Me.Label11.TabIndex = 304
         Me.Label11.Text = "0.0.0.0"
         '
@@ -4425,7 +4443,7 @@ Partial Class frmMainWindow
         '
         Me.Label20.Location = New System.Drawing.Point(85, 48)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(15, 20)
+        Me.Label20.Size = New System.Drawing.Size(60, 20)
         Me.Label20.TabIndex = 305
         Me.Label20.Text = "-"
         '
@@ -4457,9 +4475,9 @@ Partial Class frmMainWindow
         '
         'LabelConfig1Min
         '
-        Me.LabelConfig1Min.Location = New System.Drawing.Point(143, 22)
+        Me.LabelConfig1Min.Location = New System.Drawing.Point(160, 22)
         Me.LabelConfig1Min.Name = "LabelConfig1Min"
-        Me.LabelConfig1Min.Size = New System.Drawing.Size(57, 20)
+        Me.LabelConfig1Min.Size = New System.Drawing.Size(60, 20)
         Me.LabelConfig1Min.TabIndex = 308
         Me.LabelConfig1Min.Text = "minutes"
         '
@@ -4468,7 +4486,7 @@ Partial Class frmMainWindow
         Me.numAutosaveTime.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
         Me.numAutosaveTime.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.numAutosaveTime.Value = New Decimal(New Integer() {5, 0, 0, 0})
-        Me.numAutosaveTime.Location = New System.Drawing.Point(57, 22)
+        Me.numAutosaveTime.Location = New System.Drawing.Point(74, 22)
         Me.numAutosaveTime.Name = "numAutosaveTime"
         Me.numAutosaveTime.Size = New System.Drawing.Size(80, 20)
         Me.numAutosaveTime.TabIndex = 309
@@ -4477,7 +4495,7 @@ Partial Class frmMainWindow
         '
         Me.LabelConfig1All.Location = New System.Drawing.Point(8, 22)
         Me.LabelConfig1All.Name = "LabelConfig1All"
-        Me.LabelConfig1All.Size = New System.Drawing.Size(43, 20)
+        Me.LabelConfig1All.Size = New System.Drawing.Size(60, 20)
         Me.LabelConfig1All.TabIndex = 310
         Me.LabelConfig1All.Text = "Every"
         '
@@ -4559,16 +4577,16 @@ Partial Class frmMainWindow
         Me.GroupBox28.Controls.Add(Me.lblCalcDPS)
         Me.GroupBox28.Location = New System.Drawing.Point(8, 126)
         Me.GroupBox28.Name = "GroupBox28"
-        Me.GroupBox28.Size = New System.Drawing.Size(93, 80)
+        Me.GroupBox28.Size = New System.Drawing.Size(148, 80)
         Me.GroupBox28.TabIndex = 316
         Me.GroupBox28.TabStop = False
         Me.GroupBox28.Text = "Result"
         '
         'lblCalcDPS
         '
-        Me.lblCalcDPS.Location = New System.Drawing.Point(43, 48)
+        Me.lblCalcDPS.Location = New System.Drawing.Point(74, 48)
         Me.lblCalcDPS.Name = "lblCalcDPS"
-        Me.lblCalcDPS.Size = New System.Drawing.Size(15, 20)
+        Me.lblCalcDPS.Size = New System.Drawing.Size(60, 20)
         Me.lblCalcDPS.TabIndex = 317
         Me.lblCalcDPS.Text = "0"
         '
@@ -4576,15 +4594,15 @@ Partial Class frmMainWindow
         '
         Me.LabelDCDPS.Location = New System.Drawing.Point(8, 48)
         Me.LabelDCDPS.Name = "LabelDCDPS"
-        Me.LabelDCDPS.Size = New System.Drawing.Size(29, 20)
+        Me.LabelDCDPS.Size = New System.Drawing.Size(60, 20)
         Me.LabelDCDPS.TabIndex = 318
         Me.LabelDCDPS.Text = "DPS"
         '
         'lblCalcDamage
         '
-        Me.lblCalcDamage.Location = New System.Drawing.Point(64, 22)
+        Me.lblCalcDamage.Location = New System.Drawing.Point(74, 22)
         Me.lblCalcDamage.Name = "lblCalcDamage"
-        Me.lblCalcDamage.Size = New System.Drawing.Size(15, 20)
+        Me.lblCalcDamage.Size = New System.Drawing.Size(60, 20)
         Me.lblCalcDamage.TabIndex = 319
         Me.lblCalcDamage.Text = "0"
         '
@@ -4592,13 +4610,13 @@ Partial Class frmMainWindow
         '
         Me.LabelDCDamage.Location = New System.Drawing.Point(8, 22)
         Me.LabelDCDamage.Name = "LabelDCDamage"
-        Me.LabelDCDamage.Size = New System.Drawing.Size(50, 20)
+        Me.LabelDCDamage.Size = New System.Drawing.Size(60, 20)
         Me.LabelDCDamage.TabIndex = 320
         Me.LabelDCDamage.Text = "Damage"
         '
         'mtxtCalcAttackCooldown
         '
-        Me.mtxtCalcAttackCooldown.Location = New System.Drawing.Point(64, 100)
+        Me.mtxtCalcAttackCooldown.Location = New System.Drawing.Point(74, 100)
         Me.mtxtCalcAttackCooldown.Name = "mtxtCalcAttackCooldown"
         Me.mtxtCalcAttackCooldown.Size = New System.Drawing.Size(80, 20)
         Me.mtxtCalcAttackCooldown.TabIndex = 321
@@ -4608,7 +4626,7 @@ Partial Class frmMainWindow
         '
         Me.LabelDCAtkCD.Location = New System.Drawing.Point(8, 100)
         Me.LabelDCAtkCD.Name = "LabelDCAtkCD"
-        Me.LabelDCAtkCD.Size = New System.Drawing.Size(50, 20)
+        Me.LabelDCAtkCD.Size = New System.Drawing.Size(60, 20)
         Me.LabelDCAtkCD.TabIndex = 322
         Me.LabelDCAtkCD.Text = "Atk CD"
         '
@@ -4678,7 +4696,7 @@ Partial Class frmMainWindow
         Me.GroupBoxArmorCalculator.Controls.Add(Me.lblCalcDamageReduction)
         Me.GroupBoxArmorCalculator.Location = New System.Drawing.Point(233, 6)
         Me.GroupBoxArmorCalculator.Name = "GroupBoxArmorCalculator"
-        Me.GroupBoxArmorCalculator.Size = New System.Drawing.Size(165, 106)
+        Me.GroupBoxArmorCalculator.Size = New System.Drawing.Size(208, 106)
         Me.GroupBoxArmorCalculator.TabIndex = 330
         Me.GroupBoxArmorCalculator.TabStop = False
         Me.GroupBoxArmorCalculator.Text = "Armor Calculator"
@@ -4687,7 +4705,7 @@ Partial Class frmMainWindow
         '
         Me.lblCalcDamageReduction.Location = New System.Drawing.Point(134, 74)
         Me.lblCalcDamageReduction.Name = "lblCalcDamageReduction"
-        Me.lblCalcDamageReduction.Size = New System.Drawing.Size(15, 20)
+        Me.lblCalcDamageReduction.Size = New System.Drawing.Size(60, 20)
         Me.lblCalcDamageReduction.TabIndex = 331
         Me.lblCalcDamageReduction.Text = "0"
         '
@@ -4702,7 +4720,7 @@ Partial Class frmMainWindow
         'numCalcArmor
         '
         Me.numCalcArmor.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.numCalcArmor.Location = New System.Drawing.Point(57, 22)
+        Me.numCalcArmor.Location = New System.Drawing.Point(74, 22)
         Me.numCalcArmor.Name = "numCalcArmor"
         Me.numCalcArmor.Size = New System.Drawing.Size(80, 20)
         Me.numCalcArmor.TabIndex = 333
@@ -4711,7 +4729,7 @@ Partial Class frmMainWindow
         '
         Me.LabelACArmor.Location = New System.Drawing.Point(8, 22)
         Me.LabelACArmor.Name = "LabelACArmor"
-        Me.LabelACArmor.Size = New System.Drawing.Size(43, 20)
+        Me.LabelACArmor.Size = New System.Drawing.Size(60, 20)
         Me.LabelACArmor.TabIndex = 334
         Me.LabelACArmor.Text = "Armor"
         '
@@ -4719,13 +4737,13 @@ Partial Class frmMainWindow
         '
         Me.LabelACGamevar.Location = New System.Drawing.Point(8, 48)
         Me.LabelACGamevar.Name = "LabelACGamevar"
-        Me.LabelACGamevar.Size = New System.Drawing.Size(57, 20)
+        Me.LabelACGamevar.Size = New System.Drawing.Size(60, 20)
         Me.LabelACGamevar.TabIndex = 335
         Me.LabelACGamevar.Text = "Gamevar"
         '
         'mtxtCalcArmorRedMulti
         '
-        Me.mtxtCalcArmorRedMulti.Location = New System.Drawing.Point(71, 48)
+        Me.mtxtCalcArmorRedMulti.Location = New System.Drawing.Point(74, 48)
         Me.mtxtCalcArmorRedMulti.Name = "mtxtCalcArmorRedMulti"
         Me.mtxtCalcArmorRedMulti.Size = New System.Drawing.Size(80, 20)
         Me.mtxtCalcArmorRedMulti.TabIndex = 336
@@ -4758,7 +4776,7 @@ Partial Class frmMainWindow
         Me.TabControl5.Location = New System.Drawing.Point(6, 6)
         Me.TabControl5.Name = "TabControl5"
         Me.TabControl5.SelectedIndex = 0
-        Me.TabControl5.Size = New System.Drawing.Size(1150, 810)
+        Me.TabControl5.Size = New System.Drawing.Size(1026, 950)
         Me.TabControl5.TabIndex = 338
         '
         'TabPageW3X
@@ -4910,7 +4928,7 @@ Partial Class frmMainWindow
         'GroupBoxRNGGeneratedNames
         '
         Me.GroupBoxRNGGeneratedNames.Controls.Add(Me.ListView3)
-        Me.GroupBoxRNGGeneratedNames.Location = New System.Drawing.Point(640, 457)
+        Me.GroupBoxRNGGeneratedNames.Location = New System.Drawing.Point(650, 457)
         Me.GroupBoxRNGGeneratedNames.Name = "GroupBoxRNGGeneratedNames"
         Me.GroupBoxRNGGeneratedNames.Size = New System.Drawing.Size(322, 184)
         Me.GroupBoxRNGGeneratedNames.TabIndex = 353
@@ -4922,6 +4940,8 @@ Partial Class frmMainWindow
         Me.ListView3.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader29})
         Me.ListView3.FullRowSelect = True
         Me.ListView3.HideSelection = False
+        Me.ListView3.UseCompatibleStateImageBehavior = False
+        Me.ListView3.View = System.Windows.Forms.View.Details
         Me.ListView3.Location = New System.Drawing.Point(8, 22)
         Me.ListView3.Name = "ListView3"
         Me.ListView3.Size = New System.Drawing.Size(300, 150)
@@ -4939,7 +4959,7 @@ Partial Class frmMainWindow
         Me.GroupBoxGenerateNames.Controls.Add(Me.GroupBoxRNGLog)
         Me.GroupBoxGenerateNames.Location = New System.Drawing.Point(6, 457)
         Me.GroupBoxGenerateNames.Name = "GroupBoxGenerateNames"
-        Me.GroupBoxGenerateNames.Size = New System.Drawing.Size(628, 171)
+        Me.GroupBoxGenerateNames.Size = New System.Drawing.Size(638, 171)
         Me.GroupBoxGenerateNames.TabIndex = 355
         Me.GroupBoxGenerateNames.TabStop = False
         Me.GroupBoxGenerateNames.Text = "Generate Names"
@@ -4959,6 +4979,8 @@ Partial Class frmMainWindow
         Me.ListView2.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader28})
         Me.ListView2.FullRowSelect = True
         Me.ListView2.HideSelection = False
+        Me.ListView2.UseCompatibleStateImageBehavior = False
+        Me.ListView2.View = System.Windows.Forms.View.Details
         Me.ListView2.Location = New System.Drawing.Point(8, 22)
         Me.ListView2.Name = "ListView2"
         Me.ListView2.Size = New System.Drawing.Size(300, 150)
@@ -4982,7 +5004,7 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGSetup.Controls.Add(Me.btnGenerateNames)
         Me.GroupBoxRNGSetup.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxRNGSetup.Name = "GroupBoxRNGSetup"
-        Me.GroupBoxRNGSetup.Size = New System.Drawing.Size(278, 137)
+        Me.GroupBoxRNGSetup.Size = New System.Drawing.Size(288, 137)
         Me.GroupBoxRNGSetup.TabIndex = 358
         Me.GroupBoxRNGSetup.TabStop = False
         Me.GroupBoxRNGSetup.Text = "Setup"
@@ -4990,7 +5012,7 @@ Partial Class frmMainWindow
         'GroupBoxRNGLog
         '
         Me.GroupBoxRNGLog.Controls.Add(Me.ListBox2)
-        Me.GroupBoxRNGLog.Location = New System.Drawing.Point(292, 22)
+        Me.GroupBoxRNGLog.Location = New System.Drawing.Point(302, 22)
         Me.GroupBoxRNGLog.Name = "GroupBoxRNGLog"
         Me.GroupBoxRNGLog.Size = New System.Drawing.Size(322, 134)
         Me.GroupBoxRNGLog.TabIndex = 359
@@ -5016,9 +5038,9 @@ Partial Class frmMainWindow
         '
         Me.LabelRNGNames.Location = New System.Drawing.Point(164, 74)
         Me.LabelRNGNames.Name = "LabelRNGNames"
-        Me.LabelRNGNames.Size = New System.Drawing.Size(43, 20)
+        Me.LabelRNGNames.Size = New System.Drawing.Size(60, 20)
         Me.LabelRNGNames.TabIndex = 362
-        Me.LabelRNGNames.Text = "Names"
+        Me.LabelRNGNames.Text = "names"
         '
         'NumericUpDown1
         '
@@ -5038,7 +5060,7 @@ Partial Class frmMainWindow
         '
         'TextBox28
         '
-        Me.TextBox28.Location = New System.Drawing.Point(64, 48)
+        Me.TextBox28.Location = New System.Drawing.Point(74, 48)
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New System.Drawing.Size(200, 20)
         Me.TextBox28.TabIndex = 365
@@ -5047,7 +5069,7 @@ Partial Class frmMainWindow
         '
         Me.LabelRNGScript.Location = New System.Drawing.Point(8, 48)
         Me.LabelRNGScript.Name = "LabelRNGScript"
-        Me.LabelRNGScript.Size = New System.Drawing.Size(50, 20)
+        Me.LabelRNGScript.Size = New System.Drawing.Size(60, 20)
         Me.LabelRNGScript.TabIndex = 366
         Me.LabelRNGScript.Text = "Script"
         '
@@ -5055,7 +5077,7 @@ Partial Class frmMainWindow
         '
         Me.LabelRNGActiveList.Location = New System.Drawing.Point(78, 22)
         Me.LabelRNGActiveList.Name = "LabelRNGActiveList"
-        Me.LabelRNGActiveList.Size = New System.Drawing.Size(15, 20)
+        Me.LabelRNGActiveList.Size = New System.Drawing.Size(60, 20)
         Me.LabelRNGActiveList.TabIndex = 367
         Me.LabelRNGActiveList.Text = "-"
         '
@@ -5118,15 +5140,15 @@ Partial Class frmMainWindow
         '
         Me.Label91.Location = New System.Drawing.Point(127, 100)
         Me.Label91.Name = "Label91"
-        Me.Label91.Size = New System.Drawing.Size(15, 20)
+        Me.Label91.Size = New System.Drawing.Size(60, 20)
         Me.Label91.TabIndex = 373
         Me.Label91.Text = "-"
         '
         'Label90
         '
-        Me.Label90.Location = New System.Drawing.Point(64, 74)
+        Me.Label90.Location = New System.Drawing.Point(74, 74)
         Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(15, 20)
+        Me.Label90.Size = New System.Drawing.Size(60, 20)
         Me.Label90.TabIndex = 374
         Me.Label90.Text = "-"
         '
@@ -5134,7 +5156,7 @@ Partial Class frmMainWindow
         '
         Me.Label89.Location = New System.Drawing.Point(99, 48)
         Me.Label89.Name = "Label89"
-        Me.Label89.Size = New System.Drawing.Size(15, 20)
+        Me.Label89.Size = New System.Drawing.Size(60, 20)
         Me.Label89.TabIndex = 375
         Me.Label89.Text = "-"
         '
@@ -5142,7 +5164,7 @@ Partial Class frmMainWindow
         '
         Me.Label88.Location = New System.Drawing.Point(92, 22)
         Me.Label88.Name = "Label88"
-        Me.Label88.Size = New System.Drawing.Size(15, 20)
+        Me.Label88.Size = New System.Drawing.Size(60, 20)
         Me.Label88.TabIndex = 376
         Me.Label88.Text = "-"
         '
@@ -5174,7 +5196,7 @@ Partial Class frmMainWindow
         '
         Me.LabelRNGRating.Location = New System.Drawing.Point(8, 74)
         Me.LabelRNGRating.Name = "LabelRNGRating"
-        Me.LabelRNGRating.Size = New System.Drawing.Size(50, 20)
+        Me.LabelRNGRating.Size = New System.Drawing.Size(60, 20)
         Me.LabelRNGRating.TabIndex = 380
         Me.LabelRNGRating.Text = "Rating"
         '
@@ -5218,6 +5240,8 @@ Partial Class frmMainWindow
         Me.ListView1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader25, Me.ColumnHeader26, Me.ColumnHeader27})
         Me.ListView1.FullRowSelect = True
         Me.ListView1.HideSelection = False
+        Me.ListView1.UseCompatibleStateImageBehavior = False
+        Me.ListView1.View = System.Windows.Forms.View.Details
         Me.ListView1.Location = New System.Drawing.Point(8, 22)
         Me.ListView1.Name = "ListView1"
         Me.ListView1.Size = New System.Drawing.Size(400, 150)
@@ -5294,7 +5318,7 @@ Partial Class frmMainWindow
         'ComboBox1
         '
         Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Location = New System.Drawing.Point(71, 48)
+        Me.ComboBox1.Location = New System.Drawing.Point(74, 48)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(180, 21)
         Me.ComboBox1.TabIndex = 391
@@ -5303,7 +5327,7 @@ Partial Class frmMainWindow
         '
         Me.LabelRNGOptions.Location = New System.Drawing.Point(8, 48)
         Me.LabelRNGOptions.Name = "LabelRNGOptions"
-        Me.LabelRNGOptions.Size = New System.Drawing.Size(57, 20)
+        Me.LabelRNGOptions.Size = New System.Drawing.Size(60, 20)
         Me.LabelRNGOptions.TabIndex = 392
         Me.LabelRNGOptions.Text = "Options"
         '
@@ -5370,7 +5394,7 @@ Partial Class frmMainWindow
         Me.GroupBoxEffectiveHPCalc.Enabled = False
         Me.GroupBoxEffectiveHPCalc.Location = New System.Drawing.Point(6, 446)
         Me.GroupBoxEffectiveHPCalc.Name = "GroupBoxEffectiveHPCalc"
-        Me.GroupBoxEffectiveHPCalc.Size = New System.Drawing.Size(425, 244)
+        Me.GroupBoxEffectiveHPCalc.Size = New System.Drawing.Size(428, 244)
         Me.GroupBoxEffectiveHPCalc.TabIndex = 398
         Me.GroupBoxEffectiveHPCalc.TabStop = False
         Me.GroupBoxEffectiveHPCalc.Visible = False
@@ -5384,7 +5408,7 @@ Partial Class frmMainWindow
         Me.GroupBoxEHPCResult.Controls.Add(Me.lblCalcEffHP_SkillDamageTaken)
         Me.GroupBoxEHPCResult.Location = New System.Drawing.Point(8, 126)
         Me.GroupBoxEHPCResult.Name = "GroupBoxEHPCResult"
-        Me.GroupBoxEHPCResult.Size = New System.Drawing.Size(156, 80)
+        Me.GroupBoxEHPCResult.Size = New System.Drawing.Size(201, 80)
         Me.GroupBoxEHPCResult.TabIndex = 399
         Me.GroupBoxEHPCResult.TabStop = False
         Me.GroupBoxEHPCResult.Text = "Result"
@@ -5402,7 +5426,7 @@ Partial Class frmMainWindow
         '
         Me.lblCalcEffHP_SkillDamageTaken.Location = New System.Drawing.Point(127, 48)
         Me.lblCalcEffHP_SkillDamageTaken.Name = "lblCalcEffHP_SkillDamageTaken"
-        Me.lblCalcEffHP_SkillDamageTaken.Size = New System.Drawing.Size(15, 20)
+        Me.lblCalcEffHP_SkillDamageTaken.Size = New System.Drawing.Size(60, 20)
         Me.lblCalcEffHP_SkillDamageTaken.TabIndex = 401
         Me.lblCalcEffHP_SkillDamageTaken.Text = "0"
         '
@@ -5426,7 +5450,7 @@ Partial Class frmMainWindow
         '
         Me.lblCalcEffHP_effective_hp.Location = New System.Drawing.Point(92, 22)
         Me.lblCalcEffHP_effective_hp.Name = "lblCalcEffHP_effective_hp"
-        Me.lblCalcEffHP_effective_hp.Size = New System.Drawing.Size(15, 20)
+        Me.lblCalcEffHP_effective_hp.Size = New System.Drawing.Size(60, 20)
         Me.lblCalcEffHP_effective_hp.TabIndex = 404
         Me.lblCalcEffHP_effective_hp.Text = "0"
         '
@@ -5441,7 +5465,7 @@ Partial Class frmMainWindow
         'numCalcEffHP_Armor
         '
         Me.numCalcEffHP_Armor.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.numCalcEffHP_Armor.Location = New System.Drawing.Point(57, 48)
+        Me.numCalcEffHP_Armor.Location = New System.Drawing.Point(74, 48)
         Me.numCalcEffHP_Armor.Name = "numCalcEffHP_Armor"
         Me.numCalcEffHP_Armor.Size = New System.Drawing.Size(80, 20)
         Me.numCalcEffHP_Armor.TabIndex = 406
@@ -5449,7 +5473,7 @@ Partial Class frmMainWindow
         'numCalcEffHP_BaseHP
         '
         Me.numCalcEffHP_BaseHP.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.numCalcEffHP_BaseHP.Location = New System.Drawing.Point(71, 22)
+        Me.numCalcEffHP_BaseHP.Location = New System.Drawing.Point(74, 22)
         Me.numCalcEffHP_BaseHP.Name = "numCalcEffHP_BaseHP"
         Me.numCalcEffHP_BaseHP.Size = New System.Drawing.Size(80, 20)
         Me.numCalcEffHP_BaseHP.TabIndex = 407
@@ -5458,7 +5482,7 @@ Partial Class frmMainWindow
         '
         Me.LabelEHPCEvasion.Location = New System.Drawing.Point(8, 100)
         Me.LabelEHPCEvasion.Name = "LabelEHPCEvasion"
-        Me.LabelEHPCEvasion.Size = New System.Drawing.Size(57, 20)
+        Me.LabelEHPCEvasion.Size = New System.Drawing.Size(60, 20)
         Me.LabelEHPCEvasion.TabIndex = 408
         Me.LabelEHPCEvasion.Text = "Evasion"
         '
@@ -5474,7 +5498,7 @@ Partial Class frmMainWindow
         '
         Me.LabelEHPCArmor.Location = New System.Drawing.Point(8, 48)
         Me.LabelEHPCArmor.Name = "LabelEHPCArmor"
-        Me.LabelEHPCArmor.Size = New System.Drawing.Size(43, 20)
+        Me.LabelEHPCArmor.Size = New System.Drawing.Size(60, 20)
         Me.LabelEHPCArmor.TabIndex = 410
         Me.LabelEHPCArmor.Text = "Armor"
         '
@@ -5482,13 +5506,13 @@ Partial Class frmMainWindow
         '
         Me.LabelEHPCBaseHP.Location = New System.Drawing.Point(8, 22)
         Me.LabelEHPCBaseHP.Name = "LabelEHPCBaseHP"
-        Me.LabelEHPCBaseHP.Size = New System.Drawing.Size(57, 20)
+        Me.LabelEHPCBaseHP.Size = New System.Drawing.Size(60, 20)
         Me.LabelEHPCBaseHP.TabIndex = 411
         Me.LabelEHPCBaseHP.Text = "Base HP"
         '
         'LinkLabelCalcEvasionStack
         '
-        Me.LinkLabelCalcEvasionStack.Location = New System.Drawing.Point(277, 100)
+        Me.LinkLabelCalcEvasionStack.Location = New System.Drawing.Point(280, 100)
         Me.LinkLabelCalcEvasionStack.Name = "LinkLabelCalcEvasionStack"
         Me.LinkLabelCalcEvasionStack.Size = New System.Drawing.Size(134, 20)
         Me.LinkLabelCalcEvasionStack.TabIndex = 412
@@ -5497,7 +5521,7 @@ Partial Class frmMainWindow
         '
         'txtCalcEffHP_Evasion
         '
-        Me.txtCalcEffHP_Evasion.Location = New System.Drawing.Point(71, 100)
+        Me.txtCalcEffHP_Evasion.Location = New System.Drawing.Point(74, 100)
         Me.txtCalcEffHP_Evasion.Name = "txtCalcEffHP_Evasion"
         Me.txtCalcEffHP_Evasion.Size = New System.Drawing.Size(200, 20)
         Me.txtCalcEffHP_Evasion.TabIndex = 413
@@ -5518,7 +5542,7 @@ Partial Class frmMainWindow
         Me.GroupBoxExpCalculator.Controls.Add(Me.TextBox2)
         Me.GroupBoxExpCalculator.Controls.Add(Me.GroupBoxECResult)
         Me.GroupBoxExpCalculator.Enabled = False
-        Me.GroupBoxExpCalculator.Location = New System.Drawing.Point(437, 446)
+        Me.GroupBoxExpCalculator.Location = New System.Drawing.Point(440, 446)
         Me.GroupBoxExpCalculator.Name = "GroupBoxExpCalculator"
         Me.GroupBoxExpCalculator.Size = New System.Drawing.Size(341, 192)
         Me.GroupBoxExpCalculator.TabIndex = 414
@@ -5561,7 +5585,7 @@ Partial Class frmMainWindow
         'NumericUpDown2
         '
         Me.NumericUpDown2.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.NumericUpDown2.Location = New System.Drawing.Point(43, 22)
+        Me.NumericUpDown2.Location = New System.Drawing.Point(74, 22)
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown2.TabIndex = 419
@@ -5570,7 +5594,7 @@ Partial Class frmMainWindow
         '
         Me.LabelECLvl.Location = New System.Drawing.Point(8, 22)
         Me.LabelECLvl.Name = "LabelECLvl"
-        Me.LabelECLvl.Size = New System.Drawing.Size(29, 20)
+        Me.LabelECLvl.Size = New System.Drawing.Size(60, 20)
         Me.LabelECLvl.TabIndex = 420
         Me.LabelECLvl.Text = "Lvl"
         '
@@ -5581,7 +5605,7 @@ Partial Class frmMainWindow
         Me.GroupBoxECResult.Controls.Add(Me.Label101)
         Me.GroupBoxECResult.Location = New System.Drawing.Point(8, 100)
         Me.GroupBoxECResult.Name = "GroupBoxECResult"
-        Me.GroupBoxECResult.Size = New System.Drawing.Size(135, 80)
+        Me.GroupBoxECResult.Size = New System.Drawing.Size(180, 80)
         Me.GroupBoxECResult.TabIndex = 421
         Me.GroupBoxECResult.TabStop = False
         Me.GroupBoxECResult.Text = "Result"
@@ -5590,7 +5614,7 @@ Partial Class frmMainWindow
         '
         Me.Label101.Location = New System.Drawing.Point(8, 48)
         Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(15, 20)
+        Me.Label101.Size = New System.Drawing.Size(60, 20)
         Me.Label101.TabIndex = 422
         Me.Label101.Text = "0"
         '
@@ -5598,7 +5622,7 @@ Partial Class frmMainWindow
         '
         Me.Label98.Location = New System.Drawing.Point(106, 22)
         Me.Label98.Name = "Label98"
-        Me.Label98.Size = New System.Drawing.Size(15, 20)
+        Me.Label98.Size = New System.Drawing.Size(60, 20)
         Me.Label98.TabIndex = 423
         Me.Label98.Text = "0"
         '
@@ -5670,6 +5694,8 @@ Partial Class frmMainWindow
         Me.lstManacostLevels.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader30, Me.ColumnHeader31})
         Me.lstManacostLevels.FullRowSelect = True
         Me.lstManacostLevels.HideSelection = False
+        Me.lstManacostLevels.UseCompatibleStateImageBehavior = False
+        Me.lstManacostLevels.View = System.Windows.Forms.View.Details
         Me.lstManacostLevels.Location = New System.Drawing.Point(8, 74)
         Me.lstManacostLevels.Name = "lstManacostLevels"
         Me.lstManacostLevels.Size = New System.Drawing.Size(260, 120)
@@ -5747,7 +5773,7 @@ Partial Class frmMainWindow
         Me.GroupBoxBattleSim.Controls.Add(Me.ButtonBCVars)
         Me.GroupBoxBattleSim.Location = New System.Drawing.Point(6, 696)
         Me.GroupBoxBattleSim.Name = "GroupBoxBattleSim"
-        Me.GroupBoxBattleSim.Size = New System.Drawing.Size(547, 176)
+        Me.GroupBoxBattleSim.Size = New System.Drawing.Size(633, 176)
         Me.GroupBoxBattleSim.TabIndex = 438
         Me.GroupBoxBattleSim.TabStop = False
         Me.GroupBoxBattleSim.Text = "Battle Sim"
@@ -5782,7 +5808,7 @@ Partial Class frmMainWindow
         Me.GroupBoxBCResult.Controls.Add(Me.Button25)
         Me.GroupBoxBCResult.Controls.Add(Me.Button26)
         Me.GroupBoxBCResult.Controls.Add(Me.Button27)
-        Me.GroupBoxBCResult.Location = New System.Drawing.Point(230, 22)
+        Me.GroupBoxBCResult.Location = New System.Drawing.Point(316, 22)
         Me.GroupBoxBCResult.Name = "GroupBoxBCResult"
         Me.GroupBoxBCResult.Size = New System.Drawing.Size(303, 85)
         Me.GroupBoxBCResult.TabIndex = 442
@@ -5793,7 +5819,7 @@ Partial Class frmMainWindow
         '
         Me.Label108.Location = New System.Drawing.Point(8, 22)
         Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(15, 20)
+        Me.Label108.Size = New System.Drawing.Size(60, 20)
         Me.Label108.TabIndex = 443
         Me.Label108.Text = "-"
         '
@@ -5804,9 +5830,9 @@ Partial Class frmMainWindow
         Me.GroupBoxBCHero2.Controls.Add(Me.Label112)
         Me.GroupBoxBCHero2.Controls.Add(Me.LabelBCHero2DPS)
         Me.GroupBoxBCHero2.Controls.Add(Me.ButtonBCSetHero2)
-        Me.GroupBoxBCHero2.Location = New System.Drawing.Point(119, 22)
+        Me.GroupBoxBCHero2.Location = New System.Drawing.Point(162, 22)
         Me.GroupBoxBCHero2.Name = "GroupBoxBCHero2"
-        Me.GroupBoxBCHero2.Size = New System.Drawing.Size(105, 111)
+        Me.GroupBoxBCHero2.Size = New System.Drawing.Size(148, 111)
         Me.GroupBoxBCHero2.TabIndex = 444
         Me.GroupBoxBCHero2.TabStop = False
         Me.GroupBoxBCHero2.Text = "Hero2"
@@ -5815,7 +5841,7 @@ Partial Class frmMainWindow
         '
         Me.Label111.Location = New System.Drawing.Point(8, 22)
         Me.Label111.Name = "Label111"
-        Me.Label111.Size = New System.Drawing.Size(22, 20)
+        Me.Label111.Size = New System.Drawing.Size(60, 20)
         Me.Label111.TabIndex = 445
         Me.Label111.Text = "HP"
         '
@@ -5823,7 +5849,7 @@ Partial Class frmMainWindow
         '
         Me.Label112.Location = New System.Drawing.Point(8, 48)
         Me.Label112.Name = "Label112"
-        Me.Label112.Size = New System.Drawing.Size(29, 20)
+        Me.Label112.Size = New System.Drawing.Size(60, 20)
         Me.Label112.TabIndex = 446
         Me.Label112.Text = "DPS"
         '
@@ -5837,17 +5863,17 @@ Partial Class frmMainWindow
         '
         'LabelBCHero2DPS
         '
-        Me.LabelBCHero2DPS.Location = New System.Drawing.Point(43, 48)
+        Me.LabelBCHero2DPS.Location = New System.Drawing.Point(74, 48)
         Me.LabelBCHero2DPS.Name = "LabelBCHero2DPS"
-        Me.LabelBCHero2DPS.Size = New System.Drawing.Size(15, 20)
+        Me.LabelBCHero2DPS.Size = New System.Drawing.Size(60, 20)
         Me.LabelBCHero2DPS.TabIndex = 448
         Me.LabelBCHero2DPS.Text = "0"
         '
         'LabelBCHero2HP
         '
-        Me.LabelBCHero2HP.Location = New System.Drawing.Point(36, 22)
+        Me.LabelBCHero2HP.Location = New System.Drawing.Point(74, 22)
         Me.LabelBCHero2HP.Name = "LabelBCHero2HP"
-        Me.LabelBCHero2HP.Size = New System.Drawing.Size(15, 20)
+        Me.LabelBCHero2HP.Size = New System.Drawing.Size(60, 20)
         Me.LabelBCHero2HP.TabIndex = 449
         Me.LabelBCHero2HP.Text = "0"
         '
@@ -5860,7 +5886,7 @@ Partial Class frmMainWindow
         Me.GroupBoxBCHero1.Controls.Add(Me.ButtonBCSetHero1)
         Me.GroupBoxBCHero1.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxBCHero1.Name = "GroupBoxBCHero1"
-        Me.GroupBoxBCHero1.Size = New System.Drawing.Size(105, 111)
+        Me.GroupBoxBCHero1.Size = New System.Drawing.Size(148, 111)
         Me.GroupBoxBCHero1.TabIndex = 450
         Me.GroupBoxBCHero1.TabStop = False
         Me.GroupBoxBCHero1.Text = "Hero1"
@@ -5869,7 +5895,7 @@ Partial Class frmMainWindow
         '
         Me.Label110.Location = New System.Drawing.Point(8, 48)
         Me.Label110.Name = "Label110"
-        Me.Label110.Size = New System.Drawing.Size(29, 20)
+        Me.Label110.Size = New System.Drawing.Size(60, 20)
         Me.Label110.TabIndex = 451
         Me.Label110.Text = "DPS"
         '
@@ -5877,7 +5903,7 @@ Partial Class frmMainWindow
         '
         Me.Label109.Location = New System.Drawing.Point(8, 22)
         Me.Label109.Name = "Label109"
-        Me.Label109.Size = New System.Drawing.Size(22, 20)
+        Me.Label109.Size = New System.Drawing.Size(60, 20)
         Me.Label109.TabIndex = 452
         Me.Label109.Text = "HP"
         '
@@ -5891,17 +5917,17 @@ Partial Class frmMainWindow
         '
         'LabelBCHero1DPS
         '
-        Me.LabelBCHero1DPS.Location = New System.Drawing.Point(43, 48)
+        Me.LabelBCHero1DPS.Location = New System.Drawing.Point(74, 48)
         Me.LabelBCHero1DPS.Name = "LabelBCHero1DPS"
-        Me.LabelBCHero1DPS.Size = New System.Drawing.Size(15, 20)
+        Me.LabelBCHero1DPS.Size = New System.Drawing.Size(60, 20)
         Me.LabelBCHero1DPS.TabIndex = 454
         Me.LabelBCHero1DPS.Text = "0"
         '
         'LabelBCHero1HP
         '
-        Me.LabelBCHero1HP.Location = New System.Drawing.Point(36, 22)
+        Me.LabelBCHero1HP.Location = New System.Drawing.Point(74, 22)
         Me.LabelBCHero1HP.Name = "LabelBCHero1HP"
-        Me.LabelBCHero1HP.Size = New System.Drawing.Size(15, 20)
+        Me.LabelBCHero1HP.Size = New System.Drawing.Size(60, 20)
         Me.LabelBCHero1HP.TabIndex = 455
         Me.LabelBCHero1HP.Text = "0"
         '
@@ -5972,10 +5998,10 @@ Partial Class frmMainWindow
         '
         Me.linkLabelCantWrite.Location = New System.Drawing.Point(8, 100)
         Me.linkLabelCantWrite.Name = "linkLabelCantWrite"
-        Me.linkLabelCantWrite.Size = New System.Drawing.Size(155, 20)
+        Me.linkLabelCantWrite.Size = New System.Drawing.Size(78, 20)
         Me.linkLabelCantWrite.TabIndex = 462
         Me.linkLabelCantWrite.TabStop = True
-        Me.linkLabelCantWrite.Text = "link Label Cant Write"
+        Me.linkLabelCantWrite.Text = "Cant Write"
         '
         'cmsSavedItems
         '
@@ -6039,7 +6065,7 @@ Partial Class frmMainWindow
         '
         Me.lblMapLoaded.Location = New System.Drawing.Point(78, 22)
         Me.lblMapLoaded.Name = "lblMapLoaded"
-        Me.lblMapLoaded.Size = New System.Drawing.Size(15, 20)
+        Me.lblMapLoaded.Size = New System.Drawing.Size(60, 20)
         Me.lblMapLoaded.TabIndex = 467
         Me.lblMapLoaded.Text = "-"
         '
@@ -6115,6 +6141,8 @@ Partial Class frmMainWindow
         Me.ListView6.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader32})
         Me.ListView6.FullRowSelect = True
         Me.ListView6.HideSelection = False
+        Me.ListView6.UseCompatibleStateImageBehavior = False
+        Me.ListView6.View = System.Windows.Forms.View.Details
         Me.ListView6.Location = New System.Drawing.Point(8, 22)
         Me.ListView6.Name = "ListView6"
         Me.ListView6.Size = New System.Drawing.Size(260, 150)
@@ -6149,7 +6177,7 @@ Partial Class frmMainWindow
         '
         Me.Label113.Location = New System.Drawing.Point(8, 22)
         Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(15, 20)
+        Me.Label113.Size = New System.Drawing.Size(60, 20)
         Me.Label113.TabIndex = 477
         Me.Label113.Text = "-"
         '
@@ -6317,6 +6345,8 @@ Partial Class frmMainWindow
         Me.ListView7.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader33, Me.ColumnHeader49})
         Me.ListView7.FullRowSelect = True
         Me.ListView7.HideSelection = False
+        Me.ListView7.UseCompatibleStateImageBehavior = False
+        Me.ListView7.View = System.Windows.Forms.View.Details
         Me.ListView7.ContextMenuStrip = Me.ContextMenuStrip2
         Me.ListView7.Location = New System.Drawing.Point(8, 22)
         Me.ListView7.Name = "ListView7"
@@ -6339,6 +6369,8 @@ Partial Class frmMainWindow
         ListView5Group1.Name = "ListView5Group1"
         Me.ListView5.Groups.AddRange(New System.Windows.Forms.ListViewGroup() {ListView5Group0, ListView5Group1})
         Me.ListView5.HideSelection = False
+        Me.ListView5.UseCompatibleStateImageBehavior = False
+        Me.ListView5.View = System.Windows.Forms.View.Details
         Me.ListView5.ContextMenuStrip = Me.ContextMenuStrip1
         Me.ListView5.Location = New System.Drawing.Point(8, 22)
         Me.ListView5.Name = "ListView5"
@@ -6458,7 +6490,7 @@ Partial Class frmMainWindow
         '
         'TextBox13
         '
-        Me.TextBox13.Location = New System.Drawing.Point(55, 6)
+        Me.TextBox13.Location = New System.Drawing.Point(72, 6)
         Me.TextBox13.Multiline = True
         Me.TextBox13.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox13.Name = "TextBox13"
@@ -6476,7 +6508,7 @@ Partial Class frmMainWindow
         '
         Me.LabelW3X321Basic.Location = New System.Drawing.Point(6, 6)
         Me.LabelW3X321Basic.Name = "LabelW3X321Basic"
-        Me.LabelW3X321Basic.Size = New System.Drawing.Size(43, 20)
+        Me.LabelW3X321Basic.Size = New System.Drawing.Size(60, 20)
         Me.LabelW3X321Basic.TabIndex = 510
         Me.LabelW3X321Basic.Text = "Basic"
         '
@@ -6519,7 +6551,7 @@ Partial Class frmMainWindow
         '
         Me.Label129.Location = New System.Drawing.Point(85, 22)
         Me.Label129.Name = "Label129"
-        Me.Label129.Size = New System.Drawing.Size(15, 20)
+        Me.Label129.Size = New System.Drawing.Size(60, 20)
         Me.Label129.TabIndex = 515
         Me.Label129.Text = "-"
         '
@@ -6593,7 +6625,7 @@ Partial Class frmMainWindow
         '
         Me.Label125.Location = New System.Drawing.Point(8, 22)
         Me.Label125.Name = "Label125"
-        Me.Label125.Size = New System.Drawing.Size(15, 20)
+        Me.Label125.Size = New System.Drawing.Size(60, 20)
         Me.Label125.TabIndex = 523
         Me.Label125.Text = "-"
         '
@@ -6602,7 +6634,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32ItemData.Controls.Add(Me.Label125)
         Me.GroupBoxW3X32ItemData.Location = New System.Drawing.Point(634, 6)
         Me.GroupBoxW3X32ItemData.Name = "GroupBoxW3X32ItemData"
-        Me.GroupBoxW3X32ItemData.Size = New System.Drawing.Size(68, 54)
+        Me.GroupBoxW3X32ItemData.Size = New System.Drawing.Size(82, 54)
         Me.GroupBoxW3X32ItemData.TabIndex = 524
         Me.GroupBoxW3X32ItemData.TabStop = False
         Me.GroupBoxW3X32ItemData.Text = "Item Data"
@@ -6724,7 +6756,7 @@ Partial Class frmMainWindow
         '
         'TextBox21
         '
-        Me.TextBox21.Location = New System.Drawing.Point(50, 22)
+        Me.TextBox21.Location = New System.Drawing.Point(74, 22)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(380, 20)
         Me.TextBox21.TabIndex = 534
@@ -6758,6 +6790,8 @@ Partial Class frmMainWindow
         Me.ListView8.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader35, Me.ColumnHeader36})
         Me.ListView8.FullRowSelect = True
         Me.ListView8.HideSelection = False
+        Me.ListView8.UseCompatibleStateImageBehavior = False
+        Me.ListView8.View = System.Windows.Forms.View.Details
         Me.ListView8.Location = New System.Drawing.Point(8, 22)
         Me.ListView8.Name = "ListView8"
         Me.ListView8.Size = New System.Drawing.Size(300, 300)
@@ -6773,7 +6807,7 @@ Partial Class frmMainWindow
         '
         Me.LabelW3X322Path.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X322Path.Name = "LabelW3X322Path"
-        Me.LabelW3X322Path.Size = New System.Drawing.Size(36, 20)
+        Me.LabelW3X322Path.Size = New System.Drawing.Size(60, 20)
         Me.LabelW3X322Path.TabIndex = 538
         Me.LabelW3X322Path.Text = "Path"
         '
@@ -6988,6 +7022,8 @@ Partial Class frmMainWindow
         Me.ListView9.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader37})
         Me.ListView9.FullRowSelect = True
         Me.ListView9.HideSelection = False
+        Me.ListView9.UseCompatibleStateImageBehavior = False
+        Me.ListView9.View = System.Windows.Forms.View.Details
         Me.ListView9.Location = New System.Drawing.Point(8, 22)
         Me.ListView9.Name = "ListView9"
         Me.ListView9.Size = New System.Drawing.Size(400, 150)
@@ -7037,7 +7073,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1TempData.Controls.Add(Me.Label117)
         Me.GroupBoxW3X1TempData.Controls.Add(Me.LinkLabelW3X1TempDataRefresh)
         Me.GroupBoxW3X1TempData.Controls.Add(Me.LinkLabelW3X1TempDataCleanAll)
-        Me.GroupBoxW3X1TempData.Location = New System.Drawing.Point(834, 494)
+        Me.GroupBoxW3X1TempData.Location = New System.Drawing.Point(6, 593)
         Me.GroupBoxW3X1TempData.Name = "GroupBoxW3X1TempData"
         Me.GroupBoxW3X1TempData.Size = New System.Drawing.Size(296, 80)
         Me.GroupBoxW3X1TempData.TabIndex = 566
@@ -7066,7 +7102,7 @@ Partial Class frmMainWindow
         '
         Me.Label117.Location = New System.Drawing.Point(162, 22)
         Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(50, 20)
+        Me.Label117.Size = New System.Drawing.Size(60, 20)
         Me.Label117.TabIndex = 569
         Me.Label117.Text = "0 byte"
         '
@@ -7134,7 +7170,7 @@ Partial Class frmMainWindow
         '
         Me.Label132.Location = New System.Drawing.Point(92, 22)
         Me.Label132.Name = "Label132"
-        Me.Label132.Size = New System.Drawing.Size(15, 20)
+        Me.Label132.Size = New System.Drawing.Size(60, 20)
         Me.Label132.TabIndex = 576
         Me.Label132.Text = "-"
         '
@@ -7190,6 +7226,8 @@ Partial Class frmMainWindow
         Me.ListView10.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader50})
         Me.ListView10.FullRowSelect = True
         Me.ListView10.HideSelection = False
+        Me.ListView10.UseCompatibleStateImageBehavior = False
+        Me.ListView10.View = System.Windows.Forms.View.Details
         Me.ListView10.Location = New System.Drawing.Point(8, 48)
         Me.ListView10.Name = "ListView10"
         Me.ListView10.Size = New System.Drawing.Size(260, 100)
@@ -7267,14 +7305,14 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XBImport.Controls.Add(Me.btnBrowseForCustLoadScrn)
         Me.GroupBoxW3XBImport.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3XBImport.Name = "GroupBoxW3XBImport"
-        Me.GroupBoxW3XBImport.Size = New System.Drawing.Size(486, 59)
+        Me.GroupBoxW3XBImport.Size = New System.Drawing.Size(489, 59)
         Me.GroupBoxW3XBImport.TabIndex = 591
         Me.GroupBoxW3XBImport.TabStop = False
         Me.GroupBoxW3XBImport.Text = "B Import"
         '
         'btnBrowseForCustLoadScrn
         '
-        Me.btnBrowseForCustLoadScrn.Location = New System.Drawing.Point(277, 22)
+        Me.btnBrowseForCustLoadScrn.Location = New System.Drawing.Point(280, 22)
         Me.btnBrowseForCustLoadScrn.Name = "btnBrowseForCustLoadScrn"
         Me.btnBrowseForCustLoadScrn.Size = New System.Drawing.Size(195, 25)
         Me.btnBrowseForCustLoadScrn.TabIndex = 592
@@ -7282,7 +7320,7 @@ Partial Class frmMainWindow
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(71, 22)
+        Me.TextBox32.Location = New System.Drawing.Point(74, 22)
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New System.Drawing.Size(200, 20)
         Me.TextBox32.TabIndex = 593
@@ -7291,7 +7329,7 @@ Partial Class frmMainWindow
         '
         Me.LabelW3XBImage.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3XBImage.Name = "LabelW3XBImage"
-        Me.LabelW3XBImage.Size = New System.Drawing.Size(57, 20)
+        Me.LabelW3XBImage.Size = New System.Drawing.Size(60, 20)
         Me.LabelW3XBImage.TabIndex = 594
         Me.LabelW3XBImage.Text = "B Image"
         '
@@ -7328,7 +7366,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3x14Size.Controls.Add(Me.Label135)
         Me.GroupBoxW3x14Size.Location = New System.Drawing.Point(147, 94)
         Me.GroupBoxW3x14Size.Name = "GroupBoxW3x14Size"
-        Me.GroupBoxW3x14Size.Size = New System.Drawing.Size(72, 54)
+        Me.GroupBoxW3x14Size.Size = New System.Drawing.Size(82, 54)
         Me.GroupBoxW3x14Size.TabIndex = 598
         Me.GroupBoxW3x14Size.TabStop = False
         Me.GroupBoxW3x14Size.Text = "Size"
@@ -7337,7 +7375,7 @@ Partial Class frmMainWindow
         '
         Me.Label135.Location = New System.Drawing.Point(8, 22)
         Me.Label135.Name = "Label135"
-        Me.Label135.Size = New System.Drawing.Size(50, 20)
+        Me.Label135.Size = New System.Drawing.Size(60, 20)
         Me.Label135.TabIndex = 599
         Me.Label135.Text = "0 byte"
         '
@@ -7372,6 +7410,8 @@ Partial Class frmMainWindow
         ListView11Group1.Name = "ListView11Group1"
         Me.ListView11.Groups.AddRange(New System.Windows.Forms.ListViewGroup() {ListView11Group0, ListView11Group1})
         Me.ListView11.HideSelection = False
+        Me.ListView11.UseCompatibleStateImageBehavior = False
+        Me.ListView11.View = System.Windows.Forms.View.Details
         Me.ListView11.Location = New System.Drawing.Point(8, 22)
         Me.ListView11.Name = "ListView11"
         Me.ListView11.Size = New System.Drawing.Size(380, 180)
@@ -7431,6 +7471,8 @@ Partial Class frmMainWindow
         ListView12Group1.Name = "ListView12Group1"
         Me.ListView12.Groups.AddRange(New System.Windows.Forms.ListViewGroup() {ListView12Group0, ListView12Group1})
         Me.ListView12.HideSelection = False
+        Me.ListView12.UseCompatibleStateImageBehavior = False
+        Me.ListView12.View = System.Windows.Forms.View.Details
         Me.ListView12.Location = New System.Drawing.Point(8, 22)
         Me.ListView12.Name = "ListView12"
         Me.ListView12.Size = New System.Drawing.Size(380, 180)
@@ -7465,6 +7507,8 @@ Partial Class frmMainWindow
         Me.lstSkillDetailsData.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader40, Me.ColumnHeader41})
         Me.lstSkillDetailsData.FullRowSelect = True
         Me.lstSkillDetailsData.HideSelection = False
+        Me.lstSkillDetailsData.UseCompatibleStateImageBehavior = False
+        Me.lstSkillDetailsData.View = System.Windows.Forms.View.Details
         Me.lstSkillDetailsData.ContextMenuStrip = Me.ContextMenuStrip3
         Me.lstSkillDetailsData.Location = New System.Drawing.Point(8, 22)
         Me.lstSkillDetailsData.Name = "lstSkillDetailsData"
@@ -7488,6 +7532,8 @@ Partial Class frmMainWindow
         Me.ListView14.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader42, Me.ColumnHeader43})
         Me.ListView14.FullRowSelect = True
         Me.ListView14.HideSelection = False
+        Me.ListView14.UseCompatibleStateImageBehavior = False
+        Me.ListView14.View = System.Windows.Forms.View.Details
         Me.ListView14.ContextMenuStrip = Me.ContextMenuStrip4
         Me.ListView14.Location = New System.Drawing.Point(8, 22)
         Me.ListView14.Name = "ListView14"
@@ -7551,14 +7597,14 @@ Partial Class frmMainWindow
         '
         Me.LabelW3X41Levels.Location = New System.Drawing.Point(6, 144)
         Me.LabelW3X41Levels.Name = "LabelW3X41Levels"
-        Me.LabelW3X41Levels.Size = New System.Drawing.Size(50, 20)
+        Me.LabelW3X41Levels.Size = New System.Drawing.Size(60, 20)
         Me.LabelW3X41Levels.TabIndex = 615
         Me.LabelW3X41Levels.Text = "Levels"
         '
         'NumericUpDown5
         '
         Me.NumericUpDown5.Maximum = New Decimal(New Integer() {1000000, 0, 0, 0})
-        Me.NumericUpDown5.Location = New System.Drawing.Point(62, 144)
+        Me.NumericUpDown5.Location = New System.Drawing.Point(72, 144)
         Me.NumericUpDown5.Name = "NumericUpDown5"
         Me.NumericUpDown5.Size = New System.Drawing.Size(80, 20)
         Me.NumericUpDown5.TabIndex = 616
@@ -7567,7 +7613,7 @@ Partial Class frmMainWindow
         '
         Me.Label136.Location = New System.Drawing.Point(6, 170)
         Me.Label136.Name = "Label136"
-        Me.Label136.Size = New System.Drawing.Size(36, 20)
+        Me.Label136.Size = New System.Drawing.Size(60, 20)
         Me.Label136.TabIndex = 617
         Me.Label136.Text = "Icon"
         '
@@ -7575,7 +7621,7 @@ Partial Class frmMainWindow
         '
         Me.PictureBox6.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox6.Location = New System.Drawing.Point(48, 170)
+        Me.PictureBox6.Location = New System.Drawing.Point(72, 170)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(64, 64)
         Me.PictureBox6.TabIndex = 618
@@ -7584,7 +7630,7 @@ Partial Class frmMainWindow
         '
         Me.Label137.Location = New System.Drawing.Point(83, 6)
         Me.Label137.Name = "Label137"
-        Me.Label137.Size = New System.Drawing.Size(15, 20)
+        Me.Label137.Size = New System.Drawing.Size(60, 20)
         Me.Label137.TabIndex = 619
         Me.Label137.Text = "-"
         '
@@ -7600,13 +7646,13 @@ Partial Class frmMainWindow
         '
         Me.LabelW3X41Name.Location = New System.Drawing.Point(6, 32)
         Me.LabelW3X41Name.Name = "LabelW3X41Name"
-        Me.LabelW3X41Name.Size = New System.Drawing.Size(36, 20)
+        Me.LabelW3X41Name.Size = New System.Drawing.Size(60, 20)
         Me.LabelW3X41Name.TabIndex = 621
         Me.LabelW3X41Name.Text = "Name"
         '
         'TextBox35
         '
-        Me.TextBox35.Location = New System.Drawing.Point(48, 32)
+        Me.TextBox35.Location = New System.Drawing.Point(72, 32)
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.Size = New System.Drawing.Size(200, 20)
         Me.TextBox35.TabIndex = 622
@@ -7769,7 +7815,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig6Add.Controls.Add(Me.btnSaveSkillTyp)
         Me.GroupBoxConfig6Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig6Add.Name = "GroupBoxConfig6Add"
-        Me.GroupBoxConfig6Add.Size = New System.Drawing.Size(264, 111)
+        Me.GroupBoxConfig6Add.Size = New System.Drawing.Size(288, 111)
         Me.GroupBoxConfig6Add.TabIndex = 640
         Me.GroupBoxConfig6Add.TabStop = False
         Me.GroupBoxConfig6Add.Text = "Add new skill typ"
@@ -7786,7 +7832,7 @@ Partial Class frmMainWindow
         '
         Me.PictureBox7.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.PictureBox7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.PictureBox7.Location = New System.Drawing.Point(57, 48)
+        Me.PictureBox7.Location = New System.Drawing.Point(74, 48)
         Me.PictureBox7.Name = "PictureBox7"
         Me.PictureBox7.Size = New System.Drawing.Size(40, 20)
         Me.PictureBox7.TabIndex = 642
@@ -7795,13 +7841,13 @@ Partial Class frmMainWindow
         '
         Me.Label143.Location = New System.Drawing.Point(8, 22)
         Me.Label143.Name = "Label143"
-        Me.Label143.Size = New System.Drawing.Size(36, 20)
+        Me.Label143.Size = New System.Drawing.Size(60, 20)
         Me.Label143.TabIndex = 643
         Me.Label143.Text = "Name"
         '
         'TextBox38
         '
-        Me.TextBox38.Location = New System.Drawing.Point(50, 22)
+        Me.TextBox38.Location = New System.Drawing.Point(74, 22)
         Me.TextBox38.Name = "TextBox38"
         Me.TextBox38.Size = New System.Drawing.Size(200, 20)
         Me.TextBox38.TabIndex = 644
@@ -7810,7 +7856,7 @@ Partial Class frmMainWindow
         '
         Me.Label144.Location = New System.Drawing.Point(8, 48)
         Me.Label144.Name = "Label144"
-        Me.Label144.Size = New System.Drawing.Size(43, 20)
+        Me.Label144.Size = New System.Drawing.Size(60, 20)
         Me.Label144.TabIndex = 645
         Me.Label144.Text = "Color"
         '
@@ -7819,6 +7865,8 @@ Partial Class frmMainWindow
         Me.lstSkillTyps.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader44})
         Me.lstSkillTyps.FullRowSelect = True
         Me.lstSkillTyps.HideSelection = False
+        Me.lstSkillTyps.UseCompatibleStateImageBehavior = False
+        Me.lstSkillTyps.View = System.Windows.Forms.View.Details
         ListViewItemSkillTyp0.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(204, Byte), Integer), CType(CType(0, Byte), Integer))
         ListViewItemSkillTyp1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         ListViewItemSkillTyp2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
@@ -7848,7 +7896,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Plugins.Controls.Add(Me.LabelW3X1Plugins)
         Me.GroupBoxW3X1Plugins.Controls.Add(Me.GroupBoxW3X17InstalledPlugins)
         Me.GroupBoxW3X1Plugins.Controls.Add(Me.btnManagePlugins)
-        Me.GroupBoxW3X1Plugins.Location = New System.Drawing.Point(6, 593)
+        Me.GroupBoxW3X1Plugins.Location = New System.Drawing.Point(308, 593)
         Me.GroupBoxW3X1Plugins.Name = "GroupBoxW3X1Plugins"
         Me.GroupBoxW3X1Plugins.Size = New System.Drawing.Size(304, 185)
         Me.GroupBoxW3X1Plugins.TabIndex = 648
@@ -7917,6 +7965,8 @@ Partial Class frmMainWindow
         Me.ListView17.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader47, Me.ColumnHeader51})
         Me.ListView17.FullRowSelect = True
         Me.ListView17.HideSelection = False
+        Me.ListView17.UseCompatibleStateImageBehavior = False
+        Me.ListView17.View = System.Windows.Forms.View.Details
         Me.ListView17.Location = New System.Drawing.Point(8, 22)
         Me.ListView17.Name = "ListView17"
         Me.ListView17.Size = New System.Drawing.Size(380, 180)
@@ -7962,9 +8012,9 @@ Partial Class frmMainWindow
         '
         'Label146
         '
-        Me.Label146.Location = New System.Drawing.Point(71, 22)
+        Me.Label146.Location = New System.Drawing.Point(74, 22)
         Me.Label146.Name = "Label146"
-        Me.Label146.Size = New System.Drawing.Size(15, 20)
+        Me.Label146.Size = New System.Drawing.Size(60, 20)
         Me.Label146.TabIndex = 659
         Me.Label146.Text = "-"
         '
@@ -7972,7 +8022,7 @@ Partial Class frmMainWindow
         '
         Me.Label30.Location = New System.Drawing.Point(8, 22)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(57, 20)
+        Me.Label30.Size = New System.Drawing.Size(60, 20)
         Me.Label30.TabIndex = 660
         Me.Label30.Text = "String:"
         '
@@ -8053,7 +8103,7 @@ Partial Class frmMainWindow
         '
         Me.Label148.Location = New System.Drawing.Point(6, 144)
         Me.Label148.Name = "Label148"
-        Me.Label148.Size = New System.Drawing.Size(36, 20)
+        Me.Label148.Size = New System.Drawing.Size(60, 20)
         Me.Label148.TabIndex = 668
         Me.Label148.Text = "Icon"
         '
@@ -8061,7 +8111,7 @@ Partial Class frmMainWindow
         '
         Me.PictureBox8.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
         Me.PictureBox8.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox8.Location = New System.Drawing.Point(48, 144)
+        Me.PictureBox8.Location = New System.Drawing.Point(72, 144)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Size = New System.Drawing.Size(64, 64)
         Me.PictureBox8.TabIndex = 669
@@ -8070,7 +8120,7 @@ Partial Class frmMainWindow
         '
         Me.Label149.Location = New System.Drawing.Point(83, 6)
         Me.Label149.Name = "Label149"
-        Me.Label149.Size = New System.Drawing.Size(15, 20)
+        Me.Label149.Size = New System.Drawing.Size(60, 20)
         Me.Label149.TabIndex = 670
         Me.Label149.Text = "-"
         '
@@ -8086,20 +8136,20 @@ Partial Class frmMainWindow
         '
         Me.LabelW3X51Name.Location = New System.Drawing.Point(6, 32)
         Me.LabelW3X51Name.Name = "LabelW3X51Name"
-        Me.LabelW3X51Name.Size = New System.Drawing.Size(36, 20)
+        Me.LabelW3X51Name.Size = New System.Drawing.Size(60, 20)
         Me.LabelW3X51Name.TabIndex = 672
         Me.LabelW3X51Name.Text = "Name"
         '
         'TextBox39
         '
-        Me.TextBox39.Location = New System.Drawing.Point(48, 32)
+        Me.TextBox39.Location = New System.Drawing.Point(72, 32)
         Me.TextBox39.Name = "TextBox39"
         Me.TextBox39.Size = New System.Drawing.Size(200, 20)
         Me.TextBox39.TabIndex = 673
         '
         'TextBox41
         '
-        Me.TextBox41.Location = New System.Drawing.Point(48, 58)
+        Me.TextBox41.Location = New System.Drawing.Point(72, 58)
         Me.TextBox41.Multiline = True
         Me.TextBox41.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox41.Name = "TextBox41"
@@ -8110,7 +8160,7 @@ Partial Class frmMainWindow
         '
         Me.LabelW3X51Info.Location = New System.Drawing.Point(6, 58)
         Me.LabelW3X51Info.Name = "LabelW3X51Info"
-        Me.LabelW3X51Info.Size = New System.Drawing.Size(36, 20)
+        Me.LabelW3X51Info.Size = New System.Drawing.Size(60, 20)
         Me.LabelW3X51Info.TabIndex = 675
         Me.LabelW3X51Info.Text = "Info"
         '
@@ -8173,7 +8223,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X8Data.Controls.Add(Me.GroupBoxW3X82CurrentlyInstalled)
         Me.GroupBoxW3X8Data.Location = New System.Drawing.Point(365, 6)
         Me.GroupBoxW3X8Data.Name = "GroupBoxW3X8Data"
-        Me.GroupBoxW3X8Data.Size = New System.Drawing.Size(90, 88)
+        Me.GroupBoxW3X8Data.Size = New System.Drawing.Size(104, 88)
         Me.GroupBoxW3X8Data.TabIndex = 682
         Me.GroupBoxW3X8Data.TabStop = False
         Me.GroupBoxW3X8Data.Text = "Data"
@@ -8249,7 +8299,7 @@ Partial Class frmMainWindow
         '
         Me.Label153.Location = New System.Drawing.Point(8, 22)
         Me.Label153.Name = "Label153"
-        Me.Label153.Size = New System.Drawing.Size(15, 20)
+        Me.Label153.Size = New System.Drawing.Size(60, 20)
         Me.Label153.TabIndex = 690
         Me.Label153.Text = "-"
         '
@@ -8286,7 +8336,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X82CurrentlyInstalled.Controls.Add(Me.Label153)
         Me.GroupBoxW3X82CurrentlyInstalled.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxW3X82CurrentlyInstalled.Name = "GroupBoxW3X82CurrentlyInstalled"
-        Me.GroupBoxW3X82CurrentlyInstalled.Size = New System.Drawing.Size(68, 54)
+        Me.GroupBoxW3X82CurrentlyInstalled.Size = New System.Drawing.Size(82, 54)
         Me.GroupBoxW3X82CurrentlyInstalled.TabIndex = 694
         Me.GroupBoxW3X82CurrentlyInstalled.TabStop = False
         Me.GroupBoxW3X82CurrentlyInstalled.Text = "Currently Installed"
@@ -8304,7 +8354,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X31ItemTyp.Controls.Add(Me.Label113)
         Me.GroupBoxW3X31ItemTyp.Location = New System.Drawing.Point(205, 158)
         Me.GroupBoxW3X31ItemTyp.Name = "GroupBoxW3X31ItemTyp"
-        Me.GroupBoxW3X31ItemTyp.Size = New System.Drawing.Size(68, 54)
+        Me.GroupBoxW3X31ItemTyp.Size = New System.Drawing.Size(82, 54)
         Me.GroupBoxW3X31ItemTyp.TabIndex = 696
         Me.GroupBoxW3X31ItemTyp.TabStop = False
         Me.GroupBoxW3X31ItemTyp.Text = "Item Typ"
@@ -8391,7 +8441,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32ItemIcon.Controls.Add(Me.Button40)
         Me.GroupBoxW3X32ItemIcon.Location = New System.Drawing.Point(215, 236)
         Me.GroupBoxW3X32ItemIcon.Name = "GroupBoxW3X32ItemIcon"
-        Me.GroupBoxW3X32ItemIcon.Size = New System.Drawing.Size(449, 85)
+        Me.GroupBoxW3X32ItemIcon.Size = New System.Drawing.Size(468, 85)
         Me.GroupBoxW3X32ItemIcon.TabIndex = 703
         Me.GroupBoxW3X32ItemIcon.TabStop = False
         Me.GroupBoxW3X32ItemIcon.Text = "Item Icon"
@@ -8539,6 +8589,8 @@ Partial Class frmMainWindow
         Me.ListView16.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader45})
         Me.ListView16.FullRowSelect = True
         Me.ListView16.HideSelection = False
+        Me.ListView16.UseCompatibleStateImageBehavior = False
+        Me.ListView16.View = System.Windows.Forms.View.Details
         Me.ListView16.Location = New System.Drawing.Point(8, 22)
         Me.ListView16.Name = "ListView16"
         Me.ListView16.Size = New System.Drawing.Size(260, 60)
@@ -8647,6 +8699,8 @@ Partial Class frmMainWindow
         Me.ListView15.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader46})
         Me.ListView15.FullRowSelect = True
         Me.ListView15.HideSelection = False
+        Me.ListView15.UseCompatibleStateImageBehavior = False
+        Me.ListView15.View = System.Windows.Forms.View.Details
         Me.ListView15.Location = New System.Drawing.Point(8, 22)
         Me.ListView15.Name = "ListView15"
         Me.ListView15.Size = New System.Drawing.Size(200, 100)
@@ -8664,7 +8718,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Please.Controls.Add(Me.LinkLabel30)
         Me.GroupBoxW3X1Please.Controls.Add(Me.LinkLabel31)
         Me.GroupBoxW3X1Please.Controls.Add(Me.LinkLabel32)
-        Me.GroupBoxW3X1Please.Location = New System.Drawing.Point(316, 593)
+        Me.GroupBoxW3X1Please.Location = New System.Drawing.Point(618, 593)
         Me.GroupBoxW3X1Please.Name = "GroupBoxW3X1Please"
         Me.GroupBoxW3X1Please.Size = New System.Drawing.Size(149, 132)
         Me.GroupBoxW3X1Please.TabIndex = 730

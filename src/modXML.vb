@@ -461,13 +461,13 @@ Module modXML
     End Function
 
     ''' <summary>
-    ''' Appends strFiller at the end until the length reaches intLen. FillTill("5", 3) gives "500".
+    ''' Puts strFiller in front until the length reaches intLen. FillTill("5", 3) gives "005".
     ''' A text already that long comes back unchanged, and a filler longer than one character can
     ''' overshoot intLen.
     ''' </summary>
     Function FillTill(ByVal strText As String, ByVal intLen As Integer, Optional ByVal strFiller As String = "0") As String
         While strText.Length < intLen
-            strText = strText & strFiller
+            strText = strFiller & strText
         End While
         Return strText
     End Function
@@ -493,13 +493,13 @@ Module modXML
         Dim G As String = Hex(colColor.G)
         Dim B As String = Hex(colColor.B)
         If R.Length = 1 Then
-            R &= "0"
+            R = "0" & R
         End If
         If G.Length = 1 Then
-            G &= "0"
+            G = "0" & G
         End If
         If B.Length = 1 Then
-            B &= "0"
+            B = "0" & B
         End If
         ' Color.FromArgb(255, 255, 255) with "Sword" gives "|c00FFFFFFSword|r".
         Return "|c00" & R & G & B & strString & "|r"
@@ -517,22 +517,22 @@ Module modXML
         Dim Gt As String = Hex(colText.G)
         Dim Bt As String = Hex(colText.B)
         If R.Length = 1 Then
-            R &= "0"
+            R = "0" & R
         End If
         If G.Length = 1 Then
-            G &= "0"
+            G = "0" & G
         End If
         If B.Length = 1 Then
-            B &= "0"
+            B = "0" & B
         End If
         If Rt.Length = 1 Then
-            Rt &= "0"
+            Rt = "0" & Rt
         End If
         If Gt.Length = 1 Then
-            Gt &= "0"
+            Gt = "0" & Gt
         End If
         If Bt.Length = 1 Then
-            Bt &= "0"
+            Bt = "0" & Bt
         End If
         Dim strOut As New System.Text.StringBuilder
         ' An empty strBefore or strAfter adds nothing, so ColorBuyString(x, c, t, "") returns only
@@ -562,7 +562,7 @@ Module modXML
         Dim Gm As String = FillTill(Hex(colColorMana.G), 2, "0")
         Dim Bm As String = FillTill(Hex(colColorMana.B), 2, "0")
 
-        strOut.Append("|c00" & R & G & Bt)
+        strOut.Append("|c00" & R & G & B)
         For Each line As String In frmMainWindow.txtSkillDescription.Lines
             strOut.Append(line & vbCrLf)
         Next
@@ -602,22 +602,22 @@ Module modXML
         Dim Gt As String = Hex(colText.G)
         Dim Bt As String = Hex(colText.B)
         If R.Length = 1 Then
-            R &= "0"
+            R = "0" & R
         End If
         If G.Length = 1 Then
-            G &= "0"
+            G = "0" & G
         End If
         If B.Length = 1 Then
-            B &= "0"
+            B = "0" & B
         End If
         If Rt.Length = 1 Then
-            Rt &= "0"
+            Rt = "0" & Rt
         End If
         If Gt.Length = 1 Then
-            Gt &= "0"
+            Gt = "0" & Gt
         End If
         If Bt.Length = 1 Then
-            Bt &= "0"
+            Bt = "0" & Bt
         End If
         Return ("|c00" & R & G & B & "Learn|r |c00" & Rt & Gt & Bt & strString & "|r")
     End Function

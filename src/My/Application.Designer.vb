@@ -15,5 +15,10 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.WC3_Item_Skill_Designer.frmMainWindow
         End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateSplashScreen()
+            Me.SplashScreen = Global.WC3_Item_Skill_Designer.frmSplash
+        End Sub
     End Class
 End Namespace
