@@ -9,10 +9,6 @@ Module Program
 
     Sub Main(ByVal args() As String)
         Dim here As String = AppDomain.CurrentDomain.BaseDirectory
-        Dim settings As New Dictionary(Of String, String)
-        For Each line As String In File.ReadAllLines(Path.Combine(here, "server.settings"))
-            If line.Contains("=") Then settings(line.Split("="c)(0)) = line.Substring(line.IndexOf("="c) + 1)
-        Next
         ' A TcpListener, not an HttpListener: Mono's HttpListener bound to 127.0.0.1 refuses the proxied
         ' requests, whose host is the server's name, and one bound to every address is more than is needed.
         Dim listener As New Sockets.TcpListener(IPAddress.Loopback, Integer.Parse(args(0)))
@@ -38,7 +34,7 @@ Module Program
                 Dim body() As Byte = Nothing
                 If request(0) = "POST" AndAlso url.EndsWith("/version.php") Then
                     Dim form As Specialized.NameValueCollection = Web.HttpUtility.ParseQueryString(Encoding.UTF8.GetString(content))
-                    body = Encoding.UTF8.GetBytes(VersionReply(form("version"), settings))
+                    body = Encoding.UTF8.GetBytes(VersionReply(form("version"), Path.Combine(here, "server.settings")))
                 ElseIf url.Contains("/download/lang/") Then
                     body = ReadIfExists(Path.Combine(here, "lang", Path.GetFileName(url)))
                 ElseIf url.EndsWith("/BLPconv.exe") Then
@@ -56,11 +52,17 @@ Module Program
         End While
     End Sub
 
-    Function VersionReply(ByVal posted As String, ByVal settings As Dictionary(Of String, String)) As String
-        Dim version As Version = Nothing
+    ' The settings file is read on each request, so a change to it takes effect at once.
+    Function VersionReply(ByVal posted As String, ByVal settingsFile As String) As String
+        Dim settings As New Dictionary(Of String, String)
+        For Each line As String In File.ReadAllLines(settingsFile)
+            If line.Contains("=") Then settings(line.Split("="c)(0)) = line.Substring(line.IndexOf("="c) + 1)
+        Next
+        Dim version As Version = Nothing, newest As Version = Nothing, lowest As Version = Nothing
         If posted Is Nothing OrElse Not Version.TryParse(posted.Trim(), version) Then Return "NOVERSION;No version was posted;"
-        If version >= New Version(settings("newest")) Then Return "OK;Version up to date;"
-        If version < New Version(settings("lowest")) Then Return "OOD;Version " & posted & " is outdated, please download version " & settings("newest") & ";" & settings("page")
+        If Not (settings.ContainsKey("newest") AndAlso Version.TryParse(settings("newest"), newest) AndAlso settings.ContainsKey("lowest") AndAlso Version.TryParse(settings("lowest"), lowest)) Then Return "NOSETTINGS;The server's version settings can't be read;"
+        If version >= newest Then Return "OK;Version up to date;"
+        If version < lowest Then Return "OOD;Version " & posted & " is outdated, please download version " & settings("newest") & ";" & settings("page")
         Return "ERR;Version " & settings("newest") & " is available;" & settings("page")
     End Function
 

@@ -58,6 +58,7 @@ Public Class Harness
         Invoke(f, "RefreshProjectlist", f, Nothing)
         modXML.ComboboxRefresh()
         Invoke(f, "ResetAllFiels", "All")
+        modXML.ComboboxRefresh()
         f.Show()
         Application.DoEvents()
         Return f
@@ -74,6 +75,30 @@ Public Class Harness
         Application.DoEvents()
     End Sub
 
+    '''<summary>Raises a control's event through its protected On... method, as user input does.</summary>
+    Public Shared Sub Raise(ByVal c As Object, ByVal onEvent As String, ByVal args As EventArgs)
+        c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {args.GetType()}, Nothing).Invoke(c, New Object() {args})
+        Application.DoEvents()
+    End Sub
+
+    Public Shared Sub LinkClick(ByVal l As LinkLabel)
+        Raise(l, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(l.Links(0)))
+    End Sub
+
+    Public Shared Sub DoubleClick(ByVal lv As ListView, ByVal index As Integer)
+        lv.SelectedItems.Clear()
+        lv.Items(index).Selected = True
+        Raise(lv, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+    End Sub
+
+    Public Shared Sub PressDelete(ByVal c As Control, ByVal Optional index As Integer = -1)
+        If index >= 0 Then
+            CType(c, ListView).SelectedItems.Clear()
+            CType(c, ListView).Items(index).Selected = True
+        End If
+        Raise(c, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+    End Sub
+
     Public Shared Sub InstallLanguage(ByVal name As String)
         Directory.CreateDirectory(Path.Combine(Data, "lang"))
         File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "lang", name), Path.Combine(Data, "lang", name), True)
@@ -82,29 +107,35 @@ End Class
 
 ''' <summary>
 ''' Answers the message boxes a job raises: each box's text is kept, and the box is closed with the
-''' next answer given (OK when none is left).
+''' next answer given (OK when none is left). Outside a test's own Answers, a box is closed with OK.
 ''' </summary>
 Public Class Answers
     Implements IDisposable
     Public ReadOnly Texts As New List(Of String)
     Private ReadOnly _answers As Queue(Of DialogResult)
-    Private WithEvents _timer As New Timer With {.Interval = 100}
+    Private Shared _current As Answers
+    Private Shared WithEvents _timer As New Timer With {.Interval = 100, .Enabled = True}
 
     Public Sub New(ByVal ParamArray answers() As DialogResult)
         _answers = New Queue(Of DialogResult)(answers)
-        _timer.Start()
+        _current = Me
     End Sub
 
-    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
+    Private Shared Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                Texts.Add(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).ToString)
-                f.DialogResult = If(_answers.Count > 0, _answers.Dequeue(), DialogResult.OK)
+                Dim text As String = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).ToString
+                If _current Is Nothing Then
+                    f.DialogResult = DialogResult.OK
+                Else
+                    _current.Texts.Add(text)
+                    f.DialogResult = If(_current._answers.Count > 0, _current._answers.Dequeue(), DialogResult.OK)
+                End If
             End If
         Next
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        _timer.Stop()
+        _current = Nothing
     End Sub
 End Class

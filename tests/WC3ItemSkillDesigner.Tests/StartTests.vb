@@ -1,3 +1,5 @@
+Imports System.Text.RegularExpressions
+
 <TestFixture>
 Public Class StartTests
 
@@ -8,5 +10,138 @@ Public Class StartTests
         Assert.That(ping.IpAddress, [Is].EqualTo("127.0.0.1").Or.EqualTo("::1"))
         Assert.IsFalse(ping.Ping("no-such-host.invalid", 1000, True))
         Assert.AreEqual("", ping.IpAddress)
+    End Sub
+
+    <Test>
+    Public Sub MachineIdIsTheMd5OfThisMachinesIds()
+        Dim f = Harness.MainWindow()
+        Dim mac As String = ""
+        For Each dir As String In Directory.GetDirectories("/sys/class/net").OrderBy(Function(d) d)
+            If Path.GetFileName(dir) <> "lo" AndAlso mac = "" AndAlso File.ReadAllText(Path.Combine(dir, "operstate")).Trim() = "up" Then mac = File.ReadAllText(Path.Combine(dir, "address")).Trim().ToUpperInvariant()
+        Next
+        Dim cpu As String = File.ReadAllText("/proc/cpuinfo")
+        Dim stepping As String = Regex.Match(cpu, "stepping\s*:\s*(\d+)").Groups(1).Value
+        Assert.AreEqual(mac, f.hw_mac_adress)
+        Assert.That(f.hw_cpu_id, [Does].Match("^[0-9A-F]{8}$"))
+        Assert.AreEqual(CInt(stepping), Convert.ToInt32(f.hw_cpu_id, 16) And 15)
+        Assert.AreEqual(modCrypt.MD5StringHash(f.hw_cpu_id & mac & f.hw_mainboard_id), f.hw_machineid)
+    End Sub
+
+    Private Shared Sub WithServerSettings(ByVal settings As String, ByVal action As Action)
+        Dim file As String = Path.Combine(TestContext.CurrentContext.TestDirectory, "server.settings")
+        Dim saved As String = IO.File.ReadAllText(file)
+        IO.File.WriteAllText(file, settings)
+        Try
+            action()
+        Finally
+            IO.File.WriteAllText(file, saved)
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub UpdateCheckActsOnTheServersReply()
+        Harness.MainWindow()
+        Using a As New Answers()
+            modXML.ThreadedCheckForUpdates(True)
+            Application.DoEvents()
+            CollectionAssert.AreEqual({"Version up2date."}, a.Texts)
+        End Using
+        WithServerSettings("newest=0.5.0.0" & vbLf & "lowest=0.4.0.0" & vbLf & "page=http://www.designer-home.example/" & vbLf,
+            Sub()
+                Using a As New Answers(DialogResult.OK, DialogResult.No)
+                    modXML.ThreadedCheckForUpdates(False)
+                    CollectionAssert.AreEqual({"Version 0.5.0.0 is available", "Optional update available" & vbCrLf & "Launch download-website?"}, a.Texts)
+                End Using
+            End Sub)
+        WithServerSettings("newest=soon" & vbLf,
+            Sub()
+                Using a As New Answers()
+                    modXML.ThreadedCheckForUpdates(False)
+                    Assert.AreEqual(2, a.Texts.Count)
+                    Assert.AreEqual("err" & vbCrLf & "NOSETTINGS", a.Texts(0))
+                    StringAssert.StartsWith("NOSETTINGS;", a.Texts(1))
+                End Using
+            End Sub)
+    End Sub
+
+    <Test>
+    Public Sub BothLanguageFilesHoldEveryKeyTheSourcesRead()
+        Dim src As String = Path.Combine(TestContext.CurrentContext.TestDirectory, "..", "..", "..", "..", "..", "src")
+        Dim keys As New HashSet(Of String)
+        For Each file As String In Directory.GetFiles(src, "*.vb")
+            For Each m As Match In Regex.Matches(IO.File.ReadAllText(file), "GetText\(""([^""]*)""\)")
+                keys.Add(m.Groups(1).Value)
+            Next
+        Next
+        Assert.AreEqual(112, keys.Count)
+        For Each lang As String In {"English", "German"}
+            Dim names = Xml.Linq.XDocument.Load(Path.Combine(src, "lang", lang)).Descendants("String").Select(Function(x) x.Attribute("Name").Value).ToList()
+            CollectionAssert.IsSubsetOf(keys, names, lang)
+        Next
+    End Sub
+
+    <Test>
+    Public Sub LimitMessageShowsTheLimit()
+        Dim f = Harness.MainWindow()
+        Dim saved = f.lstQuality.Items.Cast(Of ListViewItem).ToArray()
+        While f.lstQuality.Items.Count < f.intSavedQualityLimit
+            f.lstQuality.Items.Add("q" & f.lstQuality.Items.Count)
+        End While
+        Using a As New Answers()
+            Harness.Click(f.btnSaveQuality)
+            CollectionAssert.AreEqual({"You can save at most 16 qualities." & vbCrLf & "You can increase the limits on the Config page."}, a.Texts)
+        End Using
+        f.lstQuality.Items.Clear()
+        f.lstQuality.Items.AddRange(saved)
+    End Sub
+
+    <Test>
+    Public Sub MissingLanguageFileIsDownloadedAndApplied()
+        Dim f = Harness.MainWindow()
+        File.Delete(Path.Combine(Harness.Data, "lang", "German"))
+        Try
+            Using a As New Answers(DialogResult.OK)
+                Harness.Invoke(f, "ApplyLanguage", "German")
+                CollectionAssert.AreEqual({"Missing Language file." & vbCrLf & "Download now?", "Download complete."}, a.Texts)
+            End Using
+            Assert.AreEqual("Fertig", f.myLanguage.GetText("Done"))
+        Finally
+            Harness.Invoke(f, "ApplyLanguage", "English")
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub FirstRunWindowWritesItsMarker()
+        Dim core As String = Path.Combine(Harness.Data, "core")
+        File.Delete(core)
+        Using a As New Answers()
+            Dim t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   Harness.Click(WC3_Item_Skill_Designer.My.MyProject.Forms.frmFirstRun.btnOK)
+                               End Sub
+            t.Start()
+            WC3_Item_Skill_Designer.My.MyProject.Forms.frmFirstRun.ShowDialog()
+        End Using
+        Assert.AreNotEqual(0, File.ReadAllBytes(core)(0))
+    End Sub
+
+    <Test>
+    Public Sub ClearDbDeletesTheDataWhenTheProgramCloses()
+        Dim f = Harness.MainWindow()
+        Harness.Click(f.tsbSave)
+        Assert.IsTrue(Directory.Exists(Harness.Data))
+        Try
+            Using a As New Answers(DialogResult.Yes)
+                Harness.Click(f.tsbClearDB)
+                Harness.Invoke(f, "Form1_FormClosing", f, New FormClosingEventArgs(CloseReason.UserClosing, False))
+                Assert.Contains("Deleted all config files and item/skill data", a.Texts)
+            End Using
+            Assert.IsFalse(Directory.Exists(Harness.Data))
+        Finally
+            f.bolSkipSave = False
+            f.bolDeleteConfig = False
+            Harness.InstallLanguage("English")
+        End Try
     End Sub
 End Class
