@@ -2,10 +2,12 @@ Imports System.IO
 
 ''' <summary>
 ''' Reads a true-colour TGA (uncompressed or run-length encoded, 24 or 32 bit, either origin) into a Bitmap.
+''' Nothing when there is no such file, as when the plugin could not convert the picture.
 ''' </summary>
 Public Class clsTGA
 
     Public Function ConvertTga2Bmp(ByVal strPath As String) As Bitmap
+        If Not File.Exists(strPath) Then Return Nothing
         Dim data() As Byte = File.ReadAllBytes(strPath)
         Dim intWidth As Integer = BitConverter.ToUInt16(data, 12)
         Dim intHeight As Integer = BitConverter.ToUInt16(data, 14)

@@ -317,7 +317,7 @@ Partial Public Class frmMainWindow
             Try
                 objWar3XData.Close()
                 objWar3Data.Close()
-                btnItemReset.Text = "Load WarIII Data"
+                Button40.Text = "Load WarIII Data"
             Catch ex As Exception
             End Try
             Exit Sub

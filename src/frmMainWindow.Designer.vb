@@ -6726,9 +6726,9 @@ Partial Class frmMainWindow
         '
         Me.Button40.Location = New System.Drawing.Point(324, 48)
         Me.Button40.Name = "Button40"
-        Me.Button40.Size = New System.Drawing.Size(111, 25)
+        Me.Button40.Size = New System.Drawing.Size(132, 25)
         Me.Button40.TabIndex = 530
-        Me.Button40.Text = "Open archives"
+        Me.Button40.Text = "Load WarIII Data"
         '
         'TextBox19
         '
@@ -8441,7 +8441,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32ItemIcon.Controls.Add(Me.Button40)
         Me.GroupBoxW3X32ItemIcon.Location = New System.Drawing.Point(215, 236)
         Me.GroupBoxW3X32ItemIcon.Name = "GroupBoxW3X32ItemIcon"
-        Me.GroupBoxW3X32ItemIcon.Size = New System.Drawing.Size(468, 85)
+        Me.GroupBoxW3X32ItemIcon.Size = New System.Drawing.Size(470, 85)
         Me.GroupBoxW3X32ItemIcon.TabIndex = 703
         Me.GroupBoxW3X32ItemIcon.TabStop = False
         Me.GroupBoxW3X32ItemIcon.Text = "Item Icon"

@@ -52,6 +52,8 @@ Namespace MpqLib.Mpq
 
         Public Sub New(ByVal path As String, ByVal create As Boolean, ByVal format As EArchiveFormat)
             Dim flags As UInteger = If(format = EArchiveFormat.ReadOnly, STREAM_FLAG_READ_ONLY, 0UI)
+            ' libstorm closes descriptor 0 when it fails to open a missing file, so a missing archive is refused here.
+            If Not IO.File.Exists(LocalPath(path)) Then Throw New IO.FileNotFoundException("cannot open archive " & path & ": no such file")
             If Not SFileOpenArchive(LocalPath(path), 0, flags, _handle) Then Fail("open archive " & path)
         End Sub
 

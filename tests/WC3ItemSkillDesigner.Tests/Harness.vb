@@ -81,6 +81,16 @@ Public Class Harness
         Application.DoEvents()
     End Sub
 
+    '''<summary>Brings the tab pages that hold a control to the front, as a user does before using it.</summary>
+    Public Shared Sub Reveal(ByVal c As Control)
+        Dim page As Control = c
+        While page IsNot Nothing
+            If TypeOf page Is TabPage Then CType(page.Parent, TabControl).SelectedTab = CType(page, TabPage)
+            page = page.Parent
+        End While
+        Application.DoEvents()
+    End Sub
+
     Public Shared Sub LinkClick(ByVal l As LinkLabel)
         Raise(l, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(l.Links(0)))
     End Sub
@@ -114,6 +124,8 @@ Public Class Answers
     Public ReadOnly Texts As New List(Of String)
     Private ReadOnly _answers As Queue(Of DialogResult)
     Private Shared _current As Answers
+    '''<summary>The file a file dialog is answered with; Nothing cancels it.</summary>
+    Public Shared FileToPick As String
     Private Shared WithEvents _timer As New Timer With {.Interval = 100, .Enabled = True}
 
     Public Sub New(ByVal ParamArray answers() As DialogResult)
@@ -123,6 +135,15 @@ Public Class Answers
 
     Private Shared Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+                Dim dialog As Object = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                If FileToPick Is Nothing Then
+                    f.DialogResult = DialogResult.Cancel
+                Else
+                    GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog).Text = FileToPick
+                    GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog, New Object() {Nothing, EventArgs.Empty})
+                End If
+            End If
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Dim text As String = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).ToString
                 If _current Is Nothing Then
