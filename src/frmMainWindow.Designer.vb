@@ -924,231 +924,6 @@ Partial Class frmMainWindow
         CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SplitContainer5, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.TabControl1.SuspendLayout()
-        Me.TabPageItem.SuspendLayout()
-        Me.GroupBoxItemInput.SuspendLayout()
-        Me.TabPageSkill.SuspendLayout()
-        Me.TabPageConfig.SuspendLayout()
-        Me.GroupBoxItemPreview.SuspendLayout()
-        Me.GroupBoxConfigItemQuality.SuspendLayout()
-        Me.GroupBoxConfig1Add.SuspendLayout()
-        Me.GroupBoxConfigItemTyp.SuspendLayout()
-        Me.GroupBoxConfig2Add.SuspendLayout()
-        Me.ToolStrip1.SuspendLayout()
-        Me.GroupBoxConfigItemClass.SuspendLayout()
-        Me.GroupBoxW3XCMain.SuspendLayout()
-        Me.GroupBox1.SuspendLayout()
-        Me.GroupBox2.SuspendLayout()
-        Me.TabPageQuest.SuspendLayout()
-        Me.TabPage1.SuspendLayout()
-        Me.GroupBox3.SuspendLayout()
-        Me.GroupBoxConfigGeneralColors.SuspendLayout()
-        Me.StatusStrip1.SuspendLayout()
-        Me.GroupBoxConfig5Add.SuspendLayout()
-        Me.GroupBoxSavedItems.SuspendLayout()
-        Me.GroupBoxSavedSkills.SuspendLayout()
-        Me.GroupBoxSkillPreview.SuspendLayout()
-        Me.GroupBoxConfig7VersionInfo.SuspendLayout()
-        Me.GroupBoxSkillInput.SuspendLayout()
-        Me.ContextMenuStrip4.SuspendLayout()
-        Me.GroupBoxW3X1Readme.SuspendLayout()
-        Me.GroupBoxW3X12Adv.SuspendLayout()
-        Me.GroupBoxW3X12W3Path.SuspendLayout()
-        Me.GroupBoxConfig22Strings.SuspendLayout()
-        Me.GroupBoxConfig1SupportThisTool.SuspendLayout()
-        Me.GroupBoxConfig1AutoSave.SuspendLayout()
-        Me.GroupBoxConfig1GeneralSettings.SuspendLayout()
-        Me.GroupBoxConfig7IncreaseLimits.SuspendLayout()
-        Me.GroupBoxConfig7Account.SuspendLayout()
-        Me.GroupBoxConfig4Strings.SuspendLayout()
-        Me.GroupBoxConfig3ColorSkillName.SuspendLayout()
-        Me.TabPageUnit.SuspendLayout()
-        Me.TabPageUpgrade.SuspendLayout()
-        Me.TabPageW3XCopyData.SuspendLayout()
-        Me.GroupBoxUnitInput.SuspendLayout()
-        Me.GroupBoxHeroStats.SuspendLayout()
-        Me.GroupBoxW3X2UpgradesData.SuspendLayout()
-        Me.GroupBoxW3X2UnitData.SuspendLayout()
-        Me.GroupBoxW3X2SkillData.SuspendLayout()
-        Me.GroupBoxW3X2ItemData.SuspendLayout()
-        Me.GroupBox1SkillAdvanced.SuspendLayout()
-        Me.TabControl4.SuspendLayout()
-        Me.TabPageConfig2Item.SuspendLayout()
-        Me.TabPageConfig2Skill.SuspendLayout()
-        Me.TabPageConfig2Unit.SuspendLayout()
-        Me.GroupBoxConfig23Layout.SuspendLayout()
-        Me.TabControl9.SuspendLayout()
-        Me.TabPageConfig23StatsHero.SuspendLayout()
-        Me.TabPageConfig23StatsUnit.SuspendLayout()
-        Me.GroupBoxConfig233UnitTextLayout.SuspendLayout()
-        Me.TabPageConfig2More.SuspendLayout()
-        Me.GroupBoxW3X1MapPreview.SuspendLayout()
-        Me.TabPageW3XTools.SuspendLayout()
-        Me.GroupBoxW3XDConverter.SuspendLayout()
-        Me.GroupBoxW3XD1List.SuspendLayout()
-        Me.GroupBoxConfig6LanguageInfo.SuspendLayout()
-        Me.GroupBoxW3XAAddNewFile.SuspendLayout()
-        Me.GroupBoxW3XAManage.SuspendLayout()
-        Me.GroupBoxW3XAImportedFiles.SuspendLayout()
-        Me.GroupBoxConfigSkillTyp.SuspendLayout()
-        Me.GroupBoxConfigGeneralAdvSettings.SuspendLayout()
-        Me.TabControl3.SuspendLayout()
-        Me.TabPageConfigAdvGeneral.SuspendLayout()
-        Me.TabPageConfigAdvLayout.SuspendLayout()
-        Me.GroupBoxConfig22SkillTextLayout.SuspendLayout()
-        Me.GroupBoxConfig21ItemTextLayout.SuspendLayout()
-        Me.TabPageConfigAdvAdvLayout.SuspendLayout()
-        Me.TabPageConfigAdvStrings.SuspendLayout()
-        Me.GroupBoxConfig3Item.SuspendLayout()
-        Me.TabPageColorize.SuspendLayout()
-        Me.GroupBoxConfig3Add.SuspendLayout()
-        Me.GroupBoxConfigItemBoosts.SuspendLayout()
-        Me.TabPageConfigAdvLimits.SuspendLayout()
-        Me.GroupBoxConfig4Add.SuspendLayout()
-        Me.GroupBoxSkillCopyBtns.SuspendLayout()
-        Me.TabPageCalculators.SuspendLayout()
-        Me.TabPageW3XImport.SuspendLayout()
-        Me.GroupBoxMiscCalcs.SuspendLayout()
-        Me.GroupBoxDamageCalculator.SuspendLayout()
-        Me.GroupBox28.SuspendLayout()
-        Me.GroupBoxArmorCalculator.SuspendLayout()
-        Me.TabControl5.SuspendLayout()
-        Me.TabPageW3X.SuspendLayout()
-        Me.TabPageW3XItems.SuspendLayout()
-        Me.TabPageW3XSkills.SuspendLayout()
-        Me.TabPageW3XTrigger.SuspendLayout()
-        Me.TabPageW3XMisc.SuspendLayout()
-        Me.GroupBoxW3X3EditItem.SuspendLayout()
-        Me.GroupBoxW3X3Items.SuspendLayout()
-        Me.GroupBoxW3X4EditSkills.SuspendLayout()
-        Me.GroupBoxW3X4Skills.SuspendLayout()
-        Me.GroupBox34.SuspendLayout()
-        Me.TabPageNameGen.SuspendLayout()
-        Me.GroupBoxRNGGeneratedNames.SuspendLayout()
-        Me.GroupBoxGenerateNames.SuspendLayout()
-        Me.GroupBoxRNGChooseList.SuspendLayout()
-        Me.GroupBoxRNGSetup.SuspendLayout()
-        Me.GroupBoxRNGLog.SuspendLayout()
-        Me.GroupBoxRNGDetails.SuspendLayout()
-        Me.GroupBoxRNGListsResult.SuspendLayout()
-        Me.GroupBoxRNGSearchOnline.SuspendLayout()
-        Me.GroupBoxEffectiveHPCalc.SuspendLayout()
-        Me.GroupBoxEHPCResult.SuspendLayout()
-        Me.GroupBoxExpCalculator.SuspendLayout()
-        Me.GroupBoxECResult.SuspendLayout()
-        Me.GroupBoxSkillManacost.SuspendLayout()
-        Me.GroupBoxBattleSim.SuspendLayout()
-        Me.GroupBoxBCResult.SuspendLayout()
-        Me.GroupBoxBCHero2.SuspendLayout()
-        Me.GroupBoxBCHero1.SuspendLayout()
-        Me.cmsSavedItems.SuspendLayout()
-        Me.GroupBoxW3X1NewProject.SuspendLayout()
-        Me.GroupBoxW3X1Project.SuspendLayout()
-        Me.GroupBoxW3x14Manage.SuspendLayout()
-        Me.GroupBoxW3x14Map.SuspendLayout()
-        Me.GroupBoxW3X1OpenProject.SuspendLayout()
-        Me.GroupBoxConfig21BuyString.SuspendLayout()
-        Me.GroupBoxGradientTextGen.SuspendLayout()
-        Me.GroupBoxTextBuilder.SuspendLayout()
-        Me.GroupBoxColorString.SuspendLayout()
-        Me.TabControl6.SuspendLayout()
-        Me.TabPageW3X3Summary.SuspendLayout()
-        Me.TabPageW3X3General.SuspendLayout()
-        Me.TabPageW3X3DetailsData.SuspendLayout()
-        Me.SplitContainer1.Panel1.SuspendLayout()
-        Me.SplitContainer1.Panel2.SuspendLayout()
-        Me.SplitContainer1.SuspendLayout()
-        Me.GroupBoxW3X32Data.SuspendLayout()
-        Me.GroupBoxW3X32ItemData.SuspendLayout()
-        Me.GroupBoxW3X6Trigger.SuspendLayout()
-        Me.GroupBoxW3X9Tweaks.SuspendLayout()
-        Me.ContextMenuStrip1.SuspendLayout()
-        Me.TabPageW3X3Advanced.SuspendLayout()
-        Me.TabPageW3X3Skills.SuspendLayout()
-        Me.GroupBoxW3X33AddAbility.SuspendLayout()
-        Me.GroupBoxW3X33List.SuspendLayout()
-        Me.TabPageW3XAI.SuspendLayout()
-        Me.TabPageW3XImportedFiles.SuspendLayout()
-        Me.GroupBoxW3X1Config.SuspendLayout()
-        Me.GroupBoxW3X6Other.SuspendLayout()
-        Me.GroupBoxW3X6MapScript.SuspendLayout()
-        Me.GroupBoxW3X6Variables.SuspendLayout()
-        Me.GroupBoxW3X6TriggerEditor.SuspendLayout()
-        Me.GroupBoxW3X1TempData.SuspendLayout()
-        Me.GroupBox73.SuspendLayout()
-        Me.GroupBoxW3X33AbilityInfo.SuspendLayout()
-        Me.TabPageW3XUnits.SuspendLayout()
-        Me.SplitContainer2.Panel1.SuspendLayout()
-        Me.SplitContainer2.Panel2.SuspendLayout()
-        Me.SplitContainer2.SuspendLayout()
-        Me.TabPageW3XStrings.SuspendLayout()
-        Me.TabPageW3XLoadingScreen.SuspendLayout()
-        Me.TabPageW3XCustomMinimap.SuspendLayout()
-        Me.GroupBoxW3XBImport.SuspendLayout()
-        Me.GroupBoxW3XBImage.SuspendLayout()
-        Me.GroupBoxW3XBText.SuspendLayout()
-        Me.GroupBoxW3x14Size.SuspendLayout()
-        Me.SplitContainer3.Panel1.SuspendLayout()
-        Me.SplitContainer3.Panel2.SuspendLayout()
-        Me.SplitContainer3.SuspendLayout()
-        Me.GroupBoxW3X5Units.SuspendLayout()
-        Me.SplitContainer4.Panel1.SuspendLayout()
-        Me.SplitContainer4.Panel2.SuspendLayout()
-        Me.SplitContainer4.SuspendLayout()
-        Me.GroupBoxW3X5EditUnits.SuspendLayout()
-        Me.GroupBoxW3X42SkillData.SuspendLayout()
-        Me.TabControl7.SuspendLayout()
-        Me.TabPageW3X4Summary.SuspendLayout()
-        Me.TabPageW3X4General.SuspendLayout()
-        Me.TabPageW3X4SkillDetailsData.SuspendLayout()
-        Me.TabPageW3X4Advanced.SuspendLayout()
-        Me.TabPageConfigAdvLanguage.SuspendLayout()
-        Me.TabPageConfigAdvVersion.SuspendLayout()
-        Me.GroupBoxConfig6Language.SuspendLayout()
-        Me.GroupBoxConfig6Add.SuspendLayout()
-        Me.GroupBoxW3X1Plugins.SuspendLayout()
-        Me.GroupBoxW3X17InstalledPlugins.SuspendLayout()
-        Me.GroupBoxW3X7Strings.SuspendLayout()
-        Me.SplitContainer5.Panel1.SuspendLayout()
-        Me.SplitContainer5.Panel2.SuspendLayout()
-        Me.SplitContainer5.SuspendLayout()
-        Me.GroupBoxW3X7EditStrings.SuspendLayout()
-        Me.GroupBoxW3X72Text.SuspendLayout()
-        Me.GroupBoxW3X52UnitData.SuspendLayout()
-        Me.TabControl2.SuspendLayout()
-        Me.TabPageW3X5Summary.SuspendLayout()
-        Me.TabPageW3X5General.SuspendLayout()
-        Me.TabPageW3X5UnitDetailsData.SuspendLayout()
-        Me.TabPageW3X5Advanced.SuspendLayout()
-        Me.GroupBoxW3X8ManageAI.SuspendLayout()
-        Me.GroupBoxW3X8Data.SuspendLayout()
-        Me.GroupBoxW3X83AIStuff.SuspendLayout()
-        Me.GroupBoxW3X831GetNew.SuspendLayout()
-        Me.GroupBoxW3X831Save.SuspendLayout()
-        Me.GroupBox96.SuspendLayout()
-        Me.GroupBox95.SuspendLayout()
-        Me.GroupBoxW3X8AIs.SuspendLayout()
-        Me.GroupBoxW3X82CurrentlyInstalled.SuspendLayout()
-        Me.GroupBoxW3X31ItemTyp.SuspendLayout()
-        Me.GroupBoxW3X31Image.SuspendLayout()
-        Me.GroupBoxW3X31ItemPrice.SuspendLayout()
-        Me.GroupBoxW3X31ItemInfo.SuspendLayout()
-        Me.GroupBoxW3X32Manipulation.SuspendLayout()
-        Me.GroupBoxW3X32Strings.SuspendLayout()
-        Me.GroupBoxW3X32ItemIcon.SuspendLayout()
-        Me.GroupBoxW3X32TextAndTooltip.SuspendLayout()
-        Me.TabControl8.SuspendLayout()
-        Me.TabPageW3X32NameDesc.SuspendLayout()
-        Me.TabPageW3X32Tooltip.SuspendLayout()
-        Me.GroupBoxW3X521HeroStats.SuspendLayout()
-        Me.GroupBoxW3X72AddTextFrom.SuspendLayout()
-        Me.GroupBoxW3X9JustForMe.SuspendLayout()
-        Me.GroupBoxCalculatorPlugins.SuspendLayout()
-        Me.GroupBoxCPDetails.SuspendLayout()
-        Me.GroupBoxCPChoosePlugin.SuspendLayout()
-        Me.GroupBoxW3X1Please.SuspendLayout()
-        Me.ContextMenuStrip2.SuspendLayout()
-        Me.ContextMenuStrip3.SuspendLayout()
         Me.SuspendLayout()
         '
         'TabControl1
@@ -1167,7 +942,6 @@ Partial Class frmMainWindow
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.TabIndex = 0
         '
         'TabPageItem
         '
@@ -1175,7 +949,6 @@ Partial Class frmMainWindow
         Me.TabPageItem.Controls.Add(Me.GroupBoxItemPreview)
         Me.TabPageItem.Controls.Add(Me.GroupBoxSavedItems)
         Me.TabPageItem.Name = "TabPageItem"
-        Me.TabPageItem.TabIndex = 1
         Me.TabPageItem.AutoScroll = True
         Me.TabPageItem.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageItem.UseVisualStyleBackColor = True
@@ -1218,8 +991,6 @@ Partial Class frmMainWindow
         Me.GroupBoxItemInput.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxItemInput.Name = "GroupBoxItemInput"
         Me.GroupBoxItemInput.Size = New System.Drawing.Size(588, 388)
-        Me.GroupBoxItemInput.TabIndex = 2
-        Me.GroupBoxItemInput.TabStop = False
         Me.GroupBoxItemInput.Text = "Item Input"
         '
         'LabelItemDescription
@@ -1227,7 +998,6 @@ Partial Class frmMainWindow
         Me.LabelItemDescription.Location = New System.Drawing.Point(8, 48)
         Me.LabelItemDescription.Name = "LabelItemDescription"
         Me.LabelItemDescription.Size = New System.Drawing.Size(120, 20)
-        Me.LabelItemDescription.TabIndex = 3
         Me.LabelItemDescription.Text = "Item Description"
         '
         'txtDescription
@@ -1237,21 +1007,18 @@ Partial Class frmMainWindow
         Me.txtDescription.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtDescription.Name = "txtDescription"
         Me.txtDescription.Size = New System.Drawing.Size(300, 80)
-        Me.txtDescription.TabIndex = 4
         '
         'txtItemName
         '
         Me.txtItemName.Location = New System.Drawing.Point(124, 22)
         Me.txtItemName.Name = "txtItemName"
         Me.txtItemName.Size = New System.Drawing.Size(200, 20)
-        Me.txtItemName.TabIndex = 5
         '
         'LabelItemName
         '
         Me.LabelItemName.Location = New System.Drawing.Point(8, 22)
         Me.LabelItemName.Name = "LabelItemName"
         Me.LabelItemName.Size = New System.Drawing.Size(110, 20)
-        Me.LabelItemName.TabIndex = 6
         Me.LabelItemName.Text = "Item Name"
         '
         'TabPageSkill
@@ -1263,7 +1030,6 @@ Partial Class frmMainWindow
         Me.TabPageSkill.Controls.Add(Me.GroupBox1SkillAdvanced)
         Me.TabPageSkill.Controls.Add(Me.GroupBoxSavedSkills)
         Me.TabPageSkill.Name = "TabPageSkill"
-        Me.TabPageSkill.TabIndex = 7
         Me.TabPageSkill.AutoScroll = True
         Me.TabPageSkill.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageSkill.UseVisualStyleBackColor = True
@@ -1274,7 +1040,6 @@ Partial Class frmMainWindow
         Me.TabPageConfig.Controls.Add(Me.TabControl4)
         Me.TabPageConfig.Controls.Add(Me.TabControl3)
         Me.TabPageConfig.Name = "TabPageConfig"
-        Me.TabPageConfig.TabIndex = 8
         Me.TabPageConfig.AutoScroll = True
         Me.TabPageConfig.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfig.UseVisualStyleBackColor = True
@@ -1286,14 +1051,12 @@ Partial Class frmMainWindow
         Me.cboxItemQuality.Location = New System.Drawing.Point(124, 134)
         Me.cboxItemQuality.Name = "cboxItemQuality"
         Me.cboxItemQuality.Size = New System.Drawing.Size(180, 21)
-        Me.cboxItemQuality.TabIndex = 9
         '
         'LabelItemQuality
         '
         Me.LabelItemQuality.Location = New System.Drawing.Point(8, 134)
         Me.LabelItemQuality.Name = "LabelItemQuality"
         Me.LabelItemQuality.Size = New System.Drawing.Size(110, 20)
-        Me.LabelItemQuality.TabIndex = 10
         Me.LabelItemQuality.Text = "Item Quality"
         '
         'LabelReqClass
@@ -1301,7 +1064,6 @@ Partial Class frmMainWindow
         Me.LabelReqClass.Location = New System.Drawing.Point(8, 190)
         Me.LabelReqClass.Name = "LabelReqClass"
         Me.LabelReqClass.Size = New System.Drawing.Size(110, 20)
-        Me.LabelReqClass.TabIndex = 11
         Me.LabelReqClass.Text = "Req Class"
         '
         'GroupBoxItemPreview
@@ -1311,8 +1073,6 @@ Partial Class frmMainWindow
         Me.GroupBoxItemPreview.Location = New System.Drawing.Point(600, 6)
         Me.GroupBoxItemPreview.Name = "GroupBoxItemPreview"
         Me.GroupBoxItemPreview.Size = New System.Drawing.Size(440, 330)
-        Me.GroupBoxItemPreview.TabIndex = 12
-        Me.GroupBoxItemPreview.TabStop = False
         Me.GroupBoxItemPreview.Text = "Item Preview"
         '
         'GroupBoxConfigItemQuality
@@ -1322,8 +1082,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigItemQuality.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfigItemQuality.Name = "GroupBoxConfigItemQuality"
         Me.GroupBoxConfigItemQuality.Size = New System.Drawing.Size(516, 194)
-        Me.GroupBoxConfigItemQuality.TabIndex = 13
-        Me.GroupBoxConfigItemQuality.TabStop = False
         Me.GroupBoxConfigItemQuality.Text = "Item Quality"
         '
         'GroupBoxConfig1Add
@@ -1336,8 +1094,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig1Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig1Add.Name = "GroupBoxConfig1Add"
         Me.GroupBoxConfig1Add.Size = New System.Drawing.Size(288, 111)
-        Me.GroupBoxConfig1Add.TabIndex = 14
-        Me.GroupBoxConfig1Add.TabStop = False
         Me.GroupBoxConfig1Add.Text = "Add new quality"
         '
         'btnSaveQuality
@@ -1345,7 +1101,6 @@ Partial Class frmMainWindow
         Me.btnSaveQuality.Location = New System.Drawing.Point(8, 74)
         Me.btnSaveQuality.Name = "btnSaveQuality"
         Me.btnSaveQuality.Size = New System.Drawing.Size(104, 25)
-        Me.btnSaveQuality.TabIndex = 15
         Me.btnSaveQuality.Text = "Save Quality"
         '
         'pbChooseColor1
@@ -1355,14 +1110,12 @@ Partial Class frmMainWindow
         Me.pbChooseColor1.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor1.Name = "pbChooseColor1"
         Me.pbChooseColor1.Size = New System.Drawing.Size(40, 20)
-        Me.pbChooseColor1.TabIndex = 16
         '
         'lblColor
         '
         Me.lblColor.Location = New System.Drawing.Point(8, 48)
         Me.lblColor.Name = "lblColor"
         Me.lblColor.Size = New System.Drawing.Size(60, 20)
-        Me.lblColor.TabIndex = 17
         Me.lblColor.Text = "Color"
         '
         'txtQualityName
@@ -1370,14 +1123,12 @@ Partial Class frmMainWindow
         Me.txtQualityName.Location = New System.Drawing.Point(74, 22)
         Me.txtQualityName.Name = "txtQualityName"
         Me.txtQualityName.Size = New System.Drawing.Size(200, 20)
-        Me.txtQualityName.TabIndex = 18
         '
         'Label7
         '
         Me.Label7.Location = New System.Drawing.Point(8, 22)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(60, 20)
-        Me.Label7.TabIndex = 19
         Me.Label7.Text = "Name"
         '
         'lstQuality
@@ -1391,7 +1142,6 @@ Partial Class frmMainWindow
         Me.lstQuality.Location = New System.Drawing.Point(8, 22)
         Me.lstQuality.Name = "lstQuality"
         Me.lstQuality.Size = New System.Drawing.Size(200, 160)
-        Me.lstQuality.TabIndex = 20
         '
         'ColumnHeader1
         '
@@ -1406,8 +1156,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigItemTyp.Location = New System.Drawing.Point(528, 6)
         Me.GroupBoxConfigItemTyp.Name = "GroupBoxConfigItemTyp"
         Me.GroupBoxConfigItemTyp.Size = New System.Drawing.Size(516, 194)
-        Me.GroupBoxConfigItemTyp.TabIndex = 21
-        Me.GroupBoxConfigItemTyp.TabStop = False
         Me.GroupBoxConfigItemTyp.Text = "Item Typ"
         '
         'GroupBoxConfig2Add
@@ -1420,8 +1168,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig2Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig2Add.Name = "GroupBoxConfig2Add"
         Me.GroupBoxConfig2Add.Size = New System.Drawing.Size(288, 111)
-        Me.GroupBoxConfig2Add.TabIndex = 22
-        Me.GroupBoxConfig2Add.TabStop = False
         Me.GroupBoxConfig2Add.Text = "Add new typ"
         '
         'btnSaveTyp
@@ -1429,7 +1175,6 @@ Partial Class frmMainWindow
         Me.btnSaveTyp.Location = New System.Drawing.Point(8, 74)
         Me.btnSaveTyp.Name = "btnSaveTyp"
         Me.btnSaveTyp.Size = New System.Drawing.Size(76, 25)
-        Me.btnSaveTyp.TabIndex = 23
         Me.btnSaveTyp.Text = "Save Typ"
         '
         'pbChooseColor2
@@ -1439,14 +1184,12 @@ Partial Class frmMainWindow
         Me.pbChooseColor2.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor2.Name = "pbChooseColor2"
         Me.pbChooseColor2.Size = New System.Drawing.Size(40, 20)
-        Me.pbChooseColor2.TabIndex = 24
         '
         'lvlBolor1
         '
         Me.lvlBolor1.Location = New System.Drawing.Point(8, 48)
         Me.lvlBolor1.Name = "lvlBolor1"
         Me.lvlBolor1.Size = New System.Drawing.Size(60, 20)
-        Me.lvlBolor1.TabIndex = 25
         Me.lvlBolor1.Text = "Color"
         '
         'txtTypName
@@ -1454,14 +1197,12 @@ Partial Class frmMainWindow
         Me.txtTypName.Location = New System.Drawing.Point(74, 22)
         Me.txtTypName.Name = "txtTypName"
         Me.txtTypName.Size = New System.Drawing.Size(200, 20)
-        Me.txtTypName.TabIndex = 26
         '
         'Label10
         '
         Me.Label10.Location = New System.Drawing.Point(8, 22)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(60, 20)
-        Me.Label10.TabIndex = 27
         Me.Label10.Text = "Name"
         '
         'lstTyp
@@ -1475,7 +1216,6 @@ Partial Class frmMainWindow
         Me.lstTyp.Location = New System.Drawing.Point(8, 22)
         Me.lstTyp.Name = "lstTyp"
         Me.lstTyp.Size = New System.Drawing.Size(200, 160)
-        Me.lstTyp.TabIndex = 28
         '
         'ColumnHeader2
         '
@@ -1581,8 +1321,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigItemClass.Location = New System.Drawing.Point(6, 206)
         Me.GroupBoxConfigItemClass.Name = "GroupBoxConfigItemClass"
         Me.GroupBoxConfigItemClass.Size = New System.Drawing.Size(516, 194)
-        Me.GroupBoxConfigItemClass.TabIndex = 29
-        Me.GroupBoxConfigItemClass.TabStop = False
         Me.GroupBoxConfigItemClass.Text = "Item Class"
         '
         'lblAgi
@@ -1590,7 +1328,6 @@ Partial Class frmMainWindow
         Me.lblAgi.Location = New System.Drawing.Point(276, 244)
         Me.lblAgi.Name = "lblAgi"
         Me.lblAgi.Size = New System.Drawing.Size(60, 20)
-        Me.lblAgi.TabIndex = 30
         Me.lblAgi.Text = "Agi"
         '
         'lblStr
@@ -1598,7 +1335,6 @@ Partial Class frmMainWindow
         Me.lblStr.Location = New System.Drawing.Point(124, 244)
         Me.lblStr.Name = "lblStr"
         Me.lblStr.Size = New System.Drawing.Size(60, 20)
-        Me.lblStr.TabIndex = 31
         Me.lblStr.Text = "Str"
         '
         'numAgi
@@ -1607,7 +1343,6 @@ Partial Class frmMainWindow
         Me.numAgi.Location = New System.Drawing.Point(342, 244)
         Me.numAgi.Name = "numAgi"
         Me.numAgi.Size = New System.Drawing.Size(80, 20)
-        Me.numAgi.TabIndex = 32
         '
         'numStr
         '
@@ -1615,7 +1350,6 @@ Partial Class frmMainWindow
         Me.numStr.Location = New System.Drawing.Point(190, 244)
         Me.numStr.Name = "numStr"
         Me.numStr.Size = New System.Drawing.Size(80, 20)
-        Me.numStr.TabIndex = 33
         '
         'numLevel
         '
@@ -1623,14 +1357,12 @@ Partial Class frmMainWindow
         Me.numLevel.Location = New System.Drawing.Point(124, 218)
         Me.numLevel.Name = "numLevel"
         Me.numLevel.Size = New System.Drawing.Size(80, 20)
-        Me.numLevel.TabIndex = 34
         '
         'LabelReqStats
         '
         Me.LabelReqStats.Location = New System.Drawing.Point(8, 244)
         Me.LabelReqStats.Name = "LabelReqStats"
         Me.LabelReqStats.Size = New System.Drawing.Size(110, 20)
-        Me.LabelReqStats.TabIndex = 35
         Me.LabelReqStats.Text = "Req Stats"
         '
         'GroupBoxW3XCMain
@@ -1643,8 +1375,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XCMain.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3XCMain.Name = "GroupBoxW3XCMain"
         Me.GroupBoxW3XCMain.Size = New System.Drawing.Size(279, 112)
-        Me.GroupBoxW3XCMain.TabIndex = 36
-        Me.GroupBoxW3XCMain.TabStop = False
         Me.GroupBoxW3XCMain.Text = "C Main"
         '
         'Label2
@@ -1652,7 +1382,6 @@ Partial Class frmMainWindow
         Me.Label2.Location = New System.Drawing.Point(8, 22)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(106, 20)
-        Me.Label2.TabIndex = 37
         Me.Label2.Text = "Quest designer"
         '
         'Button1
@@ -1660,7 +1389,6 @@ Partial Class frmMainWindow
         Me.Button1.Location = New System.Drawing.Point(8, 75)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(118, 25)
-        Me.Button1.TabIndex = 38
         Me.Button1.Text = "Item name info"
         '
         'Button3
@@ -1668,7 +1396,6 @@ Partial Class frmMainWindow
         Me.Button3.Location = New System.Drawing.Point(132, 75)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(111, 25)
-        Me.Button3.TabIndex = 39
         Me.Button3.Text = "Language keys"
         '
         'ComboBox2
@@ -1677,14 +1404,12 @@ Partial Class frmMainWindow
         Me.ComboBox2.Location = New System.Drawing.Point(85, 48)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(180, 21)
-        Me.ComboBox2.TabIndex = 40
         '
         'Label4
         '
         Me.Label4.Location = New System.Drawing.Point(8, 48)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(71, 20)
-        Me.Label4.TabIndex = 41
         Me.Label4.Text = "Quest typ"
         '
         'TextBox54
@@ -1692,14 +1417,12 @@ Partial Class frmMainWindow
         Me.TextBox54.Location = New System.Drawing.Point(124, 215)
         Me.TextBox54.Name = "TextBox54"
         Me.TextBox54.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox54.TabIndex = 42
         '
         'LabelSkillRange
         '
         Me.LabelSkillRange.Location = New System.Drawing.Point(8, 215)
         Me.LabelSkillRange.Name = "LabelSkillRange"
         Me.LabelSkillRange.Size = New System.Drawing.Size(110, 20)
-        Me.LabelSkillRange.TabIndex = 43
         Me.LabelSkillRange.Text = "Skill Range"
         '
         'LinkLabel1
@@ -1707,7 +1430,6 @@ Partial Class frmMainWindow
         Me.LinkLabel1.Location = New System.Drawing.Point(8, 48)
         Me.LinkLabel1.Name = "LinkLabel1"
         Me.LinkLabel1.Size = New System.Drawing.Size(36, 20)
-        Me.LinkLabel1.TabIndex = 44
         Me.LinkLabel1.TabStop = True
         Me.LinkLabel1.Text = "Help"
         '
@@ -1719,8 +1441,6 @@ Partial Class frmMainWindow
         Me.GroupBox1.Location = New System.Drawing.Point(434, 102)
         Me.GroupBox1.Name = "GroupBox1"
         Me.GroupBox1.Size = New System.Drawing.Size(240, 106)
-        Me.GroupBox1.TabIndex = 45
-        Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Info"
         '
         'LinkLabel2
@@ -1728,7 +1448,6 @@ Partial Class frmMainWindow
         Me.LinkLabel2.Location = New System.Drawing.Point(8, 74)
         Me.LinkLabel2.Name = "LinkLabel2"
         Me.LinkLabel2.Size = New System.Drawing.Size(36, 20)
-        Me.LinkLabel2.TabIndex = 46
         Me.LinkLabel2.TabStop = True
         Me.LinkLabel2.Text = "Why?"
         '
@@ -1737,7 +1456,6 @@ Partial Class frmMainWindow
         Me.Label9.Location = New System.Drawing.Point(8, 22)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(218, 20)
-        Me.Label9.TabIndex = 47
         Me.Label9.Text = "Export the loaded data as text"
         '
         'GroupBox2
@@ -1750,8 +1468,6 @@ Partial Class frmMainWindow
         Me.GroupBox2.Location = New System.Drawing.Point(6, 102)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(422, 215)
-        Me.GroupBox2.TabIndex = 48
-        Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Export"
         '
         'ListBox3
@@ -1759,21 +1475,18 @@ Partial Class frmMainWindow
         Me.ListBox3.Location = New System.Drawing.Point(8, 103)
         Me.ListBox3.Name = "ListBox3"
         Me.ListBox3.Size = New System.Drawing.Size(400, 100)
-        Me.ListBox3.TabIndex = 49
         '
         'ProgressBar1
         '
         Me.ProgressBar1.Location = New System.Drawing.Point(8, 74)
         Me.ProgressBar1.Name = "ProgressBar1"
         Me.ProgressBar1.Size = New System.Drawing.Size(400, 23)
-        Me.ProgressBar1.TabIndex = 50
         '
         'Label8
         '
         Me.Label8.Location = New System.Drawing.Point(8, 48)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(60, 20)
-        Me.Label8.TabIndex = 51
         Me.Label8.Text = "-"
         '
         'Label6
@@ -1781,7 +1494,6 @@ Partial Class frmMainWindow
         Me.Label6.Location = New System.Drawing.Point(74, 22)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(60, 20)
-        Me.Label6.TabIndex = 52
         Me.Label6.Text = "-"
         '
         'Label5
@@ -1789,14 +1501,12 @@ Partial Class frmMainWindow
         Me.Label5.Location = New System.Drawing.Point(8, 22)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(60, 20)
-        Me.Label5.TabIndex = 53
         Me.Label5.Text = "Status:"
         '
         'TabPageQuest
         '
         Me.TabPageQuest.Controls.Add(Me.GroupBoxW3XCMain)
         Me.TabPageQuest.Name = "TabPageQuest"
-        Me.TabPageQuest.TabIndex = 54
         Me.TabPageQuest.AutoScroll = True
         Me.TabPageQuest.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageQuest.UseVisualStyleBackColor = True
@@ -1809,13 +1519,11 @@ Partial Class frmMainWindow
         Me.textboxTextbuilderHTML.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.textboxTextbuilderHTML.Name = "textboxTextbuilderHTML"
         Me.textboxTextbuilderHTML.Size = New System.Drawing.Size(850, 60)
-        Me.textboxTextbuilderHTML.TabIndex = 55
         '
         'TabPage1
         '
         Me.TabPage1.Controls.Add(Me.GroupBox3)
         Me.TabPage1.Name = "TabPage1"
-        Me.TabPage1.TabIndex = 56
         Me.TabPage1.AutoScroll = True
         Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPage1.UseVisualStyleBackColor = True
@@ -1828,8 +1536,6 @@ Partial Class frmMainWindow
         Me.GroupBox3.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(322, 85)
-        Me.GroupBox3.TabIndex = 57
-        Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Tools"
         '
         'TextBox55
@@ -1837,14 +1543,12 @@ Partial Class frmMainWindow
         Me.TextBox55.Location = New System.Drawing.Point(8, 22)
         Me.TextBox55.Name = "TextBox55"
         Me.TextBox55.Size = New System.Drawing.Size(300, 20)
-        Me.TextBox55.TabIndex = 58
         '
         'Button4
         '
         Me.Button4.Location = New System.Drawing.Point(8, 48)
         Me.Button4.Name = "Button4"
         Me.Button4.Size = New System.Drawing.Size(167, 25)
-        Me.Button4.TabIndex = 59
         Me.Button4.Text = "Random name generator"
         '
         'LabelReqLevel
@@ -1852,7 +1556,6 @@ Partial Class frmMainWindow
         Me.LabelReqLevel.Location = New System.Drawing.Point(8, 218)
         Me.LabelReqLevel.Name = "LabelReqLevel"
         Me.LabelReqLevel.Size = New System.Drawing.Size(110, 20)
-        Me.LabelReqLevel.TabIndex = 60
         Me.LabelReqLevel.Text = "Req Level"
         '
         'GroupBoxConfigGeneralColors
@@ -1861,8 +1564,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigGeneralColors.Location = New System.Drawing.Point(6, 124)
         Me.GroupBoxConfigGeneralColors.Name = "GroupBoxConfigGeneralColors"
         Me.GroupBoxConfigGeneralColors.Size = New System.Drawing.Size(322, 274)
-        Me.GroupBoxConfigGeneralColors.TabIndex = 61
-        Me.GroupBoxConfigGeneralColors.TabStop = False
         Me.GroupBoxConfigGeneralColors.Text = "General Colors"
         '
         'ListView4
@@ -1886,7 +1587,6 @@ Partial Class frmMainWindow
         Me.ListView4.Location = New System.Drawing.Point(8, 22)
         Me.ListView4.Name = "ListView4"
         Me.ListView4.Size = New System.Drawing.Size(300, 240)
-        Me.ListView4.TabIndex = 62
         '
         'ColumnHeader4
         '
@@ -1899,7 +1599,6 @@ Partial Class frmMainWindow
         Me.lblInt.Location = New System.Drawing.Point(428, 244)
         Me.lblInt.Name = "lblInt"
         Me.lblInt.Size = New System.Drawing.Size(60, 20)
-        Me.lblInt.TabIndex = 63
         Me.lblInt.Text = "Int"
         '
         'numInt
@@ -1908,7 +1607,6 @@ Partial Class frmMainWindow
         Me.numInt.Location = New System.Drawing.Point(494, 244)
         Me.numInt.Name = "numInt"
         Me.numInt.Size = New System.Drawing.Size(80, 20)
-        Me.numInt.TabIndex = 64
         '
         'StatusStrip1
         '
@@ -1927,7 +1625,6 @@ Partial Class frmMainWindow
         Me.LabelVersion.Location = New System.Drawing.Point(8, 22)
         Me.LabelVersion.Name = "LabelVersion"
         Me.LabelVersion.Size = New System.Drawing.Size(64, 20)
-        Me.LabelVersion.TabIndex = 65
         Me.LabelVersion.Text = "Version:"
         '
         'btnCopySkillDesc
@@ -1935,7 +1632,6 @@ Partial Class frmMainWindow
         Me.btnCopySkillDesc.Location = New System.Drawing.Point(8, 115)
         Me.btnCopySkillDesc.Name = "btnCopySkillDesc"
         Me.btnCopySkillDesc.Size = New System.Drawing.Size(125, 25)
-        Me.btnCopySkillDesc.TabIndex = 66
         Me.btnCopySkillDesc.Text = "Copy Skill Desc"
         '
         'btnCopySkillName
@@ -1943,7 +1639,6 @@ Partial Class frmMainWindow
         Me.btnCopySkillName.Location = New System.Drawing.Point(8, 84)
         Me.btnCopySkillName.Name = "btnCopySkillName"
         Me.btnCopySkillName.Size = New System.Drawing.Size(125, 25)
-        Me.btnCopySkillName.TabIndex = 67
         Me.btnCopySkillName.Text = "Copy Skill Name"
         '
         'btnCopySkillLearnSkillDesc
@@ -1951,7 +1646,6 @@ Partial Class frmMainWindow
         Me.btnCopySkillLearnSkillDesc.Location = New System.Drawing.Point(8, 53)
         Me.btnCopySkillLearnSkillDesc.Name = "btnCopySkillLearnSkillDesc"
         Me.btnCopySkillLearnSkillDesc.Size = New System.Drawing.Size(209, 25)
-        Me.btnCopySkillLearnSkillDesc.TabIndex = 68
         Me.btnCopySkillLearnSkillDesc.Text = "Copy Skill Learn Skill Desc"
         '
         'btnCopySkillLearnSkill
@@ -1959,7 +1653,6 @@ Partial Class frmMainWindow
         Me.btnCopySkillLearnSkill.Location = New System.Drawing.Point(8, 22)
         Me.btnCopySkillLearnSkill.Name = "btnCopySkillLearnSkill"
         Me.btnCopySkillLearnSkill.Size = New System.Drawing.Size(174, 25)
-        Me.btnCopySkillLearnSkill.TabIndex = 69
         Me.btnCopySkillLearnSkill.Text = "Copy Skill Learn Skill"
         '
         'txtLevelSkill
@@ -1967,7 +1660,6 @@ Partial Class frmMainWindow
         Me.txtLevelSkill.Location = New System.Drawing.Point(124, 161)
         Me.txtLevelSkill.Name = "txtLevelSkill"
         Me.txtLevelSkill.Size = New System.Drawing.Size(200, 20)
-        Me.txtLevelSkill.TabIndex = 70
         '
         'txtSkillDescription
         '
@@ -1976,14 +1668,12 @@ Partial Class frmMainWindow
         Me.txtSkillDescription.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtSkillDescription.Name = "txtSkillDescription"
         Me.txtSkillDescription.Size = New System.Drawing.Size(300, 80)
-        Me.txtSkillDescription.TabIndex = 71
         '
         'LabelSkillDescription
         '
         Me.LabelSkillDescription.Location = New System.Drawing.Point(8, 48)
         Me.LabelSkillDescription.Name = "LabelSkillDescription"
         Me.LabelSkillDescription.Size = New System.Drawing.Size(127, 20)
-        Me.LabelSkillDescription.TabIndex = 72
         Me.LabelSkillDescription.Text = "Skill Description"
         '
         'txtSkillName
@@ -1991,14 +1681,12 @@ Partial Class frmMainWindow
         Me.txtSkillName.Location = New System.Drawing.Point(124, 22)
         Me.txtSkillName.Name = "txtSkillName"
         Me.txtSkillName.Size = New System.Drawing.Size(200, 20)
-        Me.txtSkillName.TabIndex = 73
         '
         'LabelSkillName
         '
         Me.LabelSkillName.Location = New System.Drawing.Point(8, 22)
         Me.LabelSkillName.Name = "LabelSkillName"
         Me.LabelSkillName.Size = New System.Drawing.Size(110, 20)
-        Me.LabelSkillName.TabIndex = 74
         Me.LabelSkillName.Text = "Skill Name"
         '
         'GroupBoxConfig5Add
@@ -2010,8 +1698,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig5Add.Location = New System.Drawing.Point(334, 124)
         Me.GroupBoxConfig5Add.Name = "GroupBoxConfig5Add"
         Me.GroupBoxConfig5Add.Size = New System.Drawing.Size(128, 111)
-        Me.GroupBoxConfig5Add.TabIndex = 75
-        Me.GroupBoxConfig5Add.TabStop = False
         Me.GroupBoxConfig5Add.Text = "Edit color"
         '
         'btnSaveColor
@@ -2019,7 +1705,6 @@ Partial Class frmMainWindow
         Me.btnSaveColor.Location = New System.Drawing.Point(8, 74)
         Me.btnSaveColor.Name = "btnSaveColor"
         Me.btnSaveColor.Size = New System.Drawing.Size(90, 25)
-        Me.btnSaveColor.TabIndex = 76
         Me.btnSaveColor.Text = "Save Color"
         '
         'pbChooseColor4
@@ -2029,14 +1714,12 @@ Partial Class frmMainWindow
         Me.pbChooseColor4.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor4.Name = "pbChooseColor4"
         Me.pbChooseColor4.Size = New System.Drawing.Size(40, 20)
-        Me.pbChooseColor4.TabIndex = 77
         '
         'lvlBolor3
         '
         Me.lvlBolor3.Location = New System.Drawing.Point(8, 48)
         Me.lvlBolor3.Name = "lvlBolor3"
         Me.lvlBolor3.Size = New System.Drawing.Size(60, 20)
-        Me.lvlBolor3.TabIndex = 78
         Me.lvlBolor3.Text = "Color"
         '
         'lblDefColorName
@@ -2044,7 +1727,6 @@ Partial Class frmMainWindow
         Me.lblDefColorName.Location = New System.Drawing.Point(8, 22)
         Me.lblDefColorName.Name = "lblDefColorName"
         Me.lblDefColorName.Size = New System.Drawing.Size(60, 20)
-        Me.lblDefColorName.TabIndex = 79
         Me.lblDefColorName.Text = "-"
         '
         'Label28
@@ -2052,7 +1734,6 @@ Partial Class frmMainWindow
         Me.Label28.Location = New System.Drawing.Point(8, 161)
         Me.Label28.Name = "Label28"
         Me.Label28.Size = New System.Drawing.Size(110, 20)
-        Me.Label28.TabIndex = 80
         Me.Label28.Text = "Level text"
         '
         'tsbREADME
@@ -2117,8 +1798,6 @@ Partial Class frmMainWindow
         Me.GroupBoxSavedItems.Location = New System.Drawing.Point(6, 400)
         Me.GroupBoxSavedItems.Name = "GroupBoxSavedItems"
         Me.GroupBoxSavedItems.Size = New System.Drawing.Size(982, 234)
-        Me.GroupBoxSavedItems.TabIndex = 81
-        Me.GroupBoxSavedItems.TabStop = False
         Me.GroupBoxSavedItems.Text = "Saved Items"
         '
         'lstSaveItems
@@ -2132,7 +1811,6 @@ Partial Class frmMainWindow
         Me.lstSaveItems.Location = New System.Drawing.Point(8, 22)
         Me.lstSaveItems.Name = "lstSaveItems"
         Me.lstSaveItems.Size = New System.Drawing.Size(960, 200)
-        Me.lstSaveItems.TabIndex = 82
         '
         'ColumnHeaderItemName
         '
@@ -2206,14 +1884,12 @@ Partial Class frmMainWindow
         Me.cboxItemTyp.Location = New System.Drawing.Point(124, 162)
         Me.cboxItemTyp.Name = "cboxItemTyp"
         Me.cboxItemTyp.Size = New System.Drawing.Size(180, 21)
-        Me.cboxItemTyp.TabIndex = 83
         '
         'LabelItemTyp
         '
         Me.LabelItemTyp.Location = New System.Drawing.Point(8, 162)
         Me.LabelItemTyp.Name = "LabelItemTyp"
         Me.LabelItemTyp.Size = New System.Drawing.Size(110, 20)
-        Me.LabelItemTyp.TabIndex = 84
         Me.LabelItemTyp.Text = "Item Typ"
         '
         'btnSaveItem
@@ -2221,7 +1897,6 @@ Partial Class frmMainWindow
         Me.btnSaveItem.Location = New System.Drawing.Point(8, 351)
         Me.btnSaveItem.Name = "btnSaveItem"
         Me.btnSaveItem.Size = New System.Drawing.Size(83, 25)
-        Me.btnSaveItem.TabIndex = 85
         Me.btnSaveItem.Text = "Save Item"
         '
         'GroupBoxSavedSkills
@@ -2230,8 +1905,6 @@ Partial Class frmMainWindow
         Me.GroupBoxSavedSkills.Location = New System.Drawing.Point(6, 606)
         Me.GroupBoxSavedSkills.Name = "GroupBoxSavedSkills"
         Me.GroupBoxSavedSkills.Size = New System.Drawing.Size(982, 214)
-        Me.GroupBoxSavedSkills.TabIndex = 86
-        Me.GroupBoxSavedSkills.TabStop = False
         Me.GroupBoxSavedSkills.Text = "Saved Skills"
         '
         'lstSavedSkills
@@ -2244,7 +1917,6 @@ Partial Class frmMainWindow
         Me.lstSavedSkills.Location = New System.Drawing.Point(8, 22)
         Me.lstSavedSkills.Name = "lstSavedSkills"
         Me.lstSavedSkills.Size = New System.Drawing.Size(960, 180)
-        Me.lstSavedSkills.TabIndex = 87
         '
         'ColumnHeader16
         '
@@ -2276,8 +1948,6 @@ Partial Class frmMainWindow
         Me.GroupBoxSkillPreview.Location = New System.Drawing.Point(470, 6)
         Me.GroupBoxSkillPreview.Name = "GroupBoxSkillPreview"
         Me.GroupBoxSkillPreview.Size = New System.Drawing.Size(440, 330)
-        Me.GroupBoxSkillPreview.TabIndex = 88
-        Me.GroupBoxSkillPreview.TabStop = False
         Me.GroupBoxSkillPreview.Text = "Skill Preview"
         '
         'GroupBoxConfig7VersionInfo
@@ -2289,8 +1959,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig7VersionInfo.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig7VersionInfo.Name = "GroupBoxConfig7VersionInfo"
         Me.GroupBoxConfig7VersionInfo.Size = New System.Drawing.Size(159, 80)
-        Me.GroupBoxConfig7VersionInfo.TabIndex = 89
-        Me.GroupBoxConfig7VersionInfo.TabStop = False
         Me.GroupBoxConfig7VersionInfo.Text = "Version Info"
         '
         'GroupBoxSkillInput
@@ -2319,8 +1987,6 @@ Partial Class frmMainWindow
         Me.GroupBoxSkillInput.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxSkillInput.Name = "GroupBoxSkillInput"
         Me.GroupBoxSkillInput.Size = New System.Drawing.Size(458, 356)
-        Me.GroupBoxSkillInput.TabIndex = 90
-        Me.GroupBoxSkillInput.TabStop = False
         Me.GroupBoxSkillInput.Text = "Skill Input"
         '
         'chkboxSkillIsPassive
@@ -2328,7 +1994,6 @@ Partial Class frmMainWindow
         Me.chkboxSkillIsPassive.Location = New System.Drawing.Point(8, 187)
         Me.chkboxSkillIsPassive.Name = "chkboxSkillIsPassive"
         Me.chkboxSkillIsPassive.Size = New System.Drawing.Size(142, 22)
-        Me.chkboxSkillIsPassive.TabIndex = 91
         Me.chkboxSkillIsPassive.Text = "Skill Is Passive"
         '
         'btnSkillSaveSkill
@@ -2336,7 +2001,6 @@ Partial Class frmMainWindow
         Me.btnSkillSaveSkill.Location = New System.Drawing.Point(8, 319)
         Me.btnSkillSaveSkill.Name = "btnSkillSaveSkill"
         Me.btnSkillSaveSkill.Size = New System.Drawing.Size(132, 25)
-        Me.btnSkillSaveSkill.TabIndex = 92
         Me.btnSkillSaveSkill.Text = "Skill Save Skill"
         '
         'CopyAllToolStripMenuItem1
@@ -2360,7 +2024,6 @@ Partial Class frmMainWindow
         Me.Label147.Location = New System.Drawing.Point(127, 178)
         Me.Label147.Name = "Label147"
         Me.Label147.Size = New System.Drawing.Size(60, 20)
-        Me.Label147.TabIndex = 93
         Me.Label147.Text = "0"
         '
         'LabelLimitSkillTyp
@@ -2368,7 +2031,6 @@ Partial Class frmMainWindow
         Me.LabelLimitSkillTyp.Location = New System.Drawing.Point(8, 178)
         Me.LabelLimitSkillTyp.Name = "LabelLimitSkillTyp"
         Me.LabelLimitSkillTyp.Size = New System.Drawing.Size(113, 20)
-        Me.LabelLimitSkillTyp.TabIndex = 94
         Me.LabelLimitSkillTyp.Text = "Limit Skill Typ"
         '
         'LinkLabelAccountMoreInfo
@@ -2376,7 +2038,6 @@ Partial Class frmMainWindow
         Me.LinkLabelAccountMoreInfo.Location = New System.Drawing.Point(132, 48)
         Me.LinkLabelAccountMoreInfo.Name = "LinkLabelAccountMoreInfo"
         Me.LinkLabelAccountMoreInfo.Size = New System.Drawing.Size(127, 20)
-        Me.LinkLabelAccountMoreInfo.TabIndex = 95
         Me.LinkLabelAccountMoreInfo.TabStop = True
         Me.LinkLabelAccountMoreInfo.Text = "Account More Info"
         '
@@ -2385,7 +2046,6 @@ Partial Class frmMainWindow
         Me.LabelLinkedAccount.Location = New System.Drawing.Point(8, 22)
         Me.LabelLinkedAccount.Name = "LabelLinkedAccount"
         Me.LabelLinkedAccount.Size = New System.Drawing.Size(99, 20)
-        Me.LabelLinkedAccount.TabIndex = 96
         Me.LabelLinkedAccount.Text = "Account: none"
         '
         'LinkLabelHowToIncreaseLimitsFree
@@ -2393,7 +2053,6 @@ Partial Class frmMainWindow
         Me.LinkLabelHowToIncreaseLimitsFree.Location = New System.Drawing.Point(8, 360)
         Me.LinkLabelHowToIncreaseLimitsFree.Name = "LinkLabelHowToIncreaseLimitsFree"
         Me.LinkLabelHowToIncreaseLimitsFree.Size = New System.Drawing.Size(197, 20)
-        Me.LinkLabelHowToIncreaseLimitsFree.TabIndex = 97
         Me.LinkLabelHowToIncreaseLimitsFree.TabStop = True
         Me.LinkLabelHowToIncreaseLimitsFree.Text = "How To Increase Limits Free"
         '
@@ -2402,7 +2061,6 @@ Partial Class frmMainWindow
         Me.Label31.Location = New System.Drawing.Point(8, 204)
         Me.Label31.Name = "Label31"
         Me.Label31.Size = New System.Drawing.Size(85, 20)
-        Me.Label31.TabIndex = 98
         Me.Label31.Text = "Saved units"
         '
         'SavedUnits
@@ -2410,7 +2068,6 @@ Partial Class frmMainWindow
         Me.SavedUnits.Location = New System.Drawing.Point(99, 204)
         Me.SavedUnits.Name = "SavedUnits"
         Me.SavedUnits.Size = New System.Drawing.Size(60, 20)
-        Me.SavedUnits.TabIndex = 99
         Me.SavedUnits.Text = "0"
         '
         'GroupBoxW3X1Readme
@@ -2419,8 +2076,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Readme.Location = New System.Drawing.Point(6, 784)
         Me.GroupBoxW3X1Readme.Name = "GroupBoxW3X1Readme"
         Me.GroupBoxW3X1Readme.Size = New System.Drawing.Size(322, 134)
-        Me.GroupBoxW3X1Readme.TabIndex = 100
-        Me.GroupBoxW3X1Readme.TabStop = False
         Me.GroupBoxW3X1Readme.Text = "Readme"
         '
         'TextBox45
@@ -2430,7 +2085,6 @@ Partial Class frmMainWindow
         Me.TextBox45.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox45.Name = "TextBox45"
         Me.TextBox45.Size = New System.Drawing.Size(300, 100)
-        Me.TextBox45.TabIndex = 101
         '
         'GroupBoxW3X12Adv
         '
@@ -2440,8 +2094,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X12Adv.Location = New System.Drawing.Point(525, 22)
         Me.GroupBoxW3X12Adv.Name = "GroupBoxW3X12Adv"
         Me.GroupBoxW3X12Adv.Size = New System.Drawing.Size(283, 59)
-        Me.GroupBoxW3X12Adv.TabIndex = 102
-        Me.GroupBoxW3X12Adv.TabStop = False
         Me.GroupBoxW3X12Adv.Text = "Adv"
         '
         'GroupBoxW3X12W3Path
@@ -2451,8 +2103,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X12W3Path.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxW3X12W3Path.Name = "GroupBoxW3X12W3Path"
         Me.GroupBoxW3X12W3Path.Size = New System.Drawing.Size(511, 59)
-        Me.GroupBoxW3X12W3Path.TabIndex = 103
-        Me.GroupBoxW3X12W3Path.TabStop = False
         Me.GroupBoxW3X12W3Path.Text = "W3 Path"
         '
         'linkLabelHowToCopyToWE
@@ -2460,7 +2110,6 @@ Partial Class frmMainWindow
         Me.linkLabelHowToCopyToWE.Location = New System.Drawing.Point(6, 118)
         Me.linkLabelHowToCopyToWE.Name = "linkLabelHowToCopyToWE"
         Me.linkLabelHowToCopyToWE.Size = New System.Drawing.Size(127, 20)
-        Me.linkLabelHowToCopyToWE.TabIndex = 104
         Me.linkLabelHowToCopyToWE.TabStop = True
         Me.linkLabelHowToCopyToWE.Text = "How To Copy To WE"
         '
@@ -2476,7 +2125,6 @@ Partial Class frmMainWindow
         Me.WebBrowser3.Location = New System.Drawing.Point(8, 22)
         Me.WebBrowser3.Name = "WebBrowser3"
         Me.WebBrowser3.Size = New System.Drawing.Size(420, 300)
-        Me.WebBrowser3.TabIndex = 105
         '
         'GroupBoxConfig22Strings
         '
@@ -2488,8 +2136,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig22Strings.Location = New System.Drawing.Point(531, 196)
         Me.GroupBoxConfig22Strings.Name = "GroupBoxConfig22Strings"
         Me.GroupBoxConfig22Strings.Size = New System.Drawing.Size(402, 146)
-        Me.GroupBoxConfig22Strings.TabIndex = 106
-        Me.GroupBoxConfig22Strings.TabStop = False
         Me.GroupBoxConfig22Strings.Text = "Strings"
         '
         'TextBox47
@@ -2499,7 +2145,6 @@ Partial Class frmMainWindow
         Me.TextBox47.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox47.Name = "TextBox47"
         Me.TextBox47.Size = New System.Drawing.Size(380, 60)
-        Me.TextBox47.TabIndex = 107
         '
         'GroupBoxConfig1SupportThisTool
         '
@@ -2510,8 +2155,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig1SupportThisTool.Location = New System.Drawing.Point(344, 404)
         Me.GroupBoxConfig1SupportThisTool.Name = "GroupBoxConfig1SupportThisTool"
         Me.GroupBoxConfig1SupportThisTool.Size = New System.Drawing.Size(135, 132)
-        Me.GroupBoxConfig1SupportThisTool.TabIndex = 108
-        Me.GroupBoxConfig1SupportThisTool.TabStop = False
         Me.GroupBoxConfig1SupportThisTool.Text = "Support This Tool"
         '
         'GroupBoxConfig1AutoSave
@@ -2523,8 +2166,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig1AutoSave.Location = New System.Drawing.Point(239, 6)
         Me.GroupBoxConfig1AutoSave.Name = "GroupBoxConfig1AutoSave"
         Me.GroupBoxConfig1AutoSave.Size = New System.Drawing.Size(234, 85)
-        Me.GroupBoxConfig1AutoSave.TabIndex = 109
-        Me.GroupBoxConfig1AutoSave.TabStop = False
         Me.GroupBoxConfig1AutoSave.Text = "Auto Save"
         '
         'GroupBoxConfig1GeneralSettings
@@ -2535,8 +2176,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig1GeneralSettings.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig1GeneralSettings.Name = "GroupBoxConfig1GeneralSettings"
         Me.GroupBoxConfig1GeneralSettings.Size = New System.Drawing.Size(227, 112)
-        Me.GroupBoxConfig1GeneralSettings.TabIndex = 110
-        Me.GroupBoxConfig1GeneralSettings.TabStop = False
         Me.GroupBoxConfig1GeneralSettings.Text = "General Settings"
         '
         'GroupBoxConfig7IncreaseLimits
@@ -2573,8 +2212,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig7IncreaseLimits.Location = New System.Drawing.Point(285, 6)
         Me.GroupBoxConfig7IncreaseLimits.Name = "GroupBoxConfig7IncreaseLimits"
         Me.GroupBoxConfig7IncreaseLimits.Size = New System.Drawing.Size(394, 392)
-        Me.GroupBoxConfig7IncreaseLimits.TabIndex = 111
-        Me.GroupBoxConfig7IncreaseLimits.TabStop = False
         Me.GroupBoxConfig7IncreaseLimits.Text = "Increase Limits"
         '
         'LinkLabelUsePoints
@@ -2582,7 +2219,6 @@ Partial Class frmMainWindow
         Me.LinkLabelUsePoints.Location = New System.Drawing.Point(211, 360)
         Me.LinkLabelUsePoints.Name = "LinkLabelUsePoints"
         Me.LinkLabelUsePoints.Size = New System.Drawing.Size(78, 20)
-        Me.LinkLabelUsePoints.TabIndex = 112
         Me.LinkLabelUsePoints.TabStop = True
         Me.LinkLabelUsePoints.Text = "Use Points"
         '
@@ -2591,7 +2227,6 @@ Partial Class frmMainWindow
         Me.LinkLabelPointsInfo.Location = New System.Drawing.Point(295, 360)
         Me.LinkLabelPointsInfo.Name = "LinkLabelPointsInfo"
         Me.LinkLabelPointsInfo.Size = New System.Drawing.Size(85, 20)
-        Me.LinkLabelPointsInfo.TabIndex = 113
         Me.LinkLabelPointsInfo.TabStop = True
         Me.LinkLabelPointsInfo.Text = "Points Info"
         '
@@ -2600,7 +2235,6 @@ Partial Class frmMainWindow
         Me.LabelLinkedAccountPointsLeft.Location = New System.Drawing.Point(113, 22)
         Me.LabelLinkedAccountPointsLeft.Name = "LabelLinkedAccountPointsLeft"
         Me.LabelLinkedAccountPointsLeft.Size = New System.Drawing.Size(71, 20)
-        Me.LabelLinkedAccountPointsLeft.TabIndex = 114
         Me.LabelLinkedAccountPointsLeft.Text = "Points: 0"
         '
         'GroupBoxConfig7Account
@@ -2612,8 +2246,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig7Account.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig7Account.Name = "GroupBoxConfig7Account"
         Me.GroupBoxConfig7Account.Size = New System.Drawing.Size(273, 85)
-        Me.GroupBoxConfig7Account.TabIndex = 115
-        Me.GroupBoxConfig7Account.TabStop = False
         Me.GroupBoxConfig7Account.Text = "Account"
         '
         'btnManageAccount
@@ -2621,7 +2253,6 @@ Partial Class frmMainWindow
         Me.btnManageAccount.Location = New System.Drawing.Point(8, 48)
         Me.btnManageAccount.Name = "btnManageAccount"
         Me.btnManageAccount.Size = New System.Drawing.Size(118, 25)
-        Me.btnManageAccount.TabIndex = 116
         Me.btnManageAccount.Text = "Manage Account"
         '
         'LinkLabelConfigProjectWebsite
@@ -2629,7 +2260,6 @@ Partial Class frmMainWindow
         Me.LinkLabelConfigProjectWebsite.Location = New System.Drawing.Point(8, 22)
         Me.LinkLabelConfigProjectWebsite.Name = "LinkLabelConfigProjectWebsite"
         Me.LinkLabelConfigProjectWebsite.Size = New System.Drawing.Size(113, 20)
-        Me.LinkLabelConfigProjectWebsite.TabIndex = 117
         Me.LinkLabelConfigProjectWebsite.TabStop = True
         Me.LinkLabelConfigProjectWebsite.Text = "Project Website"
         '
@@ -2639,8 +2269,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig4Strings.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig4Strings.Name = "GroupBoxConfig4Strings"
         Me.GroupBoxConfig4Strings.Size = New System.Drawing.Size(402, 54)
-        Me.GroupBoxConfig4Strings.TabIndex = 118
-        Me.GroupBoxConfig4Strings.TabStop = False
         Me.GroupBoxConfig4Strings.Text = "Strings"
         '
         'GroupBoxConfig3ColorSkillName
@@ -2649,8 +2277,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig3ColorSkillName.Location = New System.Drawing.Point(528, 6)
         Me.GroupBoxConfig3ColorSkillName.Name = "GroupBoxConfig3ColorSkillName"
         Me.GroupBoxConfig3ColorSkillName.Size = New System.Drawing.Size(100, 54)
-        Me.GroupBoxConfig3ColorSkillName.TabIndex = 119
-        Me.GroupBoxConfig3ColorSkillName.TabStop = False
         Me.GroupBoxConfig3ColorSkillName.Text = "Color Skill Name"
         '
         'ColumnHeader48
@@ -2664,7 +2290,6 @@ Partial Class frmMainWindow
         Me.TabPageUnit.Controls.Add(Me.GroupBoxUnitInput)
         Me.TabPageUnit.Controls.Add(Me.GroupBoxHeroStats)
         Me.TabPageUnit.Name = "TabPageUnit"
-        Me.TabPageUnit.TabIndex = 120
         Me.TabPageUnit.AutoScroll = True
         Me.TabPageUnit.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageUnit.UseVisualStyleBackColor = True
@@ -2674,7 +2299,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageUpgrade.Controls.Add(Me.Label34)
         Me.TabPageUpgrade.Name = "TabPageUpgrade"
-        Me.TabPageUpgrade.TabIndex = 121
         Me.TabPageUpgrade.AutoScroll = True
         Me.TabPageUpgrade.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageUpgrade.UseVisualStyleBackColor = True
@@ -2685,7 +2309,6 @@ Partial Class frmMainWindow
         Me.Label34.Location = New System.Drawing.Point(6, 6)
         Me.Label34.Name = "Label34"
         Me.Label34.Size = New System.Drawing.Size(155, 20)
-        Me.Label34.TabIndex = 122
         Me.Label34.Text = "Upgrades: coming soon"
         '
         'TabPageW3XCopyData
@@ -2697,7 +2320,6 @@ Partial Class frmMainWindow
         Me.TabPageW3XCopyData.Controls.Add(Me.GroupBox2)
         Me.TabPageW3XCopyData.Controls.Add(Me.GroupBox1)
         Me.TabPageW3XCopyData.Name = "TabPageW3XCopyData"
-        Me.TabPageW3XCopyData.TabIndex = 123
         Me.TabPageW3XCopyData.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XCopyData.UseVisualStyleBackColor = True
         Me.TabPageW3XCopyData.Text = "Copy data"
@@ -2725,8 +2347,6 @@ Partial Class frmMainWindow
         Me.GroupBoxUnitInput.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxUnitInput.Name = "GroupBoxUnitInput"
         Me.GroupBoxUnitInput.Size = New System.Drawing.Size(365, 247)
-        Me.GroupBoxUnitInput.TabIndex = 124
-        Me.GroupBoxUnitInput.TabStop = False
         Me.GroupBoxUnitInput.Text = "Unit Input"
         '
         'GroupBoxHeroStats
@@ -2742,8 +2362,6 @@ Partial Class frmMainWindow
         Me.GroupBoxHeroStats.Location = New System.Drawing.Point(377, 6)
         Me.GroupBoxHeroStats.Name = "GroupBoxHeroStats"
         Me.GroupBoxHeroStats.Size = New System.Drawing.Size(187, 134)
-        Me.GroupBoxHeroStats.TabIndex = 125
-        Me.GroupBoxHeroStats.TabStop = False
         Me.GroupBoxHeroStats.Text = "Hero Stats"
         '
         'chkboxIsHero
@@ -2751,7 +2369,6 @@ Partial Class frmMainWindow
         Me.chkboxIsHero.Location = New System.Drawing.Point(8, 22)
         Me.chkboxIsHero.Name = "chkboxIsHero"
         Me.chkboxIsHero.Size = New System.Drawing.Size(79, 22)
-        Me.chkboxIsHero.TabIndex = 126
         Me.chkboxIsHero.Text = "Is Hero"
         '
         'NumericUpDown10
@@ -2760,7 +2377,6 @@ Partial Class frmMainWindow
         Me.NumericUpDown10.Location = New System.Drawing.Point(93, 22)
         Me.NumericUpDown10.Name = "NumericUpDown10"
         Me.NumericUpDown10.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown10.TabIndex = 127
         '
         'NumericUpDown9
         '
@@ -2768,7 +2384,6 @@ Partial Class frmMainWindow
         Me.NumericUpDown9.Location = New System.Drawing.Point(74, 102)
         Me.NumericUpDown9.Name = "NumericUpDown9"
         Me.NumericUpDown9.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown9.TabIndex = 128
         '
         'NumericUpDown8
         '
@@ -2776,7 +2391,6 @@ Partial Class frmMainWindow
         Me.NumericUpDown8.Location = New System.Drawing.Point(74, 76)
         Me.NumericUpDown8.Name = "NumericUpDown8"
         Me.NumericUpDown8.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown8.TabIndex = 129
         '
         'NumericUpDown7
         '
@@ -2784,14 +2398,12 @@ Partial Class frmMainWindow
         Me.NumericUpDown7.Location = New System.Drawing.Point(74, 50)
         Me.NumericUpDown7.Name = "NumericUpDown7"
         Me.NumericUpDown7.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown7.TabIndex = 130
         '
         'lblStrUnitStats
         '
         Me.lblStrUnitStats.Location = New System.Drawing.Point(8, 50)
         Me.lblStrUnitStats.Name = "lblStrUnitStats"
         Me.lblStrUnitStats.Size = New System.Drawing.Size(60, 20)
-        Me.lblStrUnitStats.TabIndex = 131
         Me.lblStrUnitStats.Text = "Str"
         '
         'lblAgiUnitStats
@@ -2799,7 +2411,6 @@ Partial Class frmMainWindow
         Me.lblAgiUnitStats.Location = New System.Drawing.Point(8, 76)
         Me.lblAgiUnitStats.Name = "lblAgiUnitStats"
         Me.lblAgiUnitStats.Size = New System.Drawing.Size(60, 20)
-        Me.lblAgiUnitStats.TabIndex = 132
         Me.lblAgiUnitStats.Text = "Agi"
         '
         'lblIntUnitStats
@@ -2807,7 +2418,6 @@ Partial Class frmMainWindow
         Me.lblIntUnitStats.Location = New System.Drawing.Point(8, 102)
         Me.lblIntUnitStats.Name = "lblIntUnitStats"
         Me.lblIntUnitStats.Size = New System.Drawing.Size(60, 20)
-        Me.lblIntUnitStats.TabIndex = 133
         Me.lblIntUnitStats.Text = "Int"
         '
         'LinkLabel45
@@ -2815,7 +2425,6 @@ Partial Class frmMainWindow
         Me.LinkLabel45.Location = New System.Drawing.Point(99, 153)
         Me.LinkLabel45.Name = "LinkLabel45"
         Me.LinkLabel45.Size = New System.Drawing.Size(92, 20)
-        Me.LinkLabel45.TabIndex = 134
         Me.LinkLabel45.TabStop = True
         Me.LinkLabel45.Text = "Go to config"
         '
@@ -2824,7 +2433,6 @@ Partial Class frmMainWindow
         Me.btnResetUnit.Location = New System.Drawing.Point(97, 210)
         Me.btnResetUnit.Name = "btnResetUnit"
         Me.btnResetUnit.Size = New System.Drawing.Size(90, 25)
-        Me.btnResetUnit.TabIndex = 135
         Me.btnResetUnit.Text = "Reset Unit"
         '
         'cboxClasses
@@ -2833,14 +2441,12 @@ Partial Class frmMainWindow
         Me.cboxClasses.Location = New System.Drawing.Point(92, 74)
         Me.cboxClasses.Name = "cboxClasses"
         Me.cboxClasses.Size = New System.Drawing.Size(180, 21)
-        Me.cboxClasses.TabIndex = 136
         '
         'btnSaveUnit
         '
         Me.btnSaveUnit.Location = New System.Drawing.Point(8, 210)
         Me.btnSaveUnit.Name = "btnSaveUnit"
         Me.btnSaveUnit.Size = New System.Drawing.Size(83, 25)
-        Me.btnSaveUnit.TabIndex = 137
         Me.btnSaveUnit.Text = "Save Unit"
         '
         'LabelUnitClass
@@ -2848,7 +2454,6 @@ Partial Class frmMainWindow
         Me.LabelUnitClass.Location = New System.Drawing.Point(8, 74)
         Me.LabelUnitClass.Name = "LabelUnitClass"
         Me.LabelUnitClass.Size = New System.Drawing.Size(78, 20)
-        Me.LabelUnitClass.TabIndex = 138
         Me.LabelUnitClass.Text = "Unit Class"
         '
         'LabelUnitDescription
@@ -2856,7 +2461,6 @@ Partial Class frmMainWindow
         Me.LabelUnitDescription.Location = New System.Drawing.Point(8, 48)
         Me.LabelUnitDescription.Name = "LabelUnitDescription"
         Me.LabelUnitDescription.Size = New System.Drawing.Size(120, 20)
-        Me.LabelUnitDescription.TabIndex = 139
         Me.LabelUnitDescription.Text = "Unit Description"
         '
         'TextBox49
@@ -2864,21 +2468,18 @@ Partial Class frmMainWindow
         Me.TextBox49.Location = New System.Drawing.Point(134, 48)
         Me.TextBox49.Name = "TextBox49"
         Me.TextBox49.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox49.TabIndex = 140
         '
         'TextBox50
         '
         Me.TextBox50.Location = New System.Drawing.Point(85, 22)
         Me.TextBox50.Name = "TextBox50"
         Me.TextBox50.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox50.TabIndex = 141
         '
         'LabelUnitName
         '
         Me.LabelUnitName.Location = New System.Drawing.Point(8, 22)
         Me.LabelUnitName.Name = "LabelUnitName"
         Me.LabelUnitName.Size = New System.Drawing.Size(71, 20)
-        Me.LabelUnitName.TabIndex = 142
         Me.LabelUnitName.Text = "Unit Name"
         '
         'GroupBoxW3X2UpgradesData
@@ -2888,8 +2489,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X2UpgradesData.Location = New System.Drawing.Point(493, 6)
         Me.GroupBoxW3X2UpgradesData.Name = "GroupBoxW3X2UpgradesData"
         Me.GroupBoxW3X2UpgradesData.Size = New System.Drawing.Size(182, 90)
-        Me.GroupBoxW3X2UpgradesData.TabIndex = 143
-        Me.GroupBoxW3X2UpgradesData.TabStop = False
         Me.GroupBoxW3X2UpgradesData.Text = "Upgrades Data"
         '
         'btnW3XUpdateUpgradesData
@@ -2897,7 +2496,6 @@ Partial Class frmMainWindow
         Me.btnW3XUpdateUpgradesData.Location = New System.Drawing.Point(8, 22)
         Me.btnW3XUpdateUpgradesData.Name = "btnW3XUpdateUpgradesData"
         Me.btnW3XUpdateUpgradesData.Size = New System.Drawing.Size(160, 25)
-        Me.btnW3XUpdateUpgradesData.TabIndex = 144
         Me.btnW3XUpdateUpgradesData.Text = "Update Upgrades Data"
         '
         'btnW3XExportUpgradesData
@@ -2905,7 +2503,6 @@ Partial Class frmMainWindow
         Me.btnW3XExportUpgradesData.Location = New System.Drawing.Point(8, 53)
         Me.btnW3XExportUpgradesData.Name = "btnW3XExportUpgradesData"
         Me.btnW3XExportUpgradesData.Size = New System.Drawing.Size(160, 25)
-        Me.btnW3XExportUpgradesData.TabIndex = 145
         Me.btnW3XExportUpgradesData.Text = "Export Upgrades Data"
         '
         'GroupBoxW3X2UnitData
@@ -2915,8 +2512,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X2UnitData.Location = New System.Drawing.Point(333, 6)
         Me.GroupBoxW3X2UnitData.Name = "GroupBoxW3X2UnitData"
         Me.GroupBoxW3X2UnitData.Size = New System.Drawing.Size(154, 90)
-        Me.GroupBoxW3X2UnitData.TabIndex = 146
-        Me.GroupBoxW3X2UnitData.TabStop = False
         Me.GroupBoxW3X2UnitData.Text = "Unit Data"
         '
         'btnW3XUpdateUnitData
@@ -2924,7 +2519,6 @@ Partial Class frmMainWindow
         Me.btnW3XUpdateUnitData.Location = New System.Drawing.Point(8, 22)
         Me.btnW3XUpdateUnitData.Name = "btnW3XUpdateUnitData"
         Me.btnW3XUpdateUnitData.Size = New System.Drawing.Size(132, 25)
-        Me.btnW3XUpdateUnitData.TabIndex = 147
         Me.btnW3XUpdateUnitData.Text = "Update Unit Data"
         '
         'btnW3XExportUnitData
@@ -2932,7 +2526,6 @@ Partial Class frmMainWindow
         Me.btnW3XExportUnitData.Location = New System.Drawing.Point(8, 53)
         Me.btnW3XExportUnitData.Name = "btnW3XExportUnitData"
         Me.btnW3XExportUnitData.Size = New System.Drawing.Size(132, 25)
-        Me.btnW3XExportUnitData.TabIndex = 148
         Me.btnW3XExportUnitData.Text = "Export Unit Data"
         '
         'GroupBoxW3X2SkillData
@@ -2942,8 +2535,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X2SkillData.Location = New System.Drawing.Point(166, 6)
         Me.GroupBoxW3X2SkillData.Name = "GroupBoxW3X2SkillData"
         Me.GroupBoxW3X2SkillData.Size = New System.Drawing.Size(161, 90)
-        Me.GroupBoxW3X2SkillData.TabIndex = 149
-        Me.GroupBoxW3X2SkillData.TabStop = False
         Me.GroupBoxW3X2SkillData.Text = "Skill Data"
         '
         'btnW3XUpdateSkillData
@@ -2951,7 +2542,6 @@ Partial Class frmMainWindow
         Me.btnW3XUpdateSkillData.Location = New System.Drawing.Point(8, 22)
         Me.btnW3XUpdateSkillData.Name = "btnW3XUpdateSkillData"
         Me.btnW3XUpdateSkillData.Size = New System.Drawing.Size(139, 25)
-        Me.btnW3XUpdateSkillData.TabIndex = 150
         Me.btnW3XUpdateSkillData.Text = "Update Skill Data"
         '
         'btnW3XExportSkillData
@@ -2959,7 +2549,6 @@ Partial Class frmMainWindow
         Me.btnW3XExportSkillData.Location = New System.Drawing.Point(8, 53)
         Me.btnW3XExportSkillData.Name = "btnW3XExportSkillData"
         Me.btnW3XExportSkillData.Size = New System.Drawing.Size(139, 25)
-        Me.btnW3XExportSkillData.TabIndex = 151
         Me.btnW3XExportSkillData.Text = "Export Skill Data"
         '
         'GroupBoxW3X2ItemData
@@ -2969,8 +2558,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X2ItemData.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X2ItemData.Name = "GroupBoxW3X2ItemData"
         Me.GroupBoxW3X2ItemData.Size = New System.Drawing.Size(154, 90)
-        Me.GroupBoxW3X2ItemData.TabIndex = 152
-        Me.GroupBoxW3X2ItemData.TabStop = False
         Me.GroupBoxW3X2ItemData.Text = "Item Data"
         '
         'btnW3XUpdateItemData
@@ -2978,7 +2565,6 @@ Partial Class frmMainWindow
         Me.btnW3XUpdateItemData.Location = New System.Drawing.Point(8, 22)
         Me.btnW3XUpdateItemData.Name = "btnW3XUpdateItemData"
         Me.btnW3XUpdateItemData.Size = New System.Drawing.Size(132, 25)
-        Me.btnW3XUpdateItemData.TabIndex = 153
         Me.btnW3XUpdateItemData.Text = "Update Item Data"
         '
         'btnW3XExportItemData
@@ -2986,7 +2572,6 @@ Partial Class frmMainWindow
         Me.btnW3XExportItemData.Location = New System.Drawing.Point(8, 53)
         Me.btnW3XExportItemData.Name = "btnW3XExportItemData"
         Me.btnW3XExportItemData.Size = New System.Drawing.Size(132, 25)
-        Me.btnW3XExportItemData.TabIndex = 154
         Me.btnW3XExportItemData.Text = "Export Item Data"
         '
         'GroupBox1SkillAdvanced
@@ -2996,8 +2581,6 @@ Partial Class frmMainWindow
         Me.GroupBox1SkillAdvanced.Location = New System.Drawing.Point(660, 368)
         Me.GroupBox1SkillAdvanced.Name = "GroupBox1SkillAdvanced"
         Me.GroupBox1SkillAdvanced.Size = New System.Drawing.Size(355, 54)
-        Me.GroupBox1SkillAdvanced.TabIndex = 155
-        Me.GroupBox1SkillAdvanced.TabStop = False
         Me.GroupBox1SkillAdvanced.Text = "Skill Advanced"
         '
         'TextBox48
@@ -3005,14 +2588,12 @@ Partial Class frmMainWindow
         Me.TextBox48.Location = New System.Drawing.Point(141, 22)
         Me.TextBox48.Name = "TextBox48"
         Me.TextBox48.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox48.TabIndex = 156
         '
         'LabelSkillAdvItemID
         '
         Me.LabelSkillAdvItemID.Location = New System.Drawing.Point(8, 22)
         Me.LabelSkillAdvItemID.Name = "LabelSkillAdvItemID"
         Me.LabelSkillAdvItemID.Size = New System.Drawing.Size(127, 20)
-        Me.LabelSkillAdvItemID.TabIndex = 157
         Me.LabelSkillAdvItemID.Text = "Skill Adv Item ID"
         '
         'LabelHotkeySetHelp
@@ -3020,7 +2601,6 @@ Partial Class frmMainWindow
         Me.LabelHotkeySetHelp.Location = New System.Drawing.Point(8, 293)
         Me.LabelHotkeySetHelp.Name = "LabelHotkeySetHelp"
         Me.LabelHotkeySetHelp.Size = New System.Drawing.Size(300, 20)
-        Me.LabelHotkeySetHelp.TabIndex = 158
         Me.LabelHotkeySetHelp.Text = "Hotkey Set Help"
         '
         'TabControl4
@@ -3033,7 +2613,6 @@ Partial Class frmMainWindow
         Me.TabControl4.Name = "TabControl4"
         Me.TabControl4.SelectedIndex = 0
         Me.TabControl4.Size = New System.Drawing.Size(1064, 432)
-        Me.TabControl4.TabIndex = 159
         '
         'TabPageConfig2Item
         '
@@ -3042,7 +2621,6 @@ Partial Class frmMainWindow
         Me.TabPageConfig2Item.Controls.Add(Me.GroupBoxConfigItemClass)
         Me.TabPageConfig2Item.Controls.Add(Me.GroupBoxConfigItemBoosts)
         Me.TabPageConfig2Item.Name = "TabPageConfig2Item"
-        Me.TabPageConfig2Item.TabIndex = 160
         Me.TabPageConfig2Item.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfig2Item.UseVisualStyleBackColor = True
         Me.TabPageConfig2Item.Text = "Item"
@@ -3052,7 +2630,6 @@ Partial Class frmMainWindow
         Me.TabPageConfig2Skill.Controls.Add(Me.GroupBoxConfigSkillTyp)
         Me.TabPageConfig2Skill.Controls.Add(Me.GroupBoxConfig3ColorSkillName)
         Me.TabPageConfig2Skill.Name = "TabPageConfig2Skill"
-        Me.TabPageConfig2Skill.TabIndex = 161
         Me.TabPageConfig2Skill.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfig2Skill.UseVisualStyleBackColor = True
         Me.TabPageConfig2Skill.Text = "Skill"
@@ -3062,7 +2639,6 @@ Partial Class frmMainWindow
         Me.LabelConfig22SkillName.Location = New System.Drawing.Point(8, 22)
         Me.LabelConfig22SkillName.Name = "LabelConfig22SkillName"
         Me.LabelConfig22SkillName.Size = New System.Drawing.Size(78, 20)
-        Me.LabelConfig22SkillName.TabIndex = 162
         Me.LabelConfig22SkillName.Text = "Skill Name"
         '
         'TabPageConfig2Unit
@@ -3070,7 +2646,6 @@ Partial Class frmMainWindow
         Me.TabPageConfig2Unit.Controls.Add(Me.GroupBoxConfig23Layout)
         Me.TabPageConfig2Unit.Controls.Add(Me.GroupBoxConfig233UnitTextLayout)
         Me.TabPageConfig2Unit.Name = "TabPageConfig2Unit"
-        Me.TabPageConfig2Unit.TabIndex = 163
         Me.TabPageConfig2Unit.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfig2Unit.UseVisualStyleBackColor = True
         Me.TabPageConfig2Unit.Text = "Unit"
@@ -3081,8 +2656,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig23Layout.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig23Layout.Name = "GroupBoxConfig23Layout"
         Me.GroupBoxConfig23Layout.Size = New System.Drawing.Size(348, 192)
-        Me.GroupBoxConfig23Layout.TabIndex = 164
-        Me.GroupBoxConfig23Layout.TabStop = False
         Me.GroupBoxConfig23Layout.Text = "Layout"
         '
         'TabControl9
@@ -3093,13 +2666,11 @@ Partial Class frmMainWindow
         Me.TabControl9.Name = "TabControl9"
         Me.TabControl9.SelectedIndex = 0
         Me.TabControl9.Size = New System.Drawing.Size(326, 158)
-        Me.TabControl9.TabIndex = 165
         '
         'TabPageConfig23StatsHero
         '
         Me.TabPageConfig23StatsHero.Controls.Add(Me.TextBox52)
         Me.TabPageConfig23StatsHero.Name = "TabPageConfig23StatsHero"
-        Me.TabPageConfig23StatsHero.TabIndex = 166
         Me.TabPageConfig23StatsHero.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfig23StatsHero.UseVisualStyleBackColor = True
         Me.TabPageConfig23StatsHero.Text = "Stats Hero"
@@ -3111,13 +2682,11 @@ Partial Class frmMainWindow
         Me.TextBox52.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox52.Name = "TextBox52"
         Me.TextBox52.Size = New System.Drawing.Size(300, 120)
-        Me.TextBox52.TabIndex = 167
         '
         'TabPageConfig23StatsUnit
         '
         Me.TabPageConfig23StatsUnit.Controls.Add(Me.TextBox53)
         Me.TabPageConfig23StatsUnit.Name = "TabPageConfig23StatsUnit"
-        Me.TabPageConfig23StatsUnit.TabIndex = 168
         Me.TabPageConfig23StatsUnit.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfig23StatsUnit.UseVisualStyleBackColor = True
         Me.TabPageConfig23StatsUnit.Text = "Stats Unit"
@@ -3129,7 +2698,6 @@ Partial Class frmMainWindow
         Me.TextBox53.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox53.Name = "TextBox53"
         Me.TextBox53.Size = New System.Drawing.Size(300, 120)
-        Me.TextBox53.TabIndex = 169
         '
         'GroupBoxConfig233UnitTextLayout
         '
@@ -3137,8 +2705,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig233UnitTextLayout.Location = New System.Drawing.Point(360, 6)
         Me.GroupBoxConfig233UnitTextLayout.Name = "GroupBoxConfig233UnitTextLayout"
         Me.GroupBoxConfig233UnitTextLayout.Size = New System.Drawing.Size(322, 154)
-        Me.GroupBoxConfig233UnitTextLayout.TabIndex = 170
-        Me.GroupBoxConfig233UnitTextLayout.TabStop = False
         Me.GroupBoxConfig233UnitTextLayout.Text = "Unit Text Layout"
         '
         'TextBox51
@@ -3148,13 +2714,11 @@ Partial Class frmMainWindow
         Me.TextBox51.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox51.Name = "TextBox51"
         Me.TextBox51.Size = New System.Drawing.Size(300, 120)
-        Me.TextBox51.TabIndex = 171
         '
         'TabPageConfig2More
         '
         Me.TabPageConfig2More.Controls.Add(Me.GroupBoxConfig3Item)
         Me.TabPageConfig2More.Name = "TabPageConfig2More"
-        Me.TabPageConfig2More.TabIndex = 172
         Me.TabPageConfig2More.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfig2More.UseVisualStyleBackColor = True
         Me.TabPageConfig2More.Text = "More"
@@ -3165,7 +2729,6 @@ Partial Class frmMainWindow
         Me.NumericUpDown14.Location = New System.Drawing.Point(227, 127)
         Me.NumericUpDown14.Name = "NumericUpDown14"
         Me.NumericUpDown14.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown14.TabIndex = 173
         '
         'NumericUpDown13
         '
@@ -3173,14 +2736,12 @@ Partial Class frmMainWindow
         Me.NumericUpDown13.Location = New System.Drawing.Point(141, 127)
         Me.NumericUpDown13.Name = "NumericUpDown13"
         Me.NumericUpDown13.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown13.TabIndex = 174
         '
         'LabelUnitHpArmorLvl
         '
         Me.LabelUnitHpArmorLvl.Location = New System.Drawing.Point(8, 127)
         Me.LabelUnitHpArmorLvl.Name = "LabelUnitHpArmorLvl"
         Me.LabelUnitHpArmorLvl.Size = New System.Drawing.Size(127, 20)
-        Me.LabelUnitHpArmorLvl.TabIndex = 175
         Me.LabelUnitHpArmorLvl.Text = "Unit Hp Armor Lvl"
         '
         'LinkLabel41
@@ -3188,7 +2749,6 @@ Partial Class frmMainWindow
         Me.LinkLabel41.Location = New System.Drawing.Point(8, 153)
         Me.LinkLabel41.Name = "LinkLabel41"
         Me.LinkLabel41.Size = New System.Drawing.Size(85, 20)
-        Me.LinkLabel41.TabIndex = 176
         Me.LinkLabel41.TabStop = True
         Me.LinkLabel41.Text = "Damage help"
         '
@@ -3197,7 +2757,6 @@ Partial Class frmMainWindow
         Me.LabelUnitDamage.Location = New System.Drawing.Point(8, 101)
         Me.LabelUnitDamage.Name = "LabelUnitDamage"
         Me.LabelUnitDamage.Size = New System.Drawing.Size(85, 20)
-        Me.LabelUnitDamage.TabIndex = 177
         Me.LabelUnitDamage.Text = "Unit Damage"
         '
         'NumericUpDown12
@@ -3206,7 +2765,6 @@ Partial Class frmMainWindow
         Me.NumericUpDown12.Location = New System.Drawing.Point(271, 101)
         Me.NumericUpDown12.Name = "NumericUpDown12"
         Me.NumericUpDown12.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown12.TabIndex = 178
         '
         'NumericUpDown11
         '
@@ -3214,7 +2772,6 @@ Partial Class frmMainWindow
         Me.NumericUpDown11.Location = New System.Drawing.Point(185, 101)
         Me.NumericUpDown11.Name = "NumericUpDown11"
         Me.NumericUpDown11.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown11.TabIndex = 179
         '
         'NumericUpDown6
         '
@@ -3222,14 +2779,12 @@ Partial Class frmMainWindow
         Me.NumericUpDown6.Location = New System.Drawing.Point(99, 101)
         Me.NumericUpDown6.Name = "NumericUpDown6"
         Me.NumericUpDown6.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown6.TabIndex = 180
         '
         'btnCopyGTextGenText
         '
         Me.btnCopyGTextGenText.Location = New System.Drawing.Point(8, 74)
         Me.btnCopyGTextGenText.Name = "btnCopyGTextGenText"
         Me.btnCopyGTextGenText.Size = New System.Drawing.Size(160, 25)
-        Me.btnCopyGTextGenText.TabIndex = 181
         Me.btnCopyGTextGenText.Text = "Copy G Text Gen Text"
         '
         'btnAddGTextToSB
@@ -3237,7 +2792,6 @@ Partial Class frmMainWindow
         Me.btnAddGTextToSB.Location = New System.Drawing.Point(174, 74)
         Me.btnAddGTextToSB.Name = "btnAddGTextToSB"
         Me.btnAddGTextToSB.Size = New System.Drawing.Size(132, 25)
-        Me.btnAddGTextToSB.TabIndex = 182
         Me.btnAddGTextToSB.Text = "Add G Text To SB"
         '
         'PictureBox2
@@ -3247,14 +2801,12 @@ Partial Class frmMainWindow
         Me.PictureBox2.Location = New System.Drawing.Point(92, 194)
         Me.PictureBox2.Name = "PictureBox2"
         Me.PictureBox2.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox2.TabIndex = 183
         '
         'LabelTBBackColor
         '
         Me.LabelTBBackColor.Location = New System.Drawing.Point(8, 194)
         Me.LabelTBBackColor.Name = "LabelTBBackColor"
         Me.LabelTBBackColor.Size = New System.Drawing.Size(78, 20)
-        Me.LabelTBBackColor.TabIndex = 184
         Me.LabelTBBackColor.Text = "Background"
         '
         'GroupBoxW3X1MapPreview
@@ -3263,8 +2815,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1MapPreview.Location = New System.Drawing.Point(522, 6)
         Me.GroupBoxW3X1MapPreview.Name = "GroupBoxW3X1MapPreview"
         Me.GroupBoxW3X1MapPreview.Size = New System.Drawing.Size(182, 194)
-        Me.GroupBoxW3X1MapPreview.TabIndex = 185
-        Me.GroupBoxW3X1MapPreview.TabStop = False
         Me.GroupBoxW3X1MapPreview.Text = "Map Preview"
         '
         'PictureBox9
@@ -3274,14 +2824,12 @@ Partial Class frmMainWindow
         Me.PictureBox9.Location = New System.Drawing.Point(8, 22)
         Me.PictureBox9.Name = "PictureBox9"
         Me.PictureBox9.Size = New System.Drawing.Size(160, 160)
-        Me.PictureBox9.TabIndex = 186
         '
         'Button71
         '
         Me.Button71.Location = New System.Drawing.Point(8, 22)
         Me.Button71.Name = "Button71"
         Me.Button71.Size = New System.Drawing.Size(75, 25)
-        Me.Button71.TabIndex = 187
         Me.Button71.Text = "Debug 3"
         '
         'btnItemAdv
@@ -3289,14 +2837,12 @@ Partial Class frmMainWindow
         Me.btnItemAdv.Location = New System.Drawing.Point(193, 351)
         Me.btnItemAdv.Name = "btnItemAdv"
         Me.btnItemAdv.Size = New System.Drawing.Size(76, 25)
-        Me.btnItemAdv.TabIndex = 188
         Me.btnItemAdv.Text = "Item Adv"
         '
         'TabPageW3XTools
         '
         Me.TabPageW3XTools.Controls.Add(Me.GroupBoxW3XDConverter)
         Me.TabPageW3XTools.Name = "TabPageW3XTools"
-        Me.TabPageW3XTools.TabIndex = 189
         Me.TabPageW3XTools.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XTools.UseVisualStyleBackColor = True
         Me.TabPageW3XTools.Text = "Tools"
@@ -3309,25 +2855,21 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XDConverter.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3XDConverter.Name = "GroupBoxW3XDConverter"
         Me.GroupBoxW3XDConverter.Size = New System.Drawing.Size(644, 375)
-        Me.GroupBoxW3XDConverter.TabIndex = 190
-        Me.GroupBoxW3XDConverter.TabStop = False
-        Me.GroupBoxW3XDConverter.Text = "D Converter"
+        Me.GroupBoxW3XDConverter.Text = "BLP converter"
         '
         'btnConverter1Readme
         '
-        Me.btnConverter1Readme.Location = New System.Drawing.Point(160, 338)
+        Me.btnConverter1Readme.Location = New System.Drawing.Point(89, 338)
         Me.btnConverter1Readme.Name = "btnConverter1Readme"
-        Me.btnConverter1Readme.Size = New System.Drawing.Size(139, 25)
-        Me.btnConverter1Readme.TabIndex = 191
-        Me.btnConverter1Readme.Text = "Converter1 Readme"
+        Me.btnConverter1Readme.Size = New System.Drawing.Size(75, 25)
+        Me.btnConverter1Readme.Text = "Readme"
         '
         'btnConverter1Convert
         '
         Me.btnConverter1Convert.Location = New System.Drawing.Point(8, 338)
         Me.btnConverter1Convert.Name = "btnConverter1Convert"
-        Me.btnConverter1Convert.Size = New System.Drawing.Size(146, 25)
-        Me.btnConverter1Convert.TabIndex = 192
-        Me.btnConverter1Convert.Text = "Converter1 Convert"
+        Me.btnConverter1Convert.Size = New System.Drawing.Size(75, 25)
+        Me.btnConverter1Convert.Text = "Convert"
         '
         'GroupBoxW3XD1List
         '
@@ -3337,9 +2879,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XD1List.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxW3XD1List.Name = "GroupBoxW3XD1List"
         Me.GroupBoxW3XD1List.Size = New System.Drawing.Size(622, 310)
-        Me.GroupBoxW3XD1List.TabIndex = 193
-        Me.GroupBoxW3XD1List.TabStop = False
-        Me.GroupBoxW3XD1List.Text = "D1 List"
+        Me.GroupBoxW3XD1List.Text = "Files"
         '
         'ListView18
         '
@@ -3352,32 +2892,28 @@ Partial Class frmMainWindow
         Me.ListView18.Location = New System.Drawing.Point(8, 22)
         Me.ListView18.Name = "ListView18"
         Me.ListView18.Size = New System.Drawing.Size(600, 250)
-        Me.ListView18.TabIndex = 194
         '
         'LinkLabelConvAddSnglFile
         '
         Me.LinkLabelConvAddSnglFile.Location = New System.Drawing.Point(8, 278)
         Me.LinkLabelConvAddSnglFile.Name = "LinkLabelConvAddSnglFile"
-        Me.LinkLabelConvAddSnglFile.Size = New System.Drawing.Size(134, 20)
-        Me.LinkLabelConvAddSnglFile.TabIndex = 195
+        Me.LinkLabelConvAddSnglFile.Size = New System.Drawing.Size(64, 20)
         Me.LinkLabelConvAddSnglFile.TabStop = True
-        Me.LinkLabelConvAddSnglFile.Text = "Conv Add Sngl File"
+        Me.LinkLabelConvAddSnglFile.Text = "Add file"
         '
         'LinkLabelConvListClear
         '
-        Me.LinkLabelConvListClear.Location = New System.Drawing.Point(148, 278)
+        Me.LinkLabelConvListClear.Location = New System.Drawing.Point(78, 278)
         Me.LinkLabelConvListClear.Name = "LinkLabelConvListClear"
-        Me.LinkLabelConvListClear.Size = New System.Drawing.Size(113, 20)
-        Me.LinkLabelConvListClear.TabIndex = 196
+        Me.LinkLabelConvListClear.Size = New System.Drawing.Size(78, 20)
         Me.LinkLabelConvListClear.TabStop = True
-        Me.LinkLabelConvListClear.Text = "Conv List Clear"
+        Me.LinkLabelConvListClear.Text = "Clear list"
         '
         'LabelLimitMaxProfiles
         '
         Me.LabelLimitMaxProfiles.Location = New System.Drawing.Point(8, 282)
         Me.LabelLimitMaxProfiles.Name = "LabelLimitMaxProfiles"
         Me.LabelLimitMaxProfiles.Size = New System.Drawing.Size(134, 20)
-        Me.LabelLimitMaxProfiles.TabIndex = 197
         Me.LabelLimitMaxProfiles.Text = "Limit Max Profiles"
         '
         'Label170
@@ -3385,7 +2921,6 @@ Partial Class frmMainWindow
         Me.Label170.Location = New System.Drawing.Point(148, 282)
         Me.Label170.Name = "Label170"
         Me.Label170.Size = New System.Drawing.Size(60, 20)
-        Me.Label170.TabIndex = 198
         Me.Label170.Text = "0"
         '
         'Label166
@@ -3393,7 +2928,6 @@ Partial Class frmMainWindow
         Me.Label166.Location = New System.Drawing.Point(155, 256)
         Me.Label166.Name = "Label166"
         Me.Label166.Size = New System.Drawing.Size(60, 20)
-        Me.Label166.TabIndex = 199
         Me.Label166.Text = "0"
         '
         'LabelLimitW3XProjects
@@ -3401,7 +2935,6 @@ Partial Class frmMainWindow
         Me.LabelLimitW3XProjects.Location = New System.Drawing.Point(8, 256)
         Me.LabelLimitW3XProjects.Name = "LabelLimitW3XProjects"
         Me.LabelLimitW3XProjects.Size = New System.Drawing.Size(141, 20)
-        Me.LabelLimitW3XProjects.TabIndex = 200
         Me.LabelLimitW3XProjects.Text = "Limit W3 X Projects"
         '
         'Label164
@@ -3409,7 +2942,6 @@ Partial Class frmMainWindow
         Me.Label164.Location = New System.Drawing.Point(134, 230)
         Me.Label164.Name = "Label164"
         Me.Label164.Size = New System.Drawing.Size(60, 20)
-        Me.Label164.TabIndex = 201
         Me.Label164.Text = "0"
         '
         'LabelLimitDamageTyp
@@ -3417,7 +2949,6 @@ Partial Class frmMainWindow
         Me.LabelLimitDamageTyp.Location = New System.Drawing.Point(8, 230)
         Me.LabelLimitDamageTyp.Name = "LabelLimitDamageTyp"
         Me.LabelLimitDamageTyp.Size = New System.Drawing.Size(120, 20)
-        Me.LabelLimitDamageTyp.TabIndex = 202
         Me.LabelLimitDamageTyp.Text = "Limit Damage Typ"
         '
         'ToolStripMenuItem3
@@ -3434,7 +2965,6 @@ Partial Class frmMainWindow
         Me.rbSkillTypColor.Location = New System.Drawing.Point(8, 50)
         Me.rbSkillTypColor.Name = "rbSkillTypColor"
         Me.rbSkillTypColor.Size = New System.Drawing.Size(296, 22)
-        Me.rbSkillTypColor.TabIndex = 203
         Me.rbSkillTypColor.Text = "Color skill names with their typ color"
         '
         'rbGenSkillColor
@@ -3442,7 +2972,6 @@ Partial Class frmMainWindow
         Me.rbGenSkillColor.Location = New System.Drawing.Point(8, 22)
         Me.rbGenSkillColor.Name = "rbGenSkillColor"
         Me.rbGenSkillColor.Size = New System.Drawing.Size(310, 22)
-        Me.rbGenSkillColor.TabIndex = 204
         Me.rbGenSkillColor.Text = "Color skill names with the general color"
         '
         'LabelSkillCooldown
@@ -3450,7 +2979,6 @@ Partial Class frmMainWindow
         Me.LabelSkillCooldown.Location = New System.Drawing.Point(8, 241)
         Me.LabelSkillCooldown.Name = "LabelSkillCooldown"
         Me.LabelSkillCooldown.Size = New System.Drawing.Size(110, 20)
-        Me.LabelSkillCooldown.TabIndex = 205
         Me.LabelSkillCooldown.Text = "Skill Cooldown"
         '
         'LabelSkillCooldownSeconds
@@ -3458,7 +2986,6 @@ Partial Class frmMainWindow
         Me.LabelSkillCooldownSeconds.Location = New System.Drawing.Point(330, 241)
         Me.LabelSkillCooldownSeconds.Name = "LabelSkillCooldownSeconds"
         Me.LabelSkillCooldownSeconds.Size = New System.Drawing.Size(60, 20)
-        Me.LabelSkillCooldownSeconds.TabIndex = 206
         Me.LabelSkillCooldownSeconds.Text = "seconds"
         '
         'TextBox46
@@ -3466,14 +2993,12 @@ Partial Class frmMainWindow
         Me.TextBox46.Location = New System.Drawing.Point(124, 241)
         Me.TextBox46.Name = "TextBox46"
         Me.TextBox46.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox46.TabIndex = 207
         '
         'btnSkillAdvSettings
         '
         Me.btnSkillAdvSettings.Location = New System.Drawing.Point(298, 319)
         Me.btnSkillAdvSettings.Name = "btnSkillAdvSettings"
         Me.btnSkillAdvSettings.Size = New System.Drawing.Size(146, 25)
-        Me.btnSkillAdvSettings.TabIndex = 208
         Me.btnSkillAdvSettings.Text = "Skill Adv Settings"
         '
         'btwGetUnitDataFromCalc
@@ -3481,7 +3006,6 @@ Partial Class frmMainWindow
         Me.btwGetUnitDataFromCalc.Location = New System.Drawing.Point(8, 179)
         Me.btwGetUnitDataFromCalc.Name = "btwGetUnitDataFromCalc"
         Me.btwGetUnitDataFromCalc.Size = New System.Drawing.Size(188, 25)
-        Me.btwGetUnitDataFromCalc.TabIndex = 209
         Me.btwGetUnitDataFromCalc.Text = "Get data from calculator"
         '
         'ToolStripButton12
@@ -3519,7 +3043,6 @@ Partial Class frmMainWindow
         Me.Label1.Location = New System.Drawing.Point(8, 22)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(380, 20)
-        Me.Label1.TabIndex = 210
         Me.Label1.Text = "Strings used by the item and skill texts"
         '
         'GroupBoxConfig6LanguageInfo
@@ -3528,8 +3051,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig6LanguageInfo.Location = New System.Drawing.Point(297, 6)
         Me.GroupBoxConfig6LanguageInfo.Name = "GroupBoxConfig6LanguageInfo"
         Me.GroupBoxConfig6LanguageInfo.Size = New System.Drawing.Size(402, 114)
-        Me.GroupBoxConfig6LanguageInfo.TabIndex = 211
-        Me.GroupBoxConfig6LanguageInfo.TabStop = False
         Me.GroupBoxConfig6LanguageInfo.Text = "Language Info"
         '
         'TextBox30
@@ -3539,15 +3060,12 @@ Partial Class frmMainWindow
         Me.TextBox30.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox30.Name = "TextBox30"
         Me.TextBox30.Size = New System.Drawing.Size(380, 80)
-        Me.TextBox30.TabIndex = 212
         '
         'GroupBoxW3XAAddNewFile
         '
         Me.GroupBoxW3XAAddNewFile.Location = New System.Drawing.Point(6, 46)
         Me.GroupBoxW3XAAddNewFile.Name = "GroupBoxW3XAAddNewFile"
         Me.GroupBoxW3XAAddNewFile.Size = New System.Drawing.Size(68, 34)
-        Me.GroupBoxW3XAAddNewFile.TabIndex = 213
-        Me.GroupBoxW3XAAddNewFile.TabStop = False
         Me.GroupBoxW3XAAddNewFile.Text = "A Add New File"
         '
         'GroupBoxW3XAManage
@@ -3555,8 +3073,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XAManage.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3XAManage.Name = "GroupBoxW3XAManage"
         Me.GroupBoxW3XAManage.Size = New System.Drawing.Size(68, 34)
-        Me.GroupBoxW3XAManage.TabIndex = 214
-        Me.GroupBoxW3XAManage.TabStop = False
         Me.GroupBoxW3XAManage.Text = "A Manage"
         '
         'GroupBoxW3XAImportedFiles
@@ -3564,8 +3080,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XAImportedFiles.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3XAImportedFiles.Name = "GroupBoxW3XAImportedFiles"
         Me.GroupBoxW3XAImportedFiles.Size = New System.Drawing.Size(68, 34)
-        Me.GroupBoxW3XAImportedFiles.TabIndex = 215
-        Me.GroupBoxW3XAImportedFiles.TabStop = False
         Me.GroupBoxW3XAImportedFiles.Text = "A Imported Files"
         '
         'checkBoxShowTyp
@@ -3573,7 +3087,6 @@ Partial Class frmMainWindow
         Me.checkBoxShowTyp.Location = New System.Drawing.Point(310, 162)
         Me.checkBoxShowTyp.Name = "checkBoxShowTyp"
         Me.checkBoxShowTyp.Size = New System.Drawing.Size(86, 22)
-        Me.checkBoxShowTyp.TabIndex = 216
         Me.checkBoxShowTyp.Text = "Show Typ"
         '
         'checkBoxQuality
@@ -3581,7 +3094,6 @@ Partial Class frmMainWindow
         Me.checkBoxQuality.Location = New System.Drawing.Point(310, 134)
         Me.checkBoxQuality.Name = "checkBoxQuality"
         Me.checkBoxQuality.Size = New System.Drawing.Size(79, 22)
-        Me.checkBoxQuality.TabIndex = 217
         Me.checkBoxQuality.Text = "Quality"
         '
         'tsbCopy
@@ -3594,7 +3106,6 @@ Partial Class frmMainWindow
         Me.checkBoxShowClass.Location = New System.Drawing.Point(310, 190)
         Me.checkBoxShowClass.Name = "checkBoxShowClass"
         Me.checkBoxShowClass.Size = New System.Drawing.Size(100, 22)
-        Me.checkBoxShowClass.TabIndex = 218
         Me.checkBoxShowClass.Text = "Show Class"
         '
         'cboxReqClass
@@ -3603,7 +3114,6 @@ Partial Class frmMainWindow
         Me.cboxReqClass.Location = New System.Drawing.Point(124, 190)
         Me.cboxReqClass.Name = "cboxReqClass"
         Me.cboxReqClass.Size = New System.Drawing.Size(180, 21)
-        Me.cboxReqClass.TabIndex = 219
         '
         'GroupBoxConfigSkillTyp
         '
@@ -3612,8 +3122,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigSkillTyp.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfigSkillTyp.Name = "GroupBoxConfigSkillTyp"
         Me.GroupBoxConfigSkillTyp.Size = New System.Drawing.Size(516, 194)
-        Me.GroupBoxConfigSkillTyp.TabIndex = 220
-        Me.GroupBoxConfigSkillTyp.TabStop = False
         Me.GroupBoxConfigSkillTyp.Text = "Skill Typ"
         '
         'btnSwitchAutosave
@@ -3621,7 +3129,6 @@ Partial Class frmMainWindow
         Me.btnSwitchAutosave.Location = New System.Drawing.Point(8, 48)
         Me.btnSwitchAutosave.Name = "btnSwitchAutosave"
         Me.btnSwitchAutosave.Size = New System.Drawing.Size(125, 25)
-        Me.btnSwitchAutosave.TabIndex = 221
         Me.btnSwitchAutosave.Text = "Autosave is off"
         '
         'GroupBoxConfigGeneralAdvSettings
@@ -3632,8 +3139,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigGeneralAdvSettings.Location = New System.Drawing.Point(6, 404)
         Me.GroupBoxConfigGeneralAdvSettings.Name = "GroupBoxConfigGeneralAdvSettings"
         Me.GroupBoxConfigGeneralAdvSettings.Size = New System.Drawing.Size(332, 112)
-        Me.GroupBoxConfigGeneralAdvSettings.TabIndex = 222
-        Me.GroupBoxConfigGeneralAdvSettings.TabStop = False
         Me.GroupBoxConfigGeneralAdvSettings.Text = "General Adv Settings"
         '
         'TabControl3
@@ -3649,7 +3154,6 @@ Partial Class frmMainWindow
         Me.TabControl3.Name = "TabControl3"
         Me.TabControl3.SelectedIndex = 0
         Me.TabControl3.Size = New System.Drawing.Size(953, 568)
-        Me.TabControl3.TabIndex = 223
         '
         'TabPageConfigAdvGeneral
         '
@@ -3660,7 +3164,6 @@ Partial Class frmMainWindow
         Me.TabPageConfigAdvGeneral.Controls.Add(Me.GroupBoxConfigGeneralAdvSettings)
         Me.TabPageConfigAdvGeneral.Controls.Add(Me.GroupBoxConfig1SupportThisTool)
         Me.TabPageConfigAdvGeneral.Name = "TabPageConfigAdvGeneral"
-        Me.TabPageConfigAdvGeneral.TabIndex = 224
         Me.TabPageConfigAdvGeneral.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfigAdvGeneral.UseVisualStyleBackColor = True
         Me.TabPageConfigAdvGeneral.Text = "Adv General"
@@ -3672,7 +3175,6 @@ Partial Class frmMainWindow
         Me.TabPageConfigAdvLayout.Controls.Add(Me.GroupBoxConfig21BuyString)
         Me.TabPageConfigAdvLayout.Controls.Add(Me.GroupBoxConfig22Strings)
         Me.TabPageConfigAdvLayout.Name = "TabPageConfigAdvLayout"
-        Me.TabPageConfigAdvLayout.TabIndex = 225
         Me.TabPageConfigAdvLayout.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfigAdvLayout.UseVisualStyleBackColor = True
         Me.TabPageConfigAdvLayout.Text = "Adv Layout"
@@ -3683,8 +3185,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig22SkillTextLayout.Location = New System.Drawing.Point(454, 6)
         Me.GroupBoxConfig22SkillTextLayout.Name = "GroupBoxConfig22SkillTextLayout"
         Me.GroupBoxConfig22SkillTextLayout.Size = New System.Drawing.Size(442, 184)
-        Me.GroupBoxConfig22SkillTextLayout.TabIndex = 226
-        Me.GroupBoxConfig22SkillTextLayout.TabStop = False
         Me.GroupBoxConfig22SkillTextLayout.Text = "Skill Text Layout"
         '
         'txtSkillTextLayout
@@ -3694,7 +3194,6 @@ Partial Class frmMainWindow
         Me.txtSkillTextLayout.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtSkillTextLayout.Name = "txtSkillTextLayout"
         Me.txtSkillTextLayout.Size = New System.Drawing.Size(420, 150)
-        Me.txtSkillTextLayout.TabIndex = 227
         Me.txtSkillTextLayout.Text = "$skill_name" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "$skill_desc"
         '
         'GroupBoxConfig21ItemTextLayout
@@ -3703,8 +3202,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig21ItemTextLayout.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig21ItemTextLayout.Name = "GroupBoxConfig21ItemTextLayout"
         Me.GroupBoxConfig21ItemTextLayout.Size = New System.Drawing.Size(442, 184)
-        Me.GroupBoxConfig21ItemTextLayout.TabIndex = 228
-        Me.GroupBoxConfig21ItemTextLayout.TabStop = False
         Me.GroupBoxConfig21ItemTextLayout.Text = "Item Text Layout"
         '
         'txtItemTextLayout
@@ -3714,7 +3211,6 @@ Partial Class frmMainWindow
         Me.txtItemTextLayout.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtItemTextLayout.Name = "txtItemTextLayout"
         Me.txtItemTextLayout.Size = New System.Drawing.Size(420, 150)
-        Me.txtItemTextLayout.TabIndex = 229
         Me.txtItemTextLayout.Text = "$item_quality" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "$item_typ" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "$item_req_class" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "$item_req_stat" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "$item_desc" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "$item_boosts"
         '
         'TabPageConfigAdvAdvLayout
@@ -3729,7 +3225,6 @@ Partial Class frmMainWindow
         Me.TabPageConfigAdvAdvLayout.Controls.Add(Me.TextBox16)
         Me.TabPageConfigAdvAdvLayout.Controls.Add(Me.LinkLabelAdvLayoutHelpHowto)
         Me.TabPageConfigAdvAdvLayout.Name = "TabPageConfigAdvAdvLayout"
-        Me.TabPageConfigAdvAdvLayout.TabIndex = 230
         Me.TabPageConfigAdvAdvLayout.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfigAdvAdvLayout.UseVisualStyleBackColor = True
         Me.TabPageConfigAdvAdvLayout.Text = "Adv Adv Layout"
@@ -3739,7 +3234,6 @@ Partial Class frmMainWindow
         Me.LinkLabelAdvLayoutHelpHowto.Location = New System.Drawing.Point(6, 110)
         Me.LinkLabelAdvLayoutHelpHowto.Name = "LinkLabelAdvLayoutHelpHowto"
         Me.LinkLabelAdvLayoutHelpHowto.Size = New System.Drawing.Size(127, 20)
-        Me.LinkLabelAdvLayoutHelpHowto.TabIndex = 231
         Me.LinkLabelAdvLayoutHelpHowto.TabStop = True
         Me.LinkLabelAdvLayoutHelpHowto.Text = "Layout Help Howto"
         '
@@ -3748,7 +3242,6 @@ Partial Class frmMainWindow
         Me.LabelVarreq_class.Location = New System.Drawing.Point(6, 84)
         Me.LabelVarreq_class.Name = "LabelVarreq_class"
         Me.LabelVarreq_class.Size = New System.Drawing.Size(92, 20)
-        Me.LabelVarreq_class.TabIndex = 232
         Me.LabelVarreq_class.Text = "Varreq class"
         '
         'TextBox16
@@ -3756,28 +3249,24 @@ Partial Class frmMainWindow
         Me.TextBox16.Location = New System.Drawing.Point(104, 84)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox16.TabIndex = 233
         '
         'TextBox15
         '
         Me.TextBox15.Location = New System.Drawing.Point(104, 58)
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox15.TabIndex = 234
         '
         'LabelVarreq_stats
         '
         Me.LabelVarreq_stats.Location = New System.Drawing.Point(6, 58)
         Me.LabelVarreq_stats.Name = "LabelVarreq_stats"
         Me.LabelVarreq_stats.Size = New System.Drawing.Size(92, 20)
-        Me.LabelVarreq_stats.TabIndex = 235
         Me.LabelVarreq_stats.Text = "Varreq stats"
         '
         'TabPageConfigAdvStrings
         '
         Me.TabPageConfigAdvStrings.Controls.Add(Me.GroupBoxConfig4Strings)
         Me.TabPageConfigAdvStrings.Name = "TabPageConfigAdvStrings"
-        Me.TabPageConfigAdvStrings.TabIndex = 236
         Me.TabPageConfigAdvStrings.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfigAdvStrings.UseVisualStyleBackColor = True
         Me.TabPageConfigAdvStrings.Text = "Adv Strings"
@@ -3803,8 +3292,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig3Item.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig3Item.Name = "GroupBoxConfig3Item"
         Me.GroupBoxConfig3Item.Size = New System.Drawing.Size(560, 132)
-        Me.GroupBoxConfig3Item.TabIndex = 237
-        Me.GroupBoxConfig3Item.TabStop = False
         Me.GroupBoxConfig3Item.Text = "Item"
         '
         'TabPageColorize
@@ -3813,7 +3300,6 @@ Partial Class frmMainWindow
         Me.TabPageColorize.Controls.Add(Me.GroupBoxGradientTextGen)
         Me.TabPageColorize.Controls.Add(Me.GroupBoxTextBuilder)
         Me.TabPageColorize.Name = "TabPageColorize"
-        Me.TabPageColorize.TabIndex = 238
         Me.TabPageColorize.AutoScroll = True
         Me.TabPageColorize.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageColorize.UseVisualStyleBackColor = True
@@ -3824,7 +3310,6 @@ Partial Class frmMainWindow
         Me.LabelVarreq_stat.Location = New System.Drawing.Point(6, 6)
         Me.LabelVarreq_stat.Name = "LabelVarreq_stat"
         Me.LabelVarreq_stat.Size = New System.Drawing.Size(85, 20)
-        Me.LabelVarreq_stat.TabIndex = 239
         Me.LabelVarreq_stat.Text = "Varreq stat"
         '
         'txtReqStat
@@ -3832,7 +3317,6 @@ Partial Class frmMainWindow
         Me.txtReqStat.Location = New System.Drawing.Point(97, 6)
         Me.txtReqStat.Name = "txtReqStat"
         Me.txtReqStat.Size = New System.Drawing.Size(200, 20)
-        Me.txtReqStat.TabIndex = 240
         Me.txtReqStat.Text = "$req_stat_ln: $req_stat_int"
         '
         'txtItemTextForReqStat
@@ -3840,7 +3324,6 @@ Partial Class frmMainWindow
         Me.txtItemTextForReqStat.Location = New System.Drawing.Point(97, 32)
         Me.txtItemTextForReqStat.Name = "txtItemTextForReqStat"
         Me.txtItemTextForReqStat.Size = New System.Drawing.Size(200, 20)
-        Me.txtItemTextForReqStat.TabIndex = 241
         Me.txtItemTextForReqStat.Text = "Requires"
         '
         'LabelVarreqStat
@@ -3848,7 +3331,6 @@ Partial Class frmMainWindow
         Me.LabelVarreqStat.Location = New System.Drawing.Point(6, 32)
         Me.LabelVarreqStat.Name = "LabelVarreqStat"
         Me.LabelVarreqStat.Size = New System.Drawing.Size(85, 20)
-        Me.LabelVarreqStat.TabIndex = 242
         Me.LabelVarreqStat.Text = "Varreq Stat"
         '
         'GroupBoxConfig3Add
@@ -3861,8 +3343,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig3Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig3Add.Name = "GroupBoxConfig3Add"
         Me.GroupBoxConfig3Add.Size = New System.Drawing.Size(288, 111)
-        Me.GroupBoxConfig3Add.TabIndex = 243
-        Me.GroupBoxConfig3Add.TabStop = False
         Me.GroupBoxConfig3Add.Text = "Add new class"
         '
         'btnSaveClass
@@ -3870,7 +3350,6 @@ Partial Class frmMainWindow
         Me.btnSaveClass.Location = New System.Drawing.Point(8, 74)
         Me.btnSaveClass.Name = "btnSaveClass"
         Me.btnSaveClass.Size = New System.Drawing.Size(90, 25)
-        Me.btnSaveClass.TabIndex = 244
         Me.btnSaveClass.Text = "Save Class"
         '
         'pbChooseColor3
@@ -3880,14 +3359,12 @@ Partial Class frmMainWindow
         Me.pbChooseColor3.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor3.Name = "pbChooseColor3"
         Me.pbChooseColor3.Size = New System.Drawing.Size(40, 20)
-        Me.pbChooseColor3.TabIndex = 245
         '
         'lvlBolor2
         '
         Me.lvlBolor2.Location = New System.Drawing.Point(8, 48)
         Me.lvlBolor2.Name = "lvlBolor2"
         Me.lvlBolor2.Size = New System.Drawing.Size(60, 20)
-        Me.lvlBolor2.TabIndex = 246
         Me.lvlBolor2.Text = "Color"
         '
         'txtClassName
@@ -3895,14 +3372,12 @@ Partial Class frmMainWindow
         Me.txtClassName.Location = New System.Drawing.Point(74, 22)
         Me.txtClassName.Name = "txtClassName"
         Me.txtClassName.Size = New System.Drawing.Size(200, 20)
-        Me.txtClassName.TabIndex = 247
         '
         'Label22
         '
         Me.Label22.Location = New System.Drawing.Point(8, 22)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(60, 20)
-        Me.Label22.TabIndex = 248
         Me.Label22.Text = "Name"
         '
         'lstClass
@@ -3916,7 +3391,6 @@ Partial Class frmMainWindow
         Me.lstClass.Location = New System.Drawing.Point(8, 22)
         Me.lstClass.Name = "lstClass"
         Me.lstClass.Size = New System.Drawing.Size(200, 160)
-        Me.lstClass.TabIndex = 249
         '
         'ColumnHeader21
         '
@@ -3931,8 +3405,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfigItemBoosts.Location = New System.Drawing.Point(528, 206)
         Me.GroupBoxConfigItemBoosts.Name = "GroupBoxConfigItemBoosts"
         Me.GroupBoxConfigItemBoosts.Size = New System.Drawing.Size(516, 194)
-        Me.GroupBoxConfigItemBoosts.TabIndex = 250
-        Me.GroupBoxConfigItemBoosts.TabStop = False
         Me.GroupBoxConfigItemBoosts.Text = "Item Boosts"
         '
         'lblSavedSkills
@@ -3940,7 +3412,6 @@ Partial Class frmMainWindow
         Me.lblSavedSkills.Location = New System.Drawing.Point(148, 48)
         Me.lblSavedSkills.Name = "lblSavedSkills"
         Me.lblSavedSkills.Size = New System.Drawing.Size(92, 20)
-        Me.lblSavedSkills.TabIndex = 251
         Me.lblSavedSkills.Text = "Saved Skills"
         '
         'lblSavedItems
@@ -3948,7 +3419,6 @@ Partial Class frmMainWindow
         Me.lblSavedItems.Location = New System.Drawing.Point(141, 22)
         Me.lblSavedItems.Name = "lblSavedItems"
         Me.lblSavedItems.Size = New System.Drawing.Size(85, 20)
-        Me.lblSavedItems.TabIndex = 252
         Me.lblSavedItems.Text = "Saved Items"
         '
         'lblClassCount
@@ -3956,7 +3426,6 @@ Partial Class frmMainWindow
         Me.lblClassCount.Location = New System.Drawing.Point(134, 126)
         Me.lblClassCount.Name = "lblClassCount"
         Me.lblClassCount.Size = New System.Drawing.Size(85, 20)
-        Me.lblClassCount.TabIndex = 253
         Me.lblClassCount.Text = "Class Count"
         '
         'lblTypCount
@@ -3964,7 +3433,6 @@ Partial Class frmMainWindow
         Me.lblTypCount.Location = New System.Drawing.Point(120, 100)
         Me.lblTypCount.Name = "lblTypCount"
         Me.lblTypCount.Size = New System.Drawing.Size(71, 20)
-        Me.lblTypCount.TabIndex = 254
         Me.lblTypCount.Text = "Typ Count"
         '
         'lblQualityCount
@@ -3972,7 +3440,6 @@ Partial Class frmMainWindow
         Me.lblQualityCount.Location = New System.Drawing.Point(148, 74)
         Me.lblQualityCount.Name = "lblQualityCount"
         Me.lblQualityCount.Size = New System.Drawing.Size(99, 20)
-        Me.lblQualityCount.TabIndex = 255
         Me.lblQualityCount.Text = "Quality Count"
         '
         'LabelLimitSavedSkills
@@ -3980,7 +3447,6 @@ Partial Class frmMainWindow
         Me.LabelLimitSavedSkills.Location = New System.Drawing.Point(8, 48)
         Me.LabelLimitSavedSkills.Name = "LabelLimitSavedSkills"
         Me.LabelLimitSavedSkills.Size = New System.Drawing.Size(134, 20)
-        Me.LabelLimitSavedSkills.TabIndex = 256
         Me.LabelLimitSavedSkills.Text = "Limit Saved Skills"
         '
         'LabelLimitSavedItems
@@ -3988,7 +3454,6 @@ Partial Class frmMainWindow
         Me.LabelLimitSavedItems.Location = New System.Drawing.Point(8, 22)
         Me.LabelLimitSavedItems.Name = "LabelLimitSavedItems"
         Me.LabelLimitSavedItems.Size = New System.Drawing.Size(127, 20)
-        Me.LabelLimitSavedItems.TabIndex = 257
         Me.LabelLimitSavedItems.Text = "Limit Saved Items"
         '
         'LabelLimitItemClass
@@ -3996,7 +3461,6 @@ Partial Class frmMainWindow
         Me.LabelLimitItemClass.Location = New System.Drawing.Point(8, 126)
         Me.LabelLimitItemClass.Name = "LabelLimitItemClass"
         Me.LabelLimitItemClass.Size = New System.Drawing.Size(120, 20)
-        Me.LabelLimitItemClass.TabIndex = 258
         Me.LabelLimitItemClass.Text = "Limit Item Class"
         '
         'LabelLimitItemTyp
@@ -4004,7 +3468,6 @@ Partial Class frmMainWindow
         Me.LabelLimitItemTyp.Location = New System.Drawing.Point(8, 100)
         Me.LabelLimitItemTyp.Name = "LabelLimitItemTyp"
         Me.LabelLimitItemTyp.Size = New System.Drawing.Size(106, 20)
-        Me.LabelLimitItemTyp.TabIndex = 259
         Me.LabelLimitItemTyp.Text = "Limit Item Typ"
         '
         'LabelLimitItemQuality
@@ -4012,7 +3475,6 @@ Partial Class frmMainWindow
         Me.LabelLimitItemQuality.Location = New System.Drawing.Point(8, 74)
         Me.LabelLimitItemQuality.Name = "LabelLimitItemQuality"
         Me.LabelLimitItemQuality.Size = New System.Drawing.Size(134, 20)
-        Me.LabelLimitItemQuality.TabIndex = 260
         Me.LabelLimitItemQuality.Text = "Limit Item Quality"
         '
         'tActivateSaveButton
@@ -4025,7 +3487,6 @@ Partial Class frmMainWindow
         Me.lblDiskUsageDB.Location = New System.Drawing.Point(169, 308)
         Me.lblDiskUsageDB.Name = "lblDiskUsageDB"
         Me.lblDiskUsageDB.Size = New System.Drawing.Size(99, 20)
-        Me.lblDiskUsageDB.TabIndex = 261
         Me.lblDiskUsageDB.Text = "Disk Usage DB"
         '
         'LabelLimitConfigDBZSize
@@ -4033,7 +3494,6 @@ Partial Class frmMainWindow
         Me.LabelLimitConfigDBZSize.Location = New System.Drawing.Point(8, 308)
         Me.LabelLimitConfigDBZSize.Name = "LabelLimitConfigDBZSize"
         Me.LabelLimitConfigDBZSize.Size = New System.Drawing.Size(155, 20)
-        Me.LabelLimitConfigDBZSize.TabIndex = 262
         Me.LabelLimitConfigDBZSize.Text = "Limit Config DBZ Size"
         '
         'ToolStripMenuItem2
@@ -4055,7 +3515,6 @@ Partial Class frmMainWindow
         Me.btnItemReset.Location = New System.Drawing.Point(97, 351)
         Me.btnItemReset.Name = "btnItemReset"
         Me.btnItemReset.Size = New System.Drawing.Size(90, 25)
-        Me.btnItemReset.TabIndex = 263
         Me.btnItemReset.Text = "Item Reset"
         '
         'Button12
@@ -4063,7 +3522,6 @@ Partial Class frmMainWindow
         Me.Button12.Location = New System.Drawing.Point(275, 351)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(75, 25)
-        Me.Button12.TabIndex = 264
         Me.Button12.Text = "Debug"
         '
         'LabelAddBoost
@@ -4071,7 +3529,6 @@ Partial Class frmMainWindow
         Me.LabelAddBoost.Location = New System.Drawing.Point(8, 270)
         Me.LabelAddBoost.Name = "LabelAddBoost"
         Me.LabelAddBoost.Size = New System.Drawing.Size(110, 20)
-        Me.LabelAddBoost.TabIndex = 265
         Me.LabelAddBoost.Text = "Add Boost"
         '
         'TabPageConfigAdvLimits
@@ -4079,7 +3536,6 @@ Partial Class frmMainWindow
         Me.TabPageConfigAdvLimits.Controls.Add(Me.GroupBoxConfig7Account)
         Me.TabPageConfigAdvLimits.Controls.Add(Me.GroupBoxConfig7IncreaseLimits)
         Me.TabPageConfigAdvLimits.Name = "TabPageConfigAdvLimits"
-        Me.TabPageConfigAdvLimits.TabIndex = 266
         Me.TabPageConfigAdvLimits.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfigAdvLimits.UseVisualStyleBackColor = True
         Me.TabPageConfigAdvLimits.Text = "Adv Limits"
@@ -4094,8 +3550,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig4Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig4Add.Name = "GroupBoxConfig4Add"
         Me.GroupBoxConfig4Add.Size = New System.Drawing.Size(288, 111)
-        Me.GroupBoxConfig4Add.TabIndex = 267
-        Me.GroupBoxConfig4Add.TabStop = False
         Me.GroupBoxConfig4Add.Text = "Add new boost"
         '
         'btnSaveBoost
@@ -4103,7 +3557,6 @@ Partial Class frmMainWindow
         Me.btnSaveBoost.Location = New System.Drawing.Point(8, 74)
         Me.btnSaveBoost.Name = "btnSaveBoost"
         Me.btnSaveBoost.Size = New System.Drawing.Size(90, 25)
-        Me.btnSaveBoost.TabIndex = 268
         Me.btnSaveBoost.Text = "Save Boost"
         '
         'pbChooseColor5
@@ -4113,14 +3566,12 @@ Partial Class frmMainWindow
         Me.pbChooseColor5.Location = New System.Drawing.Point(74, 48)
         Me.pbChooseColor5.Name = "pbChooseColor5"
         Me.pbChooseColor5.Size = New System.Drawing.Size(40, 20)
-        Me.pbChooseColor5.TabIndex = 269
         '
         'lvlBolor4
         '
         Me.lvlBolor4.Location = New System.Drawing.Point(8, 48)
         Me.lvlBolor4.Name = "lvlBolor4"
         Me.lvlBolor4.Size = New System.Drawing.Size(60, 20)
-        Me.lvlBolor4.TabIndex = 270
         Me.lvlBolor4.Text = "Color"
         '
         'TextBox14
@@ -4128,14 +3579,12 @@ Partial Class frmMainWindow
         Me.TextBox14.Location = New System.Drawing.Point(74, 22)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox14.TabIndex = 271
         '
         'Label59
         '
         Me.Label59.Location = New System.Drawing.Point(8, 22)
         Me.Label59.Name = "Label59"
         Me.Label59.Size = New System.Drawing.Size(60, 20)
-        Me.Label59.TabIndex = 272
         Me.Label59.Text = "Name"
         '
         'lstBoosts
@@ -4149,7 +3598,6 @@ Partial Class frmMainWindow
         Me.lstBoosts.Location = New System.Drawing.Point(8, 22)
         Me.lstBoosts.Name = "lstBoosts"
         Me.lstBoosts.Size = New System.Drawing.Size(200, 160)
-        Me.lstBoosts.TabIndex = 273
         '
         'ColumnHeader3
         '
@@ -4162,7 +3610,6 @@ Partial Class frmMainWindow
         Me.linkLabelResetBoosts.Location = New System.Drawing.Point(8, 297)
         Me.linkLabelResetBoosts.Name = "linkLabelResetBoosts"
         Me.linkLabelResetBoosts.Size = New System.Drawing.Size(92, 20)
-        Me.linkLabelResetBoosts.TabIndex = 274
         Me.linkLabelResetBoosts.TabStop = True
         Me.linkLabelResetBoosts.Text = "Reset Boosts"
         '
@@ -4172,7 +3619,6 @@ Partial Class frmMainWindow
         Me.numBoostInt.Location = New System.Drawing.Point(310, 270)
         Me.numBoostInt.Name = "numBoostInt"
         Me.numBoostInt.Size = New System.Drawing.Size(80, 20)
-        Me.numBoostInt.TabIndex = 275
         '
         'cBoxAddBoost
         '
@@ -4180,7 +3626,6 @@ Partial Class frmMainWindow
         Me.cBoxAddBoost.Location = New System.Drawing.Point(124, 270)
         Me.cBoxAddBoost.Name = "cBoxAddBoost"
         Me.cBoxAddBoost.Size = New System.Drawing.Size(180, 21)
-        Me.cBoxAddBoost.TabIndex = 276
         '
         'lstBoost
         '
@@ -4194,7 +3639,6 @@ Partial Class frmMainWindow
         Me.lstBoost.Location = New System.Drawing.Point(434, 22)
         Me.lstBoost.Name = "lstBoost"
         Me.lstBoost.Size = New System.Drawing.Size(380, 180)
-        Me.lstBoost.TabIndex = 277
         Me.lstBoost.Visible = False
         '
         'linkLabelSwitchManageBoosts
@@ -4202,7 +3646,6 @@ Partial Class frmMainWindow
         Me.linkLabelSwitchManageBoosts.Location = New System.Drawing.Point(106, 297)
         Me.linkLabelSwitchManageBoosts.Name = "linkLabelSwitchManageBoosts"
         Me.linkLabelSwitchManageBoosts.Size = New System.Drawing.Size(148, 20)
-        Me.linkLabelSwitchManageBoosts.TabIndex = 278
         Me.linkLabelSwitchManageBoosts.TabStop = True
         Me.linkLabelSwitchManageBoosts.Text = "Switch Manage Boosts"
         '
@@ -4223,7 +3666,6 @@ Partial Class frmMainWindow
         Me.btnCopyCustomString.Location = New System.Drawing.Point(8, 48)
         Me.btnCopyCustomString.Name = "btnCopyCustomString"
         Me.btnCopyCustomString.Size = New System.Drawing.Size(146, 25)
-        Me.btnCopyCustomString.TabIndex = 279
         Me.btnCopyCustomString.Text = "Copy Custom String"
         '
         'pbChooseColorCustom
@@ -4233,14 +3675,12 @@ Partial Class frmMainWindow
         Me.pbChooseColorCustom.Location = New System.Drawing.Point(314, 22)
         Me.pbChooseColorCustom.Name = "pbChooseColorCustom"
         Me.pbChooseColorCustom.Size = New System.Drawing.Size(40, 20)
-        Me.pbChooseColorCustom.TabIndex = 280
         '
         'txtCustomString
         '
         Me.txtCustomString.Location = New System.Drawing.Point(8, 22)
         Me.txtCustomString.Name = "txtCustomString"
         Me.txtCustomString.Size = New System.Drawing.Size(300, 20)
-        Me.txtCustomString.TabIndex = 281
         '
         'CheckBox1
         '
@@ -4249,7 +3689,6 @@ Partial Class frmMainWindow
         Me.CheckBox1.Location = New System.Drawing.Point(8, 323)
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(205, 22)
-        Me.CheckBox1.TabIndex = 282
         Me.CheckBox1.Text = "Load boosts with the item"
         '
         'ToolStripStatusLabel2
@@ -4262,7 +3701,6 @@ Partial Class frmMainWindow
         Me.txtIntLongname.Location = New System.Drawing.Point(346, 100)
         Me.txtIntLongname.Name = "txtIntLongname"
         Me.txtIntLongname.Size = New System.Drawing.Size(200, 20)
-        Me.txtIntLongname.TabIndex = 283
         Me.txtIntLongname.Text = "Intelligence"
         '
         'txtIntShortname
@@ -4270,7 +3708,6 @@ Partial Class frmMainWindow
         Me.txtIntShortname.Location = New System.Drawing.Point(74, 100)
         Me.txtIntShortname.Name = "txtIntShortname"
         Me.txtIntShortname.Size = New System.Drawing.Size(200, 20)
-        Me.txtIntShortname.TabIndex = 284
         Me.txtIntShortname.Text = "Int"
         '
         'txtAgiLongname
@@ -4278,7 +3715,6 @@ Partial Class frmMainWindow
         Me.txtAgiLongname.Location = New System.Drawing.Point(346, 74)
         Me.txtAgiLongname.Name = "txtAgiLongname"
         Me.txtAgiLongname.Size = New System.Drawing.Size(200, 20)
-        Me.txtAgiLongname.TabIndex = 285
         Me.txtAgiLongname.Text = "Agility"
         '
         'txtAgiShortname
@@ -4286,7 +3722,6 @@ Partial Class frmMainWindow
         Me.txtAgiShortname.Location = New System.Drawing.Point(74, 74)
         Me.txtAgiShortname.Name = "txtAgiShortname"
         Me.txtAgiShortname.Size = New System.Drawing.Size(200, 20)
-        Me.txtAgiShortname.TabIndex = 286
         Me.txtAgiShortname.Text = "Agi"
         '
         'txtStrLongname
@@ -4294,7 +3729,6 @@ Partial Class frmMainWindow
         Me.txtStrLongname.Location = New System.Drawing.Point(346, 48)
         Me.txtStrLongname.Name = "txtStrLongname"
         Me.txtStrLongname.Size = New System.Drawing.Size(200, 20)
-        Me.txtStrLongname.TabIndex = 287
         Me.txtStrLongname.Text = "Strength"
         '
         'txtStrShortname
@@ -4302,7 +3736,6 @@ Partial Class frmMainWindow
         Me.txtStrShortname.Location = New System.Drawing.Point(74, 48)
         Me.txtStrShortname.Name = "txtStrShortname"
         Me.txtStrShortname.Size = New System.Drawing.Size(200, 20)
-        Me.txtStrShortname.TabIndex = 288
         Me.txtStrShortname.Text = "Str"
         '
         'txtLvlLongname
@@ -4310,7 +3743,6 @@ Partial Class frmMainWindow
         Me.txtLvlLongname.Location = New System.Drawing.Point(346, 22)
         Me.txtLvlLongname.Name = "txtLvlLongname"
         Me.txtLvlLongname.Size = New System.Drawing.Size(200, 20)
-        Me.txtLvlLongname.TabIndex = 289
         Me.txtLvlLongname.Text = "Level"
         '
         'txtLvlShortname
@@ -4318,7 +3750,6 @@ Partial Class frmMainWindow
         Me.txtLvlShortname.Location = New System.Drawing.Point(74, 22)
         Me.txtLvlShortname.Name = "txtLvlShortname"
         Me.txtLvlShortname.Size = New System.Drawing.Size(200, 20)
-        Me.txtLvlShortname.TabIndex = 290
         Me.txtLvlShortname.Text = "Lvl"
         '
         'LabelIntLn
@@ -4326,7 +3757,6 @@ Partial Class frmMainWindow
         Me.LabelIntLn.Location = New System.Drawing.Point(280, 100)
         Me.LabelIntLn.Name = "LabelIntLn"
         Me.LabelIntLn.Size = New System.Drawing.Size(60, 20)
-        Me.LabelIntLn.TabIndex = 291
         Me.LabelIntLn.Text = "Int Ln"
         '
         'LabelIntSn
@@ -4334,7 +3764,6 @@ Partial Class frmMainWindow
         Me.LabelIntSn.Location = New System.Drawing.Point(8, 100)
         Me.LabelIntSn.Name = "LabelIntSn"
         Me.LabelIntSn.Size = New System.Drawing.Size(60, 20)
-        Me.LabelIntSn.TabIndex = 292
         Me.LabelIntSn.Text = "Int Sn"
         '
         'LabelAgiLn
@@ -4342,7 +3771,6 @@ Partial Class frmMainWindow
         Me.LabelAgiLn.Location = New System.Drawing.Point(280, 74)
         Me.LabelAgiLn.Name = "LabelAgiLn"
         Me.LabelAgiLn.Size = New System.Drawing.Size(60, 20)
-        Me.LabelAgiLn.TabIndex = 293
         Me.LabelAgiLn.Text = "Agi Ln"
         '
         'LabelAgiSn
@@ -4350,7 +3778,6 @@ Partial Class frmMainWindow
         Me.LabelAgiSn.Location = New System.Drawing.Point(8, 74)
         Me.LabelAgiSn.Name = "LabelAgiSn"
         Me.LabelAgiSn.Size = New System.Drawing.Size(60, 20)
-        Me.LabelAgiSn.TabIndex = 294
         Me.LabelAgiSn.Text = "Agi Sn"
         '
         'LabelStrLn
@@ -4358,7 +3785,6 @@ Partial Class frmMainWindow
         Me.LabelStrLn.Location = New System.Drawing.Point(280, 48)
         Me.LabelStrLn.Name = "LabelStrLn"
         Me.LabelStrLn.Size = New System.Drawing.Size(60, 20)
-        Me.LabelStrLn.TabIndex = 295
         Me.LabelStrLn.Text = "Str Ln"
         '
         'LabelStrSn
@@ -4366,7 +3792,6 @@ Partial Class frmMainWindow
         Me.LabelStrSn.Location = New System.Drawing.Point(8, 48)
         Me.LabelStrSn.Name = "LabelStrSn"
         Me.LabelStrSn.Size = New System.Drawing.Size(60, 20)
-        Me.LabelStrSn.TabIndex = 296
         Me.LabelStrSn.Text = "Str Sn"
         '
         'LabelLvlLn
@@ -4374,7 +3799,6 @@ Partial Class frmMainWindow
         Me.LabelLvlLn.Location = New System.Drawing.Point(280, 22)
         Me.LabelLvlLn.Name = "LabelLvlLn"
         Me.LabelLvlLn.Size = New System.Drawing.Size(60, 20)
-        Me.LabelLvlLn.TabIndex = 297
         Me.LabelLvlLn.Text = "Lvl Ln"
         '
         'LabelLvlSn
@@ -4382,7 +3806,6 @@ Partial Class frmMainWindow
         Me.LabelLvlSn.Location = New System.Drawing.Point(8, 22)
         Me.LabelLvlSn.Name = "LabelLvlSn"
         Me.LabelLvlSn.Size = New System.Drawing.Size(60, 20)
-        Me.LabelLvlSn.TabIndex = 298
         Me.LabelLvlSn.Text = "Lvl Sn"
         '
         'lblBoostCount
@@ -4390,7 +3813,6 @@ Partial Class frmMainWindow
         Me.lblBoostCount.Location = New System.Drawing.Point(134, 152)
         Me.lblBoostCount.Name = "lblBoostCount"
         Me.lblBoostCount.Size = New System.Drawing.Size(85, 20)
-        Me.lblBoostCount.TabIndex = 299
         Me.lblBoostCount.Text = "Boost Count"
         '
         'LabelLimitItemBoost
@@ -4398,7 +3820,6 @@ Partial Class frmMainWindow
         Me.LabelLimitItemBoost.Location = New System.Drawing.Point(8, 152)
         Me.LabelLimitItemBoost.Name = "LabelLimitItemBoost"
         Me.LabelLimitItemBoost.Size = New System.Drawing.Size(120, 20)
-        Me.LabelLimitItemBoost.TabIndex = 300
         Me.LabelLimitItemBoost.Text = "Limit Item Boost"
         '
         'LabelLimitItemBoostsDBSize
@@ -4406,7 +3827,6 @@ Partial Class frmMainWindow
         Me.LabelLimitItemBoostsDBSize.Location = New System.Drawing.Point(8, 334)
         Me.LabelLimitItemBoostsDBSize.Name = "LabelLimitItemBoostsDBSize"
         Me.LabelLimitItemBoostsDBSize.Size = New System.Drawing.Size(183, 20)
-        Me.LabelLimitItemBoostsDBSize.TabIndex = 301
         Me.LabelLimitItemBoostsDBSize.Text = "Limit Item Boosts DB Size"
         '
         'lblBoostsDbSize
@@ -4414,7 +3834,6 @@ Partial Class frmMainWindow
         Me.lblBoostsDbSize.Location = New System.Drawing.Point(197, 334)
         Me.lblBoostsDbSize.Name = "lblBoostsDbSize"
         Me.lblBoostsDbSize.Size = New System.Drawing.Size(106, 20)
-        Me.lblBoostsDbSize.TabIndex = 302
         Me.lblBoostsDbSize.Text = "Boosts Db Size"
         '
         'GroupBoxSkillCopyBtns
@@ -4427,8 +3846,6 @@ Partial Class frmMainWindow
         Me.GroupBoxSkillCopyBtns.Location = New System.Drawing.Point(409, 368)
         Me.GroupBoxSkillCopyBtns.Name = "GroupBoxSkillCopyBtns"
         Me.GroupBoxSkillCopyBtns.Size = New System.Drawing.Size(245, 183)
-        Me.GroupBoxSkillCopyBtns.TabIndex = 303
-        Me.GroupBoxSkillCopyBtns.TabStop = False
         Me.GroupBoxSkillCopyBtns.Text = "Skill Copy Btns"
         '
         'Label11
@@ -4436,7 +3853,6 @@ Partial Class frmMainWindow
         Me.Label11.Location = New System.Drawing.Point(78, 22)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(60, 20)
-        Me.Label11.TabIndex = 304
         Me.Label11.Text = "0.0.0.0"
         '
         'Label20
@@ -4444,7 +3860,6 @@ Partial Class frmMainWindow
         Me.Label20.Location = New System.Drawing.Point(85, 48)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(60, 20)
-        Me.Label20.TabIndex = 305
         Me.Label20.Text = "-"
         '
         'LabelReleased
@@ -4452,7 +3867,6 @@ Partial Class frmMainWindow
         Me.LabelReleased.Location = New System.Drawing.Point(8, 48)
         Me.LabelReleased.Name = "LabelReleased"
         Me.LabelReleased.Size = New System.Drawing.Size(71, 20)
-        Me.LabelReleased.TabIndex = 306
         Me.LabelReleased.Text = "Released:"
         '
         'Button20
@@ -4460,7 +3874,6 @@ Partial Class frmMainWindow
         Me.Button20.Location = New System.Drawing.Point(89, 22)
         Me.Button20.Name = "Button20"
         Me.Button20.Size = New System.Drawing.Size(75, 25)
-        Me.Button20.TabIndex = 307
         Me.Button20.Text = "Debug 2"
         '
         'tCheckForUpdates
@@ -4478,7 +3891,6 @@ Partial Class frmMainWindow
         Me.LabelConfig1Min.Location = New System.Drawing.Point(160, 22)
         Me.LabelConfig1Min.Name = "LabelConfig1Min"
         Me.LabelConfig1Min.Size = New System.Drawing.Size(60, 20)
-        Me.LabelConfig1Min.TabIndex = 308
         Me.LabelConfig1Min.Text = "minutes"
         '
         'numAutosaveTime
@@ -4489,14 +3901,12 @@ Partial Class frmMainWindow
         Me.numAutosaveTime.Location = New System.Drawing.Point(74, 22)
         Me.numAutosaveTime.Name = "numAutosaveTime"
         Me.numAutosaveTime.Size = New System.Drawing.Size(80, 20)
-        Me.numAutosaveTime.TabIndex = 309
         '
         'LabelConfig1All
         '
         Me.LabelConfig1All.Location = New System.Drawing.Point(8, 22)
         Me.LabelConfig1All.Name = "LabelConfig1All"
         Me.LabelConfig1All.Size = New System.Drawing.Size(60, 20)
-        Me.LabelConfig1All.TabIndex = 310
         Me.LabelConfig1All.Text = "Every"
         '
         'ColumnHeader24
@@ -4515,7 +3925,6 @@ Partial Class frmMainWindow
         Me.TabPageCalculators.Controls.Add(Me.GroupBoxExpCalculator)
         Me.TabPageCalculators.Controls.Add(Me.GroupBoxBattleSim)
         Me.TabPageCalculators.Name = "TabPageCalculators"
-        Me.TabPageCalculators.TabIndex = 311
         Me.TabPageCalculators.AutoScroll = True
         Me.TabPageCalculators.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageCalculators.UseVisualStyleBackColor = True
@@ -4525,7 +3934,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageW3XImport.Controls.Add(Me.TabControl5)
         Me.TabPageW3XImport.Name = "TabPageW3XImport"
-        Me.TabPageW3XImport.TabIndex = 312
         Me.TabPageW3XImport.AutoScroll = True
         Me.TabPageW3XImport.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XImport.UseVisualStyleBackColor = True
@@ -4535,9 +3943,8 @@ Partial Class frmMainWindow
         '
         Me.btnCreateNewW3XProject.Location = New System.Drawing.Point(8, 74)
         Me.btnCreateNewW3XProject.Name = "btnCreateNewW3XProject"
-        Me.btnCreateNewW3XProject.Size = New System.Drawing.Size(181, 25)
-        Me.btnCreateNewW3XProject.TabIndex = 313
-        Me.btnCreateNewW3XProject.Text = "Create New W3 X Project"
+        Me.btnCreateNewW3XProject.Size = New System.Drawing.Size(146, 25)
+        Me.btnCreateNewW3XProject.Text = "Create new project"
         '
         'GroupBoxMiscCalcs
         '
@@ -4546,8 +3953,6 @@ Partial Class frmMainWindow
         Me.GroupBoxMiscCalcs.Location = New System.Drawing.Point(6, 261)
         Me.GroupBoxMiscCalcs.Name = "GroupBoxMiscCalcs"
         Me.GroupBoxMiscCalcs.Size = New System.Drawing.Size(168, 90)
-        Me.GroupBoxMiscCalcs.TabIndex = 314
-        Me.GroupBoxMiscCalcs.TabStop = False
         Me.GroupBoxMiscCalcs.Text = "Misc Calcs"
         '
         'GroupBoxDamageCalculator
@@ -4565,8 +3970,6 @@ Partial Class frmMainWindow
         Me.GroupBoxDamageCalculator.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxDamageCalculator.Name = "GroupBoxDamageCalculator"
         Me.GroupBoxDamageCalculator.Size = New System.Drawing.Size(221, 249)
-        Me.GroupBoxDamageCalculator.TabIndex = 315
-        Me.GroupBoxDamageCalculator.TabStop = False
         Me.GroupBoxDamageCalculator.Text = "Damage Calculator"
         '
         'GroupBox28
@@ -4578,8 +3981,6 @@ Partial Class frmMainWindow
         Me.GroupBox28.Location = New System.Drawing.Point(8, 126)
         Me.GroupBox28.Name = "GroupBox28"
         Me.GroupBox28.Size = New System.Drawing.Size(148, 80)
-        Me.GroupBox28.TabIndex = 316
-        Me.GroupBox28.TabStop = False
         Me.GroupBox28.Text = "Result"
         '
         'lblCalcDPS
@@ -4587,7 +3988,6 @@ Partial Class frmMainWindow
         Me.lblCalcDPS.Location = New System.Drawing.Point(74, 48)
         Me.lblCalcDPS.Name = "lblCalcDPS"
         Me.lblCalcDPS.Size = New System.Drawing.Size(60, 20)
-        Me.lblCalcDPS.TabIndex = 317
         Me.lblCalcDPS.Text = "0"
         '
         'LabelDCDPS
@@ -4595,7 +3995,6 @@ Partial Class frmMainWindow
         Me.LabelDCDPS.Location = New System.Drawing.Point(8, 48)
         Me.LabelDCDPS.Name = "LabelDCDPS"
         Me.LabelDCDPS.Size = New System.Drawing.Size(60, 20)
-        Me.LabelDCDPS.TabIndex = 318
         Me.LabelDCDPS.Text = "DPS"
         '
         'lblCalcDamage
@@ -4603,7 +4002,6 @@ Partial Class frmMainWindow
         Me.lblCalcDamage.Location = New System.Drawing.Point(74, 22)
         Me.lblCalcDamage.Name = "lblCalcDamage"
         Me.lblCalcDamage.Size = New System.Drawing.Size(60, 20)
-        Me.lblCalcDamage.TabIndex = 319
         Me.lblCalcDamage.Text = "0"
         '
         'LabelDCDamage
@@ -4611,7 +4009,6 @@ Partial Class frmMainWindow
         Me.LabelDCDamage.Location = New System.Drawing.Point(8, 22)
         Me.LabelDCDamage.Name = "LabelDCDamage"
         Me.LabelDCDamage.Size = New System.Drawing.Size(60, 20)
-        Me.LabelDCDamage.TabIndex = 320
         Me.LabelDCDamage.Text = "Damage"
         '
         'mtxtCalcAttackCooldown
@@ -4619,7 +4016,6 @@ Partial Class frmMainWindow
         Me.mtxtCalcAttackCooldown.Location = New System.Drawing.Point(74, 100)
         Me.mtxtCalcAttackCooldown.Name = "mtxtCalcAttackCooldown"
         Me.mtxtCalcAttackCooldown.Size = New System.Drawing.Size(80, 20)
-        Me.mtxtCalcAttackCooldown.TabIndex = 321
         Me.mtxtCalcAttackCooldown.Text = "1.5"
         '
         'LabelDCAtkCD
@@ -4627,7 +4023,6 @@ Partial Class frmMainWindow
         Me.LabelDCAtkCD.Location = New System.Drawing.Point(8, 100)
         Me.LabelDCAtkCD.Name = "LabelDCAtkCD"
         Me.LabelDCAtkCD.Size = New System.Drawing.Size(60, 20)
-        Me.LabelDCAtkCD.TabIndex = 322
         Me.LabelDCAtkCD.Text = "Atk CD"
         '
         'numCalcSidesPerDice
@@ -4636,7 +4031,6 @@ Partial Class frmMainWindow
         Me.numCalcSidesPerDice.Location = New System.Drawing.Point(120, 74)
         Me.numCalcSidesPerDice.Name = "numCalcSidesPerDice"
         Me.numCalcSidesPerDice.Size = New System.Drawing.Size(80, 20)
-        Me.numCalcSidesPerDice.TabIndex = 323
         '
         'numCalcDiceAmount
         '
@@ -4644,7 +4038,6 @@ Partial Class frmMainWindow
         Me.numCalcDiceAmount.Location = New System.Drawing.Point(127, 48)
         Me.numCalcDiceAmount.Name = "numCalcDiceAmount"
         Me.numCalcDiceAmount.Size = New System.Drawing.Size(80, 20)
-        Me.numCalcDiceAmount.TabIndex = 324
         '
         'numCalcBaseDmg
         '
@@ -4652,14 +4045,12 @@ Partial Class frmMainWindow
         Me.numCalcBaseDmg.Location = New System.Drawing.Point(78, 22)
         Me.numCalcBaseDmg.Name = "numCalcBaseDmg"
         Me.numCalcBaseDmg.Size = New System.Drawing.Size(80, 20)
-        Me.numCalcBaseDmg.TabIndex = 325
         '
         'LabelDCSidesPerDice
         '
         Me.LabelDCSidesPerDice.Location = New System.Drawing.Point(8, 74)
         Me.LabelDCSidesPerDice.Name = "LabelDCSidesPerDice"
         Me.LabelDCSidesPerDice.Size = New System.Drawing.Size(106, 20)
-        Me.LabelDCSidesPerDice.TabIndex = 326
         Me.LabelDCSidesPerDice.Text = "Sides Per Dice"
         '
         'LabelDCAmountOfDices
@@ -4667,7 +4058,6 @@ Partial Class frmMainWindow
         Me.LabelDCAmountOfDices.Location = New System.Drawing.Point(8, 48)
         Me.LabelDCAmountOfDices.Name = "LabelDCAmountOfDices"
         Me.LabelDCAmountOfDices.Size = New System.Drawing.Size(113, 20)
-        Me.LabelDCAmountOfDices.TabIndex = 327
         Me.LabelDCAmountOfDices.Text = "Amount Of Dices"
         '
         'LabelDCBaseDmg
@@ -4675,7 +4065,6 @@ Partial Class frmMainWindow
         Me.LabelDCBaseDmg.Location = New System.Drawing.Point(8, 22)
         Me.LabelDCBaseDmg.Name = "LabelDCBaseDmg"
         Me.LabelDCBaseDmg.Size = New System.Drawing.Size(64, 20)
-        Me.LabelDCBaseDmg.TabIndex = 328
         Me.LabelDCBaseDmg.Text = "Base Dmg"
         '
         'Button2
@@ -4683,7 +4072,6 @@ Partial Class frmMainWindow
         Me.Button2.Location = New System.Drawing.Point(8, 212)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(83, 25)
-        Me.Button2.TabIndex = 329
         Me.Button2.Text = "Calculate"
         '
         'GroupBoxArmorCalculator
@@ -4697,8 +4085,6 @@ Partial Class frmMainWindow
         Me.GroupBoxArmorCalculator.Location = New System.Drawing.Point(233, 6)
         Me.GroupBoxArmorCalculator.Name = "GroupBoxArmorCalculator"
         Me.GroupBoxArmorCalculator.Size = New System.Drawing.Size(208, 106)
-        Me.GroupBoxArmorCalculator.TabIndex = 330
-        Me.GroupBoxArmorCalculator.TabStop = False
         Me.GroupBoxArmorCalculator.Text = "Armor Calculator"
         '
         'lblCalcDamageReduction
@@ -4706,7 +4092,6 @@ Partial Class frmMainWindow
         Me.lblCalcDamageReduction.Location = New System.Drawing.Point(134, 74)
         Me.lblCalcDamageReduction.Name = "lblCalcDamageReduction"
         Me.lblCalcDamageReduction.Size = New System.Drawing.Size(60, 20)
-        Me.lblCalcDamageReduction.TabIndex = 331
         Me.lblCalcDamageReduction.Text = "0"
         '
         'LabelACDamageReduction
@@ -4714,7 +4099,6 @@ Partial Class frmMainWindow
         Me.LabelACDamageReduction.Location = New System.Drawing.Point(8, 74)
         Me.LabelACDamageReduction.Name = "LabelACDamageReduction"
         Me.LabelACDamageReduction.Size = New System.Drawing.Size(120, 20)
-        Me.LabelACDamageReduction.TabIndex = 332
         Me.LabelACDamageReduction.Text = "Damage Reduction"
         '
         'numCalcArmor
@@ -4723,14 +4107,12 @@ Partial Class frmMainWindow
         Me.numCalcArmor.Location = New System.Drawing.Point(74, 22)
         Me.numCalcArmor.Name = "numCalcArmor"
         Me.numCalcArmor.Size = New System.Drawing.Size(80, 20)
-        Me.numCalcArmor.TabIndex = 333
         '
         'LabelACArmor
         '
         Me.LabelACArmor.Location = New System.Drawing.Point(8, 22)
         Me.LabelACArmor.Name = "LabelACArmor"
         Me.LabelACArmor.Size = New System.Drawing.Size(60, 20)
-        Me.LabelACArmor.TabIndex = 334
         Me.LabelACArmor.Text = "Armor"
         '
         'LabelACGamevar
@@ -4738,7 +4120,6 @@ Partial Class frmMainWindow
         Me.LabelACGamevar.Location = New System.Drawing.Point(8, 48)
         Me.LabelACGamevar.Name = "LabelACGamevar"
         Me.LabelACGamevar.Size = New System.Drawing.Size(60, 20)
-        Me.LabelACGamevar.TabIndex = 335
         Me.LabelACGamevar.Text = "Gamevar"
         '
         'mtxtCalcArmorRedMulti
@@ -4746,7 +4127,6 @@ Partial Class frmMainWindow
         Me.mtxtCalcArmorRedMulti.Location = New System.Drawing.Point(74, 48)
         Me.mtxtCalcArmorRedMulti.Name = "mtxtCalcArmorRedMulti"
         Me.mtxtCalcArmorRedMulti.Size = New System.Drawing.Size(80, 20)
-        Me.mtxtCalcArmorRedMulti.TabIndex = 336
         Me.mtxtCalcArmorRedMulti.Text = "0.06"
         '
         'btnSwitchCalcMisc
@@ -4754,7 +4134,6 @@ Partial Class frmMainWindow
         Me.btnSwitchCalcMisc.Location = New System.Drawing.Point(8, 22)
         Me.btnSwitchCalcMisc.Name = "btnSwitchCalcMisc"
         Me.btnSwitchCalcMisc.Size = New System.Drawing.Size(132, 25)
-        Me.btnSwitchCalcMisc.TabIndex = 337
         Me.btnSwitchCalcMisc.Text = "Switch Calc Misc"
         '
         'TabControl5
@@ -4776,8 +4155,7 @@ Partial Class frmMainWindow
         Me.TabControl5.Location = New System.Drawing.Point(6, 6)
         Me.TabControl5.Name = "TabControl5"
         Me.TabControl5.SelectedIndex = 0
-        Me.TabControl5.Size = New System.Drawing.Size(1026, 950)
-        Me.TabControl5.TabIndex = 338
+        Me.TabControl5.Size = New System.Drawing.Size(1046, 950)
         '
         'TabPageW3X
         '
@@ -4792,7 +4170,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X.Controls.Add(Me.GroupBoxW3X1Please)
         Me.TabPageW3X.Controls.Add(Me.GroupBoxW3X1Readme)
         Me.TabPageW3X.Name = "TabPageW3X"
-        Me.TabPageW3X.TabIndex = 339
         Me.TabPageW3X.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X.UseVisualStyleBackColor = True
         Me.TabPageW3X.Text = "Project"
@@ -4801,7 +4178,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageW3XItems.Controls.Add(Me.SplitContainer1)
         Me.TabPageW3XItems.Name = "TabPageW3XItems"
-        Me.TabPageW3XItems.TabIndex = 340
         Me.TabPageW3XItems.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XItems.UseVisualStyleBackColor = True
         Me.TabPageW3XItems.Text = "Items"
@@ -4810,7 +4186,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageW3XSkills.Controls.Add(Me.SplitContainer3)
         Me.TabPageW3XSkills.Name = "TabPageW3XSkills"
-        Me.TabPageW3XSkills.TabIndex = 341
         Me.TabPageW3XSkills.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XSkills.UseVisualStyleBackColor = True
         Me.TabPageW3XSkills.Text = "Abilities"
@@ -4819,7 +4194,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageW3XTrigger.Controls.Add(Me.GroupBoxW3X6Trigger)
         Me.TabPageW3XTrigger.Name = "TabPageW3XTrigger"
-        Me.TabPageW3XTrigger.TabIndex = 342
         Me.TabPageW3XTrigger.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XTrigger.UseVisualStyleBackColor = True
         Me.TabPageW3XTrigger.Text = "Trigger"
@@ -4830,7 +4204,6 @@ Partial Class frmMainWindow
         Me.TabPageW3XMisc.Controls.Add(Me.GroupBoxW3X9JustForMe)
         Me.TabPageW3XMisc.Controls.Add(Me.linkLabelHowToCopyToWE)
         Me.TabPageW3XMisc.Name = "TabPageW3XMisc"
-        Me.TabPageW3XMisc.TabIndex = 343
         Me.TabPageW3XMisc.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XMisc.UseVisualStyleBackColor = True
         Me.TabPageW3XMisc.Text = "Misc"
@@ -4840,7 +4213,6 @@ Partial Class frmMainWindow
         Me.Button13.Location = New System.Drawing.Point(8, 53)
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(146, 25)
-        Me.Button13.TabIndex = 344
         Me.Button13.Text = "Read map header..."
         '
         'GroupBoxW3X3EditItem
@@ -4850,8 +4222,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X3EditItem.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X3EditItem.Name = "GroupBoxW3X3EditItem"
         Me.GroupBoxW3X3EditItem.Size = New System.Drawing.Size(778, 514)
-        Me.GroupBoxW3X3EditItem.TabIndex = 345
-        Me.GroupBoxW3X3EditItem.TabStop = False
         Me.GroupBoxW3X3EditItem.Text = "Edit Item"
         '
         'GroupBoxW3X3Items
@@ -4860,8 +4230,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X3Items.Location = New System.Drawing.Point(6, 68)
         Me.GroupBoxW3X3Items.Name = "GroupBoxW3X3Items"
         Me.GroupBoxW3X3Items.Size = New System.Drawing.Size(316, 470)
-        Me.GroupBoxW3X3Items.TabIndex = 346
-        Me.GroupBoxW3X3Items.TabStop = False
         Me.GroupBoxW3X3Items.Text = "Items"
         '
         'GroupBoxW3X4EditSkills
@@ -4871,8 +4239,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X4EditSkills.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X4EditSkills.Name = "GroupBoxW3X4EditSkills"
         Me.GroupBoxW3X4EditSkills.Size = New System.Drawing.Size(670, 486)
-        Me.GroupBoxW3X4EditSkills.TabIndex = 347
-        Me.GroupBoxW3X4EditSkills.TabStop = False
         Me.GroupBoxW3X4EditSkills.Text = "Edit Skills"
         '
         'GroupBoxW3X4Skills
@@ -4881,8 +4247,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X4Skills.Location = New System.Drawing.Point(6, 37)
         Me.GroupBoxW3X4Skills.Name = "GroupBoxW3X4Skills"
         Me.GroupBoxW3X4Skills.Size = New System.Drawing.Size(316, 470)
-        Me.GroupBoxW3X4Skills.TabIndex = 348
-        Me.GroupBoxW3X4Skills.TabStop = False
         Me.GroupBoxW3X4Skills.Text = "Skills"
         '
         'cboxKeepOnTop
@@ -4890,7 +4254,6 @@ Partial Class frmMainWindow
         Me.cboxKeepOnTop.Location = New System.Drawing.Point(8, 22)
         Me.cboxKeepOnTop.Name = "cboxKeepOnTop"
         Me.cboxKeepOnTop.Size = New System.Drawing.Size(107, 22)
-        Me.cboxKeepOnTop.TabIndex = 349
         Me.cboxKeepOnTop.Text = "Keep on top"
         '
         'ListBox1
@@ -4898,7 +4261,6 @@ Partial Class frmMainWindow
         Me.ListBox1.Location = New System.Drawing.Point(8, 22)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(300, 150)
-        Me.ListBox1.TabIndex = 350
         '
         'GroupBox34
         '
@@ -4906,8 +4268,6 @@ Partial Class frmMainWindow
         Me.GroupBox34.Location = New System.Drawing.Point(334, 227)
         Me.GroupBox34.Name = "GroupBox34"
         Me.GroupBox34.Size = New System.Drawing.Size(322, 184)
-        Me.GroupBox34.TabIndex = 351
-        Me.GroupBox34.TabStop = False
         Me.GroupBox34.Text = "Log"
         '
         'TabPageNameGen
@@ -4919,7 +4279,6 @@ Partial Class frmMainWindow
         Me.TabPageNameGen.Controls.Add(Me.GroupBoxGenerateNames)
         Me.TabPageNameGen.Controls.Add(Me.GroupBoxRNGGeneratedNames)
         Me.TabPageNameGen.Name = "TabPageNameGen"
-        Me.TabPageNameGen.TabIndex = 352
         Me.TabPageNameGen.AutoScroll = True
         Me.TabPageNameGen.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageNameGen.UseVisualStyleBackColor = True
@@ -4931,8 +4290,6 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGGeneratedNames.Location = New System.Drawing.Point(650, 457)
         Me.GroupBoxRNGGeneratedNames.Name = "GroupBoxRNGGeneratedNames"
         Me.GroupBoxRNGGeneratedNames.Size = New System.Drawing.Size(322, 184)
-        Me.GroupBoxRNGGeneratedNames.TabIndex = 353
-        Me.GroupBoxRNGGeneratedNames.TabStop = False
         Me.GroupBoxRNGGeneratedNames.Text = "Generated Names"
         '
         'ListView3
@@ -4945,7 +4302,6 @@ Partial Class frmMainWindow
         Me.ListView3.Location = New System.Drawing.Point(8, 22)
         Me.ListView3.Name = "ListView3"
         Me.ListView3.Size = New System.Drawing.Size(300, 150)
-        Me.ListView3.TabIndex = 354
         '
         'ColumnHeader29
         '
@@ -4960,8 +4316,6 @@ Partial Class frmMainWindow
         Me.GroupBoxGenerateNames.Location = New System.Drawing.Point(6, 457)
         Me.GroupBoxGenerateNames.Name = "GroupBoxGenerateNames"
         Me.GroupBoxGenerateNames.Size = New System.Drawing.Size(638, 171)
-        Me.GroupBoxGenerateNames.TabIndex = 355
-        Me.GroupBoxGenerateNames.TabStop = False
         Me.GroupBoxGenerateNames.Text = "Generate Names"
         '
         'GroupBoxRNGChooseList
@@ -4970,8 +4324,6 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGChooseList.Location = New System.Drawing.Point(378, 196)
         Me.GroupBoxRNGChooseList.Name = "GroupBoxRNGChooseList"
         Me.GroupBoxRNGChooseList.Size = New System.Drawing.Size(322, 184)
-        Me.GroupBoxRNGChooseList.TabIndex = 356
-        Me.GroupBoxRNGChooseList.TabStop = False
         Me.GroupBoxRNGChooseList.Text = "Choose List"
         '
         'ListView2
@@ -4984,7 +4336,6 @@ Partial Class frmMainWindow
         Me.ListView2.Location = New System.Drawing.Point(8, 22)
         Me.ListView2.Name = "ListView2"
         Me.ListView2.Size = New System.Drawing.Size(300, 150)
-        Me.ListView2.TabIndex = 357
         '
         'ColumnHeader28
         '
@@ -5005,8 +4356,6 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGSetup.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxRNGSetup.Name = "GroupBoxRNGSetup"
         Me.GroupBoxRNGSetup.Size = New System.Drawing.Size(288, 137)
-        Me.GroupBoxRNGSetup.TabIndex = 358
-        Me.GroupBoxRNGSetup.TabStop = False
         Me.GroupBoxRNGSetup.Text = "Setup"
         '
         'GroupBoxRNGLog
@@ -5015,8 +4364,6 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGLog.Location = New System.Drawing.Point(302, 22)
         Me.GroupBoxRNGLog.Name = "GroupBoxRNGLog"
         Me.GroupBoxRNGLog.Size = New System.Drawing.Size(322, 134)
-        Me.GroupBoxRNGLog.TabIndex = 359
-        Me.GroupBoxRNGLog.TabStop = False
         Me.GroupBoxRNGLog.Text = "Log"
         '
         'ListBox2
@@ -5024,14 +4371,12 @@ Partial Class frmMainWindow
         Me.ListBox2.Location = New System.Drawing.Point(8, 22)
         Me.ListBox2.Name = "ListBox2"
         Me.ListBox2.Size = New System.Drawing.Size(300, 100)
-        Me.ListBox2.TabIndex = 360
         '
         'btnGenerateNames
         '
         Me.btnGenerateNames.Location = New System.Drawing.Point(8, 100)
         Me.btnGenerateNames.Name = "btnGenerateNames"
         Me.btnGenerateNames.Size = New System.Drawing.Size(118, 25)
-        Me.btnGenerateNames.TabIndex = 361
         Me.btnGenerateNames.Text = "Generate Names"
         '
         'LabelRNGNames
@@ -5039,7 +4384,6 @@ Partial Class frmMainWindow
         Me.LabelRNGNames.Location = New System.Drawing.Point(164, 74)
         Me.LabelRNGNames.Name = "LabelRNGNames"
         Me.LabelRNGNames.Size = New System.Drawing.Size(60, 20)
-        Me.LabelRNGNames.TabIndex = 362
         Me.LabelRNGNames.Text = "names"
         '
         'NumericUpDown1
@@ -5048,14 +4392,12 @@ Partial Class frmMainWindow
         Me.NumericUpDown1.Location = New System.Drawing.Point(78, 74)
         Me.NumericUpDown1.Name = "NumericUpDown1"
         Me.NumericUpDown1.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown1.TabIndex = 363
         '
         'LabelRNGGenerate
         '
         Me.LabelRNGGenerate.Location = New System.Drawing.Point(8, 74)
         Me.LabelRNGGenerate.Name = "LabelRNGGenerate"
         Me.LabelRNGGenerate.Size = New System.Drawing.Size(64, 20)
-        Me.LabelRNGGenerate.TabIndex = 364
         Me.LabelRNGGenerate.Text = "Generate"
         '
         'TextBox28
@@ -5063,14 +4405,12 @@ Partial Class frmMainWindow
         Me.TextBox28.Location = New System.Drawing.Point(74, 48)
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox28.TabIndex = 365
         '
         'LabelRNGScript
         '
         Me.LabelRNGScript.Location = New System.Drawing.Point(8, 48)
         Me.LabelRNGScript.Name = "LabelRNGScript"
         Me.LabelRNGScript.Size = New System.Drawing.Size(60, 20)
-        Me.LabelRNGScript.TabIndex = 366
         Me.LabelRNGScript.Text = "Script"
         '
         'LabelRNGActiveList
@@ -5078,7 +4418,6 @@ Partial Class frmMainWindow
         Me.LabelRNGActiveList.Location = New System.Drawing.Point(78, 22)
         Me.LabelRNGActiveList.Name = "LabelRNGActiveList"
         Me.LabelRNGActiveList.Size = New System.Drawing.Size(60, 20)
-        Me.LabelRNGActiveList.TabIndex = 367
         Me.LabelRNGActiveList.Text = "-"
         '
         'LabelRNGUseList
@@ -5086,7 +4425,6 @@ Partial Class frmMainWindow
         Me.LabelRNGUseList.Location = New System.Drawing.Point(8, 22)
         Me.LabelRNGUseList.Name = "LabelRNGUseList"
         Me.LabelRNGUseList.Size = New System.Drawing.Size(64, 20)
-        Me.LabelRNGUseList.TabIndex = 368
         Me.LabelRNGUseList.Text = "Use List"
         '
         'GroupBoxRNGDetails
@@ -5108,8 +4446,6 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGDetails.Location = New System.Drawing.Point(6, 196)
         Me.GroupBoxRNGDetails.Name = "GroupBoxRNGDetails"
         Me.GroupBoxRNGDetails.Size = New System.Drawing.Size(366, 255)
-        Me.GroupBoxRNGDetails.TabIndex = 369
-        Me.GroupBoxRNGDetails.TabStop = False
         Me.GroupBoxRNGDetails.Text = "Details"
         '
         'btnNameListComments
@@ -5117,7 +4453,6 @@ Partial Class frmMainWindow
         Me.btnNameListComments.Location = New System.Drawing.Point(206, 218)
         Me.btnNameListComments.Name = "btnNameListComments"
         Me.btnNameListComments.Size = New System.Drawing.Size(146, 25)
-        Me.btnNameListComments.TabIndex = 370
         Me.btnNameListComments.Text = "Name List Comments"
         '
         'btnRate
@@ -5125,7 +4460,6 @@ Partial Class frmMainWindow
         Me.btnRate.Location = New System.Drawing.Point(125, 218)
         Me.btnRate.Name = "btnRate"
         Me.btnRate.Size = New System.Drawing.Size(75, 25)
-        Me.btnRate.TabIndex = 371
         Me.btnRate.Text = "Rate"
         '
         'btnDownloadList
@@ -5133,7 +4467,6 @@ Partial Class frmMainWindow
         Me.btnDownloadList.Location = New System.Drawing.Point(8, 218)
         Me.btnDownloadList.Name = "btnDownloadList"
         Me.btnDownloadList.Size = New System.Drawing.Size(111, 25)
-        Me.btnDownloadList.TabIndex = 372
         Me.btnDownloadList.Text = "Download List"
         '
         'Label91
@@ -5141,7 +4474,6 @@ Partial Class frmMainWindow
         Me.Label91.Location = New System.Drawing.Point(127, 100)
         Me.Label91.Name = "Label91"
         Me.Label91.Size = New System.Drawing.Size(60, 20)
-        Me.Label91.TabIndex = 373
         Me.Label91.Text = "-"
         '
         'Label90
@@ -5149,7 +4481,6 @@ Partial Class frmMainWindow
         Me.Label90.Location = New System.Drawing.Point(74, 74)
         Me.Label90.Name = "Label90"
         Me.Label90.Size = New System.Drawing.Size(60, 20)
-        Me.Label90.TabIndex = 374
         Me.Label90.Text = "-"
         '
         'Label89
@@ -5157,7 +4488,6 @@ Partial Class frmMainWindow
         Me.Label89.Location = New System.Drawing.Point(99, 48)
         Me.Label89.Name = "Label89"
         Me.Label89.Size = New System.Drawing.Size(60, 20)
-        Me.Label89.TabIndex = 375
         Me.Label89.Text = "-"
         '
         'Label88
@@ -5165,7 +4495,6 @@ Partial Class frmMainWindow
         Me.Label88.Location = New System.Drawing.Point(92, 22)
         Me.Label88.Name = "Label88"
         Me.Label88.Size = New System.Drawing.Size(60, 20)
-        Me.Label88.TabIndex = 376
         Me.Label88.Text = "-"
         '
         'LabelRNGListOptions
@@ -5173,7 +4502,6 @@ Partial Class frmMainWindow
         Me.LabelRNGListOptions.Location = New System.Drawing.Point(8, 192)
         Me.LabelRNGListOptions.Name = "LabelRNGListOptions"
         Me.LabelRNGListOptions.Size = New System.Drawing.Size(92, 20)
-        Me.LabelRNGListOptions.TabIndex = 377
         Me.LabelRNGListOptions.Text = "List Options"
         '
         'LabelRNGListCountSize
@@ -5181,7 +4509,6 @@ Partial Class frmMainWindow
         Me.LabelRNGListCountSize.Location = New System.Drawing.Point(8, 100)
         Me.LabelRNGListCountSize.Name = "LabelRNGListCountSize"
         Me.LabelRNGListCountSize.Size = New System.Drawing.Size(113, 20)
-        Me.LabelRNGListCountSize.TabIndex = 378
         Me.LabelRNGListCountSize.Text = "List Count Size"
         '
         'LabelRNGDescription
@@ -5189,7 +4516,6 @@ Partial Class frmMainWindow
         Me.LabelRNGDescription.Location = New System.Drawing.Point(8, 126)
         Me.LabelRNGDescription.Name = "LabelRNGDescription"
         Me.LabelRNGDescription.Size = New System.Drawing.Size(85, 20)
-        Me.LabelRNGDescription.TabIndex = 379
         Me.LabelRNGDescription.Text = "Description"
         '
         'LabelRNGRating
@@ -5197,7 +4523,6 @@ Partial Class frmMainWindow
         Me.LabelRNGRating.Location = New System.Drawing.Point(8, 74)
         Me.LabelRNGRating.Name = "LabelRNGRating"
         Me.LabelRNGRating.Size = New System.Drawing.Size(60, 20)
-        Me.LabelRNGRating.TabIndex = 380
         Me.LabelRNGRating.Text = "Rating"
         '
         'LabelRNGLastUpdate
@@ -5205,7 +4530,6 @@ Partial Class frmMainWindow
         Me.LabelRNGLastUpdate.Location = New System.Drawing.Point(8, 48)
         Me.LabelRNGLastUpdate.Name = "LabelRNGLastUpdate"
         Me.LabelRNGLastUpdate.Size = New System.Drawing.Size(85, 20)
-        Me.LabelRNGLastUpdate.TabIndex = 381
         Me.LabelRNGLastUpdate.Text = "Last Update"
         '
         'TextBox27
@@ -5215,14 +4539,12 @@ Partial Class frmMainWindow
         Me.TextBox27.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.Size = New System.Drawing.Size(250, 60)
-        Me.TextBox27.TabIndex = 382
         '
         'LabelRNGCreatedBy
         '
         Me.LabelRNGCreatedBy.Location = New System.Drawing.Point(8, 22)
         Me.LabelRNGCreatedBy.Name = "LabelRNGCreatedBy"
         Me.LabelRNGCreatedBy.Size = New System.Drawing.Size(78, 20)
-        Me.LabelRNGCreatedBy.TabIndex = 383
         Me.LabelRNGCreatedBy.Text = "Created By"
         '
         'GroupBoxRNGListsResult
@@ -5231,8 +4553,6 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGListsResult.Location = New System.Drawing.Point(325, 6)
         Me.GroupBoxRNGListsResult.Name = "GroupBoxRNGListsResult"
         Me.GroupBoxRNGListsResult.Size = New System.Drawing.Size(422, 184)
-        Me.GroupBoxRNGListsResult.TabIndex = 384
-        Me.GroupBoxRNGListsResult.TabStop = False
         Me.GroupBoxRNGListsResult.Text = "Lists Result"
         '
         'ListView1
@@ -5245,7 +4565,6 @@ Partial Class frmMainWindow
         Me.ListView1.Location = New System.Drawing.Point(8, 22)
         Me.ListView1.Name = "ListView1"
         Me.ListView1.Size = New System.Drawing.Size(400, 150)
-        Me.ListView1.TabIndex = 385
         '
         'ColumnHeader25
         '
@@ -5279,8 +4598,6 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGSearchOnline.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxRNGSearchOnline.Name = "GroupBoxRNGSearchOnline"
         Me.GroupBoxRNGSearchOnline.Size = New System.Drawing.Size(313, 140)
-        Me.GroupBoxRNGSearchOnline.TabIndex = 386
-        Me.GroupBoxRNGSearchOnline.TabStop = False
         Me.GroupBoxRNGSearchOnline.Text = "Search Online"
         '
         'ButtonRNGSearch
@@ -5288,7 +4605,6 @@ Partial Class frmMainWindow
         Me.ButtonRNGSearch.Location = New System.Drawing.Point(8, 103)
         Me.ButtonRNGSearch.Name = "ButtonRNGSearch"
         Me.ButtonRNGSearch.Size = New System.Drawing.Size(75, 25)
-        Me.ButtonRNGSearch.TabIndex = 387
         Me.ButtonRNGSearch.Text = "Search"
         '
         'rbRNGfemale
@@ -5296,7 +4612,6 @@ Partial Class frmMainWindow
         Me.rbRNGfemale.Location = New System.Drawing.Point(72, 75)
         Me.rbRNGfemale.Name = "rbRNGfemale"
         Me.rbRNGfemale.Size = New System.Drawing.Size(72, 22)
-        Me.rbRNGfemale.TabIndex = 388
         Me.rbRNGfemale.Text = "female"
         '
         'rbRNGmale
@@ -5304,7 +4619,6 @@ Partial Class frmMainWindow
         Me.rbRNGmale.Location = New System.Drawing.Point(8, 75)
         Me.rbRNGmale.Name = "rbRNGmale"
         Me.rbRNGmale.Size = New System.Drawing.Size(58, 22)
-        Me.rbRNGmale.TabIndex = 389
         Me.rbRNGmale.Text = "male"
         '
         'chkboxRNGOnly
@@ -5312,7 +4626,6 @@ Partial Class frmMainWindow
         Me.chkboxRNGOnly.Location = New System.Drawing.Point(150, 75)
         Me.chkboxRNGOnly.Name = "chkboxRNGOnly"
         Me.chkboxRNGOnly.Size = New System.Drawing.Size(58, 22)
-        Me.chkboxRNGOnly.TabIndex = 390
         Me.chkboxRNGOnly.Text = "Only"
         '
         'ComboBox1
@@ -5321,14 +4634,12 @@ Partial Class frmMainWindow
         Me.ComboBox1.Location = New System.Drawing.Point(74, 48)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(180, 21)
-        Me.ComboBox1.TabIndex = 391
         '
         'LabelRNGOptions
         '
         Me.LabelRNGOptions.Location = New System.Drawing.Point(8, 48)
         Me.LabelRNGOptions.Name = "LabelRNGOptions"
         Me.LabelRNGOptions.Size = New System.Drawing.Size(60, 20)
-        Me.LabelRNGOptions.TabIndex = 392
         Me.LabelRNGOptions.Text = "Options"
         '
         'txtSearchList
@@ -5336,14 +4647,12 @@ Partial Class frmMainWindow
         Me.txtSearchList.Location = New System.Drawing.Point(99, 22)
         Me.txtSearchList.Name = "txtSearchList"
         Me.txtSearchList.Size = New System.Drawing.Size(200, 20)
-        Me.txtSearchList.TabIndex = 393
         '
         'LabelRNGSearchName
         '
         Me.LabelRNGSearchName.Location = New System.Drawing.Point(8, 22)
         Me.LabelRNGSearchName.Name = "LabelRNGSearchName"
         Me.LabelRNGSearchName.Size = New System.Drawing.Size(85, 20)
-        Me.LabelRNGSearchName.TabIndex = 394
         Me.LabelRNGSearchName.Text = "Search Name"
         '
         'tsstatusSWMIA
@@ -5356,7 +4665,6 @@ Partial Class frmMainWindow
         Me.LinkLabelGetScripts.Location = New System.Drawing.Point(8, 22)
         Me.LinkLabelGetScripts.Name = "LinkLabelGetScripts"
         Me.LinkLabelGetScripts.Size = New System.Drawing.Size(85, 20)
-        Me.LinkLabelGetScripts.TabIndex = 395
         Me.LinkLabelGetScripts.TabStop = True
         Me.LinkLabelGetScripts.Text = "Get Scripts"
         '
@@ -5365,7 +4673,6 @@ Partial Class frmMainWindow
         Me.LinkLabelConfigForum.Location = New System.Drawing.Point(8, 48)
         Me.LinkLabelConfigForum.Name = "LinkLabelConfigForum"
         Me.LinkLabelConfigForum.Size = New System.Drawing.Size(43, 20)
-        Me.LinkLabelConfigForum.TabIndex = 396
         Me.LinkLabelConfigForum.TabStop = True
         Me.LinkLabelConfigForum.Text = "Forum"
         '
@@ -5374,7 +4681,6 @@ Partial Class frmMainWindow
         Me.LinkLabel7.Location = New System.Drawing.Point(8, 178)
         Me.LinkLabel7.Name = "LinkLabel7"
         Me.LinkLabel7.Size = New System.Drawing.Size(99, 20)
-        Me.LinkLabel7.TabIndex = 397
         Me.LinkLabel7.TabStop = True
         Me.LinkLabel7.Text = "Script editor"
         '
@@ -5395,8 +4701,6 @@ Partial Class frmMainWindow
         Me.GroupBoxEffectiveHPCalc.Location = New System.Drawing.Point(6, 446)
         Me.GroupBoxEffectiveHPCalc.Name = "GroupBoxEffectiveHPCalc"
         Me.GroupBoxEffectiveHPCalc.Size = New System.Drawing.Size(428, 244)
-        Me.GroupBoxEffectiveHPCalc.TabIndex = 398
-        Me.GroupBoxEffectiveHPCalc.TabStop = False
         Me.GroupBoxEffectiveHPCalc.Visible = False
         Me.GroupBoxEffectiveHPCalc.Text = "Effective HP Calc"
         '
@@ -5409,8 +4713,6 @@ Partial Class frmMainWindow
         Me.GroupBoxEHPCResult.Location = New System.Drawing.Point(8, 126)
         Me.GroupBoxEHPCResult.Name = "GroupBoxEHPCResult"
         Me.GroupBoxEHPCResult.Size = New System.Drawing.Size(201, 80)
-        Me.GroupBoxEHPCResult.TabIndex = 399
-        Me.GroupBoxEHPCResult.TabStop = False
         Me.GroupBoxEHPCResult.Text = "Result"
         '
         'LinkLabelEHPCLearnMore
@@ -5418,7 +4720,6 @@ Partial Class frmMainWindow
         Me.LinkLabelEHPCLearnMore.Location = New System.Drawing.Point(8, 212)
         Me.LinkLabelEHPCLearnMore.Name = "LinkLabelEHPCLearnMore"
         Me.LinkLabelEHPCLearnMore.Size = New System.Drawing.Size(78, 20)
-        Me.LinkLabelEHPCLearnMore.TabIndex = 400
         Me.LinkLabelEHPCLearnMore.TabStop = True
         Me.LinkLabelEHPCLearnMore.Text = "Learn More"
         '
@@ -5427,7 +4728,6 @@ Partial Class frmMainWindow
         Me.lblCalcEffHP_SkillDamageTaken.Location = New System.Drawing.Point(127, 48)
         Me.lblCalcEffHP_SkillDamageTaken.Name = "lblCalcEffHP_SkillDamageTaken"
         Me.lblCalcEffHP_SkillDamageTaken.Size = New System.Drawing.Size(60, 20)
-        Me.lblCalcEffHP_SkillDamageTaken.TabIndex = 401
         Me.lblCalcEffHP_SkillDamageTaken.Text = "0"
         '
         'LabelEHPCResSklDmgTkn
@@ -5435,7 +4735,6 @@ Partial Class frmMainWindow
         Me.LabelEHPCResSklDmgTkn.Location = New System.Drawing.Point(8, 48)
         Me.LabelEHPCResSklDmgTkn.Name = "LabelEHPCResSklDmgTkn"
         Me.LabelEHPCResSklDmgTkn.Size = New System.Drawing.Size(113, 20)
-        Me.LabelEHPCResSklDmgTkn.TabIndex = 402
         Me.LabelEHPCResSklDmgTkn.Text = "Res Skl Dmg Tkn"
         '
         'LabelEHPCResEffHP
@@ -5443,7 +4742,6 @@ Partial Class frmMainWindow
         Me.LabelEHPCResEffHP.Location = New System.Drawing.Point(8, 22)
         Me.LabelEHPCResEffHP.Name = "LabelEHPCResEffHP"
         Me.LabelEHPCResEffHP.Size = New System.Drawing.Size(78, 20)
-        Me.LabelEHPCResEffHP.TabIndex = 403
         Me.LabelEHPCResEffHP.Text = "Res Eff HP"
         '
         'lblCalcEffHP_effective_hp
@@ -5451,7 +4749,6 @@ Partial Class frmMainWindow
         Me.lblCalcEffHP_effective_hp.Location = New System.Drawing.Point(92, 22)
         Me.lblCalcEffHP_effective_hp.Name = "lblCalcEffHP_effective_hp"
         Me.lblCalcEffHP_effective_hp.Size = New System.Drawing.Size(60, 20)
-        Me.lblCalcEffHP_effective_hp.TabIndex = 404
         Me.lblCalcEffHP_effective_hp.Text = "0"
         '
         'mtxtCalcEffHP_ArmorMulti
@@ -5459,7 +4756,6 @@ Partial Class frmMainWindow
         Me.mtxtCalcEffHP_ArmorMulti.Location = New System.Drawing.Point(85, 74)
         Me.mtxtCalcEffHP_ArmorMulti.Name = "mtxtCalcEffHP_ArmorMulti"
         Me.mtxtCalcEffHP_ArmorMulti.Size = New System.Drawing.Size(80, 20)
-        Me.mtxtCalcEffHP_ArmorMulti.TabIndex = 405
         Me.mtxtCalcEffHP_ArmorMulti.Text = "0.06"
         '
         'numCalcEffHP_Armor
@@ -5468,7 +4764,6 @@ Partial Class frmMainWindow
         Me.numCalcEffHP_Armor.Location = New System.Drawing.Point(74, 48)
         Me.numCalcEffHP_Armor.Name = "numCalcEffHP_Armor"
         Me.numCalcEffHP_Armor.Size = New System.Drawing.Size(80, 20)
-        Me.numCalcEffHP_Armor.TabIndex = 406
         '
         'numCalcEffHP_BaseHP
         '
@@ -5476,14 +4771,12 @@ Partial Class frmMainWindow
         Me.numCalcEffHP_BaseHP.Location = New System.Drawing.Point(74, 22)
         Me.numCalcEffHP_BaseHP.Name = "numCalcEffHP_BaseHP"
         Me.numCalcEffHP_BaseHP.Size = New System.Drawing.Size(80, 20)
-        Me.numCalcEffHP_BaseHP.TabIndex = 407
         '
         'LabelEHPCEvasion
         '
         Me.LabelEHPCEvasion.Location = New System.Drawing.Point(8, 100)
         Me.LabelEHPCEvasion.Name = "LabelEHPCEvasion"
         Me.LabelEHPCEvasion.Size = New System.Drawing.Size(60, 20)
-        Me.LabelEHPCEvasion.TabIndex = 408
         Me.LabelEHPCEvasion.Text = "Evasion"
         '
         'LabelEHPCGameVar1
@@ -5491,7 +4784,6 @@ Partial Class frmMainWindow
         Me.LabelEHPCGameVar1.Location = New System.Drawing.Point(8, 74)
         Me.LabelEHPCGameVar1.Name = "LabelEHPCGameVar1"
         Me.LabelEHPCGameVar1.Size = New System.Drawing.Size(71, 20)
-        Me.LabelEHPCGameVar1.TabIndex = 409
         Me.LabelEHPCGameVar1.Text = "Game Var1"
         '
         'LabelEHPCArmor
@@ -5499,7 +4791,6 @@ Partial Class frmMainWindow
         Me.LabelEHPCArmor.Location = New System.Drawing.Point(8, 48)
         Me.LabelEHPCArmor.Name = "LabelEHPCArmor"
         Me.LabelEHPCArmor.Size = New System.Drawing.Size(60, 20)
-        Me.LabelEHPCArmor.TabIndex = 410
         Me.LabelEHPCArmor.Text = "Armor"
         '
         'LabelEHPCBaseHP
@@ -5507,7 +4798,6 @@ Partial Class frmMainWindow
         Me.LabelEHPCBaseHP.Location = New System.Drawing.Point(8, 22)
         Me.LabelEHPCBaseHP.Name = "LabelEHPCBaseHP"
         Me.LabelEHPCBaseHP.Size = New System.Drawing.Size(60, 20)
-        Me.LabelEHPCBaseHP.TabIndex = 411
         Me.LabelEHPCBaseHP.Text = "Base HP"
         '
         'LinkLabelCalcEvasionStack
@@ -5515,7 +4805,6 @@ Partial Class frmMainWindow
         Me.LinkLabelCalcEvasionStack.Location = New System.Drawing.Point(280, 100)
         Me.LinkLabelCalcEvasionStack.Name = "LinkLabelCalcEvasionStack"
         Me.LinkLabelCalcEvasionStack.Size = New System.Drawing.Size(134, 20)
-        Me.LinkLabelCalcEvasionStack.TabIndex = 412
         Me.LinkLabelCalcEvasionStack.TabStop = True
         Me.LinkLabelCalcEvasionStack.Text = "Calc Evasion Stack"
         '
@@ -5524,7 +4813,6 @@ Partial Class frmMainWindow
         Me.txtCalcEffHP_Evasion.Location = New System.Drawing.Point(74, 100)
         Me.txtCalcEffHP_Evasion.Name = "txtCalcEffHP_Evasion"
         Me.txtCalcEffHP_Evasion.Size = New System.Drawing.Size(200, 20)
-        Me.txtCalcEffHP_Evasion.TabIndex = 413
         Me.txtCalcEffHP_Evasion.Text = "0"
         '
         'tLockFeatures
@@ -5545,8 +4833,6 @@ Partial Class frmMainWindow
         Me.GroupBoxExpCalculator.Location = New System.Drawing.Point(440, 446)
         Me.GroupBoxExpCalculator.Name = "GroupBoxExpCalculator"
         Me.GroupBoxExpCalculator.Size = New System.Drawing.Size(341, 192)
-        Me.GroupBoxExpCalculator.TabIndex = 414
-        Me.GroupBoxExpCalculator.TabStop = False
         Me.GroupBoxExpCalculator.Visible = False
         Me.GroupBoxExpCalculator.Text = "Exp Calculator"
         '
@@ -5555,7 +4841,6 @@ Partial Class frmMainWindow
         Me.TextBox2.Location = New System.Drawing.Point(127, 74)
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox2.TabIndex = 415
         Me.TextBox2.Text = "100"
         '
         'TextBox1
@@ -5563,7 +4848,6 @@ Partial Class frmMainWindow
         Me.TextBox1.Location = New System.Drawing.Point(92, 48)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox1.TabIndex = 416
         Me.TextBox1.Text = "100"
         '
         'LabelECConstantFactor
@@ -5571,7 +4855,6 @@ Partial Class frmMainWindow
         Me.LabelECConstantFactor.Location = New System.Drawing.Point(8, 74)
         Me.LabelECConstantFactor.Name = "LabelECConstantFactor"
         Me.LabelECConstantFactor.Size = New System.Drawing.Size(113, 20)
-        Me.LabelECConstantFactor.TabIndex = 417
         Me.LabelECConstantFactor.Text = "Constant Factor"
         '
         'LabelECLvlFactor
@@ -5579,7 +4862,6 @@ Partial Class frmMainWindow
         Me.LabelECLvlFactor.Location = New System.Drawing.Point(8, 48)
         Me.LabelECLvlFactor.Name = "LabelECLvlFactor"
         Me.LabelECLvlFactor.Size = New System.Drawing.Size(78, 20)
-        Me.LabelECLvlFactor.TabIndex = 418
         Me.LabelECLvlFactor.Text = "Lvl Factor"
         '
         'NumericUpDown2
@@ -5588,14 +4870,12 @@ Partial Class frmMainWindow
         Me.NumericUpDown2.Location = New System.Drawing.Point(74, 22)
         Me.NumericUpDown2.Name = "NumericUpDown2"
         Me.NumericUpDown2.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown2.TabIndex = 419
         '
         'LabelECLvl
         '
         Me.LabelECLvl.Location = New System.Drawing.Point(8, 22)
         Me.LabelECLvl.Name = "LabelECLvl"
         Me.LabelECLvl.Size = New System.Drawing.Size(60, 20)
-        Me.LabelECLvl.TabIndex = 420
         Me.LabelECLvl.Text = "Lvl"
         '
         'GroupBoxECResult
@@ -5606,8 +4886,6 @@ Partial Class frmMainWindow
         Me.GroupBoxECResult.Location = New System.Drawing.Point(8, 100)
         Me.GroupBoxECResult.Name = "GroupBoxECResult"
         Me.GroupBoxECResult.Size = New System.Drawing.Size(180, 80)
-        Me.GroupBoxECResult.TabIndex = 421
-        Me.GroupBoxECResult.TabStop = False
         Me.GroupBoxECResult.Text = "Result"
         '
         'Label101
@@ -5615,7 +4893,6 @@ Partial Class frmMainWindow
         Me.Label101.Location = New System.Drawing.Point(8, 48)
         Me.Label101.Name = "Label101"
         Me.Label101.Size = New System.Drawing.Size(60, 20)
-        Me.Label101.TabIndex = 422
         Me.Label101.Text = "0"
         '
         'Label98
@@ -5623,7 +4900,6 @@ Partial Class frmMainWindow
         Me.Label98.Location = New System.Drawing.Point(106, 22)
         Me.Label98.Name = "Label98"
         Me.Label98.Size = New System.Drawing.Size(60, 20)
-        Me.Label98.TabIndex = 423
         Me.Label98.Text = "0"
         '
         'LabelECResultLevel
@@ -5631,7 +4907,6 @@ Partial Class frmMainWindow
         Me.LabelECResultLevel.Location = New System.Drawing.Point(8, 22)
         Me.LabelECResultLevel.Name = "LabelECResultLevel"
         Me.LabelECResultLevel.Size = New System.Drawing.Size(92, 20)
-        Me.LabelECResultLevel.TabIndex = 424
         Me.LabelECResultLevel.Text = "Result Level"
         '
         'TextBox3
@@ -5639,7 +4914,6 @@ Partial Class frmMainWindow
         Me.TextBox3.Location = New System.Drawing.Point(106, 48)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox3.TabIndex = 425
         Me.TextBox3.Text = "Passive"
         '
         'LabelConfig22PassiveText
@@ -5647,7 +4921,6 @@ Partial Class frmMainWindow
         Me.LabelConfig22PassiveText.Location = New System.Drawing.Point(8, 48)
         Me.LabelConfig22PassiveText.Name = "LabelConfig22PassiveText"
         Me.LabelConfig22PassiveText.Size = New System.Drawing.Size(92, 20)
-        Me.LabelConfig22PassiveText.TabIndex = 426
         Me.LabelConfig22PassiveText.Text = "Passive Text"
         '
         'txtManaCostString
@@ -5655,7 +4928,6 @@ Partial Class frmMainWindow
         Me.txtManaCostString.Location = New System.Drawing.Point(78, 22)
         Me.txtManaCostString.Name = "txtManaCostString"
         Me.txtManaCostString.Size = New System.Drawing.Size(200, 20)
-        Me.txtManaCostString.TabIndex = 427
         Me.txtManaCostString.Text = "Level $level: $manacost mana"
         '
         'LabelConfig22Manacost
@@ -5663,7 +4935,6 @@ Partial Class frmMainWindow
         Me.LabelConfig22Manacost.Location = New System.Drawing.Point(8, 22)
         Me.LabelConfig22Manacost.Name = "LabelConfig22Manacost"
         Me.LabelConfig22Manacost.Size = New System.Drawing.Size(64, 20)
-        Me.LabelConfig22Manacost.TabIndex = 428
         Me.LabelConfig22Manacost.Text = "Manacost"
         '
         'txtManaCostSkill
@@ -5671,14 +4942,12 @@ Partial Class frmMainWindow
         Me.txtManaCostSkill.Location = New System.Drawing.Point(183, 22)
         Me.txtManaCostSkill.Name = "txtManaCostSkill"
         Me.txtManaCostSkill.Size = New System.Drawing.Size(200, 20)
-        Me.txtManaCostSkill.TabIndex = 429
         '
         'LabelSkillManacostAddMana
         '
         Me.LabelSkillManacostAddMana.Location = New System.Drawing.Point(8, 22)
         Me.LabelSkillManacostAddMana.Name = "LabelSkillManacostAddMana"
         Me.LabelSkillManacostAddMana.Size = New System.Drawing.Size(169, 20)
-        Me.LabelSkillManacostAddMana.TabIndex = 430
         Me.LabelSkillManacostAddMana.Text = "Skill Manacost Add Mana"
         '
         'LabelSkillManacostAddLevel
@@ -5686,7 +4955,6 @@ Partial Class frmMainWindow
         Me.LabelSkillManacostAddLevel.Location = New System.Drawing.Point(8, 48)
         Me.LabelSkillManacostAddLevel.Name = "LabelSkillManacostAddLevel"
         Me.LabelSkillManacostAddLevel.Size = New System.Drawing.Size(176, 20)
-        Me.LabelSkillManacostAddLevel.TabIndex = 431
         Me.LabelSkillManacostAddLevel.Text = "Skill Manacost Add Level"
         '
         'lstManacostLevels
@@ -5699,7 +4967,6 @@ Partial Class frmMainWindow
         Me.lstManacostLevels.Location = New System.Drawing.Point(8, 74)
         Me.lstManacostLevels.Name = "lstManacostLevels"
         Me.lstManacostLevels.Size = New System.Drawing.Size(260, 120)
-        Me.lstManacostLevels.TabIndex = 432
         '
         'ColumnHeader30
         '
@@ -5718,7 +4985,6 @@ Partial Class frmMainWindow
         Me.LinkLabelResetSkillManaLevels.Location = New System.Drawing.Point(8, 200)
         Me.LinkLabelResetSkillManaLevels.Name = "LinkLabelResetSkillManaLevels"
         Me.LinkLabelResetSkillManaLevels.Size = New System.Drawing.Size(169, 20)
-        Me.LinkLabelResetSkillManaLevels.TabIndex = 433
         Me.LinkLabelResetSkillManaLevels.TabStop = True
         Me.LinkLabelResetSkillManaLevels.Text = "Reset Skill Mana Levels"
         '
@@ -5727,7 +4993,6 @@ Partial Class frmMainWindow
         Me.LinkLabelAddManacostLevel.Location = New System.Drawing.Point(190, 48)
         Me.LinkLabelAddManacostLevel.Name = "LinkLabelAddManacostLevel"
         Me.LinkLabelAddManacostLevel.Size = New System.Drawing.Size(134, 20)
-        Me.LinkLabelAddManacostLevel.TabIndex = 434
         Me.LinkLabelAddManacostLevel.TabStop = True
         Me.LinkLabelAddManacostLevel.Text = "Add Manacost Level"
         '
@@ -5736,7 +5001,6 @@ Partial Class frmMainWindow
         Me.btnSkillResetFields.Location = New System.Drawing.Point(146, 319)
         Me.btnSkillResetFields.Name = "btnSkillResetFields"
         Me.btnSkillResetFields.Size = New System.Drawing.Size(146, 25)
-        Me.btnSkillResetFields.TabIndex = 435
         Me.btnSkillResetFields.Text = "Skill Reset Fields"
         '
         'GroupBoxSkillManacost
@@ -5751,8 +5015,6 @@ Partial Class frmMainWindow
         Me.GroupBoxSkillManacost.Location = New System.Drawing.Point(6, 368)
         Me.GroupBoxSkillManacost.Name = "GroupBoxSkillManacost"
         Me.GroupBoxSkillManacost.Size = New System.Drawing.Size(397, 232)
-        Me.GroupBoxSkillManacost.TabIndex = 436
-        Me.GroupBoxSkillManacost.TabStop = False
         Me.GroupBoxSkillManacost.Text = "Skill Manacost"
         '
         'WebBrowser1
@@ -5761,7 +5023,6 @@ Partial Class frmMainWindow
         Me.WebBrowser1.Location = New System.Drawing.Point(8, 22)
         Me.WebBrowser1.Name = "WebBrowser1"
         Me.WebBrowser1.Size = New System.Drawing.Size(420, 300)
-        Me.WebBrowser1.TabIndex = 437
         '
         'GroupBoxBattleSim
         '
@@ -5774,8 +5035,6 @@ Partial Class frmMainWindow
         Me.GroupBoxBattleSim.Location = New System.Drawing.Point(6, 696)
         Me.GroupBoxBattleSim.Name = "GroupBoxBattleSim"
         Me.GroupBoxBattleSim.Size = New System.Drawing.Size(633, 176)
-        Me.GroupBoxBattleSim.TabIndex = 438
-        Me.GroupBoxBattleSim.TabStop = False
         Me.GroupBoxBattleSim.Text = "Battle Sim"
         '
         'ButtonBCVars
@@ -5783,7 +5042,6 @@ Partial Class frmMainWindow
         Me.ButtonBCVars.Location = New System.Drawing.Point(170, 139)
         Me.ButtonBCVars.Name = "ButtonBCVars"
         Me.ButtonBCVars.Size = New System.Drawing.Size(75, 25)
-        Me.ButtonBCVars.TabIndex = 439
         Me.ButtonBCVars.Text = "Vars"
         '
         'ButtonBCReset
@@ -5791,7 +5049,6 @@ Partial Class frmMainWindow
         Me.ButtonBCReset.Location = New System.Drawing.Point(89, 139)
         Me.ButtonBCReset.Name = "ButtonBCReset"
         Me.ButtonBCReset.Size = New System.Drawing.Size(75, 25)
-        Me.ButtonBCReset.TabIndex = 440
         Me.ButtonBCReset.Text = "Reset"
         '
         'ButtonBCCalc
@@ -5799,7 +5056,6 @@ Partial Class frmMainWindow
         Me.ButtonBCCalc.Location = New System.Drawing.Point(8, 139)
         Me.ButtonBCCalc.Name = "ButtonBCCalc"
         Me.ButtonBCCalc.Size = New System.Drawing.Size(75, 25)
-        Me.ButtonBCCalc.TabIndex = 441
         Me.ButtonBCCalc.Text = "Calc"
         '
         'GroupBoxBCResult
@@ -5811,8 +5067,6 @@ Partial Class frmMainWindow
         Me.GroupBoxBCResult.Location = New System.Drawing.Point(316, 22)
         Me.GroupBoxBCResult.Name = "GroupBoxBCResult"
         Me.GroupBoxBCResult.Size = New System.Drawing.Size(303, 85)
-        Me.GroupBoxBCResult.TabIndex = 442
-        Me.GroupBoxBCResult.TabStop = False
         Me.GroupBoxBCResult.Text = "Result"
         '
         'Label108
@@ -5820,7 +5074,6 @@ Partial Class frmMainWindow
         Me.Label108.Location = New System.Drawing.Point(8, 22)
         Me.Label108.Name = "Label108"
         Me.Label108.Size = New System.Drawing.Size(60, 20)
-        Me.Label108.TabIndex = 443
         Me.Label108.Text = "-"
         '
         'GroupBoxBCHero2
@@ -5833,8 +5086,6 @@ Partial Class frmMainWindow
         Me.GroupBoxBCHero2.Location = New System.Drawing.Point(162, 22)
         Me.GroupBoxBCHero2.Name = "GroupBoxBCHero2"
         Me.GroupBoxBCHero2.Size = New System.Drawing.Size(148, 111)
-        Me.GroupBoxBCHero2.TabIndex = 444
-        Me.GroupBoxBCHero2.TabStop = False
         Me.GroupBoxBCHero2.Text = "Hero2"
         '
         'Label111
@@ -5842,7 +5093,6 @@ Partial Class frmMainWindow
         Me.Label111.Location = New System.Drawing.Point(8, 22)
         Me.Label111.Name = "Label111"
         Me.Label111.Size = New System.Drawing.Size(60, 20)
-        Me.Label111.TabIndex = 445
         Me.Label111.Text = "HP"
         '
         'Label112
@@ -5850,7 +5100,6 @@ Partial Class frmMainWindow
         Me.Label112.Location = New System.Drawing.Point(8, 48)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(60, 20)
-        Me.Label112.TabIndex = 446
         Me.Label112.Text = "DPS"
         '
         'ButtonBCSetHero2
@@ -5858,7 +5107,6 @@ Partial Class frmMainWindow
         Me.ButtonBCSetHero2.Location = New System.Drawing.Point(8, 74)
         Me.ButtonBCSetHero2.Name = "ButtonBCSetHero2"
         Me.ButtonBCSetHero2.Size = New System.Drawing.Size(83, 25)
-        Me.ButtonBCSetHero2.TabIndex = 447
         Me.ButtonBCSetHero2.Text = "Set Hero2"
         '
         'LabelBCHero2DPS
@@ -5866,7 +5114,6 @@ Partial Class frmMainWindow
         Me.LabelBCHero2DPS.Location = New System.Drawing.Point(74, 48)
         Me.LabelBCHero2DPS.Name = "LabelBCHero2DPS"
         Me.LabelBCHero2DPS.Size = New System.Drawing.Size(60, 20)
-        Me.LabelBCHero2DPS.TabIndex = 448
         Me.LabelBCHero2DPS.Text = "0"
         '
         'LabelBCHero2HP
@@ -5874,7 +5121,6 @@ Partial Class frmMainWindow
         Me.LabelBCHero2HP.Location = New System.Drawing.Point(74, 22)
         Me.LabelBCHero2HP.Name = "LabelBCHero2HP"
         Me.LabelBCHero2HP.Size = New System.Drawing.Size(60, 20)
-        Me.LabelBCHero2HP.TabIndex = 449
         Me.LabelBCHero2HP.Text = "0"
         '
         'GroupBoxBCHero1
@@ -5887,8 +5133,6 @@ Partial Class frmMainWindow
         Me.GroupBoxBCHero1.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxBCHero1.Name = "GroupBoxBCHero1"
         Me.GroupBoxBCHero1.Size = New System.Drawing.Size(148, 111)
-        Me.GroupBoxBCHero1.TabIndex = 450
-        Me.GroupBoxBCHero1.TabStop = False
         Me.GroupBoxBCHero1.Text = "Hero1"
         '
         'Label110
@@ -5896,7 +5140,6 @@ Partial Class frmMainWindow
         Me.Label110.Location = New System.Drawing.Point(8, 48)
         Me.Label110.Name = "Label110"
         Me.Label110.Size = New System.Drawing.Size(60, 20)
-        Me.Label110.TabIndex = 451
         Me.Label110.Text = "DPS"
         '
         'Label109
@@ -5904,7 +5147,6 @@ Partial Class frmMainWindow
         Me.Label109.Location = New System.Drawing.Point(8, 22)
         Me.Label109.Name = "Label109"
         Me.Label109.Size = New System.Drawing.Size(60, 20)
-        Me.Label109.TabIndex = 452
         Me.Label109.Text = "HP"
         '
         'ButtonBCSetHero1
@@ -5912,7 +5154,6 @@ Partial Class frmMainWindow
         Me.ButtonBCSetHero1.Location = New System.Drawing.Point(8, 74)
         Me.ButtonBCSetHero1.Name = "ButtonBCSetHero1"
         Me.ButtonBCSetHero1.Size = New System.Drawing.Size(83, 25)
-        Me.ButtonBCSetHero1.TabIndex = 453
         Me.ButtonBCSetHero1.Text = "Set Hero1"
         '
         'LabelBCHero1DPS
@@ -5920,7 +5161,6 @@ Partial Class frmMainWindow
         Me.LabelBCHero1DPS.Location = New System.Drawing.Point(74, 48)
         Me.LabelBCHero1DPS.Name = "LabelBCHero1DPS"
         Me.LabelBCHero1DPS.Size = New System.Drawing.Size(60, 20)
-        Me.LabelBCHero1DPS.TabIndex = 454
         Me.LabelBCHero1DPS.Text = "0"
         '
         'LabelBCHero1HP
@@ -5928,7 +5168,6 @@ Partial Class frmMainWindow
         Me.LabelBCHero1HP.Location = New System.Drawing.Point(74, 22)
         Me.LabelBCHero1HP.Name = "LabelBCHero1HP"
         Me.LabelBCHero1HP.Size = New System.Drawing.Size(60, 20)
-        Me.LabelBCHero1HP.TabIndex = 455
         Me.LabelBCHero1HP.Text = "0"
         '
         'Button27
@@ -5936,7 +5175,6 @@ Partial Class frmMainWindow
         Me.Button27.Location = New System.Drawing.Point(214, 48)
         Me.Button27.Name = "Button27"
         Me.Button27.Size = New System.Drawing.Size(75, 25)
-        Me.Button27.TabIndex = 456
         Me.Button27.Text = "Draw"
         '
         'Button26
@@ -5944,7 +5182,6 @@ Partial Class frmMainWindow
         Me.Button26.Location = New System.Drawing.Point(111, 48)
         Me.Button26.Name = "Button26"
         Me.Button26.Size = New System.Drawing.Size(97, 25)
-        Me.Button26.TabIndex = 457
         Me.Button26.Text = "Hero 2 wins"
         '
         'Button25
@@ -5952,7 +5189,6 @@ Partial Class frmMainWindow
         Me.Button25.Location = New System.Drawing.Point(8, 48)
         Me.Button25.Name = "Button25"
         Me.Button25.Size = New System.Drawing.Size(97, 25)
-        Me.Button25.TabIndex = 458
         Me.Button25.Text = "Hero 1 wins"
         '
         'cboxLivePreview
@@ -5962,7 +5198,6 @@ Partial Class frmMainWindow
         Me.cboxLivePreview.Location = New System.Drawing.Point(8, 50)
         Me.cboxLivePreview.Name = "cboxLivePreview"
         Me.cboxLivePreview.Size = New System.Drawing.Size(114, 22)
-        Me.cboxLivePreview.TabIndex = 459
         Me.cboxLivePreview.Text = "Live preview"
         '
         'tssbRefresh
@@ -5982,7 +5217,6 @@ Partial Class frmMainWindow
         Me.cboxAskForSave.Location = New System.Drawing.Point(8, 78)
         Me.cboxAskForSave.Name = "cboxAskForSave"
         Me.cboxAskForSave.Size = New System.Drawing.Size(205, 22)
-        Me.cboxAskForSave.TabIndex = 460
         Me.cboxAskForSave.Text = "Ask for save after delete"
         '
         'LinkLabelConfigFacebookPage
@@ -5990,7 +5224,6 @@ Partial Class frmMainWindow
         Me.LinkLabelConfigFacebookPage.Location = New System.Drawing.Point(8, 74)
         Me.LinkLabelConfigFacebookPage.Name = "LinkLabelConfigFacebookPage"
         Me.LinkLabelConfigFacebookPage.Size = New System.Drawing.Size(99, 20)
-        Me.LinkLabelConfigFacebookPage.TabIndex = 461
         Me.LinkLabelConfigFacebookPage.TabStop = True
         Me.LinkLabelConfigFacebookPage.Text = "Facebook Page"
         '
@@ -5999,7 +5232,6 @@ Partial Class frmMainWindow
         Me.linkLabelCantWrite.Location = New System.Drawing.Point(8, 100)
         Me.linkLabelCantWrite.Name = "linkLabelCantWrite"
         Me.linkLabelCantWrite.Size = New System.Drawing.Size(78, 20)
-        Me.linkLabelCantWrite.TabIndex = 462
         Me.linkLabelCantWrite.TabStop = True
         Me.linkLabelCantWrite.Text = "Cant Write"
         '
@@ -6027,8 +5259,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1NewProject.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X1NewProject.Name = "GroupBoxW3X1NewProject"
         Me.GroupBoxW3X1NewProject.Size = New System.Drawing.Size(222, 111)
-        Me.GroupBoxW3X1NewProject.TabIndex = 463
-        Me.GroupBoxW3X1NewProject.TabStop = False
         Me.GroupBoxW3X1NewProject.Text = "New Project"
         '
         'TextBox6
@@ -6036,14 +5266,12 @@ Partial Class frmMainWindow
         Me.TextBox6.Location = New System.Drawing.Point(8, 48)
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox6.TabIndex = 464
         '
         'LabelW3X1NewProjectName
         '
         Me.LabelW3X1NewProjectName.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X1NewProjectName.Name = "LabelW3X1NewProjectName"
         Me.LabelW3X1NewProjectName.Size = New System.Drawing.Size(120, 20)
-        Me.LabelW3X1NewProjectName.TabIndex = 465
         Me.LabelW3X1NewProjectName.Text = "New Project Name"
         '
         'GroupBoxW3X1Project
@@ -6057,8 +5285,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Project.Location = New System.Drawing.Point(6, 227)
         Me.GroupBoxW3X1Project.Name = "GroupBoxW3X1Project"
         Me.GroupBoxW3X1Project.Size = New System.Drawing.Size(322, 261)
-        Me.GroupBoxW3X1Project.TabIndex = 466
-        Me.GroupBoxW3X1Project.TabStop = False
         Me.GroupBoxW3X1Project.Text = "Project"
         '
         'lblMapLoaded
@@ -6066,7 +5292,6 @@ Partial Class frmMainWindow
         Me.lblMapLoaded.Location = New System.Drawing.Point(78, 22)
         Me.lblMapLoaded.Name = "lblMapLoaded"
         Me.lblMapLoaded.Size = New System.Drawing.Size(60, 20)
-        Me.lblMapLoaded.TabIndex = 467
         Me.lblMapLoaded.Text = "-"
         '
         'LabelW3x1MapDetails
@@ -6074,7 +5299,6 @@ Partial Class frmMainWindow
         Me.LabelW3x1MapDetails.Location = New System.Drawing.Point(8, 48)
         Me.LabelW3x1MapDetails.Name = "LabelW3x1MapDetails"
         Me.LabelW3x1MapDetails.Size = New System.Drawing.Size(300, 40)
-        Me.LabelW3x1MapDetails.TabIndex = 468
         Me.LabelW3x1MapDetails.Text = "-"
         '
         'LabelW3X1MapName
@@ -6082,7 +5306,6 @@ Partial Class frmMainWindow
         Me.LabelW3X1MapName.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X1MapName.Name = "LabelW3X1MapName"
         Me.LabelW3X1MapName.Size = New System.Drawing.Size(64, 20)
-        Me.LabelW3X1MapName.TabIndex = 469
         Me.LabelW3X1MapName.Text = "Map Name"
         '
         'GroupBoxW3x14Manage
@@ -6092,8 +5315,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3x14Manage.Location = New System.Drawing.Point(8, 94)
         Me.GroupBoxW3x14Manage.Name = "GroupBoxW3x14Manage"
         Me.GroupBoxW3x14Manage.Size = New System.Drawing.Size(133, 90)
-        Me.GroupBoxW3x14Manage.TabIndex = 470
-        Me.GroupBoxW3x14Manage.TabStop = False
         Me.GroupBoxW3x14Manage.Text = "Manage"
         '
         'btnCloseProject
@@ -6102,7 +5323,6 @@ Partial Class frmMainWindow
         Me.btnCloseProject.Location = New System.Drawing.Point(8, 53)
         Me.btnCloseProject.Name = "btnCloseProject"
         Me.btnCloseProject.Size = New System.Drawing.Size(111, 25)
-        Me.btnCloseProject.TabIndex = 471
         Me.btnCloseProject.Text = "Close Project"
         '
         'btnSaveProject
@@ -6111,7 +5331,6 @@ Partial Class frmMainWindow
         Me.btnSaveProject.Location = New System.Drawing.Point(8, 22)
         Me.btnSaveProject.Name = "btnSaveProject"
         Me.btnSaveProject.Size = New System.Drawing.Size(104, 25)
-        Me.btnSaveProject.TabIndex = 472
         Me.btnSaveProject.Text = "Save Project"
         '
         'GroupBoxW3x14Map
@@ -6121,8 +5340,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3x14Map.Location = New System.Drawing.Point(8, 190)
         Me.GroupBoxW3x14Map.Name = "GroupBoxW3x14Map"
         Me.GroupBoxW3x14Map.Size = New System.Drawing.Size(295, 59)
-        Me.GroupBoxW3x14Map.TabIndex = 473
-        Me.GroupBoxW3x14Map.TabStop = False
         Me.GroupBoxW3x14Map.Text = "Map"
         '
         'GroupBoxW3X1OpenProject
@@ -6132,8 +5349,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1OpenProject.Location = New System.Drawing.Point(234, 6)
         Me.GroupBoxW3X1OpenProject.Name = "GroupBoxW3X1OpenProject"
         Me.GroupBoxW3X1OpenProject.Size = New System.Drawing.Size(282, 215)
-        Me.GroupBoxW3X1OpenProject.TabIndex = 474
-        Me.GroupBoxW3X1OpenProject.TabStop = False
         Me.GroupBoxW3X1OpenProject.Text = "Open Project"
         '
         'ListView6
@@ -6146,7 +5361,6 @@ Partial Class frmMainWindow
         Me.ListView6.Location = New System.Drawing.Point(8, 22)
         Me.ListView6.Name = "ListView6"
         Me.ListView6.Size = New System.Drawing.Size(260, 150)
-        Me.ListView6.TabIndex = 475
         '
         'ColumnHeader32
         '
@@ -6160,7 +5374,6 @@ Partial Class frmMainWindow
         Me.btnExportMap.Location = New System.Drawing.Point(8, 22)
         Me.btnExportMap.Name = "btnExportMap"
         Me.btnExportMap.Size = New System.Drawing.Size(90, 25)
-        Me.btnExportMap.TabIndex = 476
         Me.btnExportMap.Text = "Export Map"
         '
         'ToolStripSeparator6
@@ -6178,7 +5391,6 @@ Partial Class frmMainWindow
         Me.Label113.Location = New System.Drawing.Point(8, 22)
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(60, 20)
-        Me.Label113.TabIndex = 477
         Me.Label113.Text = "-"
         '
         'GroupBoxConfig21BuyString
@@ -6189,8 +5401,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig21BuyString.Location = New System.Drawing.Point(6, 196)
         Me.GroupBoxConfig21BuyString.Name = "GroupBoxConfig21BuyString"
         Me.GroupBoxConfig21BuyString.Size = New System.Drawing.Size(519, 54)
-        Me.GroupBoxConfig21BuyString.TabIndex = 478
-        Me.GroupBoxConfig21BuyString.TabStop = False
         Me.GroupBoxConfig21BuyString.Text = "Buy String"
         '
         'TextBox5
@@ -6198,7 +5408,6 @@ Partial Class frmMainWindow
         Me.TextBox5.Location = New System.Drawing.Point(305, 22)
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox5.TabIndex = 479
         Me.TextBox5.Text = ""
         '
         'LabelVarItemname
@@ -6206,7 +5415,6 @@ Partial Class frmMainWindow
         Me.LabelVarItemname.Location = New System.Drawing.Point(214, 22)
         Me.LabelVarItemname.Name = "LabelVarItemname"
         Me.LabelVarItemname.Size = New System.Drawing.Size(85, 20)
-        Me.LabelVarItemname.TabIndex = 480
         Me.LabelVarItemname.Text = "<item name>"
         '
         'TextBox4
@@ -6214,7 +5422,6 @@ Partial Class frmMainWindow
         Me.TextBox4.Location = New System.Drawing.Point(8, 22)
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox4.TabIndex = 481
         Me.TextBox4.Text = "Buy "
         '
         'GroupBoxGradientTextGen
@@ -6227,8 +5434,6 @@ Partial Class frmMainWindow
         Me.GroupBoxGradientTextGen.Location = New System.Drawing.Point(380, 6)
         Me.GroupBoxGradientTextGen.Name = "GroupBoxGradientTextGen"
         Me.GroupBoxGradientTextGen.Size = New System.Drawing.Size(322, 111)
-        Me.GroupBoxGradientTextGen.TabIndex = 482
-        Me.GroupBoxGradientTextGen.TabStop = False
         Me.GroupBoxGradientTextGen.Text = "Gradient Text Gen"
         '
         'PictureBox3
@@ -6238,7 +5443,6 @@ Partial Class frmMainWindow
         Me.PictureBox3.Location = New System.Drawing.Point(54, 48)
         Me.PictureBox3.Name = "PictureBox3"
         Me.PictureBox3.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox3.TabIndex = 483
         '
         'PictureBox1
         '
@@ -6247,14 +5451,12 @@ Partial Class frmMainWindow
         Me.PictureBox1.Location = New System.Drawing.Point(8, 48)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox1.TabIndex = 484
         '
         'TextBox8
         '
         Me.TextBox8.Location = New System.Drawing.Point(8, 22)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(300, 20)
-        Me.TextBox8.TabIndex = 485
         '
         'GroupBoxTextBuilder
         '
@@ -6268,8 +5470,6 @@ Partial Class frmMainWindow
         Me.GroupBoxTextBuilder.Location = New System.Drawing.Point(6, 123)
         Me.GroupBoxTextBuilder.Name = "GroupBoxTextBuilder"
         Me.GroupBoxTextBuilder.Size = New System.Drawing.Size(872, 257)
-        Me.GroupBoxTextBuilder.TabIndex = 486
-        Me.GroupBoxTextBuilder.TabStop = False
         Me.GroupBoxTextBuilder.Text = "Text Builder"
         '
         'btnClearTB
@@ -6277,7 +5477,6 @@ Partial Class frmMainWindow
         Me.btnClearTB.Location = New System.Drawing.Point(89, 220)
         Me.btnClearTB.Name = "btnClearTB"
         Me.btnClearTB.Size = New System.Drawing.Size(76, 25)
-        Me.btnClearTB.TabIndex = 487
         Me.btnClearTB.Text = "Clear TB"
         '
         'btnCopyTB
@@ -6285,7 +5484,6 @@ Partial Class frmMainWindow
         Me.btnCopyTB.Location = New System.Drawing.Point(8, 220)
         Me.btnCopyTB.Name = "btnCopyTB"
         Me.btnCopyTB.Size = New System.Drawing.Size(75, 25)
-        Me.btnCopyTB.TabIndex = 488
         Me.btnCopyTB.Text = "Copy TB"
         '
         'WebBrowser2
@@ -6293,7 +5491,6 @@ Partial Class frmMainWindow
         Me.WebBrowser2.Location = New System.Drawing.Point(434, 22)
         Me.WebBrowser2.Name = "WebBrowser2"
         Me.WebBrowser2.Size = New System.Drawing.Size(420, 100)
-        Me.WebBrowser2.TabIndex = 489
         '
         'TextBox7
         '
@@ -6302,7 +5499,6 @@ Partial Class frmMainWindow
         Me.TextBox7.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox7.Name = "TextBox7"
         Me.TextBox7.Size = New System.Drawing.Size(420, 100)
-        Me.TextBox7.TabIndex = 490
         '
         'GroupBoxColorString
         '
@@ -6313,8 +5509,6 @@ Partial Class frmMainWindow
         Me.GroupBoxColorString.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxColorString.Name = "GroupBoxColorString"
         Me.GroupBoxColorString.Size = New System.Drawing.Size(368, 85)
-        Me.GroupBoxColorString.TabIndex = 491
-        Me.GroupBoxColorString.TabStop = False
         Me.GroupBoxColorString.Text = "Color String"
         '
         'btnAddCustomStringToSB
@@ -6322,7 +5516,6 @@ Partial Class frmMainWindow
         Me.btnAddCustomStringToSB.Location = New System.Drawing.Point(160, 48)
         Me.btnAddCustomStringToSB.Name = "btnAddCustomStringToSB"
         Me.btnAddCustomStringToSB.Size = New System.Drawing.Size(181, 25)
-        Me.btnAddCustomStringToSB.TabIndex = 492
         Me.btnAddCustomStringToSB.Text = "Add Custom String To SB"
         '
         'TextBox9
@@ -6330,14 +5523,12 @@ Partial Class frmMainWindow
         Me.TextBox9.Location = New System.Drawing.Point(85, 48)
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox9.TabIndex = 493
         '
         'LabelW3X31ItemName
         '
         Me.LabelW3X31ItemName.Location = New System.Drawing.Point(8, 48)
         Me.LabelW3X31ItemName.Name = "LabelW3X31ItemName"
         Me.LabelW3X31ItemName.Size = New System.Drawing.Size(71, 20)
-        Me.LabelW3X31ItemName.TabIndex = 494
         Me.LabelW3X31ItemName.Text = "Item Name"
         '
         'ListView7
@@ -6351,7 +5542,6 @@ Partial Class frmMainWindow
         Me.ListView7.Location = New System.Drawing.Point(8, 22)
         Me.ListView7.Name = "ListView7"
         Me.ListView7.Size = New System.Drawing.Size(600, 380)
-        Me.ListView7.TabIndex = 495
         '
         'ColumnHeader33
         '
@@ -6375,7 +5565,6 @@ Partial Class frmMainWindow
         Me.ListView5.Location = New System.Drawing.Point(8, 22)
         Me.ListView5.Name = "ListView5"
         Me.ListView5.Size = New System.Drawing.Size(380, 180)
-        Me.ListView5.TabIndex = 496
         '
         'ColumnHeader34
         '
@@ -6388,7 +5577,6 @@ Partial Class frmMainWindow
         Me.LabelW3X31Description.Location = New System.Drawing.Point(8, 74)
         Me.LabelW3X31Description.Name = "LabelW3X31Description"
         Me.LabelW3X31Description.Size = New System.Drawing.Size(85, 20)
-        Me.LabelW3X31Description.TabIndex = 497
         Me.LabelW3X31Description.Text = "Description"
         '
         'TextBox11
@@ -6398,7 +5586,6 @@ Partial Class frmMainWindow
         Me.TextBox11.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(300, 60)
-        Me.TextBox11.TabIndex = 498
         '
         'TabControl6
         '
@@ -6412,7 +5599,6 @@ Partial Class frmMainWindow
         Me.TabControl6.Name = "TabControl6"
         Me.TabControl6.SelectedIndex = 0
         Me.TabControl6.Size = New System.Drawing.Size(756, 480)
-        Me.TabControl6.TabIndex = 499
         '
         'TabPageW3X3Summary
         '
@@ -6421,7 +5607,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X3Summary.Controls.Add(Me.GroupBoxW3X31ItemPrice)
         Me.TabPageW3X3Summary.Controls.Add(Me.GroupBoxW3X31ItemTyp)
         Me.TabPageW3X3Summary.Name = "TabPageW3X3Summary"
-        Me.TabPageW3X3Summary.TabIndex = 500
         Me.TabPageW3X3Summary.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X3Summary.UseVisualStyleBackColor = True
         Me.TabPageW3X3Summary.Text = "Summary"
@@ -6431,7 +5616,6 @@ Partial Class frmMainWindow
         Me.LabelW3X31GoldCost.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X31GoldCost.Name = "LabelW3X31GoldCost"
         Me.LabelW3X31GoldCost.Size = New System.Drawing.Size(71, 20)
-        Me.LabelW3X31GoldCost.TabIndex = 501
         Me.LabelW3X31GoldCost.Text = "Gold Cost"
         '
         'NumericUpDown3
@@ -6440,7 +5624,6 @@ Partial Class frmMainWindow
         Me.NumericUpDown3.Location = New System.Drawing.Point(85, 22)
         Me.NumericUpDown3.Name = "NumericUpDown3"
         Me.NumericUpDown3.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown3.TabIndex = 502
         '
         'TabPageW3X3General
         '
@@ -6449,7 +5632,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X3General.Controls.Add(Me.GroupBoxW3X32ItemIcon)
         Me.TabPageW3X3General.Controls.Add(Me.GroupBoxW3X32Manipulation)
         Me.TabPageW3X3General.Name = "TabPageW3X3General"
-        Me.TabPageW3X3General.TabIndex = 503
         Me.TabPageW3X3General.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X3General.UseVisualStyleBackColor = True
         Me.TabPageW3X3General.Text = "General"
@@ -6461,14 +5643,12 @@ Partial Class frmMainWindow
         Me.TextBox18.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(420, 80)
-        Me.TextBox18.TabIndex = 504
         '
         'LabelW3X321Extended
         '
         Me.LabelW3X321Extended.Location = New System.Drawing.Point(6, 52)
         Me.LabelW3X321Extended.Name = "LabelW3X321Extended"
         Me.LabelW3X321Extended.Size = New System.Drawing.Size(64, 20)
-        Me.LabelW3X321Extended.TabIndex = 505
         Me.LabelW3X321Extended.Text = "Extended"
         '
         'LabelW3X321ItemDesc
@@ -6476,7 +5656,6 @@ Partial Class frmMainWindow
         Me.LabelW3X321ItemDesc.Location = New System.Drawing.Point(6, 32)
         Me.LabelW3X321ItemDesc.Name = "LabelW3X321ItemDesc"
         Me.LabelW3X321ItemDesc.Size = New System.Drawing.Size(71, 20)
-        Me.LabelW3X321ItemDesc.TabIndex = 506
         Me.LabelW3X321ItemDesc.Text = "Item Desc"
         '
         'TextBox17
@@ -6486,7 +5665,6 @@ Partial Class frmMainWindow
         Me.TextBox17.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(420, 80)
-        Me.TextBox17.TabIndex = 507
         '
         'TextBox13
         '
@@ -6495,21 +5673,18 @@ Partial Class frmMainWindow
         Me.TextBox13.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(420, 40)
-        Me.TextBox13.TabIndex = 508
         '
         'TextBox12
         '
         Me.TextBox12.Location = New System.Drawing.Point(83, 6)
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(420, 20)
-        Me.TextBox12.TabIndex = 509
         '
         'LabelW3X321Basic
         '
         Me.LabelW3X321Basic.Location = New System.Drawing.Point(6, 6)
         Me.LabelW3X321Basic.Name = "LabelW3X321Basic"
         Me.LabelW3X321Basic.Size = New System.Drawing.Size(60, 20)
-        Me.LabelW3X321Basic.TabIndex = 510
         Me.LabelW3X321Basic.Text = "Basic"
         '
         'LabelW3X321ItemName
@@ -6517,7 +5692,6 @@ Partial Class frmMainWindow
         Me.LabelW3X321ItemName.Location = New System.Drawing.Point(6, 6)
         Me.LabelW3X321ItemName.Name = "LabelW3X321ItemName"
         Me.LabelW3X321ItemName.Size = New System.Drawing.Size(71, 20)
-        Me.LabelW3X321ItemName.TabIndex = 511
         Me.LabelW3X321ItemName.Text = "Item Name"
         '
         'TabPageW3X3DetailsData
@@ -6525,7 +5699,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X3DetailsData.Controls.Add(Me.GroupBoxW3X32Data)
         Me.TabPageW3X3DetailsData.Controls.Add(Me.GroupBoxW3X32ItemData)
         Me.TabPageW3X3DetailsData.Name = "TabPageW3X3DetailsData"
-        Me.TabPageW3X3DetailsData.TabIndex = 512
         Me.TabPageW3X3DetailsData.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X3DetailsData.UseVisualStyleBackColor = True
         Me.TabPageW3X3DetailsData.Text = "Details Data"
@@ -6535,7 +5708,6 @@ Partial Class frmMainWindow
         Me.Label127.Location = New System.Drawing.Point(8, 48)
         Me.Label127.Name = "Label127"
         Me.Label127.Size = New System.Drawing.Size(85, 20)
-        Me.Label127.TabIndex = 513
         Me.Label127.Text = "Lumber cost"
         '
         'LabelW3X31LumberCost
@@ -6544,7 +5716,6 @@ Partial Class frmMainWindow
         Me.LabelW3X31LumberCost.Location = New System.Drawing.Point(99, 48)
         Me.LabelW3X31LumberCost.Name = "LabelW3X31LumberCost"
         Me.LabelW3X31LumberCost.Size = New System.Drawing.Size(80, 20)
-        Me.LabelW3X31LumberCost.TabIndex = 514
         Me.LabelW3X31LumberCost.Text = ""
         '
         'Label129
@@ -6552,7 +5723,6 @@ Partial Class frmMainWindow
         Me.Label129.Location = New System.Drawing.Point(85, 22)
         Me.Label129.Name = "Label129"
         Me.Label129.Size = New System.Drawing.Size(60, 20)
-        Me.Label129.TabIndex = 515
         Me.Label129.Text = "-"
         '
         'LabelW3X31ObjectID
@@ -6560,7 +5730,6 @@ Partial Class frmMainWindow
         Me.LabelW3X31ObjectID.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X31ObjectID.Name = "LabelW3X31ObjectID"
         Me.LabelW3X31ObjectID.Size = New System.Drawing.Size(71, 20)
-        Me.LabelW3X31ObjectID.TabIndex = 516
         Me.LabelW3X31ObjectID.Text = "Object ID"
         '
         'SplitContainer1
@@ -6571,27 +5740,24 @@ Partial Class frmMainWindow
         Me.SplitContainer1.Panel1.Controls.Add(Me.Button35)
         Me.SplitContainer1.Panel1.Controls.Add(Me.GroupBoxW3X3Items)
         Me.SplitContainer1.Panel2.Controls.Add(Me.GroupBoxW3X3EditItem)
-        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer1.Location = New System.Drawing.Point(6, 6)
         Me.SplitContainer1.Name = "SplitContainer1"
+        Me.SplitContainer1.Size = New System.Drawing.Size(1020, 560)
+        Me.SplitContainer1.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
         Me.SplitContainer1.SplitterDistance = 330
-        Me.SplitContainer1.Size = New System.Drawing.Size(1000, 500)
-        Me.SplitContainer1.TabIndex = 517
         '
         'btnW3X3CreateNewItem
         '
         Me.btnW3X3CreateNewItem.Location = New System.Drawing.Point(8, 115)
         Me.btnW3X3CreateNewItem.Name = "btnW3X3CreateNewItem"
         Me.btnW3X3CreateNewItem.Size = New System.Drawing.Size(125, 25)
-        Me.btnW3X3CreateNewItem.TabIndex = 518
-        Me.btnW3X3CreateNewItem.Text = "Create New Item"
+        Me.btnW3X3CreateNewItem.Text = "Create new item"
         '
         'btnW3X3Apply
         '
         Me.btnW3X3Apply.Location = New System.Drawing.Point(8, 84)
         Me.btnW3X3Apply.Name = "btnW3X3Apply"
         Me.btnW3X3Apply.Size = New System.Drawing.Size(75, 25)
-        Me.btnW3X3Apply.TabIndex = 519
         Me.btnW3X3Apply.Text = "Apply"
         '
         'PictureBox4
@@ -6601,15 +5767,13 @@ Partial Class frmMainWindow
         Me.PictureBox4.Location = New System.Drawing.Point(8, 22)
         Me.PictureBox4.Name = "PictureBox4"
         Me.PictureBox4.Size = New System.Drawing.Size(64, 64)
-        Me.PictureBox4.TabIndex = 520
         '
         'btnW3X3GetFromSkillDesigner
         '
         Me.btnW3X3GetFromSkillDesigner.Location = New System.Drawing.Point(8, 53)
         Me.btnW3X3GetFromSkillDesigner.Name = "btnW3X3GetFromSkillDesigner"
         Me.btnW3X3GetFromSkillDesigner.Size = New System.Drawing.Size(181, 25)
-        Me.btnW3X3GetFromSkillDesigner.TabIndex = 521
-        Me.btnW3X3GetFromSkillDesigner.Text = "Get From Skill Designer"
+        Me.btnW3X3GetFromSkillDesigner.Text = "Get from skill designer"
         '
         'GroupBoxW3X32Data
         '
@@ -6617,8 +5781,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32Data.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X32Data.Name = "GroupBoxW3X32Data"
         Me.GroupBoxW3X32Data.Size = New System.Drawing.Size(622, 414)
-        Me.GroupBoxW3X32Data.TabIndex = 522
-        Me.GroupBoxW3X32Data.TabStop = False
         Me.GroupBoxW3X32Data.Text = "Data"
         '
         'Label125
@@ -6626,7 +5788,6 @@ Partial Class frmMainWindow
         Me.Label125.Location = New System.Drawing.Point(8, 22)
         Me.Label125.Name = "Label125"
         Me.Label125.Size = New System.Drawing.Size(60, 20)
-        Me.Label125.TabIndex = 523
         Me.Label125.Text = "-"
         '
         'GroupBoxW3X32ItemData
@@ -6635,8 +5796,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32ItemData.Location = New System.Drawing.Point(634, 6)
         Me.GroupBoxW3X32ItemData.Name = "GroupBoxW3X32ItemData"
         Me.GroupBoxW3X32ItemData.Size = New System.Drawing.Size(82, 54)
-        Me.GroupBoxW3X32ItemData.TabIndex = 524
-        Me.GroupBoxW3X32ItemData.TabStop = False
         Me.GroupBoxW3X32ItemData.Text = "Item Data"
         '
         'GroupBoxW3X6Trigger
@@ -6648,8 +5807,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X6Trigger.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X6Trigger.Name = "GroupBoxW3X6Trigger"
         Me.GroupBoxW3X6Trigger.Size = New System.Drawing.Size(872, 415)
-        Me.GroupBoxW3X6Trigger.TabIndex = 525
-        Me.GroupBoxW3X6Trigger.TabStop = False
         Me.GroupBoxW3X6Trigger.Text = "Trigger"
         '
         'GroupBoxW3X9Tweaks
@@ -6662,8 +5819,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X9Tweaks.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X9Tweaks.Name = "GroupBoxW3X9Tweaks"
         Me.GroupBoxW3X9Tweaks.Size = New System.Drawing.Size(135, 106)
-        Me.GroupBoxW3X9Tweaks.TabIndex = 526
-        Me.GroupBoxW3X9Tweaks.TabStop = False
         Me.GroupBoxW3X9Tweaks.Text = "Tweaks"
         '
         'chboxSimpleMapProtection
@@ -6671,7 +5826,6 @@ Partial Class frmMainWindow
         Me.chboxSimpleMapProtection.Location = New System.Drawing.Point(104, 22)
         Me.chboxSimpleMapProtection.Name = "chboxSimpleMapProtection"
         Me.chboxSimpleMapProtection.Size = New System.Drawing.Size(177, 22)
-        Me.chboxSimpleMapProtection.TabIndex = 527
         Me.chboxSimpleMapProtection.Text = "Simple Map Protection"
         '
         'ContextMenuStrip1
@@ -6690,14 +5844,12 @@ Partial Class frmMainWindow
         Me.ButtonRNGReadme.Location = New System.Drawing.Point(89, 103)
         Me.ButtonRNGReadme.Name = "ButtonRNGReadme"
         Me.ButtonRNGReadme.Size = New System.Drawing.Size(75, 25)
-        Me.ButtonRNGReadme.TabIndex = 528
         Me.ButtonRNGReadme.Text = "Readme"
         '
         'TabPageW3X3Advanced
         '
         Me.TabPageW3X3Advanced.Controls.Add(Me.TextBox20)
         Me.TabPageW3X3Advanced.Name = "TabPageW3X3Advanced"
-        Me.TabPageW3X3Advanced.TabIndex = 529
         Me.TabPageW3X3Advanced.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X3Advanced.UseVisualStyleBackColor = True
         Me.TabPageW3X3Advanced.Text = "Advanced"
@@ -6727,7 +5879,6 @@ Partial Class frmMainWindow
         Me.Button40.Location = New System.Drawing.Point(324, 48)
         Me.Button40.Name = "Button40"
         Me.Button40.Size = New System.Drawing.Size(132, 25)
-        Me.Button40.TabIndex = 530
         Me.Button40.Text = "Load WarIII Data"
         '
         'TextBox19
@@ -6735,7 +5886,6 @@ Partial Class frmMainWindow
         Me.TextBox19.Location = New System.Drawing.Point(90, 138)
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox19.TabIndex = 531
         '
         'TextBox20
         '
@@ -6744,14 +5894,12 @@ Partial Class frmMainWindow
         Me.TextBox20.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(600, 300)
-        Me.TextBox20.TabIndex = 532
         '
         'Button35
         '
-        Me.Button35.Location = New System.Drawing.Point(6, 37)
+        Me.Button35.Location = New System.Drawing.Point(140, 37)
         Me.Button35.Name = "Button35"
         Me.Button35.Size = New System.Drawing.Size(90, 25)
-        Me.Button35.TabIndex = 533
         Me.Button35.Text = "Load items"
         '
         'TextBox21
@@ -6759,14 +5907,12 @@ Partial Class frmMainWindow
         Me.TextBox21.Location = New System.Drawing.Point(74, 22)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(380, 20)
-        Me.TextBox21.TabIndex = 534
         '
         'Button36
         '
         Me.Button36.Location = New System.Drawing.Point(207, 48)
         Me.Button36.Name = "Button36"
         Me.Button36.Size = New System.Drawing.Size(111, 25)
-        Me.Button36.TabIndex = 535
         Me.Button36.Text = "Generate icon"
         '
         'TabPageW3X3Skills
@@ -6774,7 +5920,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X3Skills.Controls.Add(Me.GroupBoxW3X33List)
         Me.TabPageW3X3Skills.Controls.Add(Me.GroupBoxW3X33AddAbility)
         Me.TabPageW3X3Skills.Name = "TabPageW3X3Skills"
-        Me.TabPageW3X3Skills.TabIndex = 536
         Me.TabPageW3X3Skills.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X3Skills.UseVisualStyleBackColor = True
         Me.TabPageW3X3Skills.Text = "Skills"
@@ -6795,7 +5940,6 @@ Partial Class frmMainWindow
         Me.ListView8.Location = New System.Drawing.Point(8, 22)
         Me.ListView8.Name = "ListView8"
         Me.ListView8.Size = New System.Drawing.Size(300, 300)
-        Me.ListView8.TabIndex = 537
         '
         'ColumnHeader36
         '
@@ -6808,7 +5952,6 @@ Partial Class frmMainWindow
         Me.LabelW3X322Path.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X322Path.Name = "LabelW3X322Path"
         Me.LabelW3X322Path.Size = New System.Drawing.Size(60, 20)
-        Me.LabelW3X322Path.TabIndex = 538
         Me.LabelW3X322Path.Text = "Path"
         '
         'LabelW3X323BuyString
@@ -6816,7 +5959,6 @@ Partial Class frmMainWindow
         Me.LabelW3X323BuyString.Location = New System.Drawing.Point(6, 138)
         Me.LabelW3X323BuyString.Name = "LabelW3X323BuyString"
         Me.LabelW3X323BuyString.Size = New System.Drawing.Size(78, 20)
-        Me.LabelW3X323BuyString.TabIndex = 539
         Me.LabelW3X323BuyString.Text = "Buy String"
         '
         'GroupBoxW3X33AddAbility
@@ -6828,8 +5970,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X33AddAbility.Location = New System.Drawing.Point(334, 6)
         Me.GroupBoxW3X33AddAbility.Name = "GroupBoxW3X33AddAbility"
         Me.GroupBoxW3X33AddAbility.Size = New System.Drawing.Size(402, 389)
-        Me.GroupBoxW3X33AddAbility.TabIndex = 540
-        Me.GroupBoxW3X33AddAbility.TabStop = False
         Me.GroupBoxW3X33AddAbility.Text = "Add Ability"
         '
         'GroupBoxW3X33List
@@ -6838,8 +5978,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X33List.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X33List.Name = "GroupBoxW3X33List"
         Me.GroupBoxW3X33List.Size = New System.Drawing.Size(322, 334)
-        Me.GroupBoxW3X33List.TabIndex = 541
-        Me.GroupBoxW3X33List.TabStop = False
         Me.GroupBoxW3X33List.Text = "List"
         '
         'Button42
@@ -6847,7 +5985,6 @@ Partial Class frmMainWindow
         Me.Button42.Location = New System.Drawing.Point(8, 48)
         Me.Button42.Name = "Button42"
         Me.Button42.Size = New System.Drawing.Size(83, 25)
-        Me.Button42.TabIndex = 542
         Me.Button42.Text = "Find icon"
         '
         'TabPageW3XAI
@@ -6856,7 +5993,6 @@ Partial Class frmMainWindow
         Me.TabPageW3XAI.Controls.Add(Me.GroupBoxW3X8Data)
         Me.TabPageW3XAI.Controls.Add(Me.GroupBoxW3X8AIs)
         Me.TabPageW3XAI.Name = "TabPageW3XAI"
-        Me.TabPageW3XAI.TabIndex = 543
         Me.TabPageW3XAI.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XAI.UseVisualStyleBackColor = True
         Me.TabPageW3XAI.Text = "AI"
@@ -6865,7 +6001,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageW3XImportedFiles.Controls.Add(Me.SplitContainer2)
         Me.TabPageW3XImportedFiles.Name = "TabPageW3XImportedFiles"
-        Me.TabPageW3XImportedFiles.TabIndex = 544
         Me.TabPageW3XImportedFiles.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XImportedFiles.UseVisualStyleBackColor = True
         Me.TabPageW3XImportedFiles.Text = "Imported files"
@@ -6877,8 +6012,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Config.Location = New System.Drawing.Point(6, 494)
         Me.GroupBoxW3X1Config.Name = "GroupBoxW3X1Config"
         Me.GroupBoxW3X1Config.Size = New System.Drawing.Size(822, 93)
-        Me.GroupBoxW3X1Config.TabIndex = 545
-        Me.GroupBoxW3X1Config.TabStop = False
         Me.GroupBoxW3X1Config.Text = "Config"
         '
         'Button44
@@ -6886,7 +6019,6 @@ Partial Class frmMainWindow
         Me.Button44.Location = New System.Drawing.Point(414, 22)
         Me.Button44.Name = "Button44"
         Me.Button44.Size = New System.Drawing.Size(83, 25)
-        Me.Button44.TabIndex = 546
         Me.Button44.Text = "Browse..."
         '
         'TextBox22
@@ -6894,14 +6026,12 @@ Partial Class frmMainWindow
         Me.TextBox22.Location = New System.Drawing.Point(8, 22)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(400, 20)
-        Me.TextBox22.TabIndex = 547
         '
         'Button43
         '
         Me.Button43.Location = New System.Drawing.Point(8, 22)
         Me.Button43.Name = "Button43"
         Me.Button43.Size = New System.Drawing.Size(76, 25)
-        Me.Button43.TabIndex = 548
         Me.Button43.Text = "Advanced"
         '
         'LinkLabel18
@@ -6909,7 +6039,6 @@ Partial Class frmMainWindow
         Me.LinkLabel18.Location = New System.Drawing.Point(64, 48)
         Me.LinkLabel18.Name = "LinkLabel18"
         Me.LinkLabel18.Size = New System.Drawing.Size(50, 20)
-        Me.LinkLabel18.TabIndex = 549
         Me.LinkLabel18.TabStop = True
         Me.LinkLabel18.Text = "Limits"
         '
@@ -6918,7 +6047,6 @@ Partial Class frmMainWindow
         Me.LinkLabel17.Location = New System.Drawing.Point(8, 48)
         Me.LinkLabel17.Name = "LinkLabel17"
         Me.LinkLabel17.Size = New System.Drawing.Size(50, 20)
-        Me.LinkLabel17.TabIndex = 550
         Me.LinkLabel17.TabStop = True
         Me.LinkLabel17.Text = "Colors"
         '
@@ -6927,7 +6055,6 @@ Partial Class frmMainWindow
         Me.LinkLabel16.Location = New System.Drawing.Point(64, 22)
         Me.LinkLabel16.Name = "LinkLabel16"
         Me.LinkLabel16.Size = New System.Drawing.Size(57, 20)
-        Me.LinkLabel16.TabIndex = 551
         Me.LinkLabel16.TabStop = True
         Me.LinkLabel16.Text = "Layouts"
         '
@@ -6936,7 +6063,6 @@ Partial Class frmMainWindow
         Me.LinkLabel15.Location = New System.Drawing.Point(8, 22)
         Me.LinkLabel15.Name = "LinkLabel15"
         Me.LinkLabel15.Size = New System.Drawing.Size(50, 20)
-        Me.LinkLabel15.TabIndex = 552
         Me.LinkLabel15.TabStop = True
         Me.LinkLabel15.Text = "Config"
         '
@@ -6946,8 +6072,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X6Other.Location = New System.Drawing.Point(436, 238)
         Me.GroupBoxW3X6Other.Name = "GroupBoxW3X6Other"
         Me.GroupBoxW3X6Other.Size = New System.Drawing.Size(107, 54)
-        Me.GroupBoxW3X6Other.TabIndex = 553
-        Me.GroupBoxW3X6Other.TabStop = False
         Me.GroupBoxW3X6Other.Text = "Other"
         '
         'GroupBoxW3X6MapScript
@@ -6957,8 +6081,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X6MapScript.Location = New System.Drawing.Point(8, 238)
         Me.GroupBoxW3X6MapScript.Name = "GroupBoxW3X6MapScript"
         Me.GroupBoxW3X6MapScript.Size = New System.Drawing.Size(422, 165)
-        Me.GroupBoxW3X6MapScript.TabIndex = 554
-        Me.GroupBoxW3X6MapScript.TabStop = False
         Me.GroupBoxW3X6MapScript.Text = "Map Script"
         '
         'Button46
@@ -6966,7 +6088,6 @@ Partial Class frmMainWindow
         Me.Button46.Location = New System.Drawing.Point(8, 128)
         Me.Button46.Name = "Button46"
         Me.Button46.Size = New System.Drawing.Size(97, 25)
-        Me.Button46.TabIndex = 555
         Me.Button46.Text = "Load script"
         '
         'TextBox24
@@ -6976,7 +6097,6 @@ Partial Class frmMainWindow
         Me.TextBox24.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(400, 100)
-        Me.TextBox24.TabIndex = 556
         '
         'GroupBoxW3X6Variables
         '
@@ -6985,8 +6105,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X6Variables.Location = New System.Drawing.Point(436, 22)
         Me.GroupBoxW3X6Variables.Name = "GroupBoxW3X6Variables"
         Me.GroupBoxW3X6Variables.Size = New System.Drawing.Size(422, 165)
-        Me.GroupBoxW3X6Variables.TabIndex = 557
-        Me.GroupBoxW3X6Variables.TabStop = False
         Me.GroupBoxW3X6Variables.Text = "Variables"
         '
         'GroupBoxW3X6TriggerEditor
@@ -6996,8 +6114,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X6TriggerEditor.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxW3X6TriggerEditor.Name = "GroupBoxW3X6TriggerEditor"
         Me.GroupBoxW3X6TriggerEditor.Size = New System.Drawing.Size(422, 210)
-        Me.GroupBoxW3X6TriggerEditor.TabIndex = 558
-        Me.GroupBoxW3X6TriggerEditor.TabStop = False
         Me.GroupBoxW3X6TriggerEditor.Text = "Trigger Editor"
         '
         'Button45
@@ -7005,7 +6121,6 @@ Partial Class frmMainWindow
         Me.Button45.Location = New System.Drawing.Point(8, 128)
         Me.Button45.Name = "Button45"
         Me.Button45.Size = New System.Drawing.Size(118, 25)
-        Me.Button45.TabIndex = 559
         Me.Button45.Text = "Load variables"
         '
         'TextBox23
@@ -7015,7 +6130,6 @@ Partial Class frmMainWindow
         Me.TextBox23.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(400, 100)
-        Me.TextBox23.TabIndex = 560
         '
         'ListView9
         '
@@ -7027,7 +6141,6 @@ Partial Class frmMainWindow
         Me.ListView9.Location = New System.Drawing.Point(8, 22)
         Me.ListView9.Name = "ListView9"
         Me.ListView9.Size = New System.Drawing.Size(400, 150)
-        Me.ListView9.TabIndex = 561
         '
         'ColumnHeader37
         '
@@ -7040,7 +6153,6 @@ Partial Class frmMainWindow
         Me.Button47.Location = New System.Drawing.Point(8, 178)
         Me.Button47.Name = "Button47"
         Me.Button47.Size = New System.Drawing.Size(75, 25)
-        Me.Button47.TabIndex = 562
         Me.Button47.Text = "Refresh"
         '
         'btnW3X3GetFromItemDesigner
@@ -7048,15 +6160,13 @@ Partial Class frmMainWindow
         Me.btnW3X3GetFromItemDesigner.Location = New System.Drawing.Point(8, 22)
         Me.btnW3X3GetFromItemDesigner.Name = "btnW3X3GetFromItemDesigner"
         Me.btnW3X3GetFromItemDesigner.Size = New System.Drawing.Size(174, 25)
-        Me.btnW3X3GetFromItemDesigner.TabIndex = 563
-        Me.btnW3X3GetFromItemDesigner.Text = "Get From Item Designer"
+        Me.btnW3X3GetFromItemDesigner.Text = "Get from item designer"
         '
         'Button49
         '
         Me.Button49.Location = New System.Drawing.Point(90, 22)
         Me.Button49.Name = "Button49"
         Me.Button49.Size = New System.Drawing.Size(76, 25)
-        Me.Button49.TabIndex = 564
         Me.Button49.Text = "TGA test"
         '
         'Button50
@@ -7064,7 +6174,6 @@ Partial Class frmMainWindow
         Me.Button50.Location = New System.Drawing.Point(97, 48)
         Me.Button50.Name = "Button50"
         Me.Button50.Size = New System.Drawing.Size(104, 25)
-        Me.Button50.TabIndex = 565
         Me.Button50.Text = "Convert icon"
         '
         'GroupBoxW3X1TempData
@@ -7076,8 +6185,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1TempData.Location = New System.Drawing.Point(6, 593)
         Me.GroupBoxW3X1TempData.Name = "GroupBoxW3X1TempData"
         Me.GroupBoxW3X1TempData.Size = New System.Drawing.Size(296, 80)
-        Me.GroupBoxW3X1TempData.TabIndex = 566
-        Me.GroupBoxW3X1TempData.TabStop = False
         Me.GroupBoxW3X1TempData.Text = "Temp Data"
         '
         'LinkLabelW3X1TempDataCleanAll
@@ -7085,7 +6192,6 @@ Partial Class frmMainWindow
         Me.LinkLabelW3X1TempDataCleanAll.Location = New System.Drawing.Point(141, 48)
         Me.LinkLabelW3X1TempDataCleanAll.Name = "LinkLabelW3X1TempDataCleanAll"
         Me.LinkLabelW3X1TempDataCleanAll.Size = New System.Drawing.Size(141, 20)
-        Me.LinkLabelW3X1TempDataCleanAll.TabIndex = 567
         Me.LinkLabelW3X1TempDataCleanAll.TabStop = True
         Me.LinkLabelW3X1TempDataCleanAll.Text = "Temp Data Clean All"
         '
@@ -7094,7 +6200,6 @@ Partial Class frmMainWindow
         Me.LinkLabelW3X1TempDataRefresh.Location = New System.Drawing.Point(8, 48)
         Me.LinkLabelW3X1TempDataRefresh.Name = "LinkLabelW3X1TempDataRefresh"
         Me.LinkLabelW3X1TempDataRefresh.Size = New System.Drawing.Size(127, 20)
-        Me.LinkLabelW3X1TempDataRefresh.TabIndex = 568
         Me.LinkLabelW3X1TempDataRefresh.TabStop = True
         Me.LinkLabelW3X1TempDataRefresh.Text = "Temp Data Refresh"
         '
@@ -7103,7 +6208,6 @@ Partial Class frmMainWindow
         Me.Label117.Location = New System.Drawing.Point(162, 22)
         Me.Label117.Name = "Label117"
         Me.Label117.Size = New System.Drawing.Size(60, 20)
-        Me.Label117.TabIndex = 569
         Me.Label117.Text = "0 byte"
         '
         'LabelW3X1TempDataDiskUsage
@@ -7111,7 +6215,6 @@ Partial Class frmMainWindow
         Me.LabelW3X1TempDataDiskUsage.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X1TempDataDiskUsage.Name = "LabelW3X1TempDataDiskUsage"
         Me.LabelW3X1TempDataDiskUsage.Size = New System.Drawing.Size(148, 20)
-        Me.LabelW3X1TempDataDiskUsage.TabIndex = 570
         Me.LabelW3X1TempDataDiskUsage.Text = "Temp Data Disk Usage"
         '
         'GroupBox73
@@ -7119,8 +6222,6 @@ Partial Class frmMainWindow
         Me.GroupBox73.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox73.Name = "GroupBox73"
         Me.GroupBox73.Size = New System.Drawing.Size(68, 34)
-        Me.GroupBox73.TabIndex = 571
-        Me.GroupBox73.TabStop = False
         Me.GroupBox73.Text = "Custom minimap"
         '
         'LinkLabelW3X3AddMods
@@ -7128,7 +6229,6 @@ Partial Class frmMainWindow
         Me.LinkLabelW3X3AddMods.Location = New System.Drawing.Point(64, 22)
         Me.LinkLabelW3X3AddMods.Name = "LinkLabelW3X3AddMods"
         Me.LinkLabelW3X3AddMods.Size = New System.Drawing.Size(64, 20)
-        Me.LinkLabelW3X3AddMods.TabIndex = 572
         Me.LinkLabelW3X3AddMods.TabStop = True
         Me.LinkLabelW3X3AddMods.Text = "Add Mods"
         '
@@ -7145,8 +6245,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X33AbilityInfo.Location = New System.Drawing.Point(8, 154)
         Me.GroupBoxW3X33AbilityInfo.Name = "GroupBoxW3X33AbilityInfo"
         Me.GroupBoxW3X33AbilityInfo.Size = New System.Drawing.Size(380, 192)
-        Me.GroupBoxW3X33AbilityInfo.TabIndex = 573
-        Me.GroupBoxW3X33AbilityInfo.TabStop = False
         Me.GroupBoxW3X33AbilityInfo.Text = "Ability Info"
         '
         'LabelW3X333AbilityInfo
@@ -7154,7 +6252,6 @@ Partial Class frmMainWindow
         Me.LabelW3X333AbilityInfo.Location = New System.Drawing.Point(8, 140)
         Me.LabelW3X333AbilityInfo.Name = "LabelW3X333AbilityInfo"
         Me.LabelW3X333AbilityInfo.Size = New System.Drawing.Size(92, 20)
-        Me.LabelW3X333AbilityInfo.TabIndex = 574
         Me.LabelW3X333AbilityInfo.Text = "Ability Info"
         '
         'TextBox29
@@ -7164,14 +6261,12 @@ Partial Class frmMainWindow
         Me.TextBox29.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox29.Name = "TextBox29"
         Me.TextBox29.Size = New System.Drawing.Size(260, 40)
-        Me.TextBox29.TabIndex = 575
         '
         'Label132
         '
         Me.Label132.Location = New System.Drawing.Point(92, 22)
         Me.Label132.Name = "Label132"
         Me.Label132.Size = New System.Drawing.Size(60, 20)
-        Me.Label132.TabIndex = 576
         Me.Label132.Text = "-"
         '
         'LabelW3X333Description
@@ -7179,7 +6274,6 @@ Partial Class frmMainWindow
         Me.LabelW3X333Description.Location = New System.Drawing.Point(8, 74)
         Me.LabelW3X333Description.Name = "LabelW3X333Description"
         Me.LabelW3X333Description.Size = New System.Drawing.Size(85, 20)
-        Me.LabelW3X333Description.TabIndex = 577
         Me.LabelW3X333Description.Text = "Description"
         '
         'TextBox26
@@ -7189,21 +6283,18 @@ Partial Class frmMainWindow
         Me.TextBox26.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(260, 60)
-        Me.TextBox26.TabIndex = 578
         '
         'TextBox25
         '
         Me.TextBox25.Location = New System.Drawing.Point(106, 48)
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox25.TabIndex = 579
         '
         'LabelW3X333AbilityName
         '
         Me.LabelW3X333AbilityName.Location = New System.Drawing.Point(8, 48)
         Me.LabelW3X333AbilityName.Name = "LabelW3X333AbilityName"
         Me.LabelW3X333AbilityName.Size = New System.Drawing.Size(92, 20)
-        Me.LabelW3X333AbilityName.TabIndex = 580
         Me.LabelW3X333AbilityName.Text = "Ability Name"
         '
         'LabelW3X333AbilityID
@@ -7211,7 +6302,6 @@ Partial Class frmMainWindow
         Me.LabelW3X333AbilityID.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X333AbilityID.Name = "LabelW3X333AbilityID"
         Me.LabelW3X333AbilityID.Size = New System.Drawing.Size(78, 20)
-        Me.LabelW3X333AbilityID.TabIndex = 581
         Me.LabelW3X333AbilityID.Text = "Ability ID"
         '
         'txtSearchAbilityToLink
@@ -7219,7 +6309,6 @@ Partial Class frmMainWindow
         Me.txtSearchAbilityToLink.Location = New System.Drawing.Point(8, 22)
         Me.txtSearchAbilityToLink.Name = "txtSearchAbilityToLink"
         Me.txtSearchAbilityToLink.Size = New System.Drawing.Size(200, 20)
-        Me.txtSearchAbilityToLink.TabIndex = 582
         '
         'ListView10
         '
@@ -7231,21 +6320,18 @@ Partial Class frmMainWindow
         Me.ListView10.Location = New System.Drawing.Point(8, 48)
         Me.ListView10.Name = "ListView10"
         Me.ListView10.Size = New System.Drawing.Size(260, 100)
-        Me.ListView10.TabIndex = 583
         '
         'btnAddAbilityToItem
         '
         Me.btnAddAbilityToItem.Location = New System.Drawing.Point(8, 352)
         Me.btnAddAbilityToItem.Name = "btnAddAbilityToItem"
         Me.btnAddAbilityToItem.Size = New System.Drawing.Size(153, 25)
-        Me.btnAddAbilityToItem.TabIndex = 584
         Me.btnAddAbilityToItem.Text = "Add Ability To Item"
         '
         'TabPageW3XUnits
         '
         Me.TabPageW3XUnits.Controls.Add(Me.SplitContainer4)
         Me.TabPageW3XUnits.Name = "TabPageW3XUnits"
-        Me.TabPageW3XUnits.TabIndex = 585
         Me.TabPageW3XUnits.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XUnits.UseVisualStyleBackColor = True
         Me.TabPageW3XUnits.Text = "Units"
@@ -7255,25 +6341,22 @@ Partial Class frmMainWindow
         Me.SplitContainer2.Panel1.Controls.Add(Me.GroupBoxW3XAImportedFiles)
         Me.SplitContainer2.Panel2.Controls.Add(Me.GroupBoxW3XAManage)
         Me.SplitContainer2.Panel2.Controls.Add(Me.GroupBoxW3XAAddNewFile)
-        Me.SplitContainer2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer2.Location = New System.Drawing.Point(6, 6)
         Me.SplitContainer2.Name = "SplitContainer2"
+        Me.SplitContainer2.Size = New System.Drawing.Size(1020, 560)
+        Me.SplitContainer2.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
         Me.SplitContainer2.SplitterDistance = 330
-        Me.SplitContainer2.Size = New System.Drawing.Size(1000, 500)
-        Me.SplitContainer2.TabIndex = 586
         '
         'TextBox31
         '
         Me.TextBox31.Location = New System.Drawing.Point(6, 6)
         Me.TextBox31.Name = "TextBox31"
-        Me.TextBox31.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox31.TabIndex = 587
+        Me.TextBox31.Size = New System.Drawing.Size(150, 20)
         '
         'TabPageW3XStrings
         '
         Me.TabPageW3XStrings.Controls.Add(Me.SplitContainer5)
         Me.TabPageW3XStrings.Name = "TabPageW3XStrings"
-        Me.TabPageW3XStrings.TabIndex = 588
         Me.TabPageW3XStrings.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XStrings.UseVisualStyleBackColor = True
         Me.TabPageW3XStrings.Text = "Strings"
@@ -7284,7 +6367,6 @@ Partial Class frmMainWindow
         Me.TabPageW3XLoadingScreen.Controls.Add(Me.GroupBoxW3XBImage)
         Me.TabPageW3XLoadingScreen.Controls.Add(Me.GroupBoxW3XBText)
         Me.TabPageW3XLoadingScreen.Name = "TabPageW3XLoadingScreen"
-        Me.TabPageW3XLoadingScreen.TabIndex = 589
         Me.TabPageW3XLoadingScreen.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XLoadingScreen.UseVisualStyleBackColor = True
         Me.TabPageW3XLoadingScreen.Text = "Loading screen"
@@ -7293,7 +6375,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageW3XCustomMinimap.Controls.Add(Me.GroupBox73)
         Me.TabPageW3XCustomMinimap.Name = "TabPageW3XCustomMinimap"
-        Me.TabPageW3XCustomMinimap.TabIndex = 590
         Me.TabPageW3XCustomMinimap.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3XCustomMinimap.UseVisualStyleBackColor = True
         Me.TabPageW3XCustomMinimap.Text = "Minimap"
@@ -7306,8 +6387,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XBImport.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3XBImport.Name = "GroupBoxW3XBImport"
         Me.GroupBoxW3XBImport.Size = New System.Drawing.Size(489, 59)
-        Me.GroupBoxW3XBImport.TabIndex = 591
-        Me.GroupBoxW3XBImport.TabStop = False
         Me.GroupBoxW3XBImport.Text = "B Import"
         '
         'btnBrowseForCustLoadScrn
@@ -7315,7 +6394,6 @@ Partial Class frmMainWindow
         Me.btnBrowseForCustLoadScrn.Location = New System.Drawing.Point(280, 22)
         Me.btnBrowseForCustLoadScrn.Name = "btnBrowseForCustLoadScrn"
         Me.btnBrowseForCustLoadScrn.Size = New System.Drawing.Size(195, 25)
-        Me.btnBrowseForCustLoadScrn.TabIndex = 592
         Me.btnBrowseForCustLoadScrn.Text = "Browse For Cust Load Scrn"
         '
         'TextBox32
@@ -7323,14 +6401,12 @@ Partial Class frmMainWindow
         Me.TextBox32.Location = New System.Drawing.Point(74, 22)
         Me.TextBox32.Name = "TextBox32"
         Me.TextBox32.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox32.TabIndex = 593
         '
         'LabelW3XBImage
         '
         Me.LabelW3XBImage.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3XBImage.Name = "LabelW3XBImage"
         Me.LabelW3XBImage.Size = New System.Drawing.Size(60, 20)
-        Me.LabelW3XBImage.TabIndex = 594
         Me.LabelW3XBImage.Text = "B Image"
         '
         'GroupBoxW3XBImage
@@ -7339,8 +6415,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XBImage.Location = New System.Drawing.Point(6, 71)
         Me.GroupBoxW3XBImage.Name = "GroupBoxW3XBImage"
         Me.GroupBoxW3XBImage.Size = New System.Drawing.Size(278, 226)
-        Me.GroupBoxW3XBImage.TabIndex = 595
-        Me.GroupBoxW3XBImage.TabStop = False
         Me.GroupBoxW3XBImage.Text = "B Image"
         '
         'GroupBoxW3XBText
@@ -7348,8 +6422,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3XBText.Location = New System.Drawing.Point(290, 71)
         Me.GroupBoxW3XBText.Name = "GroupBoxW3XBText"
         Me.GroupBoxW3XBText.Size = New System.Drawing.Size(68, 34)
-        Me.GroupBoxW3XBText.TabIndex = 596
-        Me.GroupBoxW3XBText.TabStop = False
         Me.GroupBoxW3XBText.Text = "B Text"
         '
         'PictureBox5
@@ -7359,7 +6431,6 @@ Partial Class frmMainWindow
         Me.PictureBox5.Location = New System.Drawing.Point(8, 22)
         Me.PictureBox5.Name = "PictureBox5"
         Me.PictureBox5.Size = New System.Drawing.Size(256, 192)
-        Me.PictureBox5.TabIndex = 597
         '
         'GroupBoxW3x14Size
         '
@@ -7367,8 +6438,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3x14Size.Location = New System.Drawing.Point(147, 94)
         Me.GroupBoxW3x14Size.Name = "GroupBoxW3x14Size"
         Me.GroupBoxW3x14Size.Size = New System.Drawing.Size(82, 54)
-        Me.GroupBoxW3x14Size.TabIndex = 598
-        Me.GroupBoxW3x14Size.TabStop = False
         Me.GroupBoxW3x14Size.Text = "Size"
         '
         'Label135
@@ -7376,7 +6445,6 @@ Partial Class frmMainWindow
         Me.Label135.Location = New System.Drawing.Point(8, 22)
         Me.Label135.Name = "Label135"
         Me.Label135.Size = New System.Drawing.Size(60, 20)
-        Me.Label135.TabIndex = 599
         Me.Label135.Text = "0 byte"
         '
         'SplitContainer3
@@ -7385,19 +6453,17 @@ Partial Class frmMainWindow
         Me.SplitContainer3.Panel1.Controls.Add(Me.Button52)
         Me.SplitContainer3.Panel1.Controls.Add(Me.GroupBoxW3X4Skills)
         Me.SplitContainer3.Panel2.Controls.Add(Me.GroupBoxW3X4EditSkills)
-        Me.SplitContainer3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer3.Location = New System.Drawing.Point(6, 6)
         Me.SplitContainer3.Name = "SplitContainer3"
+        Me.SplitContainer3.Size = New System.Drawing.Size(1020, 560)
+        Me.SplitContainer3.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
         Me.SplitContainer3.SplitterDistance = 330
-        Me.SplitContainer3.Size = New System.Drawing.Size(1000, 500)
-        Me.SplitContainer3.TabIndex = 600
         '
         'Button52
         '
-        Me.Button52.Location = New System.Drawing.Point(212, 6)
+        Me.Button52.Location = New System.Drawing.Point(162, 6)
         Me.Button52.Name = "Button52"
         Me.Button52.Size = New System.Drawing.Size(118, 25)
-        Me.Button52.TabIndex = 601
         Me.Button52.Text = "Load abilities"
         '
         'ListView11
@@ -7415,7 +6481,6 @@ Partial Class frmMainWindow
         Me.ListView11.Location = New System.Drawing.Point(8, 22)
         Me.ListView11.Name = "ListView11"
         Me.ListView11.Size = New System.Drawing.Size(380, 180)
-        Me.ListView11.TabIndex = 602
         '
         'ColumnHeader38
         '
@@ -7427,8 +6492,7 @@ Partial Class frmMainWindow
         '
         Me.TextBox33.Location = New System.Drawing.Point(6, 6)
         Me.TextBox33.Name = "TextBox33"
-        Me.TextBox33.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox33.TabIndex = 603
+        Me.TextBox33.Size = New System.Drawing.Size(150, 20)
         '
         'GroupBoxW3X5Units
         '
@@ -7436,8 +6500,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X5Units.Location = New System.Drawing.Point(6, 37)
         Me.GroupBoxW3X5Units.Name = "GroupBoxW3X5Units"
         Me.GroupBoxW3X5Units.Size = New System.Drawing.Size(316, 470)
-        Me.GroupBoxW3X5Units.TabIndex = 604
-        Me.GroupBoxW3X5Units.TabStop = False
         Me.GroupBoxW3X5Units.Text = "Units"
         '
         'SplitContainer4
@@ -7446,19 +6508,17 @@ Partial Class frmMainWindow
         Me.SplitContainer4.Panel1.Controls.Add(Me.Button53)
         Me.SplitContainer4.Panel1.Controls.Add(Me.GroupBoxW3X5Units)
         Me.SplitContainer4.Panel2.Controls.Add(Me.GroupBoxW3X5EditUnits)
-        Me.SplitContainer4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer4.Location = New System.Drawing.Point(6, 6)
         Me.SplitContainer4.Name = "SplitContainer4"
+        Me.SplitContainer4.Size = New System.Drawing.Size(1020, 560)
+        Me.SplitContainer4.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
         Me.SplitContainer4.SplitterDistance = 330
-        Me.SplitContainer4.Size = New System.Drawing.Size(1000, 500)
-        Me.SplitContainer4.TabIndex = 605
         '
         'Button53
         '
-        Me.Button53.Location = New System.Drawing.Point(212, 6)
+        Me.Button53.Location = New System.Drawing.Point(162, 6)
         Me.Button53.Name = "Button53"
         Me.Button53.Size = New System.Drawing.Size(90, 25)
-        Me.Button53.TabIndex = 606
         Me.Button53.Text = "Load units"
         '
         'ListView12
@@ -7476,7 +6536,6 @@ Partial Class frmMainWindow
         Me.ListView12.Location = New System.Drawing.Point(8, 22)
         Me.ListView12.Name = "ListView12"
         Me.ListView12.Size = New System.Drawing.Size(380, 180)
-        Me.ListView12.TabIndex = 607
         '
         'ColumnHeader39
         '
@@ -7488,8 +6547,7 @@ Partial Class frmMainWindow
         '
         Me.TextBox34.Location = New System.Drawing.Point(6, 6)
         Me.TextBox34.Name = "TextBox34"
-        Me.TextBox34.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox34.TabIndex = 608
+        Me.TextBox34.Size = New System.Drawing.Size(150, 20)
         '
         'GroupBoxW3X5EditUnits
         '
@@ -7498,8 +6556,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X5EditUnits.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X5EditUnits.Name = "GroupBoxW3X5EditUnits"
         Me.GroupBoxW3X5EditUnits.Size = New System.Drawing.Size(670, 486)
-        Me.GroupBoxW3X5EditUnits.TabIndex = 609
-        Me.GroupBoxW3X5EditUnits.TabStop = False
         Me.GroupBoxW3X5EditUnits.Text = "Edit Units"
         '
         'lstSkillDetailsData
@@ -7513,7 +6569,6 @@ Partial Class frmMainWindow
         Me.lstSkillDetailsData.Location = New System.Drawing.Point(8, 22)
         Me.lstSkillDetailsData.Name = "lstSkillDetailsData"
         Me.lstSkillDetailsData.Size = New System.Drawing.Size(600, 380)
-        Me.lstSkillDetailsData.TabIndex = 610
         '
         'ColumnHeader40
         '
@@ -7538,7 +6593,6 @@ Partial Class frmMainWindow
         Me.ListView14.Location = New System.Drawing.Point(8, 22)
         Me.ListView14.Name = "ListView14"
         Me.ListView14.Size = New System.Drawing.Size(600, 380)
-        Me.ListView14.TabIndex = 611
         '
         'ColumnHeader42
         '
@@ -7558,8 +6612,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X42SkillData.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X42SkillData.Name = "GroupBoxW3X42SkillData"
         Me.GroupBoxW3X42SkillData.Size = New System.Drawing.Size(622, 414)
-        Me.GroupBoxW3X42SkillData.TabIndex = 612
-        Me.GroupBoxW3X42SkillData.TabStop = False
         Me.GroupBoxW3X42SkillData.Text = "Skill Data"
         '
         'TabControl7
@@ -7573,7 +6625,6 @@ Partial Class frmMainWindow
         Me.TabControl7.Name = "TabControl7"
         Me.TabControl7.SelectedIndex = 0
         Me.TabControl7.Size = New System.Drawing.Size(648, 452)
-        Me.TabControl7.TabIndex = 613
         '
         'TabPageW3X4Summary
         '
@@ -7588,7 +6639,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X4Summary.Controls.Add(Me.Label136)
         Me.TabPageW3X4Summary.Controls.Add(Me.PictureBox6)
         Me.TabPageW3X4Summary.Name = "TabPageW3X4Summary"
-        Me.TabPageW3X4Summary.TabIndex = 614
         Me.TabPageW3X4Summary.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X4Summary.UseVisualStyleBackColor = True
         Me.TabPageW3X4Summary.Text = "Summary"
@@ -7598,7 +6648,6 @@ Partial Class frmMainWindow
         Me.LabelW3X41Levels.Location = New System.Drawing.Point(6, 144)
         Me.LabelW3X41Levels.Name = "LabelW3X41Levels"
         Me.LabelW3X41Levels.Size = New System.Drawing.Size(60, 20)
-        Me.LabelW3X41Levels.TabIndex = 615
         Me.LabelW3X41Levels.Text = "Levels"
         '
         'NumericUpDown5
@@ -7607,14 +6656,12 @@ Partial Class frmMainWindow
         Me.NumericUpDown5.Location = New System.Drawing.Point(72, 144)
         Me.NumericUpDown5.Name = "NumericUpDown5"
         Me.NumericUpDown5.Size = New System.Drawing.Size(80, 20)
-        Me.NumericUpDown5.TabIndex = 616
         '
         'Label136
         '
         Me.Label136.Location = New System.Drawing.Point(6, 170)
         Me.Label136.Name = "Label136"
         Me.Label136.Size = New System.Drawing.Size(60, 20)
-        Me.Label136.TabIndex = 617
         Me.Label136.Text = "Icon"
         '
         'PictureBox6
@@ -7624,14 +6671,12 @@ Partial Class frmMainWindow
         Me.PictureBox6.Location = New System.Drawing.Point(72, 170)
         Me.PictureBox6.Name = "PictureBox6"
         Me.PictureBox6.Size = New System.Drawing.Size(64, 64)
-        Me.PictureBox6.TabIndex = 618
         '
         'Label137
         '
         Me.Label137.Location = New System.Drawing.Point(83, 6)
         Me.Label137.Name = "Label137"
         Me.Label137.Size = New System.Drawing.Size(60, 20)
-        Me.Label137.TabIndex = 619
         Me.Label137.Text = "-"
         '
         'LabelW3X41ObjectID
@@ -7639,7 +6684,6 @@ Partial Class frmMainWindow
         Me.LabelW3X41ObjectID.Location = New System.Drawing.Point(6, 6)
         Me.LabelW3X41ObjectID.Name = "LabelW3X41ObjectID"
         Me.LabelW3X41ObjectID.Size = New System.Drawing.Size(71, 20)
-        Me.LabelW3X41ObjectID.TabIndex = 620
         Me.LabelW3X41ObjectID.Text = "Object ID"
         '
         'LabelW3X41Name
@@ -7647,7 +6691,6 @@ Partial Class frmMainWindow
         Me.LabelW3X41Name.Location = New System.Drawing.Point(6, 32)
         Me.LabelW3X41Name.Name = "LabelW3X41Name"
         Me.LabelW3X41Name.Size = New System.Drawing.Size(60, 20)
-        Me.LabelW3X41Name.TabIndex = 621
         Me.LabelW3X41Name.Text = "Name"
         '
         'TextBox35
@@ -7655,7 +6698,6 @@ Partial Class frmMainWindow
         Me.TextBox35.Location = New System.Drawing.Point(72, 32)
         Me.TextBox35.Name = "TextBox35"
         Me.TextBox35.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox35.TabIndex = 622
         '
         'TextBox36
         '
@@ -7664,20 +6706,17 @@ Partial Class frmMainWindow
         Me.TextBox36.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox36.Name = "TextBox36"
         Me.TextBox36.Size = New System.Drawing.Size(300, 80)
-        Me.TextBox36.TabIndex = 623
         '
         'LabelW3X41Description
         '
         Me.LabelW3X41Description.Location = New System.Drawing.Point(6, 58)
         Me.LabelW3X41Description.Name = "LabelW3X41Description"
         Me.LabelW3X41Description.Size = New System.Drawing.Size(85, 20)
-        Me.LabelW3X41Description.TabIndex = 624
         Me.LabelW3X41Description.Text = "Description"
         '
         'TabPageW3X4General
         '
         Me.TabPageW3X4General.Name = "TabPageW3X4General"
-        Me.TabPageW3X4General.TabIndex = 625
         Me.TabPageW3X4General.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X4General.UseVisualStyleBackColor = True
         Me.TabPageW3X4General.Text = "General"
@@ -7686,7 +6725,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageW3X4SkillDetailsData.Controls.Add(Me.GroupBoxW3X42SkillData)
         Me.TabPageW3X4SkillDetailsData.Name = "TabPageW3X4SkillDetailsData"
-        Me.TabPageW3X4SkillDetailsData.TabIndex = 626
         Me.TabPageW3X4SkillDetailsData.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X4SkillDetailsData.UseVisualStyleBackColor = True
         Me.TabPageW3X4SkillDetailsData.Text = "Skill Details Data"
@@ -7694,7 +6732,6 @@ Partial Class frmMainWindow
         'TabPageW3X4Advanced
         '
         Me.TabPageW3X4Advanced.Name = "TabPageW3X4Advanced"
-        Me.TabPageW3X4Advanced.TabIndex = 627
         Me.TabPageW3X4Advanced.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X4Advanced.UseVisualStyleBackColor = True
         Me.TabPageW3X4Advanced.Text = "Advanced"
@@ -7704,7 +6741,6 @@ Partial Class frmMainWindow
         Me.LabelSkillHotKey.Location = New System.Drawing.Point(8, 267)
         Me.LabelSkillHotKey.Name = "LabelSkillHotKey"
         Me.LabelSkillHotKey.Size = New System.Drawing.Size(110, 20)
-        Me.LabelSkillHotKey.TabIndex = 628
         Me.LabelSkillHotKey.Text = "Skill Hot Key"
         '
         'TextBox37
@@ -7712,14 +6748,12 @@ Partial Class frmMainWindow
         Me.TextBox37.Location = New System.Drawing.Point(124, 267)
         Me.TextBox37.Name = "TextBox37"
         Me.TextBox37.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox37.TabIndex = 629
         '
         'LinkLabelSkillManaLevelsHint
         '
         Me.LinkLabelSkillManaLevelsHint.Location = New System.Drawing.Point(183, 200)
         Me.LinkLabelSkillManaLevelsHint.Name = "LinkLabelSkillManaLevelsHint"
         Me.LinkLabelSkillManaLevelsHint.Size = New System.Drawing.Size(162, 20)
-        Me.LinkLabelSkillManaLevelsHint.TabIndex = 630
         Me.LinkLabelSkillManaLevelsHint.TabStop = True
         Me.LinkLabelSkillManaLevelsHint.Text = "Skill Mana Levels Hint"
         '
@@ -7728,7 +6762,6 @@ Partial Class frmMainWindow
         Me.TabPageConfigAdvLanguage.Controls.Add(Me.GroupBoxConfig6Language)
         Me.TabPageConfigAdvLanguage.Controls.Add(Me.GroupBoxConfig6LanguageInfo)
         Me.TabPageConfigAdvLanguage.Name = "TabPageConfigAdvLanguage"
-        Me.TabPageConfigAdvLanguage.TabIndex = 631
         Me.TabPageConfigAdvLanguage.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfigAdvLanguage.UseVisualStyleBackColor = True
         Me.TabPageConfigAdvLanguage.Text = "Adv Language"
@@ -7737,7 +6770,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageConfigAdvVersion.Controls.Add(Me.GroupBoxConfig7VersionInfo)
         Me.TabPageConfigAdvVersion.Name = "TabPageConfigAdvVersion"
-        Me.TabPageConfigAdvVersion.TabIndex = 632
         Me.TabPageConfigAdvVersion.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageConfigAdvVersion.UseVisualStyleBackColor = True
         Me.TabPageConfigAdvVersion.Text = "Adv Version"
@@ -7751,8 +6783,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig6Language.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig6Language.Name = "GroupBoxConfig6Language"
         Me.GroupBoxConfig6Language.Size = New System.Drawing.Size(285, 112)
-        Me.GroupBoxConfig6Language.TabIndex = 633
-        Me.GroupBoxConfig6Language.TabStop = False
         Me.GroupBoxConfig6Language.Text = "Language"
         '
         'btnApplyLanguage
@@ -7760,7 +6790,6 @@ Partial Class frmMainWindow
         Me.btnApplyLanguage.Location = New System.Drawing.Point(8, 49)
         Me.btnApplyLanguage.Name = "btnApplyLanguage"
         Me.btnApplyLanguage.Size = New System.Drawing.Size(118, 25)
-        Me.btnApplyLanguage.TabIndex = 634
         Me.btnApplyLanguage.Text = "Apply Language"
         '
         'btnDownloadLanguage
@@ -7768,7 +6797,6 @@ Partial Class frmMainWindow
         Me.btnDownloadLanguage.Location = New System.Drawing.Point(132, 49)
         Me.btnDownloadLanguage.Name = "btnDownloadLanguage"
         Me.btnDownloadLanguage.Size = New System.Drawing.Size(139, 25)
-        Me.btnDownloadLanguage.TabIndex = 635
         Me.btnDownloadLanguage.Text = "Download Language"
         '
         'LinkLabelHelpTranslating
@@ -7776,7 +6804,6 @@ Partial Class frmMainWindow
         Me.LinkLabelHelpTranslating.Location = New System.Drawing.Point(8, 80)
         Me.LinkLabelHelpTranslating.Name = "LinkLabelHelpTranslating"
         Me.LinkLabelHelpTranslating.Size = New System.Drawing.Size(120, 20)
-        Me.LinkLabelHelpTranslating.TabIndex = 636
         Me.LinkLabelHelpTranslating.TabStop = True
         Me.LinkLabelHelpTranslating.Text = "Help Translating"
         '
@@ -7788,14 +6815,12 @@ Partial Class frmMainWindow
         Me.cboxLanguage.Location = New System.Drawing.Point(8, 22)
         Me.cboxLanguage.Name = "cboxLanguage"
         Me.cboxLanguage.Size = New System.Drawing.Size(180, 21)
-        Me.cboxLanguage.TabIndex = 637
         '
         'LabelSkillTyp
         '
         Me.LabelSkillTyp.Location = New System.Drawing.Point(8, 134)
         Me.LabelSkillTyp.Name = "LabelSkillTyp"
         Me.LabelSkillTyp.Size = New System.Drawing.Size(110, 20)
-        Me.LabelSkillTyp.TabIndex = 638
         Me.LabelSkillTyp.Text = "Skill Typ"
         '
         'cboxSkillTyp
@@ -7804,7 +6829,6 @@ Partial Class frmMainWindow
         Me.cboxSkillTyp.Location = New System.Drawing.Point(124, 134)
         Me.cboxSkillTyp.Name = "cboxSkillTyp"
         Me.cboxSkillTyp.Size = New System.Drawing.Size(180, 21)
-        Me.cboxSkillTyp.TabIndex = 639
         '
         'GroupBoxConfig6Add
         '
@@ -7816,8 +6840,6 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig6Add.Location = New System.Drawing.Point(214, 22)
         Me.GroupBoxConfig6Add.Name = "GroupBoxConfig6Add"
         Me.GroupBoxConfig6Add.Size = New System.Drawing.Size(288, 111)
-        Me.GroupBoxConfig6Add.TabIndex = 640
-        Me.GroupBoxConfig6Add.TabStop = False
         Me.GroupBoxConfig6Add.Text = "Add new skill typ"
         '
         'btnSaveSkillTyp
@@ -7825,7 +6847,6 @@ Partial Class frmMainWindow
         Me.btnSaveSkillTyp.Location = New System.Drawing.Point(8, 74)
         Me.btnSaveSkillTyp.Name = "btnSaveSkillTyp"
         Me.btnSaveSkillTyp.Size = New System.Drawing.Size(118, 25)
-        Me.btnSaveSkillTyp.TabIndex = 641
         Me.btnSaveSkillTyp.Text = "Save Skill Typ"
         '
         'PictureBox7
@@ -7835,14 +6856,12 @@ Partial Class frmMainWindow
         Me.PictureBox7.Location = New System.Drawing.Point(74, 48)
         Me.PictureBox7.Name = "PictureBox7"
         Me.PictureBox7.Size = New System.Drawing.Size(40, 20)
-        Me.PictureBox7.TabIndex = 642
         '
         'Label143
         '
         Me.Label143.Location = New System.Drawing.Point(8, 22)
         Me.Label143.Name = "Label143"
         Me.Label143.Size = New System.Drawing.Size(60, 20)
-        Me.Label143.TabIndex = 643
         Me.Label143.Text = "Name"
         '
         'TextBox38
@@ -7850,14 +6869,12 @@ Partial Class frmMainWindow
         Me.TextBox38.Location = New System.Drawing.Point(74, 22)
         Me.TextBox38.Name = "TextBox38"
         Me.TextBox38.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox38.TabIndex = 644
         '
         'Label144
         '
         Me.Label144.Location = New System.Drawing.Point(8, 48)
         Me.Label144.Name = "Label144"
         Me.Label144.Size = New System.Drawing.Size(60, 20)
-        Me.Label144.TabIndex = 645
         Me.Label144.Text = "Color"
         '
         'lstSkillTyps
@@ -7875,7 +6892,6 @@ Partial Class frmMainWindow
         Me.lstSkillTyps.Location = New System.Drawing.Point(8, 22)
         Me.lstSkillTyps.Name = "lstSkillTyps"
         Me.lstSkillTyps.Size = New System.Drawing.Size(200, 160)
-        Me.lstSkillTyps.TabIndex = 646
         '
         'ColumnHeader44
         '
@@ -7888,7 +6904,6 @@ Partial Class frmMainWindow
         Me.chkboxSkillUseTypForColor.Location = New System.Drawing.Point(8, 78)
         Me.chkboxSkillUseTypForColor.Name = "chkboxSkillUseTypForColor"
         Me.chkboxSkillUseTypForColor.Size = New System.Drawing.Size(191, 22)
-        Me.chkboxSkillUseTypForColor.TabIndex = 647
         Me.chkboxSkillUseTypForColor.Text = "Skill Use Typ For Color"
         '
         'GroupBoxW3X1Plugins
@@ -7899,8 +6914,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Plugins.Location = New System.Drawing.Point(308, 593)
         Me.GroupBoxW3X1Plugins.Name = "GroupBoxW3X1Plugins"
         Me.GroupBoxW3X1Plugins.Size = New System.Drawing.Size(304, 185)
-        Me.GroupBoxW3X1Plugins.TabIndex = 648
-        Me.GroupBoxW3X1Plugins.TabStop = False
         Me.GroupBoxW3X1Plugins.Text = "Plugins"
         '
         'btnManagePlugins
@@ -7908,7 +6921,6 @@ Partial Class frmMainWindow
         Me.btnManagePlugins.Location = New System.Drawing.Point(8, 148)
         Me.btnManagePlugins.Name = "btnManagePlugins"
         Me.btnManagePlugins.Size = New System.Drawing.Size(118, 25)
-        Me.btnManagePlugins.TabIndex = 649
         Me.btnManagePlugins.Text = "Manage Plugins"
         '
         'GroupBoxW3X17InstalledPlugins
@@ -7917,8 +6929,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X17InstalledPlugins.Location = New System.Drawing.Point(8, 48)
         Me.GroupBoxW3X17InstalledPlugins.Name = "GroupBoxW3X17InstalledPlugins"
         Me.GroupBoxW3X17InstalledPlugins.Size = New System.Drawing.Size(282, 94)
-        Me.GroupBoxW3X17InstalledPlugins.TabIndex = 650
-        Me.GroupBoxW3X17InstalledPlugins.TabStop = False
         Me.GroupBoxW3X17InstalledPlugins.Text = "Installed Plugins"
         '
         'LabelW3X1Plugins
@@ -7926,7 +6936,6 @@ Partial Class frmMainWindow
         Me.LabelW3X1Plugins.Location = New System.Drawing.Point(8, 22)
         Me.LabelW3X1Plugins.Name = "LabelW3X1Plugins"
         Me.LabelW3X1Plugins.Size = New System.Drawing.Size(134, 20)
-        Me.LabelW3X1Plugins.TabIndex = 651
         Me.LabelW3X1Plugins.Text = "Plugins installed:"
         '
         'GroupBoxW3X7Strings
@@ -7935,8 +6944,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X7Strings.Location = New System.Drawing.Point(6, 37)
         Me.GroupBoxW3X7Strings.Name = "GroupBoxW3X7Strings"
         Me.GroupBoxW3X7Strings.Size = New System.Drawing.Size(316, 470)
-        Me.GroupBoxW3X7Strings.TabIndex = 652
-        Me.GroupBoxW3X7Strings.TabStop = False
         Me.GroupBoxW3X7Strings.Text = "Strings"
         '
         'SplitContainer5
@@ -7945,19 +6952,17 @@ Partial Class frmMainWindow
         Me.SplitContainer5.Panel1.Controls.Add(Me.Button56)
         Me.SplitContainer5.Panel1.Controls.Add(Me.GroupBoxW3X7Strings)
         Me.SplitContainer5.Panel2.Controls.Add(Me.GroupBoxW3X7EditStrings)
-        Me.SplitContainer5.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer5.Location = New System.Drawing.Point(6, 6)
         Me.SplitContainer5.Name = "SplitContainer5"
+        Me.SplitContainer5.Size = New System.Drawing.Size(1020, 560)
+        Me.SplitContainer5.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
         Me.SplitContainer5.SplitterDistance = 330
-        Me.SplitContainer5.Size = New System.Drawing.Size(1000, 500)
-        Me.SplitContainer5.TabIndex = 653
         '
         'Button56
         '
-        Me.Button56.Location = New System.Drawing.Point(212, 6)
+        Me.Button56.Location = New System.Drawing.Point(162, 6)
         Me.Button56.Name = "Button56"
         Me.Button56.Size = New System.Drawing.Size(104, 25)
-        Me.Button56.TabIndex = 654
         Me.Button56.Text = "Load strings"
         '
         'ListView17
@@ -7970,7 +6975,6 @@ Partial Class frmMainWindow
         Me.ListView17.Location = New System.Drawing.Point(8, 22)
         Me.ListView17.Name = "ListView17"
         Me.ListView17.Size = New System.Drawing.Size(380, 180)
-        Me.ListView17.TabIndex = 655
         '
         'ColumnHeader47
         '
@@ -7982,8 +6986,7 @@ Partial Class frmMainWindow
         '
         Me.TextBox40.Location = New System.Drawing.Point(6, 6)
         Me.TextBox40.Name = "TextBox40"
-        Me.TextBox40.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox40.TabIndex = 656
+        Me.TextBox40.Size = New System.Drawing.Size(150, 20)
         '
         'GroupBoxW3X7EditStrings
         '
@@ -7995,8 +6998,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X7EditStrings.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X7EditStrings.Name = "GroupBoxW3X7EditStrings"
         Me.GroupBoxW3X7EditStrings.Size = New System.Drawing.Size(604, 376)
-        Me.GroupBoxW3X7EditStrings.TabIndex = 657
-        Me.GroupBoxW3X7EditStrings.TabStop = False
         Me.GroupBoxW3X7EditStrings.Text = "Edit Strings"
         '
         'GroupBoxW3X72Text
@@ -8006,8 +7007,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X72Text.Location = New System.Drawing.Point(8, 48)
         Me.GroupBoxW3X72Text.Name = "GroupBoxW3X72Text"
         Me.GroupBoxW3X72Text.Size = New System.Drawing.Size(582, 220)
-        Me.GroupBoxW3X72Text.TabIndex = 658
-        Me.GroupBoxW3X72Text.TabStop = False
         Me.GroupBoxW3X72Text.Text = "Text"
         '
         'Label146
@@ -8015,7 +7014,6 @@ Partial Class frmMainWindow
         Me.Label146.Location = New System.Drawing.Point(74, 22)
         Me.Label146.Name = "Label146"
         Me.Label146.Size = New System.Drawing.Size(60, 20)
-        Me.Label146.TabIndex = 659
         Me.Label146.Text = "-"
         '
         'Label30
@@ -8023,7 +7021,6 @@ Partial Class frmMainWindow
         Me.Label30.Location = New System.Drawing.Point(8, 22)
         Me.Label30.Name = "Label30"
         Me.Label30.Size = New System.Drawing.Size(60, 20)
-        Me.Label30.TabIndex = 660
         Me.Label30.Text = "String:"
         '
         'TextBox10
@@ -8033,30 +7030,26 @@ Partial Class frmMainWindow
         Me.TextBox10.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(560, 120)
-        Me.TextBox10.TabIndex = 661
         '
         'btnW3X3Search
         '
-        Me.btnW3X3Search.Location = New System.Drawing.Point(212, 6)
+        Me.btnW3X3Search.Location = New System.Drawing.Point(162, 6)
         Me.btnW3X3Search.Name = "btnW3X3Search"
         Me.btnW3X3Search.Size = New System.Drawing.Size(75, 25)
-        Me.btnW3X3Search.TabIndex = 662
         Me.btnW3X3Search.Text = "Search"
         '
         'cboxSearchCS
         '
-        Me.cboxSearchCS.Location = New System.Drawing.Point(293, 6)
+        Me.cboxSearchCS.Location = New System.Drawing.Point(6, 37)
         Me.cboxSearchCS.Name = "cboxSearchCS"
-        Me.cboxSearchCS.Size = New System.Drawing.Size(93, 22)
-        Me.cboxSearchCS.TabIndex = 663
-        Me.cboxSearchCS.Text = "Search CS"
+        Me.cboxSearchCS.Size = New System.Drawing.Size(128, 22)
+        Me.cboxSearchCS.Text = "Case sensitive"
         '
         'LinkLabel24
         '
         Me.LinkLabel24.Location = New System.Drawing.Point(8, 74)
         Me.LinkLabel24.Name = "LinkLabel24"
         Me.LinkLabel24.Size = New System.Drawing.Size(85, 20)
-        Me.LinkLabel24.TabIndex = 664
         Me.LinkLabel24.TabStop = True
         Me.LinkLabel24.Text = "Game folder"
         '
@@ -8066,8 +7059,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X52UnitData.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X52UnitData.Name = "GroupBoxW3X52UnitData"
         Me.GroupBoxW3X52UnitData.Size = New System.Drawing.Size(622, 414)
-        Me.GroupBoxW3X52UnitData.TabIndex = 665
-        Me.GroupBoxW3X52UnitData.TabStop = False
         Me.GroupBoxW3X52UnitData.Text = "Unit Data"
         '
         'TabControl2
@@ -8081,7 +7072,6 @@ Partial Class frmMainWindow
         Me.TabControl2.Name = "TabControl2"
         Me.TabControl2.SelectedIndex = 0
         Me.TabControl2.Size = New System.Drawing.Size(648, 452)
-        Me.TabControl2.TabIndex = 666
         '
         'TabPageW3X5Summary
         '
@@ -8094,7 +7084,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X5Summary.Controls.Add(Me.Label148)
         Me.TabPageW3X5Summary.Controls.Add(Me.PictureBox8)
         Me.TabPageW3X5Summary.Name = "TabPageW3X5Summary"
-        Me.TabPageW3X5Summary.TabIndex = 667
         Me.TabPageW3X5Summary.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X5Summary.UseVisualStyleBackColor = True
         Me.TabPageW3X5Summary.Text = "Summary"
@@ -8104,7 +7093,6 @@ Partial Class frmMainWindow
         Me.Label148.Location = New System.Drawing.Point(6, 144)
         Me.Label148.Name = "Label148"
         Me.Label148.Size = New System.Drawing.Size(60, 20)
-        Me.Label148.TabIndex = 668
         Me.Label148.Text = "Icon"
         '
         'PictureBox8
@@ -8114,14 +7102,12 @@ Partial Class frmMainWindow
         Me.PictureBox8.Location = New System.Drawing.Point(72, 144)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Size = New System.Drawing.Size(64, 64)
-        Me.PictureBox8.TabIndex = 669
         '
         'Label149
         '
         Me.Label149.Location = New System.Drawing.Point(83, 6)
         Me.Label149.Name = "Label149"
         Me.Label149.Size = New System.Drawing.Size(60, 20)
-        Me.Label149.TabIndex = 670
         Me.Label149.Text = "-"
         '
         'LabelW3X51ObjectID
@@ -8129,7 +7115,6 @@ Partial Class frmMainWindow
         Me.LabelW3X51ObjectID.Location = New System.Drawing.Point(6, 6)
         Me.LabelW3X51ObjectID.Name = "LabelW3X51ObjectID"
         Me.LabelW3X51ObjectID.Size = New System.Drawing.Size(71, 20)
-        Me.LabelW3X51ObjectID.TabIndex = 671
         Me.LabelW3X51ObjectID.Text = "Object ID"
         '
         'LabelW3X51Name
@@ -8137,7 +7122,6 @@ Partial Class frmMainWindow
         Me.LabelW3X51Name.Location = New System.Drawing.Point(6, 32)
         Me.LabelW3X51Name.Name = "LabelW3X51Name"
         Me.LabelW3X51Name.Size = New System.Drawing.Size(60, 20)
-        Me.LabelW3X51Name.TabIndex = 672
         Me.LabelW3X51Name.Text = "Name"
         '
         'TextBox39
@@ -8145,7 +7129,6 @@ Partial Class frmMainWindow
         Me.TextBox39.Location = New System.Drawing.Point(72, 32)
         Me.TextBox39.Name = "TextBox39"
         Me.TextBox39.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox39.TabIndex = 673
         '
         'TextBox41
         '
@@ -8154,21 +7137,18 @@ Partial Class frmMainWindow
         Me.TextBox41.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.Size = New System.Drawing.Size(300, 80)
-        Me.TextBox41.TabIndex = 674
         '
         'LabelW3X51Info
         '
         Me.LabelW3X51Info.Location = New System.Drawing.Point(6, 58)
         Me.LabelW3X51Info.Name = "LabelW3X51Info"
         Me.LabelW3X51Info.Size = New System.Drawing.Size(60, 20)
-        Me.LabelW3X51Info.TabIndex = 675
         Me.LabelW3X51Info.Text = "Info"
         '
         'TabPageW3X5General
         '
         Me.TabPageW3X5General.Controls.Add(Me.GroupBoxW3X521HeroStats)
         Me.TabPageW3X5General.Name = "TabPageW3X5General"
-        Me.TabPageW3X5General.TabIndex = 676
         Me.TabPageW3X5General.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X5General.UseVisualStyleBackColor = True
         Me.TabPageW3X5General.Text = "General"
@@ -8177,7 +7157,6 @@ Partial Class frmMainWindow
         '
         Me.TabPageW3X5UnitDetailsData.Controls.Add(Me.GroupBoxW3X52UnitData)
         Me.TabPageW3X5UnitDetailsData.Name = "TabPageW3X5UnitDetailsData"
-        Me.TabPageW3X5UnitDetailsData.TabIndex = 677
         Me.TabPageW3X5UnitDetailsData.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X5UnitDetailsData.UseVisualStyleBackColor = True
         Me.TabPageW3X5UnitDetailsData.Text = "Unit Details Data"
@@ -8185,7 +7164,6 @@ Partial Class frmMainWindow
         'TabPageW3X5Advanced
         '
         Me.TabPageW3X5Advanced.Name = "TabPageW3X5Advanced"
-        Me.TabPageW3X5Advanced.TabIndex = 678
         Me.TabPageW3X5Advanced.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X5Advanced.UseVisualStyleBackColor = True
         Me.TabPageW3X5Advanced.Text = "Advanced"
@@ -8198,8 +7176,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X8ManageAI.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X8ManageAI.Name = "GroupBoxW3X8ManageAI"
         Me.GroupBoxW3X8ManageAI.Size = New System.Drawing.Size(353, 59)
-        Me.GroupBoxW3X8ManageAI.TabIndex = 679
-        Me.GroupBoxW3X8ManageAI.TabStop = False
         Me.GroupBoxW3X8ManageAI.Text = "Manage AI"
         '
         'btnReadMapAI
@@ -8207,7 +7183,6 @@ Partial Class frmMainWindow
         Me.btnReadMapAI.Location = New System.Drawing.Point(8, 22)
         Me.btnReadMapAI.Name = "btnReadMapAI"
         Me.btnReadMapAI.Size = New System.Drawing.Size(97, 25)
-        Me.btnReadMapAI.TabIndex = 680
         Me.btnReadMapAI.Text = "Read Map AI"
         '
         'btnExportMapAI
@@ -8215,7 +7190,6 @@ Partial Class frmMainWindow
         Me.btnExportMapAI.Location = New System.Drawing.Point(228, 22)
         Me.btnExportMapAI.Name = "btnExportMapAI"
         Me.btnExportMapAI.Size = New System.Drawing.Size(111, 25)
-        Me.btnExportMapAI.TabIndex = 681
         Me.btnExportMapAI.Text = "Export Map AI"
         '
         'GroupBoxW3X8Data
@@ -8224,8 +7198,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X8Data.Location = New System.Drawing.Point(365, 6)
         Me.GroupBoxW3X8Data.Name = "GroupBoxW3X8Data"
         Me.GroupBoxW3X8Data.Size = New System.Drawing.Size(104, 88)
-        Me.GroupBoxW3X8Data.TabIndex = 682
-        Me.GroupBoxW3X8Data.TabStop = False
         Me.GroupBoxW3X8Data.Text = "Data"
         '
         'GroupBoxW3X83AIStuff
@@ -8237,8 +7209,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X83AIStuff.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxW3X83AIStuff.Name = "GroupBoxW3X83AIStuff"
         Me.GroupBoxW3X83AIStuff.Size = New System.Drawing.Size(562, 133)
-        Me.GroupBoxW3X83AIStuff.TabIndex = 683
-        Me.GroupBoxW3X83AIStuff.TabStop = False
         Me.GroupBoxW3X83AIStuff.Text = "AI Stuff"
         '
         'GroupBoxW3X831GetNew
@@ -8248,8 +7218,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X831GetNew.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxW3X831GetNew.Name = "GroupBoxW3X831GetNew"
         Me.GroupBoxW3X831GetNew.Size = New System.Drawing.Size(231, 59)
-        Me.GroupBoxW3X831GetNew.TabIndex = 684
-        Me.GroupBoxW3X831GetNew.TabStop = False
         Me.GroupBoxW3X831GetNew.Text = "Get New"
         '
         'LinkLabelMoreAboutAIs
@@ -8257,7 +7225,6 @@ Partial Class frmMainWindow
         Me.LinkLabelMoreAboutAIs.Location = New System.Drawing.Point(104, 22)
         Me.LinkLabelMoreAboutAIs.Name = "LinkLabelMoreAboutAIs"
         Me.LinkLabelMoreAboutAIs.Size = New System.Drawing.Size(113, 20)
-        Me.LinkLabelMoreAboutAIs.TabIndex = 685
         Me.LinkLabelMoreAboutAIs.TabStop = True
         Me.LinkLabelMoreAboutAIs.Text = "More About A Is"
         '
@@ -8266,7 +7233,6 @@ Partial Class frmMainWindow
         Me.Button62.Location = New System.Drawing.Point(8, 22)
         Me.Button62.Name = "Button62"
         Me.Button62.Size = New System.Drawing.Size(90, 25)
-        Me.Button62.TabIndex = 686
         Me.Button62.Text = "Get new AI"
         '
         'GroupBoxW3X831Save
@@ -8276,8 +7242,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X831Save.Location = New System.Drawing.Point(245, 22)
         Me.GroupBoxW3X831Save.Name = "GroupBoxW3X831Save"
         Me.GroupBoxW3X831Save.Size = New System.Drawing.Size(303, 59)
-        Me.GroupBoxW3X831Save.TabIndex = 687
-        Me.GroupBoxW3X831Save.TabStop = False
         Me.GroupBoxW3X831Save.Text = "Save"
         '
         'Button61
@@ -8285,7 +7249,6 @@ Partial Class frmMainWindow
         Me.Button61.Location = New System.Drawing.Point(214, 22)
         Me.Button61.Name = "Button61"
         Me.Button61.Size = New System.Drawing.Size(75, 25)
-        Me.Button61.TabIndex = 688
         Me.Button61.Text = "Save AI"
         '
         'TextBox42
@@ -8293,14 +7256,12 @@ Partial Class frmMainWindow
         Me.TextBox42.Location = New System.Drawing.Point(8, 22)
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.Size = New System.Drawing.Size(200, 20)
-        Me.TextBox42.TabIndex = 689
         '
         'Label153
         '
         Me.Label153.Location = New System.Drawing.Point(8, 22)
         Me.Label153.Name = "Label153"
         Me.Label153.Size = New System.Drawing.Size(60, 20)
-        Me.Label153.TabIndex = 690
         Me.Label153.Text = "-"
         '
         'GroupBox96
@@ -8308,8 +7269,6 @@ Partial Class frmMainWindow
         Me.GroupBox96.Location = New System.Drawing.Point(82, 87)
         Me.GroupBox96.Name = "GroupBox96"
         Me.GroupBox96.Size = New System.Drawing.Size(68, 34)
-        Me.GroupBox96.TabIndex = 691
-        Me.GroupBox96.TabStop = False
         Me.GroupBox96.Text = "AI 2"
         '
         'GroupBox95
@@ -8317,8 +7276,6 @@ Partial Class frmMainWindow
         Me.GroupBox95.Location = New System.Drawing.Point(8, 87)
         Me.GroupBox95.Name = "GroupBox95"
         Me.GroupBox95.Size = New System.Drawing.Size(68, 34)
-        Me.GroupBox95.TabIndex = 692
-        Me.GroupBox95.TabStop = False
         Me.GroupBox95.Text = "AI 1"
         '
         'GroupBoxW3X8AIs
@@ -8327,8 +7284,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X8AIs.Location = New System.Drawing.Point(6, 100)
         Me.GroupBoxW3X8AIs.Name = "GroupBoxW3X8AIs"
         Me.GroupBoxW3X8AIs.Size = New System.Drawing.Size(584, 167)
-        Me.GroupBoxW3X8AIs.TabIndex = 693
-        Me.GroupBoxW3X8AIs.TabStop = False
         Me.GroupBoxW3X8AIs.Text = "A Is"
         '
         'GroupBoxW3X82CurrentlyInstalled
@@ -8337,8 +7292,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X82CurrentlyInstalled.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxW3X82CurrentlyInstalled.Name = "GroupBoxW3X82CurrentlyInstalled"
         Me.GroupBoxW3X82CurrentlyInstalled.Size = New System.Drawing.Size(82, 54)
-        Me.GroupBoxW3X82CurrentlyInstalled.TabIndex = 694
-        Me.GroupBoxW3X82CurrentlyInstalled.TabStop = False
         Me.GroupBoxW3X82CurrentlyInstalled.Text = "Currently Installed"
         '
         'btnImportMapAI
@@ -8346,7 +7299,6 @@ Partial Class frmMainWindow
         Me.btnImportMapAI.Location = New System.Drawing.Point(111, 22)
         Me.btnImportMapAI.Name = "btnImportMapAI"
         Me.btnImportMapAI.Size = New System.Drawing.Size(111, 25)
-        Me.btnImportMapAI.TabIndex = 695
         Me.btnImportMapAI.Text = "Import Map AI"
         '
         'GroupBoxW3X31ItemTyp
@@ -8355,8 +7307,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X31ItemTyp.Location = New System.Drawing.Point(205, 158)
         Me.GroupBoxW3X31ItemTyp.Name = "GroupBoxW3X31ItemTyp"
         Me.GroupBoxW3X31ItemTyp.Size = New System.Drawing.Size(82, 54)
-        Me.GroupBoxW3X31ItemTyp.TabIndex = 696
-        Me.GroupBoxW3X31ItemTyp.TabStop = False
         Me.GroupBoxW3X31ItemTyp.Text = "Item Typ"
         '
         'GroupBoxW3X31Image
@@ -8366,8 +7316,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X31Image.Location = New System.Drawing.Point(425, 6)
         Me.GroupBoxW3X31Image.Name = "GroupBoxW3X31Image"
         Me.GroupBoxW3X31Image.Size = New System.Drawing.Size(142, 124)
-        Me.GroupBoxW3X31Image.TabIndex = 697
-        Me.GroupBoxW3X31Image.TabStop = False
         Me.GroupBoxW3X31Image.Text = "Image"
         '
         'GroupBoxW3X31ItemPrice
@@ -8379,8 +7327,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X31ItemPrice.Location = New System.Drawing.Point(6, 158)
         Me.GroupBoxW3X31ItemPrice.Name = "GroupBoxW3X31ItemPrice"
         Me.GroupBoxW3X31ItemPrice.Size = New System.Drawing.Size(193, 80)
-        Me.GroupBoxW3X31ItemPrice.TabIndex = 698
-        Me.GroupBoxW3X31ItemPrice.TabStop = False
         Me.GroupBoxW3X31ItemPrice.Text = "Item Price"
         '
         'GroupBoxW3X31ItemInfo
@@ -8394,8 +7340,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X31ItemInfo.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X31ItemInfo.Name = "GroupBoxW3X31ItemInfo"
         Me.GroupBoxW3X31ItemInfo.Size = New System.Drawing.Size(413, 146)
-        Me.GroupBoxW3X31ItemInfo.TabIndex = 699
-        Me.GroupBoxW3X31ItemInfo.TabStop = False
         Me.GroupBoxW3X31ItemInfo.Text = "Item Info"
         '
         'GroupBoxW3X32Manipulation
@@ -8405,8 +7349,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32Manipulation.Location = New System.Drawing.Point(6, 394)
         Me.GroupBoxW3X32Manipulation.Name = "GroupBoxW3X32Manipulation"
         Me.GroupBoxW3X32Manipulation.Size = New System.Drawing.Size(142, 54)
-        Me.GroupBoxW3X32Manipulation.TabIndex = 700
-        Me.GroupBoxW3X32Manipulation.TabStop = False
         Me.GroupBoxW3X32Manipulation.Text = "Manipulation"
         '
         'LinkLabelW3X3HowTo
@@ -8414,7 +7356,6 @@ Partial Class frmMainWindow
         Me.LinkLabelW3X3HowTo.Location = New System.Drawing.Point(8, 22)
         Me.LinkLabelW3X3HowTo.Name = "LinkLabelW3X3HowTo"
         Me.LinkLabelW3X3HowTo.Size = New System.Drawing.Size(50, 20)
-        Me.LinkLabelW3X3HowTo.TabIndex = 701
         Me.LinkLabelW3X3HowTo.TabStop = True
         Me.LinkLabelW3X3HowTo.Text = "How To"
         '
@@ -8427,8 +7368,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32Strings.Location = New System.Drawing.Point(6, 236)
         Me.GroupBoxW3X32Strings.Name = "GroupBoxW3X32Strings"
         Me.GroupBoxW3X32Strings.Size = New System.Drawing.Size(203, 152)
-        Me.GroupBoxW3X32Strings.TabIndex = 702
-        Me.GroupBoxW3X32Strings.TabStop = False
         Me.GroupBoxW3X32Strings.Text = "Strings"
         '
         'GroupBoxW3X32ItemIcon
@@ -8442,8 +7381,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32ItemIcon.Location = New System.Drawing.Point(215, 236)
         Me.GroupBoxW3X32ItemIcon.Name = "GroupBoxW3X32ItemIcon"
         Me.GroupBoxW3X32ItemIcon.Size = New System.Drawing.Size(470, 85)
-        Me.GroupBoxW3X32ItemIcon.TabIndex = 703
-        Me.GroupBoxW3X32ItemIcon.TabStop = False
         Me.GroupBoxW3X32ItemIcon.Text = "Item Icon"
         '
         'LinkLabelW3XItemIcoPreview
@@ -8451,7 +7388,6 @@ Partial Class frmMainWindow
         Me.LinkLabelW3XItemIcoPreview.Location = New System.Drawing.Point(8, 92)
         Me.LinkLabelW3XItemIcoPreview.Name = "LinkLabelW3XItemIcoPreview"
         Me.LinkLabelW3XItemIcoPreview.Size = New System.Drawing.Size(120, 20)
-        Me.LinkLabelW3XItemIcoPreview.TabIndex = 704
         Me.LinkLabelW3XItemIcoPreview.TabStop = True
         Me.LinkLabelW3XItemIcoPreview.Text = "Item Ico Preview"
         '
@@ -8461,8 +7397,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32TextAndTooltip.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X32TextAndTooltip.Name = "GroupBoxW3X32TextAndTooltip"
         Me.GroupBoxW3X32TextAndTooltip.Size = New System.Drawing.Size(545, 224)
-        Me.GroupBoxW3X32TextAndTooltip.TabIndex = 705
-        Me.GroupBoxW3X32TextAndTooltip.TabStop = False
         Me.GroupBoxW3X32TextAndTooltip.Text = "Text And Tooltip"
         '
         'TabControl8
@@ -8473,7 +7407,6 @@ Partial Class frmMainWindow
         Me.TabControl8.Name = "TabControl8"
         Me.TabControl8.SelectedIndex = 0
         Me.TabControl8.Size = New System.Drawing.Size(523, 190)
-        Me.TabControl8.TabIndex = 706
         '
         'TabPageW3X32NameDesc
         '
@@ -8482,7 +7415,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X32NameDesc.Controls.Add(Me.LabelW3X321ItemDesc)
         Me.TabPageW3X32NameDesc.Controls.Add(Me.TextBox17)
         Me.TabPageW3X32NameDesc.Name = "TabPageW3X32NameDesc"
-        Me.TabPageW3X32NameDesc.TabIndex = 707
         Me.TabPageW3X32NameDesc.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X32NameDesc.UseVisualStyleBackColor = True
         Me.TabPageW3X32NameDesc.Text = "Name Desc"
@@ -8496,7 +7428,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X32Tooltip.Controls.Add(Me.LabelW3X323BuyString)
         Me.TabPageW3X32Tooltip.Controls.Add(Me.TextBox19)
         Me.TabPageW3X32Tooltip.Name = "TabPageW3X32Tooltip"
-        Me.TabPageW3X32Tooltip.TabIndex = 708
         Me.TabPageW3X32Tooltip.Padding = New System.Windows.Forms.Padding(3)
         Me.TabPageW3X32Tooltip.UseVisualStyleBackColor = True
         Me.TabPageW3X32Tooltip.Text = "Tooltip"
@@ -8507,8 +7438,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X521HeroStats.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X521HeroStats.Name = "GroupBoxW3X521HeroStats"
         Me.GroupBoxW3X521HeroStats.Size = New System.Drawing.Size(136, 56)
-        Me.GroupBoxW3X521HeroStats.TabIndex = 709
-        Me.GroupBoxW3X521HeroStats.TabStop = False
         Me.GroupBoxW3X521HeroStats.Text = "Hero Stats"
         '
         'cbxUnitIsHero
@@ -8516,7 +7445,6 @@ Partial Class frmMainWindow
         Me.cbxUnitIsHero.Location = New System.Drawing.Point(8, 22)
         Me.cbxUnitIsHero.Name = "cbxUnitIsHero"
         Me.cbxUnitIsHero.Size = New System.Drawing.Size(114, 22)
-        Me.cbxUnitIsHero.TabIndex = 710
         Me.cbxUnitIsHero.Text = "Unit Is Hero"
         '
         'GroupBoxW3X72AddTextFrom
@@ -8528,50 +7456,43 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X72AddTextFrom.Controls.Add(Me.btnATFGradient)
         Me.GroupBoxW3X72AddTextFrom.Location = New System.Drawing.Point(8, 274)
         Me.GroupBoxW3X72AddTextFrom.Name = "GroupBoxW3X72AddTextFrom"
-        Me.GroupBoxW3X72AddTextFrom.Size = New System.Drawing.Size(458, 90)
-        Me.GroupBoxW3X72AddTextFrom.TabIndex = 711
-        Me.GroupBoxW3X72AddTextFrom.TabStop = False
+        Me.GroupBoxW3X72AddTextFrom.Size = New System.Drawing.Size(374, 90)
         Me.GroupBoxW3X72AddTextFrom.Text = "Add Text From"
         '
         'btnATFGradient
         '
-        Me.btnATFGradient.Location = New System.Drawing.Point(125, 53)
+        Me.btnATFGradient.Location = New System.Drawing.Point(97, 53)
         Me.btnATFGradient.Name = "btnATFGradient"
-        Me.btnATFGradient.Size = New System.Drawing.Size(104, 25)
-        Me.btnATFGradient.TabIndex = 712
-        Me.btnATFGradient.Text = "ATF Gradient"
+        Me.btnATFGradient.Size = New System.Drawing.Size(76, 25)
+        Me.btnATFGradient.Text = "Gradient"
         '
         'btnATFColorizer
         '
         Me.btnATFColorizer.Location = New System.Drawing.Point(8, 53)
         Me.btnATFColorizer.Name = "btnATFColorizer"
-        Me.btnATFColorizer.Size = New System.Drawing.Size(111, 25)
-        Me.btnATFColorizer.TabIndex = 713
-        Me.btnATFColorizer.Text = "ATF Colorizer"
+        Me.btnATFColorizer.Size = New System.Drawing.Size(83, 25)
+        Me.btnATFColorizer.Text = "Colorizer"
         '
         'btnATFUnitDesigner
         '
-        Me.btnATFUnitDesigner.Location = New System.Drawing.Point(305, 22)
+        Me.btnATFUnitDesigner.Location = New System.Drawing.Point(249, 22)
         Me.btnATFUnitDesigner.Name = "btnATFUnitDesigner"
-        Me.btnATFUnitDesigner.Size = New System.Drawing.Size(139, 25)
-        Me.btnATFUnitDesigner.TabIndex = 714
-        Me.btnATFUnitDesigner.Text = "ATF Unit Designer"
+        Me.btnATFUnitDesigner.Size = New System.Drawing.Size(111, 25)
+        Me.btnATFUnitDesigner.Text = "Unit designer"
         '
         'btnATFSkillDesigner
         '
-        Me.btnATFSkillDesigner.Location = New System.Drawing.Point(153, 22)
+        Me.btnATFSkillDesigner.Location = New System.Drawing.Point(125, 22)
         Me.btnATFSkillDesigner.Name = "btnATFSkillDesigner"
-        Me.btnATFSkillDesigner.Size = New System.Drawing.Size(146, 25)
-        Me.btnATFSkillDesigner.TabIndex = 715
-        Me.btnATFSkillDesigner.Text = "ATF Skill Designer"
+        Me.btnATFSkillDesigner.Size = New System.Drawing.Size(118, 25)
+        Me.btnATFSkillDesigner.Text = "Skill designer"
         '
         'btnATFItemDesigner
         '
         Me.btnATFItemDesigner.Location = New System.Drawing.Point(8, 22)
         Me.btnATFItemDesigner.Name = "btnATFItemDesigner"
-        Me.btnATFItemDesigner.Size = New System.Drawing.Size(139, 25)
-        Me.btnATFItemDesigner.TabIndex = 716
-        Me.btnATFItemDesigner.Text = "ATF Item Designer"
+        Me.btnATFItemDesigner.Size = New System.Drawing.Size(111, 25)
+        Me.btnATFItemDesigner.Text = "Item designer"
         '
         'GroupBoxW3X9JustForMe
         '
@@ -8580,8 +7501,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X9JustForMe.Location = New System.Drawing.Point(147, 6)
         Me.GroupBoxW3X9JustForMe.Name = "GroupBoxW3X9JustForMe"
         Me.GroupBoxW3X9JustForMe.Size = New System.Drawing.Size(178, 59)
-        Me.GroupBoxW3X9JustForMe.TabIndex = 717
-        Me.GroupBoxW3X9JustForMe.TabStop = False
         Me.GroupBoxW3X9JustForMe.Text = "Just For Me"
         '
         'ListView16
@@ -8594,7 +7513,6 @@ Partial Class frmMainWindow
         Me.ListView16.Location = New System.Drawing.Point(8, 22)
         Me.ListView16.Name = "ListView16"
         Me.ListView16.Size = New System.Drawing.Size(260, 60)
-        Me.ListView16.TabIndex = 718
         '
         'ColumnHeader45
         '
@@ -8609,14 +7527,12 @@ Partial Class frmMainWindow
         Me.TextBox43.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox43.Name = "TextBox43"
         Me.TextBox43.Size = New System.Drawing.Size(560, 60)
-        Me.TextBox43.TabIndex = 719
         '
         'chkboxSkillIsAutocast
         '
         Me.chkboxSkillIsAutocast.Location = New System.Drawing.Point(156, 187)
         Me.chkboxSkillIsAutocast.Name = "chkboxSkillIsAutocast"
         Me.chkboxSkillIsAutocast.Size = New System.Drawing.Size(149, 22)
-        Me.chkboxSkillIsAutocast.TabIndex = 720
         Me.chkboxSkillIsAutocast.Text = "Skill Is Autocast"
         '
         'btnCopySkillTurnOffAutoCast
@@ -8624,7 +7540,6 @@ Partial Class frmMainWindow
         Me.btnCopySkillTurnOffAutoCast.Location = New System.Drawing.Point(8, 146)
         Me.btnCopySkillTurnOffAutoCast.Name = "btnCopySkillTurnOffAutoCast"
         Me.btnCopySkillTurnOffAutoCast.Size = New System.Drawing.Size(223, 25)
-        Me.btnCopySkillTurnOffAutoCast.TabIndex = 721
         Me.btnCopySkillTurnOffAutoCast.Text = "Copy Skill Turn Off Auto Cast"
         '
         'Button69
@@ -8632,7 +7547,6 @@ Partial Class frmMainWindow
         Me.Button69.Location = New System.Drawing.Point(172, 22)
         Me.Button69.Name = "Button69"
         Me.Button69.Size = New System.Drawing.Size(97, 25)
-        Me.Button69.TabIndex = 722
         Me.Button69.Text = "Machine IDs"
         '
         'GroupBoxCalculatorPlugins
@@ -8642,8 +7556,6 @@ Partial Class frmMainWindow
         Me.GroupBoxCalculatorPlugins.Location = New System.Drawing.Point(180, 261)
         Me.GroupBoxCalculatorPlugins.Name = "GroupBoxCalculatorPlugins"
         Me.GroupBoxCalculatorPlugins.Size = New System.Drawing.Size(572, 179)
-        Me.GroupBoxCalculatorPlugins.TabIndex = 723
-        Me.GroupBoxCalculatorPlugins.TabStop = False
         Me.GroupBoxCalculatorPlugins.Text = "Calculator Plugins"
         '
         'GroupBoxCPDetails
@@ -8654,8 +7566,6 @@ Partial Class frmMainWindow
         Me.GroupBoxCPDetails.Location = New System.Drawing.Point(236, 22)
         Me.GroupBoxCPDetails.Name = "GroupBoxCPDetails"
         Me.GroupBoxCPDetails.Size = New System.Drawing.Size(322, 145)
-        Me.GroupBoxCPDetails.TabIndex = 724
-        Me.GroupBoxCPDetails.TabStop = False
         Me.GroupBoxCPDetails.Text = "Details"
         '
         'LinkLabelGetPlugins
@@ -8663,7 +7573,6 @@ Partial Class frmMainWindow
         Me.LinkLabelGetPlugins.Location = New System.Drawing.Point(97, 108)
         Me.LinkLabelGetPlugins.Name = "LinkLabelGetPlugins"
         Me.LinkLabelGetPlugins.Size = New System.Drawing.Size(85, 20)
-        Me.LinkLabelGetPlugins.TabIndex = 725
         Me.LinkLabelGetPlugins.TabStop = True
         Me.LinkLabelGetPlugins.Text = "Get Plugins"
         '
@@ -8672,7 +7581,6 @@ Partial Class frmMainWindow
         Me.ButtonLaunchCP.Location = New System.Drawing.Point(8, 108)
         Me.ButtonLaunchCP.Name = "ButtonLaunchCP"
         Me.ButtonLaunchCP.Size = New System.Drawing.Size(83, 25)
-        Me.ButtonLaunchCP.TabIndex = 726
         Me.ButtonLaunchCP.Text = "Launch CP"
         '
         'TextBox44
@@ -8682,7 +7590,6 @@ Partial Class frmMainWindow
         Me.TextBox44.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.TextBox44.Name = "TextBox44"
         Me.TextBox44.Size = New System.Drawing.Size(300, 80)
-        Me.TextBox44.TabIndex = 727
         '
         'GroupBoxCPChoosePlugin
         '
@@ -8690,8 +7597,6 @@ Partial Class frmMainWindow
         Me.GroupBoxCPChoosePlugin.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxCPChoosePlugin.Name = "GroupBoxCPChoosePlugin"
         Me.GroupBoxCPChoosePlugin.Size = New System.Drawing.Size(222, 134)
-        Me.GroupBoxCPChoosePlugin.TabIndex = 728
-        Me.GroupBoxCPChoosePlugin.TabStop = False
         Me.GroupBoxCPChoosePlugin.Text = "Choose Plugin"
         '
         'ListView15
@@ -8704,7 +7609,6 @@ Partial Class frmMainWindow
         Me.ListView15.Location = New System.Drawing.Point(8, 22)
         Me.ListView15.Name = "ListView15"
         Me.ListView15.Size = New System.Drawing.Size(200, 100)
-        Me.ListView15.TabIndex = 729
         '
         'ColumnHeader46
         '
@@ -8721,8 +7625,6 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Please.Location = New System.Drawing.Point(618, 593)
         Me.GroupBoxW3X1Please.Name = "GroupBoxW3X1Please"
         Me.GroupBoxW3X1Please.Size = New System.Drawing.Size(149, 132)
-        Me.GroupBoxW3X1Please.TabIndex = 730
-        Me.GroupBoxW3X1Please.TabStop = False
         Me.GroupBoxW3X1Please.Text = "Please"
         '
         'LinkLabel32
@@ -8730,7 +7632,6 @@ Partial Class frmMainWindow
         Me.LinkLabel32.Location = New System.Drawing.Point(8, 100)
         Me.LinkLabel32.Name = "LinkLabel32"
         Me.LinkLabel32.Size = New System.Drawing.Size(120, 20)
-        Me.LinkLabel32.TabIndex = 731
         Me.LinkLabel32.TabStop = True
         Me.LinkLabel32.Text = "Tell me about it"
         '
@@ -8739,7 +7640,6 @@ Partial Class frmMainWindow
         Me.LinkLabel31.Location = New System.Drawing.Point(8, 74)
         Me.LinkLabel31.Name = "LinkLabel31"
         Me.LinkLabel31.Size = New System.Drawing.Size(127, 20)
-        Me.LinkLabel31.TabIndex = 732
         Me.LinkLabel31.TabStop = True
         Me.LinkLabel31.Text = "Request a feature"
         '
@@ -8748,7 +7648,6 @@ Partial Class frmMainWindow
         Me.LinkLabel30.Location = New System.Drawing.Point(8, 48)
         Me.LinkLabel30.Name = "LinkLabel30"
         Me.LinkLabel30.Size = New System.Drawing.Size(92, 20)
-        Me.LinkLabel30.TabIndex = 733
         Me.LinkLabel30.TabStop = True
         Me.LinkLabel30.Text = "Report a bug"
         '
@@ -8757,7 +7656,6 @@ Partial Class frmMainWindow
         Me.LinkLabelW3X11.Location = New System.Drawing.Point(8, 22)
         Me.LinkLabelW3X11.Name = "LinkLabelW3X11"
         Me.LinkLabelW3X11.Size = New System.Drawing.Size(85, 20)
-        Me.LinkLabelW3X11.TabIndex = 734
         Me.LinkLabelW3X11.TabStop = True
         Me.LinkLabelW3X11.Text = "Please read"
         '
@@ -8835,427 +7733,6 @@ Partial Class frmMainWindow
         CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SplitContainer5, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.TabControl1.ResumeLayout(False)
-        Me.TabPageItem.ResumeLayout(False)
-        Me.TabPageItem.PerformLayout()
-        Me.GroupBoxItemInput.ResumeLayout(False)
-        Me.GroupBoxItemInput.PerformLayout()
-        Me.TabPageSkill.ResumeLayout(False)
-        Me.TabPageSkill.PerformLayout()
-        Me.TabPageConfig.ResumeLayout(False)
-        Me.TabPageConfig.PerformLayout()
-        Me.GroupBoxItemPreview.ResumeLayout(False)
-        Me.GroupBoxItemPreview.PerformLayout()
-        Me.GroupBoxConfigItemQuality.ResumeLayout(False)
-        Me.GroupBoxConfigItemQuality.PerformLayout()
-        Me.GroupBoxConfig1Add.ResumeLayout(False)
-        Me.GroupBoxConfig1Add.PerformLayout()
-        Me.GroupBoxConfigItemTyp.ResumeLayout(False)
-        Me.GroupBoxConfigItemTyp.PerformLayout()
-        Me.GroupBoxConfig2Add.ResumeLayout(False)
-        Me.GroupBoxConfig2Add.PerformLayout()
-        Me.ToolStrip1.ResumeLayout(False)
-        Me.ToolStrip1.PerformLayout()
-        Me.GroupBoxConfigItemClass.ResumeLayout(False)
-        Me.GroupBoxConfigItemClass.PerformLayout()
-        Me.GroupBoxW3XCMain.ResumeLayout(False)
-        Me.GroupBoxW3XCMain.PerformLayout()
-        Me.GroupBox1.ResumeLayout(False)
-        Me.GroupBox1.PerformLayout()
-        Me.GroupBox2.ResumeLayout(False)
-        Me.GroupBox2.PerformLayout()
-        Me.TabPageQuest.ResumeLayout(False)
-        Me.TabPageQuest.PerformLayout()
-        Me.TabPage1.ResumeLayout(False)
-        Me.TabPage1.PerformLayout()
-        Me.GroupBox3.ResumeLayout(False)
-        Me.GroupBox3.PerformLayout()
-        Me.GroupBoxConfigGeneralColors.ResumeLayout(False)
-        Me.GroupBoxConfigGeneralColors.PerformLayout()
-        Me.StatusStrip1.ResumeLayout(False)
-        Me.StatusStrip1.PerformLayout()
-        Me.GroupBoxConfig5Add.ResumeLayout(False)
-        Me.GroupBoxConfig5Add.PerformLayout()
-        Me.GroupBoxSavedItems.ResumeLayout(False)
-        Me.GroupBoxSavedItems.PerformLayout()
-        Me.GroupBoxSavedSkills.ResumeLayout(False)
-        Me.GroupBoxSavedSkills.PerformLayout()
-        Me.GroupBoxSkillPreview.ResumeLayout(False)
-        Me.GroupBoxSkillPreview.PerformLayout()
-        Me.GroupBoxConfig7VersionInfo.ResumeLayout(False)
-        Me.GroupBoxConfig7VersionInfo.PerformLayout()
-        Me.GroupBoxSkillInput.ResumeLayout(False)
-        Me.GroupBoxSkillInput.PerformLayout()
-        Me.ContextMenuStrip4.ResumeLayout(False)
-        Me.GroupBoxW3X1Readme.ResumeLayout(False)
-        Me.GroupBoxW3X1Readme.PerformLayout()
-        Me.GroupBoxW3X12Adv.ResumeLayout(False)
-        Me.GroupBoxW3X12Adv.PerformLayout()
-        Me.GroupBoxW3X12W3Path.ResumeLayout(False)
-        Me.GroupBoxW3X12W3Path.PerformLayout()
-        Me.GroupBoxConfig22Strings.ResumeLayout(False)
-        Me.GroupBoxConfig22Strings.PerformLayout()
-        Me.GroupBoxConfig1SupportThisTool.ResumeLayout(False)
-        Me.GroupBoxConfig1SupportThisTool.PerformLayout()
-        Me.GroupBoxConfig1AutoSave.ResumeLayout(False)
-        Me.GroupBoxConfig1AutoSave.PerformLayout()
-        Me.GroupBoxConfig1GeneralSettings.ResumeLayout(False)
-        Me.GroupBoxConfig1GeneralSettings.PerformLayout()
-        Me.GroupBoxConfig7IncreaseLimits.ResumeLayout(False)
-        Me.GroupBoxConfig7IncreaseLimits.PerformLayout()
-        Me.GroupBoxConfig7Account.ResumeLayout(False)
-        Me.GroupBoxConfig7Account.PerformLayout()
-        Me.GroupBoxConfig4Strings.ResumeLayout(False)
-        Me.GroupBoxConfig4Strings.PerformLayout()
-        Me.GroupBoxConfig3ColorSkillName.ResumeLayout(False)
-        Me.GroupBoxConfig3ColorSkillName.PerformLayout()
-        Me.TabPageUnit.ResumeLayout(False)
-        Me.TabPageUnit.PerformLayout()
-        Me.TabPageUpgrade.ResumeLayout(False)
-        Me.TabPageUpgrade.PerformLayout()
-        Me.TabPageW3XCopyData.ResumeLayout(False)
-        Me.TabPageW3XCopyData.PerformLayout()
-        Me.GroupBoxUnitInput.ResumeLayout(False)
-        Me.GroupBoxUnitInput.PerformLayout()
-        Me.GroupBoxHeroStats.ResumeLayout(False)
-        Me.GroupBoxHeroStats.PerformLayout()
-        Me.GroupBoxW3X2UpgradesData.ResumeLayout(False)
-        Me.GroupBoxW3X2UpgradesData.PerformLayout()
-        Me.GroupBoxW3X2UnitData.ResumeLayout(False)
-        Me.GroupBoxW3X2UnitData.PerformLayout()
-        Me.GroupBoxW3X2SkillData.ResumeLayout(False)
-        Me.GroupBoxW3X2SkillData.PerformLayout()
-        Me.GroupBoxW3X2ItemData.ResumeLayout(False)
-        Me.GroupBoxW3X2ItemData.PerformLayout()
-        Me.GroupBox1SkillAdvanced.ResumeLayout(False)
-        Me.GroupBox1SkillAdvanced.PerformLayout()
-        Me.TabControl4.ResumeLayout(False)
-        Me.TabPageConfig2Item.ResumeLayout(False)
-        Me.TabPageConfig2Item.PerformLayout()
-        Me.TabPageConfig2Skill.ResumeLayout(False)
-        Me.TabPageConfig2Skill.PerformLayout()
-        Me.TabPageConfig2Unit.ResumeLayout(False)
-        Me.TabPageConfig2Unit.PerformLayout()
-        Me.GroupBoxConfig23Layout.ResumeLayout(False)
-        Me.GroupBoxConfig23Layout.PerformLayout()
-        Me.TabControl9.ResumeLayout(False)
-        Me.TabPageConfig23StatsHero.ResumeLayout(False)
-        Me.TabPageConfig23StatsHero.PerformLayout()
-        Me.TabPageConfig23StatsUnit.ResumeLayout(False)
-        Me.TabPageConfig23StatsUnit.PerformLayout()
-        Me.GroupBoxConfig233UnitTextLayout.ResumeLayout(False)
-        Me.GroupBoxConfig233UnitTextLayout.PerformLayout()
-        Me.TabPageConfig2More.ResumeLayout(False)
-        Me.TabPageConfig2More.PerformLayout()
-        Me.GroupBoxW3X1MapPreview.ResumeLayout(False)
-        Me.GroupBoxW3X1MapPreview.PerformLayout()
-        Me.TabPageW3XTools.ResumeLayout(False)
-        Me.TabPageW3XTools.PerformLayout()
-        Me.GroupBoxW3XDConverter.ResumeLayout(False)
-        Me.GroupBoxW3XDConverter.PerformLayout()
-        Me.GroupBoxW3XD1List.ResumeLayout(False)
-        Me.GroupBoxW3XD1List.PerformLayout()
-        Me.GroupBoxConfig6LanguageInfo.ResumeLayout(False)
-        Me.GroupBoxConfig6LanguageInfo.PerformLayout()
-        Me.GroupBoxW3XAAddNewFile.ResumeLayout(False)
-        Me.GroupBoxW3XAAddNewFile.PerformLayout()
-        Me.GroupBoxW3XAManage.ResumeLayout(False)
-        Me.GroupBoxW3XAManage.PerformLayout()
-        Me.GroupBoxW3XAImportedFiles.ResumeLayout(False)
-        Me.GroupBoxW3XAImportedFiles.PerformLayout()
-        Me.GroupBoxConfigSkillTyp.ResumeLayout(False)
-        Me.GroupBoxConfigSkillTyp.PerformLayout()
-        Me.GroupBoxConfigGeneralAdvSettings.ResumeLayout(False)
-        Me.GroupBoxConfigGeneralAdvSettings.PerformLayout()
-        Me.TabControl3.ResumeLayout(False)
-        Me.TabPageConfigAdvGeneral.ResumeLayout(False)
-        Me.TabPageConfigAdvGeneral.PerformLayout()
-        Me.TabPageConfigAdvLayout.ResumeLayout(False)
-        Me.TabPageConfigAdvLayout.PerformLayout()
-        Me.GroupBoxConfig22SkillTextLayout.ResumeLayout(False)
-        Me.GroupBoxConfig22SkillTextLayout.PerformLayout()
-        Me.GroupBoxConfig21ItemTextLayout.ResumeLayout(False)
-        Me.GroupBoxConfig21ItemTextLayout.PerformLayout()
-        Me.TabPageConfigAdvAdvLayout.ResumeLayout(False)
-        Me.TabPageConfigAdvAdvLayout.PerformLayout()
-        Me.TabPageConfigAdvStrings.ResumeLayout(False)
-        Me.TabPageConfigAdvStrings.PerformLayout()
-        Me.GroupBoxConfig3Item.ResumeLayout(False)
-        Me.GroupBoxConfig3Item.PerformLayout()
-        Me.TabPageColorize.ResumeLayout(False)
-        Me.TabPageColorize.PerformLayout()
-        Me.GroupBoxConfig3Add.ResumeLayout(False)
-        Me.GroupBoxConfig3Add.PerformLayout()
-        Me.GroupBoxConfigItemBoosts.ResumeLayout(False)
-        Me.GroupBoxConfigItemBoosts.PerformLayout()
-        Me.TabPageConfigAdvLimits.ResumeLayout(False)
-        Me.TabPageConfigAdvLimits.PerformLayout()
-        Me.GroupBoxConfig4Add.ResumeLayout(False)
-        Me.GroupBoxConfig4Add.PerformLayout()
-        Me.GroupBoxSkillCopyBtns.ResumeLayout(False)
-        Me.GroupBoxSkillCopyBtns.PerformLayout()
-        Me.TabPageCalculators.ResumeLayout(False)
-        Me.TabPageCalculators.PerformLayout()
-        Me.TabPageW3XImport.ResumeLayout(False)
-        Me.TabPageW3XImport.PerformLayout()
-        Me.GroupBoxMiscCalcs.ResumeLayout(False)
-        Me.GroupBoxMiscCalcs.PerformLayout()
-        Me.GroupBoxDamageCalculator.ResumeLayout(False)
-        Me.GroupBoxDamageCalculator.PerformLayout()
-        Me.GroupBox28.ResumeLayout(False)
-        Me.GroupBox28.PerformLayout()
-        Me.GroupBoxArmorCalculator.ResumeLayout(False)
-        Me.GroupBoxArmorCalculator.PerformLayout()
-        Me.TabControl5.ResumeLayout(False)
-        Me.TabPageW3X.ResumeLayout(False)
-        Me.TabPageW3X.PerformLayout()
-        Me.TabPageW3XItems.ResumeLayout(False)
-        Me.TabPageW3XItems.PerformLayout()
-        Me.TabPageW3XSkills.ResumeLayout(False)
-        Me.TabPageW3XSkills.PerformLayout()
-        Me.TabPageW3XTrigger.ResumeLayout(False)
-        Me.TabPageW3XTrigger.PerformLayout()
-        Me.TabPageW3XMisc.ResumeLayout(False)
-        Me.TabPageW3XMisc.PerformLayout()
-        Me.GroupBoxW3X3EditItem.ResumeLayout(False)
-        Me.GroupBoxW3X3EditItem.PerformLayout()
-        Me.GroupBoxW3X3Items.ResumeLayout(False)
-        Me.GroupBoxW3X3Items.PerformLayout()
-        Me.GroupBoxW3X4EditSkills.ResumeLayout(False)
-        Me.GroupBoxW3X4EditSkills.PerformLayout()
-        Me.GroupBoxW3X4Skills.ResumeLayout(False)
-        Me.GroupBoxW3X4Skills.PerformLayout()
-        Me.GroupBox34.ResumeLayout(False)
-        Me.GroupBox34.PerformLayout()
-        Me.TabPageNameGen.ResumeLayout(False)
-        Me.TabPageNameGen.PerformLayout()
-        Me.GroupBoxRNGGeneratedNames.ResumeLayout(False)
-        Me.GroupBoxRNGGeneratedNames.PerformLayout()
-        Me.GroupBoxGenerateNames.ResumeLayout(False)
-        Me.GroupBoxGenerateNames.PerformLayout()
-        Me.GroupBoxRNGChooseList.ResumeLayout(False)
-        Me.GroupBoxRNGChooseList.PerformLayout()
-        Me.GroupBoxRNGSetup.ResumeLayout(False)
-        Me.GroupBoxRNGSetup.PerformLayout()
-        Me.GroupBoxRNGLog.ResumeLayout(False)
-        Me.GroupBoxRNGLog.PerformLayout()
-        Me.GroupBoxRNGDetails.ResumeLayout(False)
-        Me.GroupBoxRNGDetails.PerformLayout()
-        Me.GroupBoxRNGListsResult.ResumeLayout(False)
-        Me.GroupBoxRNGListsResult.PerformLayout()
-        Me.GroupBoxRNGSearchOnline.ResumeLayout(False)
-        Me.GroupBoxRNGSearchOnline.PerformLayout()
-        Me.GroupBoxEffectiveHPCalc.ResumeLayout(False)
-        Me.GroupBoxEffectiveHPCalc.PerformLayout()
-        Me.GroupBoxEHPCResult.ResumeLayout(False)
-        Me.GroupBoxEHPCResult.PerformLayout()
-        Me.GroupBoxExpCalculator.ResumeLayout(False)
-        Me.GroupBoxExpCalculator.PerformLayout()
-        Me.GroupBoxECResult.ResumeLayout(False)
-        Me.GroupBoxECResult.PerformLayout()
-        Me.GroupBoxSkillManacost.ResumeLayout(False)
-        Me.GroupBoxSkillManacost.PerformLayout()
-        Me.GroupBoxBattleSim.ResumeLayout(False)
-        Me.GroupBoxBattleSim.PerformLayout()
-        Me.GroupBoxBCResult.ResumeLayout(False)
-        Me.GroupBoxBCResult.PerformLayout()
-        Me.GroupBoxBCHero2.ResumeLayout(False)
-        Me.GroupBoxBCHero2.PerformLayout()
-        Me.GroupBoxBCHero1.ResumeLayout(False)
-        Me.GroupBoxBCHero1.PerformLayout()
-        Me.cmsSavedItems.ResumeLayout(False)
-        Me.GroupBoxW3X1NewProject.ResumeLayout(False)
-        Me.GroupBoxW3X1NewProject.PerformLayout()
-        Me.GroupBoxW3X1Project.ResumeLayout(False)
-        Me.GroupBoxW3X1Project.PerformLayout()
-        Me.GroupBoxW3x14Manage.ResumeLayout(False)
-        Me.GroupBoxW3x14Manage.PerformLayout()
-        Me.GroupBoxW3x14Map.ResumeLayout(False)
-        Me.GroupBoxW3x14Map.PerformLayout()
-        Me.GroupBoxW3X1OpenProject.ResumeLayout(False)
-        Me.GroupBoxW3X1OpenProject.PerformLayout()
-        Me.GroupBoxConfig21BuyString.ResumeLayout(False)
-        Me.GroupBoxConfig21BuyString.PerformLayout()
-        Me.GroupBoxGradientTextGen.ResumeLayout(False)
-        Me.GroupBoxGradientTextGen.PerformLayout()
-        Me.GroupBoxTextBuilder.ResumeLayout(False)
-        Me.GroupBoxTextBuilder.PerformLayout()
-        Me.GroupBoxColorString.ResumeLayout(False)
-        Me.GroupBoxColorString.PerformLayout()
-        Me.TabControl6.ResumeLayout(False)
-        Me.TabPageW3X3Summary.ResumeLayout(False)
-        Me.TabPageW3X3Summary.PerformLayout()
-        Me.TabPageW3X3General.ResumeLayout(False)
-        Me.TabPageW3X3General.PerformLayout()
-        Me.TabPageW3X3DetailsData.ResumeLayout(False)
-        Me.TabPageW3X3DetailsData.PerformLayout()
-        Me.SplitContainer1.Panel1.ResumeLayout(False)
-        Me.SplitContainer1.Panel2.ResumeLayout(False)
-        Me.SplitContainer1.ResumeLayout(False)
-        Me.GroupBoxW3X32Data.ResumeLayout(False)
-        Me.GroupBoxW3X32Data.PerformLayout()
-        Me.GroupBoxW3X32ItemData.ResumeLayout(False)
-        Me.GroupBoxW3X32ItemData.PerformLayout()
-        Me.GroupBoxW3X6Trigger.ResumeLayout(False)
-        Me.GroupBoxW3X6Trigger.PerformLayout()
-        Me.GroupBoxW3X9Tweaks.ResumeLayout(False)
-        Me.GroupBoxW3X9Tweaks.PerformLayout()
-        Me.ContextMenuStrip1.ResumeLayout(False)
-        Me.TabPageW3X3Advanced.ResumeLayout(False)
-        Me.TabPageW3X3Advanced.PerformLayout()
-        Me.TabPageW3X3Skills.ResumeLayout(False)
-        Me.TabPageW3X3Skills.PerformLayout()
-        Me.GroupBoxW3X33AddAbility.ResumeLayout(False)
-        Me.GroupBoxW3X33AddAbility.PerformLayout()
-        Me.GroupBoxW3X33List.ResumeLayout(False)
-        Me.GroupBoxW3X33List.PerformLayout()
-        Me.TabPageW3XAI.ResumeLayout(False)
-        Me.TabPageW3XAI.PerformLayout()
-        Me.TabPageW3XImportedFiles.ResumeLayout(False)
-        Me.TabPageW3XImportedFiles.PerformLayout()
-        Me.GroupBoxW3X1Config.ResumeLayout(False)
-        Me.GroupBoxW3X1Config.PerformLayout()
-        Me.GroupBoxW3X6Other.ResumeLayout(False)
-        Me.GroupBoxW3X6Other.PerformLayout()
-        Me.GroupBoxW3X6MapScript.ResumeLayout(False)
-        Me.GroupBoxW3X6MapScript.PerformLayout()
-        Me.GroupBoxW3X6Variables.ResumeLayout(False)
-        Me.GroupBoxW3X6Variables.PerformLayout()
-        Me.GroupBoxW3X6TriggerEditor.ResumeLayout(False)
-        Me.GroupBoxW3X6TriggerEditor.PerformLayout()
-        Me.GroupBoxW3X1TempData.ResumeLayout(False)
-        Me.GroupBoxW3X1TempData.PerformLayout()
-        Me.GroupBox73.ResumeLayout(False)
-        Me.GroupBox73.PerformLayout()
-        Me.GroupBoxW3X33AbilityInfo.ResumeLayout(False)
-        Me.GroupBoxW3X33AbilityInfo.PerformLayout()
-        Me.TabPageW3XUnits.ResumeLayout(False)
-        Me.TabPageW3XUnits.PerformLayout()
-        Me.SplitContainer2.Panel1.ResumeLayout(False)
-        Me.SplitContainer2.Panel2.ResumeLayout(False)
-        Me.SplitContainer2.ResumeLayout(False)
-        Me.TabPageW3XStrings.ResumeLayout(False)
-        Me.TabPageW3XStrings.PerformLayout()
-        Me.TabPageW3XLoadingScreen.ResumeLayout(False)
-        Me.TabPageW3XLoadingScreen.PerformLayout()
-        Me.TabPageW3XCustomMinimap.ResumeLayout(False)
-        Me.TabPageW3XCustomMinimap.PerformLayout()
-        Me.GroupBoxW3XBImport.ResumeLayout(False)
-        Me.GroupBoxW3XBImport.PerformLayout()
-        Me.GroupBoxW3XBImage.ResumeLayout(False)
-        Me.GroupBoxW3XBImage.PerformLayout()
-        Me.GroupBoxW3XBText.ResumeLayout(False)
-        Me.GroupBoxW3XBText.PerformLayout()
-        Me.GroupBoxW3x14Size.ResumeLayout(False)
-        Me.GroupBoxW3x14Size.PerformLayout()
-        Me.SplitContainer3.Panel1.ResumeLayout(False)
-        Me.SplitContainer3.Panel2.ResumeLayout(False)
-        Me.SplitContainer3.ResumeLayout(False)
-        Me.GroupBoxW3X5Units.ResumeLayout(False)
-        Me.GroupBoxW3X5Units.PerformLayout()
-        Me.SplitContainer4.Panel1.ResumeLayout(False)
-        Me.SplitContainer4.Panel2.ResumeLayout(False)
-        Me.SplitContainer4.ResumeLayout(False)
-        Me.GroupBoxW3X5EditUnits.ResumeLayout(False)
-        Me.GroupBoxW3X5EditUnits.PerformLayout()
-        Me.GroupBoxW3X42SkillData.ResumeLayout(False)
-        Me.GroupBoxW3X42SkillData.PerformLayout()
-        Me.TabControl7.ResumeLayout(False)
-        Me.TabPageW3X4Summary.ResumeLayout(False)
-        Me.TabPageW3X4Summary.PerformLayout()
-        Me.TabPageW3X4General.ResumeLayout(False)
-        Me.TabPageW3X4General.PerformLayout()
-        Me.TabPageW3X4SkillDetailsData.ResumeLayout(False)
-        Me.TabPageW3X4SkillDetailsData.PerformLayout()
-        Me.TabPageW3X4Advanced.ResumeLayout(False)
-        Me.TabPageW3X4Advanced.PerformLayout()
-        Me.TabPageConfigAdvLanguage.ResumeLayout(False)
-        Me.TabPageConfigAdvLanguage.PerformLayout()
-        Me.TabPageConfigAdvVersion.ResumeLayout(False)
-        Me.TabPageConfigAdvVersion.PerformLayout()
-        Me.GroupBoxConfig6Language.ResumeLayout(False)
-        Me.GroupBoxConfig6Language.PerformLayout()
-        Me.GroupBoxConfig6Add.ResumeLayout(False)
-        Me.GroupBoxConfig6Add.PerformLayout()
-        Me.GroupBoxW3X1Plugins.ResumeLayout(False)
-        Me.GroupBoxW3X1Plugins.PerformLayout()
-        Me.GroupBoxW3X17InstalledPlugins.ResumeLayout(False)
-        Me.GroupBoxW3X17InstalledPlugins.PerformLayout()
-        Me.GroupBoxW3X7Strings.ResumeLayout(False)
-        Me.GroupBoxW3X7Strings.PerformLayout()
-        Me.SplitContainer5.Panel1.ResumeLayout(False)
-        Me.SplitContainer5.Panel2.ResumeLayout(False)
-        Me.SplitContainer5.ResumeLayout(False)
-        Me.GroupBoxW3X7EditStrings.ResumeLayout(False)
-        Me.GroupBoxW3X7EditStrings.PerformLayout()
-        Me.GroupBoxW3X72Text.ResumeLayout(False)
-        Me.GroupBoxW3X72Text.PerformLayout()
-        Me.GroupBoxW3X52UnitData.ResumeLayout(False)
-        Me.GroupBoxW3X52UnitData.PerformLayout()
-        Me.TabControl2.ResumeLayout(False)
-        Me.TabPageW3X5Summary.ResumeLayout(False)
-        Me.TabPageW3X5Summary.PerformLayout()
-        Me.TabPageW3X5General.ResumeLayout(False)
-        Me.TabPageW3X5General.PerformLayout()
-        Me.TabPageW3X5UnitDetailsData.ResumeLayout(False)
-        Me.TabPageW3X5UnitDetailsData.PerformLayout()
-        Me.TabPageW3X5Advanced.ResumeLayout(False)
-        Me.TabPageW3X5Advanced.PerformLayout()
-        Me.GroupBoxW3X8ManageAI.ResumeLayout(False)
-        Me.GroupBoxW3X8ManageAI.PerformLayout()
-        Me.GroupBoxW3X8Data.ResumeLayout(False)
-        Me.GroupBoxW3X8Data.PerformLayout()
-        Me.GroupBoxW3X83AIStuff.ResumeLayout(False)
-        Me.GroupBoxW3X83AIStuff.PerformLayout()
-        Me.GroupBoxW3X831GetNew.ResumeLayout(False)
-        Me.GroupBoxW3X831GetNew.PerformLayout()
-        Me.GroupBoxW3X831Save.ResumeLayout(False)
-        Me.GroupBoxW3X831Save.PerformLayout()
-        Me.GroupBox96.ResumeLayout(False)
-        Me.GroupBox96.PerformLayout()
-        Me.GroupBox95.ResumeLayout(False)
-        Me.GroupBox95.PerformLayout()
-        Me.GroupBoxW3X8AIs.ResumeLayout(False)
-        Me.GroupBoxW3X8AIs.PerformLayout()
-        Me.GroupBoxW3X82CurrentlyInstalled.ResumeLayout(False)
-        Me.GroupBoxW3X82CurrentlyInstalled.PerformLayout()
-        Me.GroupBoxW3X31ItemTyp.ResumeLayout(False)
-        Me.GroupBoxW3X31ItemTyp.PerformLayout()
-        Me.GroupBoxW3X31Image.ResumeLayout(False)
-        Me.GroupBoxW3X31Image.PerformLayout()
-        Me.GroupBoxW3X31ItemPrice.ResumeLayout(False)
-        Me.GroupBoxW3X31ItemPrice.PerformLayout()
-        Me.GroupBoxW3X31ItemInfo.ResumeLayout(False)
-        Me.GroupBoxW3X31ItemInfo.PerformLayout()
-        Me.GroupBoxW3X32Manipulation.ResumeLayout(False)
-        Me.GroupBoxW3X32Manipulation.PerformLayout()
-        Me.GroupBoxW3X32Strings.ResumeLayout(False)
-        Me.GroupBoxW3X32Strings.PerformLayout()
-        Me.GroupBoxW3X32ItemIcon.ResumeLayout(False)
-        Me.GroupBoxW3X32ItemIcon.PerformLayout()
-        Me.GroupBoxW3X32TextAndTooltip.ResumeLayout(False)
-        Me.GroupBoxW3X32TextAndTooltip.PerformLayout()
-        Me.TabControl8.ResumeLayout(False)
-        Me.TabPageW3X32NameDesc.ResumeLayout(False)
-        Me.TabPageW3X32NameDesc.PerformLayout()
-        Me.TabPageW3X32Tooltip.ResumeLayout(False)
-        Me.TabPageW3X32Tooltip.PerformLayout()
-        Me.GroupBoxW3X521HeroStats.ResumeLayout(False)
-        Me.GroupBoxW3X521HeroStats.PerformLayout()
-        Me.GroupBoxW3X72AddTextFrom.ResumeLayout(False)
-        Me.GroupBoxW3X72AddTextFrom.PerformLayout()
-        Me.GroupBoxW3X9JustForMe.ResumeLayout(False)
-        Me.GroupBoxW3X9JustForMe.PerformLayout()
-        Me.GroupBoxCalculatorPlugins.ResumeLayout(False)
-        Me.GroupBoxCalculatorPlugins.PerformLayout()
-        Me.GroupBoxCPDetails.ResumeLayout(False)
-        Me.GroupBoxCPDetails.PerformLayout()
-        Me.GroupBoxCPChoosePlugin.ResumeLayout(False)
-        Me.GroupBoxCPChoosePlugin.PerformLayout()
-        Me.GroupBoxW3X1Please.ResumeLayout(False)
-        Me.GroupBoxW3X1Please.PerformLayout()
-        Me.ContextMenuStrip2.ResumeLayout(False)
-        Me.ContextMenuStrip3.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
