@@ -1486,14 +1486,14 @@ Partial Class frmMainWindow
         '
         Me.Label8.Location = New System.Drawing.Point(8, 48)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(60, 20)
+        Me.Label8.Size = New System.Drawing.Size(200, 20)
         Me.Label8.Text = "-"
         '
         'Label6
         '
         Me.Label6.Location = New System.Drawing.Point(74, 22)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(60, 20)
+        Me.Label6.Size = New System.Drawing.Size(200, 20)
         Me.Label6.Text = "-"
         '
         'Label5
@@ -1697,7 +1697,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig5Add.Controls.Add(Me.btnSaveColor)
         Me.GroupBoxConfig5Add.Location = New System.Drawing.Point(334, 124)
         Me.GroupBoxConfig5Add.Name = "GroupBoxConfig5Add"
-        Me.GroupBoxConfig5Add.Size = New System.Drawing.Size(128, 111)
+        Me.GroupBoxConfig5Add.Size = New System.Drawing.Size(222, 111)
         Me.GroupBoxConfig5Add.Text = "Edit color"
         '
         'btnSaveColor
@@ -1726,7 +1726,7 @@ Partial Class frmMainWindow
         '
         Me.lblDefColorName.Location = New System.Drawing.Point(8, 22)
         Me.lblDefColorName.Name = "lblDefColorName"
-        Me.lblDefColorName.Size = New System.Drawing.Size(60, 20)
+        Me.lblDefColorName.Size = New System.Drawing.Size(200, 20)
         Me.lblDefColorName.Text = "-"
         '
         'Label28
@@ -1958,7 +1958,7 @@ Partial Class frmMainWindow
         Me.GroupBoxConfig7VersionInfo.Controls.Add(Me.Label20)
         Me.GroupBoxConfig7VersionInfo.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxConfig7VersionInfo.Name = "GroupBoxConfig7VersionInfo"
-        Me.GroupBoxConfig7VersionInfo.Size = New System.Drawing.Size(159, 80)
+        Me.GroupBoxConfig7VersionInfo.Size = New System.Drawing.Size(299, 80)
         Me.GroupBoxConfig7VersionInfo.Text = "Version Info"
         '
         'GroupBoxSkillInput
@@ -2023,7 +2023,7 @@ Partial Class frmMainWindow
         '
         Me.Label147.Location = New System.Drawing.Point(127, 178)
         Me.Label147.Name = "Label147"
-        Me.Label147.Size = New System.Drawing.Size(60, 20)
+        Me.Label147.Size = New System.Drawing.Size(200, 20)
         Me.Label147.Text = "0"
         '
         'LabelLimitSkillTyp
@@ -2067,7 +2067,7 @@ Partial Class frmMainWindow
         '
         Me.SavedUnits.Location = New System.Drawing.Point(99, 204)
         Me.SavedUnits.Name = "SavedUnits"
-        Me.SavedUnits.Size = New System.Drawing.Size(60, 20)
+        Me.SavedUnits.Size = New System.Drawing.Size(200, 20)
         Me.SavedUnits.Text = "0"
         '
         'GroupBoxW3X1Readme
@@ -2920,14 +2920,14 @@ Partial Class frmMainWindow
         '
         Me.Label170.Location = New System.Drawing.Point(148, 282)
         Me.Label170.Name = "Label170"
-        Me.Label170.Size = New System.Drawing.Size(60, 20)
+        Me.Label170.Size = New System.Drawing.Size(200, 20)
         Me.Label170.Text = "0"
         '
         'Label166
         '
         Me.Label166.Location = New System.Drawing.Point(155, 256)
         Me.Label166.Name = "Label166"
-        Me.Label166.Size = New System.Drawing.Size(60, 20)
+        Me.Label166.Size = New System.Drawing.Size(200, 20)
         Me.Label166.Text = "0"
         '
         'LabelLimitW3XProjects
@@ -2941,7 +2941,7 @@ Partial Class frmMainWindow
         '
         Me.Label164.Location = New System.Drawing.Point(134, 230)
         Me.Label164.Name = "Label164"
-        Me.Label164.Size = New System.Drawing.Size(60, 20)
+        Me.Label164.Size = New System.Drawing.Size(200, 20)
         Me.Label164.Text = "0"
         '
         'LabelLimitDamageTyp
@@ -3852,14 +3852,14 @@ Partial Class frmMainWindow
         '
         Me.Label11.Location = New System.Drawing.Point(78, 22)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(60, 20)
+        Me.Label11.Size = New System.Drawing.Size(200, 20)
         Me.Label11.Text = "0.0.0.0"
         '
         'Label20
         '
         Me.Label20.Location = New System.Drawing.Point(85, 48)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(60, 20)
+        Me.Label20.Size = New System.Drawing.Size(200, 20)
         Me.Label20.Text = "-"
         '
         'LabelReleased
@@ -3969,7 +3969,7 @@ Partial Class frmMainWindow
         Me.GroupBoxDamageCalculator.Controls.Add(Me.Button2)
         Me.GroupBoxDamageCalculator.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxDamageCalculator.Name = "GroupBoxDamageCalculator"
-        Me.GroupBoxDamageCalculator.Size = New System.Drawing.Size(221, 249)
+        Me.GroupBoxDamageCalculator.Size = New System.Drawing.Size(310, 249)
         Me.GroupBoxDamageCalculator.Text = "Damage Calculator"
         '
         'GroupBox28
@@ -3980,14 +3980,14 @@ Partial Class frmMainWindow
         Me.GroupBox28.Controls.Add(Me.lblCalcDPS)
         Me.GroupBox28.Location = New System.Drawing.Point(8, 126)
         Me.GroupBox28.Name = "GroupBox28"
-        Me.GroupBox28.Size = New System.Drawing.Size(148, 80)
+        Me.GroupBox28.Size = New System.Drawing.Size(288, 80)
         Me.GroupBox28.Text = "Result"
         '
         'lblCalcDPS
         '
         Me.lblCalcDPS.Location = New System.Drawing.Point(74, 48)
         Me.lblCalcDPS.Name = "lblCalcDPS"
-        Me.lblCalcDPS.Size = New System.Drawing.Size(60, 20)
+        Me.lblCalcDPS.Size = New System.Drawing.Size(200, 20)
         Me.lblCalcDPS.Text = "0"
         '
         'LabelDCDPS
@@ -4001,7 +4001,7 @@ Partial Class frmMainWindow
         '
         Me.lblCalcDamage.Location = New System.Drawing.Point(74, 22)
         Me.lblCalcDamage.Name = "lblCalcDamage"
-        Me.lblCalcDamage.Size = New System.Drawing.Size(60, 20)
+        Me.lblCalcDamage.Size = New System.Drawing.Size(200, 20)
         Me.lblCalcDamage.Text = "0"
         '
         'LabelDCDamage
@@ -4082,16 +4082,16 @@ Partial Class frmMainWindow
         Me.GroupBoxArmorCalculator.Controls.Add(Me.mtxtCalcArmorRedMulti)
         Me.GroupBoxArmorCalculator.Controls.Add(Me.LabelACDamageReduction)
         Me.GroupBoxArmorCalculator.Controls.Add(Me.lblCalcDamageReduction)
-        Me.GroupBoxArmorCalculator.Location = New System.Drawing.Point(233, 6)
+        Me.GroupBoxArmorCalculator.Location = New System.Drawing.Point(322, 6)
         Me.GroupBoxArmorCalculator.Name = "GroupBoxArmorCalculator"
-        Me.GroupBoxArmorCalculator.Size = New System.Drawing.Size(208, 106)
+        Me.GroupBoxArmorCalculator.Size = New System.Drawing.Size(348, 106)
         Me.GroupBoxArmorCalculator.Text = "Armor Calculator"
         '
         'lblCalcDamageReduction
         '
         Me.lblCalcDamageReduction.Location = New System.Drawing.Point(134, 74)
         Me.lblCalcDamageReduction.Name = "lblCalcDamageReduction"
-        Me.lblCalcDamageReduction.Size = New System.Drawing.Size(60, 20)
+        Me.lblCalcDamageReduction.Size = New System.Drawing.Size(200, 20)
         Me.lblCalcDamageReduction.Text = "0"
         '
         'LabelACDamageReduction
@@ -4221,12 +4221,13 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X3EditItem.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GroupBoxW3X3EditItem.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3X3EditItem.Name = "GroupBoxW3X3EditItem"
-        Me.GroupBoxW3X3EditItem.Size = New System.Drawing.Size(778, 514)
+        Me.GroupBoxW3X3EditItem.Size = New System.Drawing.Size(898, 514)
         Me.GroupBoxW3X3EditItem.Text = "Edit Item"
         '
         'GroupBoxW3X3Items
         '
         Me.GroupBoxW3X3Items.Controls.Add(Me.ListView5)
+        Me.GroupBoxW3X3Items.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GroupBoxW3X3Items.Location = New System.Drawing.Point(6, 68)
         Me.GroupBoxW3X3Items.Name = "GroupBoxW3X3Items"
         Me.GroupBoxW3X3Items.Size = New System.Drawing.Size(316, 470)
@@ -4244,6 +4245,7 @@ Partial Class frmMainWindow
         'GroupBoxW3X4Skills
         '
         Me.GroupBoxW3X4Skills.Controls.Add(Me.ListView11)
+        Me.GroupBoxW3X4Skills.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GroupBoxW3X4Skills.Location = New System.Drawing.Point(6, 37)
         Me.GroupBoxW3X4Skills.Name = "GroupBoxW3X4Skills"
         Me.GroupBoxW3X4Skills.Size = New System.Drawing.Size(316, 470)
@@ -4265,7 +4267,7 @@ Partial Class frmMainWindow
         'GroupBox34
         '
         Me.GroupBox34.Controls.Add(Me.ListBox1)
-        Me.GroupBox34.Location = New System.Drawing.Point(334, 227)
+        Me.GroupBox34.Location = New System.Drawing.Point(395, 227)
         Me.GroupBox34.Name = "GroupBox34"
         Me.GroupBox34.Size = New System.Drawing.Size(322, 184)
         Me.GroupBox34.Text = "Log"
@@ -4287,7 +4289,7 @@ Partial Class frmMainWindow
         'GroupBoxRNGGeneratedNames
         '
         Me.GroupBoxRNGGeneratedNames.Controls.Add(Me.ListView3)
-        Me.GroupBoxRNGGeneratedNames.Location = New System.Drawing.Point(650, 457)
+        Me.GroupBoxRNGGeneratedNames.Location = New System.Drawing.Point(654, 457)
         Me.GroupBoxRNGGeneratedNames.Name = "GroupBoxRNGGeneratedNames"
         Me.GroupBoxRNGGeneratedNames.Size = New System.Drawing.Size(322, 184)
         Me.GroupBoxRNGGeneratedNames.Text = "Generated Names"
@@ -4315,7 +4317,7 @@ Partial Class frmMainWindow
         Me.GroupBoxGenerateNames.Controls.Add(Me.GroupBoxRNGLog)
         Me.GroupBoxGenerateNames.Location = New System.Drawing.Point(6, 457)
         Me.GroupBoxGenerateNames.Name = "GroupBoxGenerateNames"
-        Me.GroupBoxGenerateNames.Size = New System.Drawing.Size(638, 171)
+        Me.GroupBoxGenerateNames.Size = New System.Drawing.Size(642, 171)
         Me.GroupBoxGenerateNames.Text = "Generate Names"
         '
         'GroupBoxRNGChooseList
@@ -4355,13 +4357,13 @@ Partial Class frmMainWindow
         Me.GroupBoxRNGSetup.Controls.Add(Me.btnGenerateNames)
         Me.GroupBoxRNGSetup.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxRNGSetup.Name = "GroupBoxRNGSetup"
-        Me.GroupBoxRNGSetup.Size = New System.Drawing.Size(288, 137)
+        Me.GroupBoxRNGSetup.Size = New System.Drawing.Size(292, 137)
         Me.GroupBoxRNGSetup.Text = "Setup"
         '
         'GroupBoxRNGLog
         '
         Me.GroupBoxRNGLog.Controls.Add(Me.ListBox2)
-        Me.GroupBoxRNGLog.Location = New System.Drawing.Point(302, 22)
+        Me.GroupBoxRNGLog.Location = New System.Drawing.Point(306, 22)
         Me.GroupBoxRNGLog.Name = "GroupBoxRNGLog"
         Me.GroupBoxRNGLog.Size = New System.Drawing.Size(322, 134)
         Me.GroupBoxRNGLog.Text = "Log"
@@ -4417,7 +4419,7 @@ Partial Class frmMainWindow
         '
         Me.LabelRNGActiveList.Location = New System.Drawing.Point(78, 22)
         Me.LabelRNGActiveList.Name = "LabelRNGActiveList"
-        Me.LabelRNGActiveList.Size = New System.Drawing.Size(60, 20)
+        Me.LabelRNGActiveList.Size = New System.Drawing.Size(200, 20)
         Me.LabelRNGActiveList.Text = "-"
         '
         'LabelRNGUseList
@@ -4473,28 +4475,28 @@ Partial Class frmMainWindow
         '
         Me.Label91.Location = New System.Drawing.Point(127, 100)
         Me.Label91.Name = "Label91"
-        Me.Label91.Size = New System.Drawing.Size(60, 20)
+        Me.Label91.Size = New System.Drawing.Size(200, 20)
         Me.Label91.Text = "-"
         '
         'Label90
         '
         Me.Label90.Location = New System.Drawing.Point(74, 74)
         Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(60, 20)
+        Me.Label90.Size = New System.Drawing.Size(200, 20)
         Me.Label90.Text = "-"
         '
         'Label89
         '
         Me.Label89.Location = New System.Drawing.Point(99, 48)
         Me.Label89.Name = "Label89"
-        Me.Label89.Size = New System.Drawing.Size(60, 20)
+        Me.Label89.Size = New System.Drawing.Size(200, 20)
         Me.Label89.Text = "-"
         '
         'Label88
         '
         Me.Label88.Location = New System.Drawing.Point(92, 22)
         Me.Label88.Name = "Label88"
-        Me.Label88.Size = New System.Drawing.Size(60, 20)
+        Me.Label88.Size = New System.Drawing.Size(200, 20)
         Me.Label88.Text = "-"
         '
         'LabelRNGListOptions
@@ -4712,7 +4714,7 @@ Partial Class frmMainWindow
         Me.GroupBoxEHPCResult.Controls.Add(Me.lblCalcEffHP_SkillDamageTaken)
         Me.GroupBoxEHPCResult.Location = New System.Drawing.Point(8, 126)
         Me.GroupBoxEHPCResult.Name = "GroupBoxEHPCResult"
-        Me.GroupBoxEHPCResult.Size = New System.Drawing.Size(201, 80)
+        Me.GroupBoxEHPCResult.Size = New System.Drawing.Size(341, 80)
         Me.GroupBoxEHPCResult.Text = "Result"
         '
         'LinkLabelEHPCLearnMore
@@ -4727,7 +4729,7 @@ Partial Class frmMainWindow
         '
         Me.lblCalcEffHP_SkillDamageTaken.Location = New System.Drawing.Point(127, 48)
         Me.lblCalcEffHP_SkillDamageTaken.Name = "lblCalcEffHP_SkillDamageTaken"
-        Me.lblCalcEffHP_SkillDamageTaken.Size = New System.Drawing.Size(60, 20)
+        Me.lblCalcEffHP_SkillDamageTaken.Size = New System.Drawing.Size(200, 20)
         Me.lblCalcEffHP_SkillDamageTaken.Text = "0"
         '
         'LabelEHPCResSklDmgTkn
@@ -4748,7 +4750,7 @@ Partial Class frmMainWindow
         '
         Me.lblCalcEffHP_effective_hp.Location = New System.Drawing.Point(92, 22)
         Me.lblCalcEffHP_effective_hp.Name = "lblCalcEffHP_effective_hp"
-        Me.lblCalcEffHP_effective_hp.Size = New System.Drawing.Size(60, 20)
+        Me.lblCalcEffHP_effective_hp.Size = New System.Drawing.Size(200, 20)
         Me.lblCalcEffHP_effective_hp.Text = "0"
         '
         'mtxtCalcEffHP_ArmorMulti
@@ -4832,7 +4834,7 @@ Partial Class frmMainWindow
         Me.GroupBoxExpCalculator.Enabled = False
         Me.GroupBoxExpCalculator.Location = New System.Drawing.Point(440, 446)
         Me.GroupBoxExpCalculator.Name = "GroupBoxExpCalculator"
-        Me.GroupBoxExpCalculator.Size = New System.Drawing.Size(341, 192)
+        Me.GroupBoxExpCalculator.Size = New System.Drawing.Size(342, 192)
         Me.GroupBoxExpCalculator.Visible = False
         Me.GroupBoxExpCalculator.Text = "Exp Calculator"
         '
@@ -4885,21 +4887,21 @@ Partial Class frmMainWindow
         Me.GroupBoxECResult.Controls.Add(Me.Label101)
         Me.GroupBoxECResult.Location = New System.Drawing.Point(8, 100)
         Me.GroupBoxECResult.Name = "GroupBoxECResult"
-        Me.GroupBoxECResult.Size = New System.Drawing.Size(180, 80)
+        Me.GroupBoxECResult.Size = New System.Drawing.Size(320, 80)
         Me.GroupBoxECResult.Text = "Result"
         '
         'Label101
         '
         Me.Label101.Location = New System.Drawing.Point(8, 48)
         Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(60, 20)
+        Me.Label101.Size = New System.Drawing.Size(200, 20)
         Me.Label101.Text = "0"
         '
         'Label98
         '
         Me.Label98.Location = New System.Drawing.Point(106, 22)
         Me.Label98.Name = "Label98"
-        Me.Label98.Size = New System.Drawing.Size(60, 20)
+        Me.Label98.Size = New System.Drawing.Size(200, 20)
         Me.Label98.Text = "0"
         '
         'LabelECResultLevel
@@ -5034,7 +5036,7 @@ Partial Class frmMainWindow
         Me.GroupBoxBattleSim.Controls.Add(Me.ButtonBCVars)
         Me.GroupBoxBattleSim.Location = New System.Drawing.Point(6, 696)
         Me.GroupBoxBattleSim.Name = "GroupBoxBattleSim"
-        Me.GroupBoxBattleSim.Size = New System.Drawing.Size(633, 176)
+        Me.GroupBoxBattleSim.Size = New System.Drawing.Size(913, 176)
         Me.GroupBoxBattleSim.Text = "Battle Sim"
         '
         'ButtonBCVars
@@ -5064,7 +5066,7 @@ Partial Class frmMainWindow
         Me.GroupBoxBCResult.Controls.Add(Me.Button25)
         Me.GroupBoxBCResult.Controls.Add(Me.Button26)
         Me.GroupBoxBCResult.Controls.Add(Me.Button27)
-        Me.GroupBoxBCResult.Location = New System.Drawing.Point(316, 22)
+        Me.GroupBoxBCResult.Location = New System.Drawing.Point(596, 22)
         Me.GroupBoxBCResult.Name = "GroupBoxBCResult"
         Me.GroupBoxBCResult.Size = New System.Drawing.Size(303, 85)
         Me.GroupBoxBCResult.Text = "Result"
@@ -5073,7 +5075,7 @@ Partial Class frmMainWindow
         '
         Me.Label108.Location = New System.Drawing.Point(8, 22)
         Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(60, 20)
+        Me.Label108.Size = New System.Drawing.Size(200, 20)
         Me.Label108.Text = "-"
         '
         'GroupBoxBCHero2
@@ -5083,9 +5085,9 @@ Partial Class frmMainWindow
         Me.GroupBoxBCHero2.Controls.Add(Me.Label112)
         Me.GroupBoxBCHero2.Controls.Add(Me.LabelBCHero2DPS)
         Me.GroupBoxBCHero2.Controls.Add(Me.ButtonBCSetHero2)
-        Me.GroupBoxBCHero2.Location = New System.Drawing.Point(162, 22)
+        Me.GroupBoxBCHero2.Location = New System.Drawing.Point(302, 22)
         Me.GroupBoxBCHero2.Name = "GroupBoxBCHero2"
-        Me.GroupBoxBCHero2.Size = New System.Drawing.Size(148, 111)
+        Me.GroupBoxBCHero2.Size = New System.Drawing.Size(288, 111)
         Me.GroupBoxBCHero2.Text = "Hero2"
         '
         'Label111
@@ -5113,14 +5115,14 @@ Partial Class frmMainWindow
         '
         Me.LabelBCHero2DPS.Location = New System.Drawing.Point(74, 48)
         Me.LabelBCHero2DPS.Name = "LabelBCHero2DPS"
-        Me.LabelBCHero2DPS.Size = New System.Drawing.Size(60, 20)
+        Me.LabelBCHero2DPS.Size = New System.Drawing.Size(200, 20)
         Me.LabelBCHero2DPS.Text = "0"
         '
         'LabelBCHero2HP
         '
         Me.LabelBCHero2HP.Location = New System.Drawing.Point(74, 22)
         Me.LabelBCHero2HP.Name = "LabelBCHero2HP"
-        Me.LabelBCHero2HP.Size = New System.Drawing.Size(60, 20)
+        Me.LabelBCHero2HP.Size = New System.Drawing.Size(200, 20)
         Me.LabelBCHero2HP.Text = "0"
         '
         'GroupBoxBCHero1
@@ -5132,7 +5134,7 @@ Partial Class frmMainWindow
         Me.GroupBoxBCHero1.Controls.Add(Me.ButtonBCSetHero1)
         Me.GroupBoxBCHero1.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxBCHero1.Name = "GroupBoxBCHero1"
-        Me.GroupBoxBCHero1.Size = New System.Drawing.Size(148, 111)
+        Me.GroupBoxBCHero1.Size = New System.Drawing.Size(288, 111)
         Me.GroupBoxBCHero1.Text = "Hero1"
         '
         'Label110
@@ -5160,14 +5162,14 @@ Partial Class frmMainWindow
         '
         Me.LabelBCHero1DPS.Location = New System.Drawing.Point(74, 48)
         Me.LabelBCHero1DPS.Name = "LabelBCHero1DPS"
-        Me.LabelBCHero1DPS.Size = New System.Drawing.Size(60, 20)
+        Me.LabelBCHero1DPS.Size = New System.Drawing.Size(200, 20)
         Me.LabelBCHero1DPS.Text = "0"
         '
         'LabelBCHero1HP
         '
         Me.LabelBCHero1HP.Location = New System.Drawing.Point(74, 22)
         Me.LabelBCHero1HP.Name = "LabelBCHero1HP"
-        Me.LabelBCHero1HP.Size = New System.Drawing.Size(60, 20)
+        Me.LabelBCHero1HP.Size = New System.Drawing.Size(200, 20)
         Me.LabelBCHero1HP.Text = "0"
         '
         'Button27
@@ -5284,14 +5286,14 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Project.Controls.Add(Me.GroupBoxW3x14Map)
         Me.GroupBoxW3X1Project.Location = New System.Drawing.Point(6, 227)
         Me.GroupBoxW3X1Project.Name = "GroupBoxW3X1Project"
-        Me.GroupBoxW3X1Project.Size = New System.Drawing.Size(322, 261)
+        Me.GroupBoxW3X1Project.Size = New System.Drawing.Size(383, 261)
         Me.GroupBoxW3X1Project.Text = "Project"
         '
         'lblMapLoaded
         '
         Me.lblMapLoaded.Location = New System.Drawing.Point(78, 22)
         Me.lblMapLoaded.Name = "lblMapLoaded"
-        Me.lblMapLoaded.Size = New System.Drawing.Size(60, 20)
+        Me.lblMapLoaded.Size = New System.Drawing.Size(200, 20)
         Me.lblMapLoaded.Text = "-"
         '
         'LabelW3x1MapDetails
@@ -5390,7 +5392,7 @@ Partial Class frmMainWindow
         '
         Me.Label113.Location = New System.Drawing.Point(8, 22)
         Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(60, 20)
+        Me.Label113.Size = New System.Drawing.Size(200, 20)
         Me.Label113.Text = "-"
         '
         'GroupBoxConfig21BuyString
@@ -5564,7 +5566,7 @@ Partial Class frmMainWindow
         Me.ListView5.ContextMenuStrip = Me.ContextMenuStrip1
         Me.ListView5.Location = New System.Drawing.Point(8, 22)
         Me.ListView5.Name = "ListView5"
-        Me.ListView5.Size = New System.Drawing.Size(380, 180)
+        Me.ListView5.Size = New System.Drawing.Size(300, 440)
         '
         'ColumnHeader34
         '
@@ -5598,7 +5600,7 @@ Partial Class frmMainWindow
         Me.TabControl6.Location = New System.Drawing.Point(8, 22)
         Me.TabControl6.Name = "TabControl6"
         Me.TabControl6.SelectedIndex = 0
-        Me.TabControl6.Size = New System.Drawing.Size(756, 480)
+        Me.TabControl6.Size = New System.Drawing.Size(876, 480)
         '
         'TabPageW3X3Summary
         '
@@ -5722,7 +5724,7 @@ Partial Class frmMainWindow
         '
         Me.Label129.Location = New System.Drawing.Point(85, 22)
         Me.Label129.Name = "Label129"
-        Me.Label129.Size = New System.Drawing.Size(60, 20)
+        Me.Label129.Size = New System.Drawing.Size(200, 20)
         Me.Label129.Text = "-"
         '
         'LabelW3X31ObjectID
@@ -5787,7 +5789,7 @@ Partial Class frmMainWindow
         '
         Me.Label125.Location = New System.Drawing.Point(8, 22)
         Me.Label125.Name = "Label125"
-        Me.Label125.Size = New System.Drawing.Size(60, 20)
+        Me.Label125.Size = New System.Drawing.Size(200, 20)
         Me.Label125.Text = "-"
         '
         'GroupBoxW3X32ItemData
@@ -5795,7 +5797,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X32ItemData.Controls.Add(Me.Label125)
         Me.GroupBoxW3X32ItemData.Location = New System.Drawing.Point(634, 6)
         Me.GroupBoxW3X32ItemData.Name = "GroupBoxW3X32ItemData"
-        Me.GroupBoxW3X32ItemData.Size = New System.Drawing.Size(82, 54)
+        Me.GroupBoxW3X32ItemData.Size = New System.Drawing.Size(222, 54)
         Me.GroupBoxW3X32ItemData.Text = "Item Data"
         '
         'GroupBoxW3X6Trigger
@@ -6184,7 +6186,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1TempData.Controls.Add(Me.LinkLabelW3X1TempDataCleanAll)
         Me.GroupBoxW3X1TempData.Location = New System.Drawing.Point(6, 593)
         Me.GroupBoxW3X1TempData.Name = "GroupBoxW3X1TempData"
-        Me.GroupBoxW3X1TempData.Size = New System.Drawing.Size(296, 80)
+        Me.GroupBoxW3X1TempData.Size = New System.Drawing.Size(376, 80)
         Me.GroupBoxW3X1TempData.Text = "Temp Data"
         '
         'LinkLabelW3X1TempDataCleanAll
@@ -6207,7 +6209,7 @@ Partial Class frmMainWindow
         '
         Me.Label117.Location = New System.Drawing.Point(162, 22)
         Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(60, 20)
+        Me.Label117.Size = New System.Drawing.Size(200, 20)
         Me.Label117.Text = "0 byte"
         '
         'LabelW3X1TempDataDiskUsage
@@ -6266,7 +6268,7 @@ Partial Class frmMainWindow
         '
         Me.Label132.Location = New System.Drawing.Point(92, 22)
         Me.Label132.Name = "Label132"
-        Me.Label132.Size = New System.Drawing.Size(60, 20)
+        Me.Label132.Size = New System.Drawing.Size(200, 20)
         Me.Label132.Text = "-"
         '
         'LabelW3X333Description
@@ -6437,14 +6439,14 @@ Partial Class frmMainWindow
         Me.GroupBoxW3x14Size.Controls.Add(Me.Label135)
         Me.GroupBoxW3x14Size.Location = New System.Drawing.Point(147, 94)
         Me.GroupBoxW3x14Size.Name = "GroupBoxW3x14Size"
-        Me.GroupBoxW3x14Size.Size = New System.Drawing.Size(82, 54)
+        Me.GroupBoxW3x14Size.Size = New System.Drawing.Size(222, 54)
         Me.GroupBoxW3x14Size.Text = "Size"
         '
         'Label135
         '
         Me.Label135.Location = New System.Drawing.Point(8, 22)
         Me.Label135.Name = "Label135"
-        Me.Label135.Size = New System.Drawing.Size(60, 20)
+        Me.Label135.Size = New System.Drawing.Size(200, 20)
         Me.Label135.Text = "0 byte"
         '
         'SplitContainer3
@@ -6480,7 +6482,7 @@ Partial Class frmMainWindow
         Me.ListView11.View = System.Windows.Forms.View.Details
         Me.ListView11.Location = New System.Drawing.Point(8, 22)
         Me.ListView11.Name = "ListView11"
-        Me.ListView11.Size = New System.Drawing.Size(380, 180)
+        Me.ListView11.Size = New System.Drawing.Size(300, 440)
         '
         'ColumnHeader38
         '
@@ -6497,6 +6499,7 @@ Partial Class frmMainWindow
         'GroupBoxW3X5Units
         '
         Me.GroupBoxW3X5Units.Controls.Add(Me.ListView12)
+        Me.GroupBoxW3X5Units.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GroupBoxW3X5Units.Location = New System.Drawing.Point(6, 37)
         Me.GroupBoxW3X5Units.Name = "GroupBoxW3X5Units"
         Me.GroupBoxW3X5Units.Size = New System.Drawing.Size(316, 470)
@@ -6535,7 +6538,7 @@ Partial Class frmMainWindow
         Me.ListView12.View = System.Windows.Forms.View.Details
         Me.ListView12.Location = New System.Drawing.Point(8, 22)
         Me.ListView12.Name = "ListView12"
-        Me.ListView12.Size = New System.Drawing.Size(380, 180)
+        Me.ListView12.Size = New System.Drawing.Size(300, 440)
         '
         'ColumnHeader39
         '
@@ -6676,7 +6679,7 @@ Partial Class frmMainWindow
         '
         Me.Label137.Location = New System.Drawing.Point(83, 6)
         Me.Label137.Name = "Label137"
-        Me.Label137.Size = New System.Drawing.Size(60, 20)
+        Me.Label137.Size = New System.Drawing.Size(200, 20)
         Me.Label137.Text = "-"
         '
         'LabelW3X41ObjectID
@@ -6911,7 +6914,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Plugins.Controls.Add(Me.LabelW3X1Plugins)
         Me.GroupBoxW3X1Plugins.Controls.Add(Me.GroupBoxW3X17InstalledPlugins)
         Me.GroupBoxW3X1Plugins.Controls.Add(Me.btnManagePlugins)
-        Me.GroupBoxW3X1Plugins.Location = New System.Drawing.Point(308, 593)
+        Me.GroupBoxW3X1Plugins.Location = New System.Drawing.Point(388, 593)
         Me.GroupBoxW3X1Plugins.Name = "GroupBoxW3X1Plugins"
         Me.GroupBoxW3X1Plugins.Size = New System.Drawing.Size(304, 185)
         Me.GroupBoxW3X1Plugins.Text = "Plugins"
@@ -6941,6 +6944,7 @@ Partial Class frmMainWindow
         'GroupBoxW3X7Strings
         '
         Me.GroupBoxW3X7Strings.Controls.Add(Me.ListView17)
+        Me.GroupBoxW3X7Strings.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GroupBoxW3X7Strings.Location = New System.Drawing.Point(6, 37)
         Me.GroupBoxW3X7Strings.Name = "GroupBoxW3X7Strings"
         Me.GroupBoxW3X7Strings.Size = New System.Drawing.Size(316, 470)
@@ -6974,7 +6978,7 @@ Partial Class frmMainWindow
         Me.ListView17.View = System.Windows.Forms.View.Details
         Me.ListView17.Location = New System.Drawing.Point(8, 22)
         Me.ListView17.Name = "ListView17"
-        Me.ListView17.Size = New System.Drawing.Size(380, 180)
+        Me.ListView17.Size = New System.Drawing.Size(300, 440)
         '
         'ColumnHeader47
         '
@@ -7013,7 +7017,7 @@ Partial Class frmMainWindow
         '
         Me.Label146.Location = New System.Drawing.Point(74, 22)
         Me.Label146.Name = "Label146"
-        Me.Label146.Size = New System.Drawing.Size(60, 20)
+        Me.Label146.Size = New System.Drawing.Size(200, 20)
         Me.Label146.Text = "-"
         '
         'Label30
@@ -7107,7 +7111,7 @@ Partial Class frmMainWindow
         '
         Me.Label149.Location = New System.Drawing.Point(83, 6)
         Me.Label149.Name = "Label149"
-        Me.Label149.Size = New System.Drawing.Size(60, 20)
+        Me.Label149.Size = New System.Drawing.Size(200, 20)
         Me.Label149.Text = "-"
         '
         'LabelW3X51ObjectID
@@ -7197,7 +7201,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X8Data.Controls.Add(Me.GroupBoxW3X82CurrentlyInstalled)
         Me.GroupBoxW3X8Data.Location = New System.Drawing.Point(365, 6)
         Me.GroupBoxW3X8Data.Name = "GroupBoxW3X8Data"
-        Me.GroupBoxW3X8Data.Size = New System.Drawing.Size(104, 88)
+        Me.GroupBoxW3X8Data.Size = New System.Drawing.Size(244, 88)
         Me.GroupBoxW3X8Data.Text = "Data"
         '
         'GroupBoxW3X83AIStuff
@@ -7261,7 +7265,7 @@ Partial Class frmMainWindow
         '
         Me.Label153.Location = New System.Drawing.Point(8, 22)
         Me.Label153.Name = "Label153"
-        Me.Label153.Size = New System.Drawing.Size(60, 20)
+        Me.Label153.Size = New System.Drawing.Size(200, 20)
         Me.Label153.Text = "-"
         '
         'GroupBox96
@@ -7291,7 +7295,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X82CurrentlyInstalled.Controls.Add(Me.Label153)
         Me.GroupBoxW3X82CurrentlyInstalled.Location = New System.Drawing.Point(8, 22)
         Me.GroupBoxW3X82CurrentlyInstalled.Name = "GroupBoxW3X82CurrentlyInstalled"
-        Me.GroupBoxW3X82CurrentlyInstalled.Size = New System.Drawing.Size(82, 54)
+        Me.GroupBoxW3X82CurrentlyInstalled.Size = New System.Drawing.Size(222, 54)
         Me.GroupBoxW3X82CurrentlyInstalled.Text = "Currently Installed"
         '
         'btnImportMapAI
@@ -7306,7 +7310,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X31ItemTyp.Controls.Add(Me.Label113)
         Me.GroupBoxW3X31ItemTyp.Location = New System.Drawing.Point(205, 158)
         Me.GroupBoxW3X31ItemTyp.Name = "GroupBoxW3X31ItemTyp"
-        Me.GroupBoxW3X31ItemTyp.Size = New System.Drawing.Size(82, 54)
+        Me.GroupBoxW3X31ItemTyp.Size = New System.Drawing.Size(222, 54)
         Me.GroupBoxW3X31ItemTyp.Text = "Item Typ"
         '
         'GroupBoxW3X31Image
@@ -7622,7 +7626,7 @@ Partial Class frmMainWindow
         Me.GroupBoxW3X1Please.Controls.Add(Me.LinkLabel30)
         Me.GroupBoxW3X1Please.Controls.Add(Me.LinkLabel31)
         Me.GroupBoxW3X1Please.Controls.Add(Me.LinkLabel32)
-        Me.GroupBoxW3X1Please.Location = New System.Drawing.Point(618, 593)
+        Me.GroupBoxW3X1Please.Location = New System.Drawing.Point(698, 593)
         Me.GroupBoxW3X1Please.Name = "GroupBoxW3X1Please"
         Me.GroupBoxW3X1Please.Size = New System.Drawing.Size(149, 132)
         Me.GroupBoxW3X1Please.Text = "Please"

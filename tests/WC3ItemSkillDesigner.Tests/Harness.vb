@@ -58,6 +58,9 @@ Public Class Harness
         Invoke(f, "RefreshProjectlist", f, Nothing)
         modXML.ComboboxRefresh()
         Invoke(f, "ResetAllFiels", "All")
+        For Each docked As Control In {f.ListView5, f.lstBoost, f.ListView11, f.ListView12, f.ListView17}
+            docked.Dock = DockStyle.Fill
+        Next
         modXML.ComboboxRefresh()
         f.Show()
         Application.DoEvents()

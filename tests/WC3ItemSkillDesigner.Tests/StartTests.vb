@@ -40,10 +40,9 @@ Public Class StartTests
 
     <Test>
     Public Sub UpdateCheckActsOnTheServersReply()
-        Harness.MainWindow()
+        Dim f = Harness.MainWindow()
         Using a As New Answers()
-            modXML.ThreadedCheckForUpdates(True)
-            Application.DoEvents()
+            Harness.Click(f.tsbCheckForUpdates)
             CollectionAssert.AreEqual({"Version up2date."}, a.Texts)
         End Using
         WithServerSettings("newest=0.5.0.0" & vbLf & "lowest=0.4.0.0" & vbLf & "page=http://www.designer-home.example/" & vbLf,
@@ -143,5 +142,44 @@ Public Class StartTests
             f.bolDeleteConfig = False
             Harness.InstallLanguage("English")
         End Try
+    End Sub
+
+    <Test>
+    Public Sub EveryPageShowsItsControlsWithoutOverlap()
+        Dim f = Harness.MainWindow()
+        Assert.AreEqual(11, f.TabControl1.TabPages.Count)
+        Assert.AreEqual({"Item", "Skill", "Config"}, {f.TabControl1.TabPages(0).Text, f.TabControl1.TabPages(1).Text, f.TabControl1.TabPages(9).Text})
+        Dim containers As New Queue(Of Control)({f.TabControl1})
+        While containers.Count > 0
+            Dim parent As Control = containers.Dequeue()
+            Dim placed = parent.Controls.Cast(Of Control).Where(Function(c) c.Dock = DockStyle.None AndAlso Not TypeOf c Is TabPage).ToList()
+            For Each c As Control In parent.Controls
+                containers.Enqueue(c)
+                If placed.Contains(c) AndAlso Not TypeOf parent Is TabPage Then
+                    Assert.IsTrue(parent.ClientRectangle.Contains(c.Bounds), c.Name & " " & c.Bounds.ToString & " lies outside " & parent.Name & " " & parent.ClientRectangle.ToString)
+                End If
+                If TypeOf c Is ButtonBase OrElse TypeOf c Is Label Then
+                    Assert.GreaterOrEqual(c.Width, TextRenderer.MeasureText(c.Text, c.Font).Width - 4, c.Name & " cuts its caption")
+                End If
+            Next
+            For i As Integer = 0 To placed.Count - 1
+                For j As Integer = i + 1 To placed.Count - 1
+                    Assert.IsFalse(placed(i).Bounds.IntersectsWith(placed(j).Bounds), placed(i).Name & " covers " & placed(j).Name)
+                Next
+            Next
+        End While
+    End Sub
+
+    <Test>
+    Public Sub QuestAndUnitPagesRunTheirButtons()
+        Dim f = Harness.MainWindow()
+        f.TabControl1.SelectedIndex = 4
+        Using a As New Answers()
+            Harness.Click(f.Button3)
+            StringAssert.Contains("AutosaveOffString" & vbCrLf, a.Texts.Single())
+        End Using
+        f.TabControl1.SelectedIndex = 2
+        Harness.LinkClick(f.LinkLabel45)
+        Assert.AreEqual(9, f.TabControl1.SelectedIndex)
     End Sub
 End Class
