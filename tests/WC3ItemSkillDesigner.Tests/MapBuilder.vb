@@ -84,6 +84,28 @@ Public Class MapBuilder
         Return ms.ToArray()
     End Function
 
+    '''<summary>A JPEG-compressed BLP1 of one colour; the JPEG holds its channels in the order blue, green, red.</summary>
+    Public Shared Function JpegBlp(ByVal w As Integer, ByVal h As Integer, ByVal c As Color) As Byte()
+        Dim jpeg As New MemoryStream
+        Using picture As New Bitmap(w, h)
+            Using g As Graphics = Graphics.FromImage(picture)
+                g.Clear(Color.FromArgb(c.B, c.G, c.R))
+            End Using
+            picture.Save(jpeg, Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim ms As New MemoryStream
+        Dim bw As New BinaryWriter(ms)
+        bw.Write(Encoding.ASCII.GetBytes("BLP1"))
+        bw.Write(0) : bw.Write(0) : bw.Write(w) : bw.Write(h) : bw.Write(5) : bw.Write(0)
+        bw.Write(160)
+        For i As Integer = 1 To 15 : bw.Write(0) : Next
+        bw.Write(CInt(jpeg.Length))
+        For i As Integer = 1 To 15 : bw.Write(0) : Next
+        bw.Write(0)
+        bw.Write(jpeg.ToArray())
+        Return ms.ToArray()
+    End Function
+
     Public Sub Add(ByVal name As String, ByVal data() As Byte)
         Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(Dir, name)))
         File.WriteAllBytes(Path.Combine(Dir, name), data)

@@ -242,13 +242,15 @@ Public Class MapTests
         CreateProject()
         Harness.Reveal(f.ListView18)
         Dim blps As String() = {Path.Combine(map.Dir, "one.blp"), Path.Combine(map.Dir, "two.blp")}
+        File.WriteAllBytes(blps(0), MapBuilder.Blp(2, 2, {Color.Red}, False))
+        File.WriteAllBytes(blps(1), MapBuilder.JpegBlp(8, 8, Color.Red))
         For Each b As String In blps
-            File.WriteAllBytes(b, MapBuilder.Blp(2, 2, {Color.Red}, False))
             f.ListView18.Items.Add(b)
         Next
         Harness.Click(f.btnConverter1Convert)
         For Each b As String In blps
-            Assert.AreEqual(Color.Red.ToArgb, New clsTGA().ConvertTga2Bmp(Path.ChangeExtension(b, "TGA")).GetPixel(1, 1).ToArgb)
+            Dim c As Color = New clsTGA().ConvertTga2Bmp(Path.ChangeExtension(b, "TGA")).GetPixel(1, 1)
+            Assert.That({c.A, c.R, c.G, c.B}, [Is].EqualTo({255, 255, 0, 0}).Within(8), b)
         Next
         Harness.LinkClick(f.LinkLabelConvListClear)
         Assert.AreEqual(0, f.ListView18.Items.Count)
