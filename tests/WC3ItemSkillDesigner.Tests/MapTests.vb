@@ -321,6 +321,9 @@ Public Class MapTests
     <Test>
     Public Sub ZDeletingAProjectRemovesItsFolder()
         LoadProject()
+        Harness.Click(f.btnCloseProject)
+        Assert.AreEqual(0, f.w3s._items.Count)
+        StringAssert.EndsWith("Project closed.", CStr(f.ListBox1.Items(f.ListBox1.Items.Count - 1)))
         Using a As New Answers(DialogResult.Yes)
             Harness.PressDelete(f.ListView6, f.ListView6.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "TestMap").Index)
         End Using

@@ -126,6 +126,26 @@ Public Class StartTests
     End Sub
 
     <Test>
+    Public Sub ClosingWithUnsavedChangesAsksAndSaves()
+        Dim f = Harness.MainWindow()
+        Dim settings As String = Path.Combine(Harness.Data, "data", "default")
+        File.Delete(settings)
+        f.bolSaved = False
+        Dim closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
+        Using a As New Answers(DialogResult.Cancel)
+            Harness.Invoke(f, "Form1_FormClosing", f, closing)
+            Assert.AreEqual("There are unsaved changes." & vbCrLf & "Save before exit?", a.Texts.Single())
+        End Using
+        Assert.IsTrue(closing.Cancel)
+        Using New Answers(DialogResult.Yes)
+            Harness.Invoke(f, "Form1_FormClosing", f, New FormClosingEventArgs(CloseReason.UserClosing, False))
+        End Using
+        Assert.IsTrue(File.Exists(settings))
+        Assert.IsTrue(f.bolSaved)
+        f.Show()
+    End Sub
+
+    <Test>
     Public Sub ClearDbDeletesTheDataWhenTheProgramCloses()
         Dim f = Harness.MainWindow()
         Harness.Click(f.tsbSave)
