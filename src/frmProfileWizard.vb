@@ -19,7 +19,8 @@ Public Class frmProfileWizard
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        If CleanStringForFilename(TextBox1.Text).Length > 0 Then frmMainWindow.strProfileName = CleanStringForFilename(TextBox1.Text)
+        Dim strProfile As String = CleanStringForFilename(TextBox1.Text)
+        If strProfile.Length > 0 Then frmMainWindow.strProfileName = strProfile
         Me.Close()
     End Sub
 
