@@ -252,7 +252,7 @@ Public Class cToolTipGenerator
             If bolAsHTML Then
                 ' _lvDefaultColors rows are used by position: 0 for default and level, 1 strength,
                 ' 2 agility, 3 intelligence. At least four rows are needed.
-                _tempstring.Append(ColorStringHTML(_strReqStats & "<br />", _lvDefaultColors.Items(0).ForeColor))
+                _tempstring.Append(ColorStringHTML(_strReqStats, _lvDefaultColors.Items(0).ForeColor) & "<br />")
             Else
                 _tempstring.Append(ColorString(_strReqStats & vbNewLine, _lvDefaultColors.Items(0).ForeColor))
             End If
@@ -267,7 +267,7 @@ Public Class cToolTipGenerator
             strLVL = ReplacePlaceholder("$req_stat_sn", _strLvlSn, strLVL)
             strLVL = ReplacePlaceholder("$req_stat_ln", _strLvlLn, strLVL)
             If bolAsHTML Then
-                _tempstring.Append(ColorStringHTML(strLVL & "<br />", _lvDefaultColors.Items(0).ForeColor))
+                _tempstring.Append(ColorStringHTML(strLVL, _lvDefaultColors.Items(0).ForeColor) & "<br />")
             Else
                 _tempstring.Append(ColorString(strLVL & vbNewLine, _lvDefaultColors.Items(0).ForeColor))
             End If
@@ -277,7 +277,7 @@ Public Class cToolTipGenerator
             strSTR = ReplacePlaceholder("$req_stat_sn", _strStrSn, strSTR)
             strSTR = ReplacePlaceholder("$req_stat_ln", _strStrLn, strSTR)
             If bolAsHTML Then
-                _tempstring.Append(ColorStringHTML(strSTR & "<br />", _lvDefaultColors.Items(1).ForeColor))
+                _tempstring.Append(ColorStringHTML(strSTR, _lvDefaultColors.Items(1).ForeColor) & "<br />")
             Else
                 _tempstring.Append(ColorString(strSTR & vbNewLine, _lvDefaultColors.Items(1).ForeColor))
             End If
@@ -287,7 +287,7 @@ Public Class cToolTipGenerator
             strAGI = ReplacePlaceholder("$req_stat_sn", _strAgiSn, strAGI)
             strAGI = ReplacePlaceholder("$req_stat_ln", _strAgiLn, strAGI)
             If bolAsHTML Then
-                _tempstring.Append(ColorStringHTML(strAGI & "<br />", _lvDefaultColors.Items(2).ForeColor))
+                _tempstring.Append(ColorStringHTML(strAGI, _lvDefaultColors.Items(2).ForeColor) & "<br />")
             Else
                 _tempstring.Append(ColorString(strAGI & vbNewLine, _lvDefaultColors.Items(2).ForeColor))
             End If
@@ -297,7 +297,7 @@ Public Class cToolTipGenerator
             strINT = ReplacePlaceholder("$req_stat_sn", _strIntSn, strINT)
             strINT = ReplacePlaceholder("$req_stat_ln", _strIntLn, strINT)
             If bolAsHTML Then
-                _tempstring.Append(ColorStringHTML(strINT & "<br />", _lvDefaultColors.Items(3).ForeColor))
+                _tempstring.Append(ColorStringHTML(strINT, _lvDefaultColors.Items(3).ForeColor) & "<br />")
             Else
                 _tempstring.Append(ColorString(strINT & vbNewLine, _lvDefaultColors.Items(3).ForeColor))
             End If
@@ -319,7 +319,7 @@ Public Class cToolTipGenerator
                     ' matter.
                     strTextString = strTextString.Replace(">", "&gt;")
                     strTextString = strTextString.Replace("<", "&lt;")
-                    _tempstring.Append(strTextString & "<br />")
+                    _tempstring.Append(strTextString & vbNewLine)
                 Else
                     _tempstring.Append(strTextString & vbNewLine)
                 End If
@@ -327,7 +327,7 @@ Public Class cToolTipGenerator
                 If bolAsHTML Then
                     strTextString = strTextString.Replace(">", "&gt;")
                     strTextString = strTextString.Replace("<", "&lt;")
-                    _tempstring.Append(strTextString & "<br />")
+                    _tempstring.Append(strTextString & vbNewLine)
                 Else
                     _tempstring.Append(strTextString & vbNewLine)
                 End If
@@ -336,8 +336,9 @@ Public Class cToolTipGenerator
         Next
         Select Case bolAsHTML
             Case True
-                ' The whole description is coloured once with default row 0, not line by line.
-                Return ColorStringHTML(_tempstring.ToString, _lvDefaultColors.Items(0).ForeColor)
+                ' The whole description is coloured once with default row 0, not line by line; its
+                ' line breaks become <br /> after the brackets are escaped.
+                Return ColorStringHTML(_tempstring.ToString, _lvDefaultColors.Items(0).ForeColor).Replace(vbNewLine, "<br />")
             Case Else
                 Return ColorString(_tempstring.ToString, _lvDefaultColors.Items(0).ForeColor)
         End Select

@@ -189,7 +189,7 @@ Partial Public Class frmMainWindow
                 Clipboard.SetText(ColorSillDescString(txtSkillName.Text, txtLevelSkill.Text, ListView4.Items(5).ForeColor, ListView4.Items(4).ForeColor, ListView4.Items(7).ForeColor, chkboxSkillIsPassive.Checked, lstManacostLevels, txtManaCostString.Text, TextBox3.Text))
             ElseIf Clipboard.GetText = ColorSillDescString(txtSkillName.Text, txtLevelSkill.Text, ListView4.Items(5).ForeColor, ListView4.Items(4).ForeColor, ListView4.Items(7).ForeColor, chkboxSkillIsPassive.Checked, lstManacostLevels, txtManaCostString.Text, TextBox3.Text) Then
                 ToolStripStatusLabel1.Text = myLanguage.GetText("AutoClipboardTextLearnSkillNameLevel")
-                Clipboard.SetText(ColorSkillString(txtSkillName.Text, ListView4.Items(4).ForeColor, ListView4.Items(6).ForeColor))
+                Clipboard.SetText(ColorSkillString(txtSkillName.Text, ListView4.Items(6).ForeColor, ListView4.Items(4).ForeColor))
             Else
                 Clipboard.SetText(ColorLearnString(txtSkillName.Text, ListView4.Items(5).ForeColor, ListView4.Items(4).ForeColor))
                 ToolStripStatusLabel1.Text = myLanguage.GetText("AutoClipboardTextLearnSkill")
@@ -215,7 +215,7 @@ Partial Public Class frmMainWindow
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopySkillName.Click
-        Clipboard.SetText(ColorSkillString(txtSkillName.Text, ListView4.Items(5).ForeColor, ListView4.Items(4).ForeColor))
+        Clipboard.SetText(ColorSkillString(txtSkillName.Text, ListView4.Items(6).ForeColor, ListView4.Items(4).ForeColor))
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopySkillDesc.Click
@@ -284,7 +284,7 @@ Partial Public Class frmMainWindow
             If lstSavedSkills.SelectedItems.Count = 1 Then
                 If MsgBox("Delete selected skill. Are you sure?" & vbNewLine & "Linked Manacost-levels are instantly removed," & vbNewLine & "Skill-Data will be removed on next save.", MsgBoxStyle.YesNo, "Are you sure?") = vbYes Then
                     bolSaved = False
-                    DeleteManacosts(CleanStringForFilename(txtSkillName.Text, "").Replace(" ", "_"), strProfileName)
+                    DeleteManacosts(CleanStringForFilename(lstSavedSkills.SelectedItems(0).Text, "").Replace(" ", "_"), strProfileName)
                     lstSavedSkills.Items.Remove(lstSavedSkills.SelectedItems(0))
                     If cboxAskForSave.Checked Then
                         If MsgBox("Save now?", MsgBoxStyle.YesNo, "Save") = vbYes Then
@@ -294,19 +294,6 @@ Partial Public Class frmMainWindow
 
                 End If
             End If
-        End If
-        If e.KeyCode = Keys.Delete Then
-
-            If MsgBox("Delete selected item. Are you sure?" & vbNewLine & "Linkes boosts are instantly removed," & vbNewLine & "item-Data will be removed on next save.", MsgBoxStyle.YesNo, "Are you sure?") = vbYes Then
-                If lstSaveItems.SelectedItems.Count = 1 Then
-                    bolSaved = False
-                    DeleteBoosts(CleanStringForFilename(lstSaveItems.SelectedItems(0).Text, "").Replace(" ", "_"), strProfileName)
-
-                    lstSaveItems.Items.Remove(lstSaveItems.SelectedItems(0))
-
-                End If
-            End If
-
         End If
     End Sub
 
@@ -454,7 +441,7 @@ Partial Public Class frmMainWindow
                 End Try
                 txtClassName.Text = ""
                 txtClassName.Focus()
-                GroupBoxConfig3Add.Text = myLanguage.GetText("UnhandledExceptionNotSoBad")
+                GroupBoxConfig3Add.Text = myLanguage.GetText("AddNewClass")
             Else
                 Dim tmpitem As New ListViewItem(txtClassName.Text)
                 tmpitem.ForeColor = pbChooseColor3.BackColor
@@ -536,7 +523,7 @@ Partial Public Class frmMainWindow
             txtLevelSkill.Clear()
             txtManaCostSkill.Clear()
 
-            cboxSkillTyp.Items.Clear()
+            cboxSkillTyp.SelectedIndex = -1
 
             lstManacostLevels.Items.Clear()
         ElseIf strTab = "All" Then

@@ -27,7 +27,7 @@ Partial Public Class frmMainWindow
             ' breaks here.
             MsgBox(myLanguage.GetText("ACClickedWOACInUse").Replace("\n", vbNewLine))
         Else
-
+            Clipboard.SetText(ColorString("Deactivate " & txtSkillName.Text, ListView4.Items(4).ForeColor))
         End If
     End Sub
     Private Sub Button69_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button69.Click

@@ -695,7 +695,6 @@ Module modXML
             frmMainWindow.cboxItemQuality.SelectedIndex = 0
             frmMainWindow.cboxItemTyp.SelectedIndex = 0
             frmMainWindow.cboxReqClass.SelectedIndex = 0
-            frmMainWindow.cBoxAddBoost.SelectedIndex = 0
             frmMainWindow.cboxSkillTyp.SelectedIndex = 0
         Catch exp As Exception
             'Yeah I know I'm lazy ;)

@@ -24,6 +24,7 @@ Public Class ConfigTests
         f.txtClassName.Text = "Knight"
         Harness.Click(f.btnSaveClass)
         Assert.AreEqual("Knight", f.lstClass.Items(count).Text)
+        Assert.AreEqual("Add new class", f.GroupBoxConfig3Add.Text)
         Assert.AreEqual(Color.FromArgb(9, 8, 7).ToArgb, f.lstClass.Items(count).ForeColor.ToArgb)
         Assert.AreEqual(count + 1, f.lstClass.Items.Count)
         Harness.PressDelete(f.lstClass, count)

@@ -38,6 +38,11 @@ Public Class DesignerTests
         StringAssert.Contains("Strength: 12", html)
         StringAssert.Contains("+5 Strength", html)
         StringAssert.DoesNotContain("$item", html)
+        f.txtDescription.Text = "A blade." & vbCrLf & "Chills <the> foe."
+        html = f.objTooltip.GeneratePreview(True)
+        StringAssert.Contains("A blade.<br />Chills &lt;the&gt; foe.<br /></span>", html)
+        StringAssert.Contains("Requires</span><br />", html)
+        StringAssert.Contains("Strength: 12</span><br />", html)
         f.lstBoost.Items.Clear()
         f.numStr.Value = 0
         f.checkBoxQuality.Checked = False
@@ -73,6 +78,8 @@ Public Class DesignerTests
         f.numBoostInt.Value = 3
         f.cBoxAddBoost.SelectedIndex = f.cBoxAddBoost.Items.IndexOf("+$int Strength")
         Assert.AreEqual(2, f.lstBoost.Items.Count)
+        modXML.ComboboxRefresh()
+        Assert.AreEqual(2, f.lstBoost.Items.Count, "refreshing the combo boxes adds no boost")
         Harness.LinkClick(f.linkLabelSwitchManageBoosts)
         Assert.IsTrue(f.lstBoost.Visible)
         Assert.AreEqual("Manage boosts", f.GroupBoxItemPreview.Text)

@@ -45,11 +45,21 @@ Public Class SkillAndColourTests
         Harness.DoubleClick(f.lstSavedSkills, row)
         Assert.AreEqual("Hurls a ball of fire.", f.txtSkillDescription.Text)
         Assert.AreEqual("75", f.lstManacostLevels.Items(1).SubItems(1).Text)
-        Using a As New Answers(DialogResult.Yes, DialogResult.No)
+        Assert.Contains("Active", f.cboxSkillTyp.Items)
+        f.txtSkillName.Text = "Storm Bolt"
+        Harness.Click(f.btnSkillSaveSkill)
+        f.txtSkillName.Text = "Storm Bolt"
+        Dim itemCount As Integer = f.lstSaveItems.Items.Count
+        f.lstSaveItems.Items.Add("Kept Item").Selected = True
+        Using a As New Answers(DialogResult.Yes, DialogResult.Yes)
             Harness.PressDelete(f.lstSavedSkills, row)
+            Assert.AreEqual(1, a.Texts.Count)
         End Using
         Assert.IsFalse(f.lstSavedSkills.Items.Cast(Of ListViewItem).Any(Function(i) i.Text = "Fireball"))
         Assert.IsFalse(File.Exists(Path.Combine(Harness.Data, "manacost", "default", "Fireball")))
+        Assert.IsTrue(File.Exists(Path.Combine(Harness.Data, "manacost", "default", "Storm_Bolt")))
+        Assert.AreEqual(itemCount + 1, f.lstSaveItems.Items.Count)
+        f.lstSaveItems.Items.RemoveAt(itemCount)
         Harness.LinkClick(f.LinkLabelResetSkillManaLevels)
         Assert.AreEqual(0, f.lstManacostLevels.Items.Count)
     End Sub
@@ -81,23 +91,33 @@ Public Class SkillAndColourTests
     <Test>
     Public Sub CopyButtonCyclesThroughTheSkillTexts()
         EnterSkill()
+        f.ListView4.Items(4).ForeColor = Color.FromArgb(255, 204, 0)
+        f.ListView4.Items(5).ForeColor = Color.FromArgb(9, 9, 9)
+        f.ListView4.Items(6).ForeColor = Color.FromArgb(1, 2, 3)
         Clipboard.Clear()
         Harness.Raise(f.tssbCopy, "OnButtonClick", EventArgs.Empty)
         StringAssert.Contains("Learn|r", Clipboard.GetText())
         Harness.Raise(f.tssbCopy, "OnButtonClick", EventArgs.Empty)
         StringAssert.Contains("Hurls a ball of fire.", Clipboard.GetText())
         Harness.Raise(f.tssbCopy, "OnButtonClick", EventArgs.Empty)
-        StringAssert.Contains("Fireball|r |c00", Clipboard.GetText())
-        StringAssert.EndsWith("[Level 1]|r ", Clipboard.GetText())
+        Assert.AreEqual("|c00FFCC00Fireball|r |c00010203[Level 1]|r ", Clipboard.GetText())
+        Harness.Click(f.btnCopySkillName)
+        Assert.AreEqual("|c00FFCC00Fireball|r |c00010203[Level 1]|r ", Clipboard.GetText())
     End Sub
 
     <Test>
-    Public Sub AutoCastHintShowsWhenTheSkillIsNoAutoCast()
+    Public Sub AutoCastButtonCopiesTheTurnOffLineOrShowsTheHint()
         f.chkboxSkillIsAutocast.Checked = False
         Using a As New Answers()
             Harness.Click(f.btnCopySkillTurnOffAutoCast)
             StringAssert.StartsWith("This skill is not an auto-cast skill." & vbCrLf, a.Texts.Single())
         End Using
+        f.chkboxSkillIsAutocast.Checked = True
+        f.txtSkillName.Text = "Storm Bolt"
+        f.ListView4.Items(4).ForeColor = Color.FromArgb(255, 204, 0)
+        Harness.Click(f.btnCopySkillTurnOffAutoCast)
+        Assert.AreEqual("|c00FFCC00Deactivate Storm Bolt|r", Clipboard.GetText())
+        f.chkboxSkillIsAutocast.Checked = False
     End Sub
 
     <Test>

@@ -72,7 +72,7 @@ Public Class StartTests
                 keys.Add(m.Groups(1).Value)
             Next
         Next
-        Assert.AreEqual(112, keys.Count)
+        Assert.AreEqual(113, keys.Count)
         For Each lang As String In {"English", "German"}
             Dim names = Xml.Linq.XDocument.Load(Path.Combine(src, "lang", lang)).Descendants("String").Select(Function(x) x.Attribute("Name").Value).ToList()
             CollectionAssert.IsSubsetOf(keys, names, lang)
