@@ -6,6 +6,11 @@ Public Class frmScriptEditor
         Next
     End Sub
 
+    'The popup goes with the editor; a new one gets the keywords once at the next opening
+    Private Sub frmScriptEditor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        frmAutoComplete.Dispose()
+    End Sub
+
     'The word left of the caret
     Private Function CurrentWord() As String
         Dim intStart As Integer = TextBox1.SelectionStart

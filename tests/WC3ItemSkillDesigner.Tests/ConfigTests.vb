@@ -171,7 +171,7 @@ Public Class ToolsTests
     End Sub
 
     <Test>
-    Public Sub ScriptEditorCompletesTheTypedKeyword()
+    Public Sub ScriptEditorCompletesTheTypedKeywordListedOnce()
         Harness.LinkClick(f.LinkLabel7)
         Dim editor = WC3_Item_Skill_Designer.My.MyProject.Forms.frmScriptEditor
         Dim popup = WC3_Item_Skill_Designer.My.MyProject.Forms.frmAutoComplete
@@ -184,11 +184,23 @@ Public Class ToolsTests
         Harness.Raise(editor.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Tab))
         Assert.AreEqual("call endglobals", editor.TextBox1.Text)
         Assert.IsFalse(popup.Visible)
+        editor.TextBox1.Text = "endl"
+        editor.TextBox1.SelectionStart = 4
+        Harness.Raise(editor.TextBox1, "OnKeyUp", New KeyEventArgs(Keys.L))
+        Assert.IsTrue(popup.Visible)
+        editor.Close()
+        Assert.IsFalse(popup.Visible, "the popup goes with the editor")
+        Harness.LinkClick(f.LinkLabel7)
+        editor = WC3_Item_Skill_Designer.My.MyProject.Forms.frmScriptEditor
+        editor.TextBox1.Text = "endl"
+        editor.TextBox1.SelectionStart = 4
+        Harness.Raise(editor.TextBox1, "OnKeyUp", New KeyEventArgs(Keys.L))
+        CollectionAssert.AreEqual({"endloop"}, WC3_Item_Skill_Designer.My.MyProject.Forms.frmAutoComplete.ListBox1.Items)
         editor.Close()
     End Sub
 
     <Test>
-    Public Sub TgaWindowShowsTheChosenPicture()
+    Public Sub TgaWindowShowsTheChosenPictureOrNoneForAnUnreadableFile()
         Dim tga As String = Path.Combine(Harness.AppData, "one.tga")
         File.WriteAllBytes(tga, {0, 0, 2, 0, 0, 0, 0, 0, 0, 0, 0, 0, 1, 0, 1, 0, 24, 0, 10, 20, 30})
         Harness.Click(f.Button49)
@@ -197,8 +209,16 @@ Public Class ToolsTests
         Using New Answers()
             Harness.Click(viewer.Button1)
         End Using
-        Answers.FileToPick = Nothing
         Assert.AreEqual(Color.FromArgb(30, 20, 10).ToArgb, CType(viewer.PictureBox1.Image, Bitmap).GetPixel(0, 0).ToArgb)
+        For Each unreadable As Byte() In New Byte()() {Text.Encoding.ASCII.GetBytes("not a picture"), New Byte() {0, 1, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 1, 0, 1, 0, 8, 0, 0}, New Byte() {0, 0, 2, 0, 0, 0, 0, 0, 0, 0, 0, 0, 9, 0, 9, 0, 24, 0, 1}}
+            File.WriteAllBytes(tga, unreadable)
+            Using New Answers()
+                Harness.Click(viewer.Button1)
+            End Using
+            Assert.IsNull(viewer.PictureBox1.Image)
+            Assert.IsTrue(viewer.Visible)
+        Next
+        Answers.FileToPick = Nothing
         viewer.Close()
     End Sub
 
