@@ -163,8 +163,6 @@ Public Class clsW3S
                 writer.WriteLine("// " & objLine._comment)
             End If
             writer.WriteLine("{")
-            ' Values loaded by LoadW3S end with a line break, so WriteLine leaves an empty line
-            ' before the closing brace.
             writer.WriteLine(objLine._value)
             writer.WriteLine("}")
             writer.WriteLine("")
@@ -211,7 +209,8 @@ Public Class clsW3S
                     braceCount += 1
 
                     ' Only a line that is exactly "}" closes the value; a "{" inside the value is
-                    ' kept as text. Each value line is stored with a trailing line break.
+                    ' kept as text. The value's lines are joined by line breaks, with none after the
+                    ' last.
                     While braceCount > 0
                         Dim b As String = reader.ReadLine
                         If b = "}" Then
@@ -221,6 +220,7 @@ Public Class clsW3S
                         End If
                     End While
 
+                    If sbContent.Length > 0 Then sbContent.Length -= vbNewLine.Length
                     objTemp._value = sbContent.ToString
                     _items.Add(objTemp)
                     bolFound = False

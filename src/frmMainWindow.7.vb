@@ -37,6 +37,7 @@ Partial Public Class frmMainWindow
                 UpdateLoadingProgress(myLanguage.GetText("ReadMapData"), 20)
                 If Not IO.File.Exists(strProjectFolder & "map.wc3") Then
                     MsgBox(myLanguage.GetText("MapFileNotFound"))
+                    frmLoadProject.Close()
                     Return
                 End If
                 Dim objStream As New IO.FileStream(strProjectFolder & "map.wc3", IO.FileMode.Open)
@@ -294,7 +295,7 @@ Partial Public Class frmMainWindow
     End Sub
 
     Private Sub Button48_Click(sender As System.Object, e As System.EventArgs) Handles btnW3X3GetFromItemDesigner.Click
-        SetTextboxTextIfEnabled(TextBox19, objTooltip.ItemBuyText)
+        TextBox19.Text = SetTextboxTextIfEnabled(TextBox19, objTooltip.ItemBuyText)
 
         'Update normal item stuff.
         If TextBox12.Enabled Then TextBox12.Text = objTooltip.getString_ItemName(False)

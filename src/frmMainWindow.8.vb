@@ -340,9 +340,8 @@ Partial Public Class frmMainWindow
         Dim SaveFileDialog1 As New SaveFileDialog
         SaveFileDialog1.FileName = CleanStringForFilename(strProjectName, "") & ".w3x"
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK then
-            ' The map folder comes from the row selected in ListView6, while the suggested file
-            ' name comes from strProjectName. A row must be selected here.
-            Dim strMapfolder As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\proj\" & ListView6.SelectedItems(0).SubItems(0).Text & "\")
+            ' The map folder and the suggested file name both come from the loaded project.
+            Dim strMapfolder As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\proj\" & strProjectName & "\")
 
             Dim strT34ProfileArchivePath As String = strMapfolder & "war3map.wts"
             Dim mpqWAr3Map As New MpqLib.Mpq.CArchive(strMapfolder & "map.wc3", True, MpqLib.Mpq.EArchiveFormat.ArchiveHashedAndExtended)
@@ -353,9 +352,8 @@ Partial Public Class frmMainWindow
             ' strings and the archive is no longer open.
             mpqWAr3Map.Flush()
             mpqWAr3Map.Close()
-            ' Without the overwrite argument, File.Copy throws IOException if the chosen file
-            ' already exists.
-            IO.File.Copy(strMapfolder & "map.wc3", SaveFileDialog1.FileName)
+            ' The dialog has already asked before an existing file is overwritten.
+            IO.File.Copy(strMapfolder & "map.wc3", SaveFileDialog1.FileName, True)
             MsgBox(myLanguage.GetText("MapExportDone"))
         End If
     End Sub

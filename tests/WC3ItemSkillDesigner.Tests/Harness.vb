@@ -129,6 +129,7 @@ Public Class Answers
     Private Shared _current As Answers
     '''<summary>The file a file dialog is answered with; Nothing cancels it.</summary>
     Public Shared FileToPick As String
+    Private Shared _picked As Form
     Private Shared WithEvents _timer As New Timer With {.Interval = 100, .Enabled = True}
 
     Public Sub New(ByVal ParamArray answers() As DialogResult)
@@ -138,13 +139,15 @@ Public Class Answers
 
     Private Shared Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _timer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "DialogForm" AndAlso f.Visible Then
+            If f.GetType().Name = "DialogForm" AndAlso f.Visible AndAlso f IsNot _picked Then
                 Dim dialog As Object = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
                 If FileToPick Is Nothing Then
                     f.DialogResult = DialogResult.Cancel
                 Else
+                    _picked = f
                     GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog).Text = FileToPick
-                    GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog, New Object() {Nothing, EventArgs.Empty})
+                    ' Later, so that an overwrite question it raises is answered by the next tick.
+                    f.BeginInvoke(New MethodInvoker(Sub() GetType(FileDialog).GetMethod("OnClickOpenSaveButton", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dialog, New Object() {Nothing, EventArgs.Empty})))
                 End If
             End If
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then

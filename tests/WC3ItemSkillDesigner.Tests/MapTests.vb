@@ -93,7 +93,7 @@ Public Class MapTests
         Assert.IsFalse(progress.Visible)
         StringAssert.Contains("Author: Map Author", f.TextBox20.Text)
         Assert.AreEqual("Original items (1)", f.ListView5.Groups(0).Header)
-        CollectionAssert.AreEquivalent({"Alleria's Flute" & vbCrLf, "Claws of Fire" & vbCrLf}, f.ListView5.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+        CollectionAssert.AreEquivalent({"Alleria's Flute", "Claws of Fire"}, f.ListView5.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         Assert.AreEqual("Custom Abilitys (1)", f.ListView11.Groups(1).Header)
         Assert.AreEqual(2, f.ListView12.Items.Count)
         Assert.AreEqual(5, f.ListView17.Items.Count)
@@ -106,9 +106,9 @@ Public Class MapTests
     <Test>
     Public Sub CustomItemStringsGoToTheirOwnBoxesAndBackToTheTable()
         LoadProject()
-        SelectItem("Claws of Fire" & vbCrLf)
-        Assert.AreEqual("Description: claws" & vbCrLf, f.TextBox17.Text)
-        Assert.AreEqual("Extended: burns" & vbCrLf, f.TextBox18.Text)
+        SelectItem("Claws of Fire")
+        Assert.AreEqual("Description: claws", f.TextBox17.Text)
+        Assert.AreEqual("Extended: burns", f.TextBox18.Text)
         Assert.AreEqual(100D, f.NumericUpDown3.Value)
         f.TextBox17.Text = "New description"
         Using a As New Answers()
@@ -116,13 +116,13 @@ Public Class MapTests
             Assert.Contains("WTS updated.", a.Texts)
         End Using
         Assert.AreEqual("New description", f.w3s.GetString("TRIGSTR_4"))
-        Assert.AreEqual("Extended: burns" & vbCrLf, f.w3s.GetString("TRIGSTR_3"))
+        Assert.AreEqual("Extended: burns", f.w3s.GetString("TRIGSTR_3"))
     End Sub
 
     <Test>
     Public Sub ItemTextComesFromTheItemDesigner()
         LoadProject()
-        SelectItem("Claws of Fire" & vbCrLf)
+        SelectItem("Claws of Fire")
         If f.cboxItemQuality.Items.Count = 0 Then
             f.txtQualityName.Text = "Common"
             Harness.Click(f.btnSaveQuality)
@@ -133,13 +133,15 @@ Public Class MapTests
         Harness.Click(f.btnW3X3GetFromItemDesigner)
         StringAssert.Contains("Claws", f.TextBox12.Text)
         StringAssert.Contains("Sharp.", f.TextBox17.Text)
+        Assert.AreEqual(f.objTooltip.ItemBuyText, f.TextBox19.Text)
+        StringAssert.Contains("Claws", f.TextBox19.Text)
         Harness.Invoke(f, "ResetAllFiels", "Item")
     End Sub
 
     <Test>
     Public Sub SavedAndExportedMapHoldsTheChangedStringTable()
         LoadProject()
-        SelectItem("Alleria's Flute" & vbCrLf)
+        SelectItem("Alleria's Flute")
         f.TextBox12.Text = "Flute of Winds"
         Using New Answers()
             Harness.Click(f.btnW3X3Apply)
@@ -147,10 +149,12 @@ Public Class MapTests
         End Using
         StringAssert.Contains("Flute of Winds", File.ReadAllText(Path.Combine(Project, "war3map.wts")))
         Dim exported As String = Path.Combine(map.Dir, "Exported.w3x")
-        f.ListView6.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "TestMap").Selected = True
+        File.WriteAllText(exported, "an older export")
+        Harness.Click(f.Button47)
         Answers.FileToPick = exported
         Using a As New Answers()
             Harness.Click(f.btnExportMap)
+            StringAssert.EndsWith("already exists. Do you want to overwrite it?", a.Texts(0))
             Assert.Contains("Map exported.", a.Texts)
         End Using
         Answers.FileToPick = Nothing
@@ -159,6 +163,36 @@ Public Class MapTests
             archive.ExportFile("war3map.wts", wts)
         End Using
         StringAssert.Contains("Flute of Winds", File.ReadAllText(wts))
+    End Sub
+
+    <Test>
+    Public Sub SavingAProjectUnchangedKeepsItsStrings()
+        loaded = False
+        LoadProject()
+        Dim values = f.w3s._items.Select(Function(o) o._value).ToList()
+        Using New Answers()
+            Harness.Click(f.btnSaveProject)
+        End Using
+        Dim saved As New clsW3S
+        saved.LoadW3S(Path.Combine(Project, "war3map.wts"))
+        CollectionAssert.AreEqual(values, saved._items.Select(Function(o) o._value))
+        Assert.AreEqual("Claws of Fire", values(1))
+    End Sub
+
+    <Test>
+    Public Sub LoadingAProjectWithoutItsMapClosesTheProgressWindow()
+        CreateProject()
+        Dim broken As String = Path.Combine(Harness.Data, "proj", "NoMap")
+        Directory.CreateDirectory(broken)
+        Harness.Click(f.Button47)
+        Using a As New Answers(DialogResult.OK)
+            Harness.DoubleClick(f.ListView6, f.ListView6.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "NoMap").Index)
+            Assert.Contains("The map file was not found.", a.Texts)
+        End Using
+        Assert.IsFalse(MyProject.Forms.frmLoadProject.Visible)
+        Directory.Delete(broken)
+        Harness.Click(f.Button47)
+        loaded = False
     End Sub
 
     Private Shared Function GameFolder() As String
@@ -181,7 +215,7 @@ Public Class MapTests
     <Test>
     Public Sub ItemIconIsFoundInTheGameArchivesAndShown()
         LoadProject()
-        SelectItem("Claws of Fire" & vbCrLf)
+        SelectItem("Claws of Fire")
         Assert.AreEqual(Icon, f.TextBox21.Text)
         Dim picture As Bitmap = CType(f.PictureBox4.Image, Bitmap)
         For Each p In {New With {.X = 0, .C = Color.Yellow}, New With {.X = 1, .C = Color.Teal}}
@@ -264,7 +298,7 @@ Public Class MapTests
             f.ListView17.Items(1).Selected = True
             Application.DoEvents()
             Assert.AreEqual("STRING 2", f.Label146.Text)
-            Assert.AreEqual("Claws of Fire" & vbCrLf, f.TextBox10.Text)
+            Assert.AreEqual("Claws of Fire", f.TextBox10.Text)
             Dim custom As ListViewItem = f.ListView11.Items.Cast(Of ListViewItem).First(Function(i) CStr(i.Tag) = "A000")
             Harness.Reveal(f.ListView11)
             custom.Selected = True
@@ -296,7 +330,7 @@ Public Class MapTests
     <Test>
     Public Sub ExportItemDataFillsTheBoxesAsTheItemListDoes()
         LoadProject()
-        SelectItem("Claws of Fire" & vbCrLf)
+        SelectItem("Claws of Fire")
         f.TextBox17.Clear()
         f.TextBox18.Clear()
         Harness.Click(f.btnW3XExportItemData)
