@@ -97,6 +97,7 @@ Partial Public Class frmMainWindow
             End If
 
             Application.Exit()
+            End
         End If
     End Sub
 
@@ -134,6 +135,7 @@ Partial Public Class frmMainWindow
             MsgBox("Not valid! RALTEZA")
             bolSkipSave = True
             Application.Exit()
+            End
         End If
         If strLanguage = "Clean" Then
             MsgBox("You need to download a lang file for all features to work..")

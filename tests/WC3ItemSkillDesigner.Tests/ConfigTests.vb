@@ -68,15 +68,25 @@ Public Class ConfigTests
     End Sub
 
     <Test>
-    Public Sub LanguageIsAppliedFromTheList()
+    Public Sub LanguageIsAppliedFromTheListToMessagesAndCaptions()
         Harness.InstallLanguage("German")
         f.cboxLanguage.SelectedItem = "German"
         Harness.Click(f.btnApplyLanguage)
         Assert.AreEqual("Fertig", f.myLanguage.GetText("Done"))
         StringAssert.Contains("Deutsche Sprachdatei", f.TextBox30.Text)
+        CollectionAssert.AreEqual({"Gegenstand", "Eingabe", "Speichern", "Boni mitladen", "Beschreibung", "Boni verwalten"},
+            {f.TabPageItem.Text, f.GroupBoxItemInput.Text, f.btnSaveItem.Text, f.CheckBox1.Text, f.LabelItemDescription.Text, f.linkLabelSwitchManageBoosts.Text})
+        Assert.AreEqual("Autospeichern ist aus", f.btnSwitchAutosave.Text)
+        Harness.Click(f.btnSwitchAutosave)
+        Assert.IsTrue(f.tAutoSave.Enabled)
+        Assert.AreEqual("Autospeichern ist an", f.btnSwitchAutosave.Text)
+        Harness.Click(f.btnSwitchAutosave)
+        Assert.IsFalse(f.tAutoSave.Enabled)
         f.cboxLanguage.SelectedItem = "English"
         Harness.Click(f.btnApplyLanguage)
         Assert.AreEqual("Done", f.myLanguage.GetText("Done"))
+        Assert.AreEqual("Item", f.TabPageItem.Text)
+        Assert.AreEqual("Autosave is off", f.btnSwitchAutosave.Text)
     End Sub
 
     <Test>

@@ -165,29 +165,33 @@ Public Class StartTests
     End Sub
 
     <Test>
-    Public Sub EveryPageShowsItsControlsWithoutOverlap()
+    Public Sub EveryPageShowsItsControlsWithoutOverlapInEachLanguage()
         Dim f = Harness.MainWindow()
-        Assert.AreEqual(11, f.TabControl1.TabPages.Count)
-        Assert.AreEqual({"Item", "Skill", "Config"}, {f.TabControl1.TabPages(0).Text, f.TabControl1.TabPages(1).Text, f.TabControl1.TabPages(9).Text})
-        Dim containers As New Queue(Of Control)({f.TabControl1})
-        While containers.Count > 0
-            Dim parent As Control = containers.Dequeue()
-            Dim placed = parent.Controls.Cast(Of Control).Where(Function(c) c.Dock = DockStyle.None AndAlso Not TypeOf c Is TabPage).ToList()
-            For Each c As Control In parent.Controls
-                containers.Enqueue(c)
-                If placed.Contains(c) AndAlso Not TypeOf parent Is TabPage Then
-                    Assert.IsTrue(parent.ClientRectangle.Contains(c.Bounds), c.Name & " " & c.Bounds.ToString & " lies outside " & parent.Name & " " & parent.ClientRectangle.ToString)
-                End If
-                If TypeOf c Is ButtonBase OrElse TypeOf c Is Label Then
-                    Assert.GreaterOrEqual(c.Width, TextRenderer.MeasureText(c.Text, c.Font).Width - 4, c.Name & " cuts its caption")
-                End If
-            Next
-            For i As Integer = 0 To placed.Count - 1
-                For j As Integer = i + 1 To placed.Count - 1
-                    Assert.IsFalse(placed(i).Bounds.IntersectsWith(placed(j).Bounds), placed(i).Name & " covers " & placed(j).Name)
+        For Each lang As String In {"German", "English"}
+            Harness.InstallLanguage(lang)
+            Harness.Invoke(f, "ApplyLanguage", lang)
+            Assert.AreEqual(11, f.TabControl1.TabPages.Count)
+            If lang = "English" Then Assert.AreEqual({"Item", "Skill", "Config"}, {f.TabControl1.TabPages(0).Text, f.TabControl1.TabPages(1).Text, f.TabControl1.TabPages(9).Text})
+            Dim containers As New Queue(Of Control)({f.TabControl1})
+            While containers.Count > 0
+                Dim parent As Control = containers.Dequeue()
+                Dim placed = parent.Controls.Cast(Of Control).Where(Function(c) c.Dock = DockStyle.None AndAlso Not TypeOf c Is TabPage).ToList()
+                For Each c As Control In parent.Controls
+                    containers.Enqueue(c)
+                    If placed.Contains(c) AndAlso Not TypeOf parent Is TabPage Then
+                        Assert.IsTrue(parent.ClientRectangle.Contains(c.Bounds), c.Name & " " & c.Bounds.ToString & " lies outside " & parent.Name & " " & parent.ClientRectangle.ToString)
+                    End If
+                    If TypeOf c Is ButtonBase OrElse TypeOf c Is Label Then
+                        Assert.GreaterOrEqual(c.Width, TextRenderer.MeasureText(c.Text, c.Font).Width - 4, c.Name & " cuts its caption")
+                    End If
                 Next
-            Next
-        End While
+                For i As Integer = 0 To placed.Count - 1
+                    For j As Integer = i + 1 To placed.Count - 1
+                        Assert.IsFalse(placed(i).Bounds.IntersectsWith(placed(j).Bounds), placed(i).Name & " covers " & placed(j).Name)
+                    Next
+                Next
+            End While
+        Next
     End Sub
 
     <Test>
