@@ -32,6 +32,7 @@ Partial Class frmFirstRun
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(400, 110)
         Me.Label1.TabIndex = 0
+        Me.Label1.UseMnemonic = False
         Me.Label1.Text = "Welcome to the WC3 Item & Skill Designer!" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Before you start, have a look at the Config page: set up your colors, qualities, typs and classes, the item and skill layouts, and your Warcraft III folder for the map data."
         '
         'btnOK

@@ -131,7 +131,6 @@ Partial Class frmMainWindow
         Me.pbChooseColor4 = New System.Windows.Forms.PictureBox()
         Me.lvlBolor3 = New System.Windows.Forms.Label()
         Me.lblDefColorName = New System.Windows.Forms.Label()
-        Me.Label28 = New System.Windows.Forms.Label()
         Me.tsbREADME = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
         Me.CopySkillDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -297,8 +296,6 @@ Partial Class frmMainWindow
         Me.ToolStripButton12 = New System.Windows.Forms.ToolStripButton()
         Me.ColumnHeader49 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader50 = New System.Windows.Forms.ColumnHeader()
-        Me.ColumnHeader51 = New System.Windows.Forms.ColumnHeader()
-        Me.ColumnHeader52 = New System.Windows.Forms.ColumnHeader()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.GroupBoxConfig6LanguageInfo = New System.Windows.Forms.GroupBox()
         Me.TextBox30 = New System.Windows.Forms.TextBox()
@@ -666,7 +663,6 @@ Partial Class frmMainWindow
         Me.TabPageW3X3Skills = New System.Windows.Forms.TabPage()
         Me.ColumnHeader35 = New System.Windows.Forms.ColumnHeader()
         Me.ListView8 = New System.Windows.Forms.ListView()
-        Me.ColumnHeader36 = New System.Windows.Forms.ColumnHeader()
         Me.LabelW3X322Path = New System.Windows.Forms.Label()
         Me.LabelW3X323BuyString = New System.Windows.Forms.Label()
         Me.GroupBoxW3X33AddAbility = New System.Windows.Forms.GroupBox()
@@ -1068,8 +1064,8 @@ Partial Class frmMainWindow
         '
         'GroupBoxItemPreview
         '
-        Me.GroupBoxItemPreview.Controls.Add(Me.WebBrowser1)
         Me.GroupBoxItemPreview.Controls.Add(Me.lstBoost)
+        Me.GroupBoxItemPreview.Controls.Add(Me.WebBrowser1)
         Me.GroupBoxItemPreview.Location = New System.Drawing.Point(600, 6)
         Me.GroupBoxItemPreview.Name = "GroupBoxItemPreview"
         Me.GroupBoxItemPreview.Size = New System.Drawing.Size(440, 330)
@@ -1584,6 +1580,7 @@ Partial Class frmMainWindow
         ListViewItemColor8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         ListViewItemColor9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.ListView4.Items.AddRange(New System.Windows.Forms.ListViewItem() {ListViewItemColor0, ListViewItemColor1, ListViewItemColor2, ListViewItemColor3, ListViewItemColor4, ListViewItemColor5, ListViewItemColor6, ListViewItemColor7, ListViewItemColor8, ListViewItemColor9})
+        Me.ListView4.BackColor = System.Drawing.Color.Black
         Me.ListView4.Location = New System.Drawing.Point(8, 22)
         Me.ListView4.Name = "ListView4"
         Me.ListView4.Size = New System.Drawing.Size(300, 240)
@@ -1657,7 +1654,7 @@ Partial Class frmMainWindow
         '
         'txtLevelSkill
         '
-        Me.txtLevelSkill.Location = New System.Drawing.Point(124, 161)
+        Me.txtLevelSkill.Location = New System.Drawing.Point(183, 48)
         Me.txtLevelSkill.Name = "txtLevelSkill"
         Me.txtLevelSkill.Size = New System.Drawing.Size(200, 20)
         '
@@ -1728,13 +1725,6 @@ Partial Class frmMainWindow
         Me.lblDefColorName.Name = "lblDefColorName"
         Me.lblDefColorName.Size = New System.Drawing.Size(200, 20)
         Me.lblDefColorName.Text = "-"
-        '
-        'Label28
-        '
-        Me.Label28.Location = New System.Drawing.Point(8, 161)
-        Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(110, 20)
-        Me.Label28.Text = "Level text"
         '
         'tsbREADME
         '
@@ -1969,8 +1959,6 @@ Partial Class frmMainWindow
         Me.GroupBoxSkillInput.Controls.Add(Me.txtSkillDescription)
         Me.GroupBoxSkillInput.Controls.Add(Me.LabelSkillTyp)
         Me.GroupBoxSkillInput.Controls.Add(Me.cboxSkillTyp)
-        Me.GroupBoxSkillInput.Controls.Add(Me.Label28)
-        Me.GroupBoxSkillInput.Controls.Add(Me.txtLevelSkill)
         Me.GroupBoxSkillInput.Controls.Add(Me.chkboxSkillIsPassive)
         Me.GroupBoxSkillInput.Controls.Add(Me.chkboxSkillIsAutocast)
         Me.GroupBoxSkillInput.Controls.Add(Me.LabelSkillRange)
@@ -2281,7 +2269,7 @@ Partial Class frmMainWindow
         '
         'ColumnHeader48
         '
-        Me.ColumnHeader48.Text = "File"
+        Me.ColumnHeader48.Text = "Path"
         Me.ColumnHeader48.Width = 120
         Me.ColumnHeader48.Name = "ColumnHeader48"
         '
@@ -2883,7 +2871,7 @@ Partial Class frmMainWindow
         '
         'ListView18
         '
-        Me.ListView18.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader48, Me.ColumnHeader52})
+        Me.ListView18.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader48})
         Me.ListView18.FullRowSelect = True
         Me.ListView18.HideSelection = False
         Me.ListView18.UseCompatibleStateImageBehavior = False
@@ -3026,18 +3014,6 @@ Partial Class frmMainWindow
         Me.ColumnHeader50.Width = 300
         Me.ColumnHeader50.Name = "ColumnHeader50"
         '
-        'ColumnHeader51
-        '
-        Me.ColumnHeader51.Text = "Value"
-        Me.ColumnHeader51.Width = 120
-        Me.ColumnHeader51.Name = "ColumnHeader51"
-        '
-        'ColumnHeader52
-        '
-        Me.ColumnHeader52.Text = "Path"
-        Me.ColumnHeader52.Width = 120
-        Me.ColumnHeader52.Name = "ColumnHeader52"
-        '
         'Label1
         '
         Me.Label1.Location = New System.Drawing.Point(8, 22)
@@ -3065,7 +3041,7 @@ Partial Class frmMainWindow
         '
         Me.GroupBoxW3XAAddNewFile.Location = New System.Drawing.Point(6, 46)
         Me.GroupBoxW3XAAddNewFile.Name = "GroupBoxW3XAAddNewFile"
-        Me.GroupBoxW3XAAddNewFile.Size = New System.Drawing.Size(68, 34)
+        Me.GroupBoxW3XAAddNewFile.Size = New System.Drawing.Size(100, 34)
         Me.GroupBoxW3XAAddNewFile.Text = "A Add New File"
         '
         'GroupBoxW3XAManage
@@ -3079,7 +3055,7 @@ Partial Class frmMainWindow
         '
         Me.GroupBoxW3XAImportedFiles.Location = New System.Drawing.Point(6, 6)
         Me.GroupBoxW3XAImportedFiles.Name = "GroupBoxW3XAImportedFiles"
-        Me.GroupBoxW3XAImportedFiles.Size = New System.Drawing.Size(68, 34)
+        Me.GroupBoxW3XAImportedFiles.Size = New System.Drawing.Size(100, 34)
         Me.GroupBoxW3XAImportedFiles.Text = "A Imported Files"
         '
         'checkBoxShowTyp
@@ -4159,6 +4135,7 @@ Partial Class frmMainWindow
         '
         'TabPageW3X
         '
+        Me.TabPageW3X.AutoScroll = True
         Me.TabPageW3X.Controls.Add(Me.GroupBoxW3X1NewProject)
         Me.TabPageW3X.Controls.Add(Me.GroupBoxW3X1OpenProject)
         Me.TabPageW3X.Controls.Add(Me.GroupBoxW3X1MapPreview)
@@ -4966,9 +4943,9 @@ Partial Class frmMainWindow
         Me.lstManacostLevels.HideSelection = False
         Me.lstManacostLevels.UseCompatibleStateImageBehavior = False
         Me.lstManacostLevels.View = System.Windows.Forms.View.Details
-        Me.lstManacostLevels.Location = New System.Drawing.Point(8, 74)
+        Me.lstManacostLevels.Location = New System.Drawing.Point(8, 100)
         Me.lstManacostLevels.Name = "lstManacostLevels"
-        Me.lstManacostLevels.Size = New System.Drawing.Size(260, 120)
+        Me.lstManacostLevels.Size = New System.Drawing.Size(260, 94)
         '
         'ColumnHeader30
         '
@@ -4992,7 +4969,7 @@ Partial Class frmMainWindow
         '
         'LinkLabelAddManacostLevel
         '
-        Me.LinkLabelAddManacostLevel.Location = New System.Drawing.Point(190, 48)
+        Me.LinkLabelAddManacostLevel.Location = New System.Drawing.Point(183, 74)
         Me.LinkLabelAddManacostLevel.Name = "LinkLabelAddManacostLevel"
         Me.LinkLabelAddManacostLevel.Size = New System.Drawing.Size(134, 20)
         Me.LinkLabelAddManacostLevel.TabStop = True
@@ -5010,6 +4987,7 @@ Partial Class frmMainWindow
         Me.GroupBoxSkillManacost.Controls.Add(Me.LabelSkillManacostAddMana)
         Me.GroupBoxSkillManacost.Controls.Add(Me.txtManaCostSkill)
         Me.GroupBoxSkillManacost.Controls.Add(Me.LabelSkillManacostAddLevel)
+        Me.GroupBoxSkillManacost.Controls.Add(Me.txtLevelSkill)
         Me.GroupBoxSkillManacost.Controls.Add(Me.LinkLabelAddManacostLevel)
         Me.GroupBoxSkillManacost.Controls.Add(Me.lstManacostLevels)
         Me.GroupBoxSkillManacost.Controls.Add(Me.LinkLabelResetSkillManaLevels)
@@ -5698,6 +5676,7 @@ Partial Class frmMainWindow
         '
         'TabPageW3X3DetailsData
         '
+        Me.TabPageW3X3DetailsData.AutoScroll = True
         Me.TabPageW3X3DetailsData.Controls.Add(Me.GroupBoxW3X32Data)
         Me.TabPageW3X3DetailsData.Controls.Add(Me.GroupBoxW3X32ItemData)
         Me.TabPageW3X3DetailsData.Name = "TabPageW3X3DetailsData"
@@ -5919,6 +5898,7 @@ Partial Class frmMainWindow
         '
         'TabPageW3X3Skills
         '
+        Me.TabPageW3X3Skills.AutoScroll = True
         Me.TabPageW3X3Skills.Controls.Add(Me.GroupBoxW3X33List)
         Me.TabPageW3X3Skills.Controls.Add(Me.GroupBoxW3X33AddAbility)
         Me.TabPageW3X3Skills.Name = "TabPageW3X3Skills"
@@ -5928,13 +5908,13 @@ Partial Class frmMainWindow
         '
         'ColumnHeader35
         '
-        Me.ColumnHeader35.Text = "ID"
+        Me.ColumnHeader35.Text = "Ability"
         Me.ColumnHeader35.Width = 120
         Me.ColumnHeader35.Name = "ColumnHeader35"
         '
         'ListView8
         '
-        Me.ListView8.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader35, Me.ColumnHeader36})
+        Me.ListView8.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader35})
         Me.ListView8.FullRowSelect = True
         Me.ListView8.HideSelection = False
         Me.ListView8.UseCompatibleStateImageBehavior = False
@@ -5942,12 +5922,6 @@ Partial Class frmMainWindow
         Me.ListView8.Location = New System.Drawing.Point(8, 22)
         Me.ListView8.Name = "ListView8"
         Me.ListView8.Size = New System.Drawing.Size(300, 300)
-        '
-        'ColumnHeader36
-        '
-        Me.ColumnHeader36.Text = "Ability"
-        Me.ColumnHeader36.Width = 120
-        Me.ColumnHeader36.Name = "ColumnHeader36"
         '
         'LabelW3X322Path
         '
@@ -6223,7 +6197,7 @@ Partial Class frmMainWindow
         '
         Me.GroupBox73.Location = New System.Drawing.Point(6, 6)
         Me.GroupBox73.Name = "GroupBox73"
-        Me.GroupBox73.Size = New System.Drawing.Size(68, 34)
+        Me.GroupBox73.Size = New System.Drawing.Size(104, 34)
         Me.GroupBox73.Text = "Custom minimap"
         '
         'LinkLabelW3X3AddMods
@@ -6971,7 +6945,7 @@ Partial Class frmMainWindow
         '
         'ListView17
         '
-        Me.ListView17.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader47, Me.ColumnHeader51})
+        Me.ListView17.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader47})
         Me.ListView17.FullRowSelect = True
         Me.ListView17.HideSelection = False
         Me.ListView17.UseCompatibleStateImageBehavior = False
@@ -6982,7 +6956,7 @@ Partial Class frmMainWindow
         '
         'ColumnHeader47
         '
-        Me.ColumnHeader47.Text = "String"
+        Me.ColumnHeader47.Text = "Key"
         Me.ColumnHeader47.Width = 120
         Me.ColumnHeader47.Name = "ColumnHeader47"
         '

@@ -175,14 +175,19 @@ Public Class StartTests
             Dim containers As New Queue(Of Control)({f.TabControl1})
             While containers.Count > 0
                 Dim parent As Control = containers.Dequeue()
+                ' A page gets its size once shown; one that doesn't scroll must hold all it places.
+                Dim page As TabPage = TryCast(parent, TabPage)
+                If page IsNot Nothing Then Harness.Reveal(page)
                 Dim placed = parent.Controls.Cast(Of Control).Where(Function(c) c.Dock = DockStyle.None AndAlso Not TypeOf c Is TabPage).ToList()
                 For Each c As Control In parent.Controls
                     containers.Enqueue(c)
-                    If placed.Contains(c) AndAlso Not TypeOf parent Is TabPage Then
+                    If placed.Contains(c) AndAlso (page Is Nothing OrElse Not page.AutoScroll) Then
                         Assert.IsTrue(parent.ClientRectangle.Contains(c.Bounds), c.Name & " " & c.Bounds.ToString & " lies outside " & parent.Name & " " & parent.ClientRectangle.ToString)
                     End If
                     If TypeOf c Is ButtonBase OrElse TypeOf c Is Label Then
                         Assert.GreaterOrEqual(c.Width, TextRenderer.MeasureText(c.Text, c.Font).Width - 4, c.Name & " cuts its caption")
+                    ElseIf TypeOf c Is GroupBox Then
+                        Assert.GreaterOrEqual(c.Width, TextRenderer.MeasureText(c.Text, c.Font).Width + 8, c.Name & " cuts its caption")
                     End If
                 Next
                 For i As Integer = 0 To placed.Count - 1
@@ -192,6 +197,12 @@ Public Class StartTests
                 Next
             End While
         Next
+        Assert.Less(f.GroupBoxItemPreview.Controls.GetChildIndex(f.lstBoost), f.GroupBoxItemPreview.Controls.GetChildIndex(f.WebBrowser1), "the boost list lies behind the preview")
+        Assert.AreSame(f.GroupBoxSkillManacost, f.txtLevelSkill.Parent)
+        For Each row As ListViewItem In f.ListView4.Items
+            Assert.AreNotEqual(f.ListView4.BackColor.ToArgb, row.ForeColor.ToArgb, row.Text & " can't be read on the list")
+        Next
+        f.TabControl1.SelectedIndex = 0
     End Sub
 
     <Test>
