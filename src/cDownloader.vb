@@ -29,31 +29,35 @@ Public Class cDownloader
                 Dim myHttpWebRequest As HttpWebRequest = WebRequest.Create(SourceURL)
 
 
-                Dim myHttpWebResponse As HttpWebResponse = myHttpWebRequest.GetResponse()
+                Using myHttpWebResponse As HttpWebResponse = myHttpWebRequest.GetResponse()
 
 
-                Dim myProgressBarFileStream As New System.IO.FileStream(strPath, System.IO.FileMode.Create)
+                    Using myProgressBarFileStream As New System.IO.FileStream(strPath, System.IO.FileMode.Create)
 
 
-                Dim myBinaryReader As New System.IO.BinaryReader(myHttpWebResponse.GetResponseStream)
+                        Dim myBinaryReader As New System.IO.BinaryReader(myHttpWebResponse.GetResponseStream)
 
 
-                Dim myBinaryWriter As New System.IO.BinaryWriter(myProgressBarFileStream)
+                        Dim myBinaryWriter As New System.IO.BinaryWriter(myProgressBarFileStream)
 
 
-                Do
-                    intBytesRead = myBinaryReader.Read(buffer, 0, 1024)
-                    myBinaryWriter.Write(buffer, 0, intBytesRead)
-                Loop Until intBytesRead = 0
+                        Do
+                            intBytesRead = myBinaryReader.Read(buffer, 0, 1024)
+                            myBinaryWriter.Write(buffer, 0, intBytesRead)
+                        Loop Until intBytesRead = 0
 
 
-                myBinaryWriter.Close()
-                myBinaryReader.Close()
-                myProgressBarFileStream.Close()
+                        myBinaryWriter.Close()
+                        myBinaryReader.Close()
+                        myProgressBarFileStream.Close()
+                    End Using
+                End Using
 
             Catch ex As Exception
                 MessageBox.Show("Error: " & vbNewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Application.Exit()
+                ' The program is closing: no further file is fetched.
+                Exit Sub
             End Try
             intCurrent += 1
         Next
@@ -82,44 +86,50 @@ Public Class cDownloader
                 Dim myHttpWebRequest As HttpWebRequest = WebRequest.Create(SourceURL)
 
 
-                Dim myHttpWebResponse As HttpWebResponse = myHttpWebRequest.GetResponse()
+                Using myHttpWebResponse As HttpWebResponse = myHttpWebRequest.GetResponse()
 
 
-                pbarDownload.Maximum = Integer.Parse(myHttpWebResponse.ContentLength.ToString)
+                    ' A reply without a length (-1, as when it is chunked) lets the bar count up to its
+                    ' largest value, and the total shows as 0 MB.
+                    pbarDownload.Maximum = If(myHttpWebResponse.ContentLength < 0, Integer.MaxValue, Integer.Parse(myHttpWebResponse.ContentLength.ToString))
 
 
-                dblTotalBytes = Math.Round(pbarDownload.Maximum / 1024 / 1024, 2)
+                    dblTotalBytes = Math.Round(Math.Max(myHttpWebResponse.ContentLength, 0) / 1024 / 1024, 2)
 
 
-                Dim myProgressBarFileStream As New System.IO.FileStream(strPath, System.IO.FileMode.Create)
+                    Using myProgressBarFileStream As New System.IO.FileStream(strPath, System.IO.FileMode.Create)
 
 
-                Dim myBinaryReader As New System.IO.BinaryReader(myHttpWebResponse.GetResponseStream)
+                        Dim myBinaryReader As New System.IO.BinaryReader(myHttpWebResponse.GetResponseStream)
 
 
-                Dim myBinaryWriter As New System.IO.BinaryWriter(myProgressBarFileStream)
+                        Dim myBinaryWriter As New System.IO.BinaryWriter(myProgressBarFileStream)
 
 
-                Do
-                    intBytesRead = myBinaryReader.Read(buffer, 0, 1024)
-                    myBinaryWriter.Write(buffer, 0, intBytesRead)
-                    pbarDownload.Value += intBytesRead
-                    pbarDownload.Update()
-                    dblBytesRead = Math.Round(pbarDownload.Value / 1024 / 1024, 2)
-                    lblStatus.Text = "Download File " & (intCurrent + 1).ToString & " of " & _DownloadFrom.Count.ToString & "... (" & dblBytesRead & " MB /" & dblTotalBytes & " MB)"
-                    lblStatus.Refresh()
-                Loop Until intBytesRead = 0
+                        Do
+                            intBytesRead = myBinaryReader.Read(buffer, 0, 1024)
+                            myBinaryWriter.Write(buffer, 0, intBytesRead)
+                            pbarDownload.Value += intBytesRead
+                            pbarDownload.Update()
+                            dblBytesRead = Math.Round(pbarDownload.Value / 1024 / 1024, 2)
+                            lblStatus.Text = "Download File " & (intCurrent + 1).ToString & " of " & _DownloadFrom.Count.ToString & "... (" & dblBytesRead & " MB /" & dblTotalBytes & " MB)"
+                            lblStatus.Refresh()
+                        Loop Until intBytesRead = 0
 
 
-                myBinaryWriter.Close()
-                myBinaryReader.Close()
-                myProgressBarFileStream.Close()
+                        myBinaryWriter.Close()
+                        myBinaryReader.Close()
+                        myProgressBarFileStream.Close()
+                    End Using
+                End Using
 
 
                 lblStatus.Text = "Finish..."
             Catch ex As Exception
                 MessageBox.Show("Error: " & vbNewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
                 Application.Exit()
+                ' The program is closing: no further file is fetched.
+                Exit Sub
             End Try
             intCurrent += 1
         Next
@@ -140,27 +150,29 @@ Public Class cDownloader
             Dim myHttpWebRequest As HttpWebRequest = WebRequest.Create(SourceURL)
 
 
-            Dim myHttpWebResponse As HttpWebResponse = myHttpWebRequest.GetResponse()
+            Using myHttpWebResponse As HttpWebResponse = myHttpWebRequest.GetResponse()
 
 
-            Dim myProgressBarFileStream As New System.IO.FileStream(strPath, System.IO.FileMode.OpenOrCreate)
+                Using myProgressBarFileStream As New System.IO.FileStream(strPath, System.IO.FileMode.OpenOrCreate)
 
 
-            Dim myBinaryReader As New System.IO.BinaryReader(myHttpWebResponse.GetResponseStream)
+                    Dim myBinaryReader As New System.IO.BinaryReader(myHttpWebResponse.GetResponseStream)
 
 
-            Dim myBinaryWriter As New System.IO.BinaryWriter(myProgressBarFileStream)
+                    Dim myBinaryWriter As New System.IO.BinaryWriter(myProgressBarFileStream)
 
 
-            Do
-                intBytesRead = myBinaryReader.Read(buffer, 0, 1024)
-                myBinaryWriter.Write(buffer, 0, intBytesRead)
-            Loop Until intBytesRead = 0
+                    Do
+                        intBytesRead = myBinaryReader.Read(buffer, 0, 1024)
+                        myBinaryWriter.Write(buffer, 0, intBytesRead)
+                    Loop Until intBytesRead = 0
 
 
-            myBinaryWriter.Close()
-            myBinaryReader.Close()
-            myProgressBarFileStream.Close()
+                    myBinaryWriter.Close()
+                    myBinaryReader.Close()
+                    myProgressBarFileStream.Close()
+                End Using
+            End Using
         Catch ex As Exception
             MessageBox.Show("Error: " & vbNewLine & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1)
             Application.Exit()

@@ -49,8 +49,8 @@ Public Class cToolTipGenerator
     End Sub
     Public Sub New(strLayout As String)
         _strLayout = strLayout
-        ' The HTML layout is derived once here, so later changes to _strLayout do not reach the
-        ' HTML preview. The parameterless constructor leaves it unset.
+        ' GeneratePreview derives the HTML layout again from _strLayout, so a later layout reaches
+        ' the HTML preview too.
         _strLayoutHTML = _strLayout.Replace(Chr(13) & Chr(10), "<br />")
 
     End Sub
@@ -184,9 +184,9 @@ Public Class cToolTipGenerator
     Public Function getItemName(Optional bolAsHTML As Boolean = False) As String
         Select Case bolAsHTML
             Case True
-                Return ColorStringHTML(_QualityItem.Text, _QualityItem.ForeColor)
+                Return ColorStringHTML(_ItemName, _QualityItem.ForeColor)
             Case Else
-                Return ColorString(_QualityItem.Text, _QualityItem.ForeColor)
+                Return ColorString(_ItemName, _QualityItem.ForeColor)
         End Select
     End Function
     'formatted as: [click to buy ITEMNAME(<-default colored)]
@@ -354,6 +354,7 @@ Public Class cToolTipGenerator
             ' In HTML the name is put in bold above the layout. The body and html tags are closed
             ' after the layout.
             _tempstring.Append(_strHTML_Header & "<strong>" & getString_ItemName(bolAsHTML) & "</strong><br />")
+            _strLayoutHTML = _strLayout.Replace(Chr(13) & Chr(10), "<br />")
             strTempLayout = _strLayoutHTML
         Else
             strTempLayout = _strLayout

@@ -32,18 +32,21 @@ Public Class clsEncrypt
 
             byKey = System.Text.Encoding.UTF8.GetBytes(Left(strEncrKey, 8))
 
-            Dim des As New DESCryptoServiceProvider()
-            Dim inputByteArray() As Byte = Encoding.UTF8.GetBytes(strText)
+            Using des As New DESCryptoServiceProvider()
+                Dim inputByteArray() As Byte = Encoding.UTF8.GetBytes(strText)
 
-            Dim ms As New MemoryStream()
-            Dim cs As New CryptoStream(ms, des.CreateEncryptor(byKey, IV), CryptoStreamMode.Write)
+                Dim ms As New MemoryStream()
+                Using cs As New CryptoStream(ms, des.CreateEncryptor(byKey, IV), CryptoStreamMode.Write)
 
-            cs.Write(inputByteArray, 0, inputByteArray.Length)
-            cs.FlushFinalBlock()
+                    cs.Write(inputByteArray, 0, inputByteArray.Length)
+                    cs.FlushFinalBlock()
 
-            Return Convert.ToBase64String(ms.ToArray())
+                    Return Convert.ToBase64String(ms.ToArray())
+                End Using
+            End Using
         Catch ex As Exception
-            Return ex.Message
+            ' A failure gives Nothing, never text that could pass for a result.
+            Return Nothing
         End Try
     End Function
 
@@ -57,17 +60,20 @@ Public Class clsEncrypt
         Try
 
             byKey = System.Text.Encoding.UTF8.GetBytes(Left(sDecrKey, 8))
-            Dim des As New DESCryptoServiceProvider()
-            inputByteArray = Convert.FromBase64String(strText)
+            Using des As New DESCryptoServiceProvider()
+                inputByteArray = Convert.FromBase64String(strText)
 
-            Dim ms As New MemoryStream()
-            Dim cs As New CryptoStream(ms, des.CreateDecryptor(byKey, IV), CryptoStreamMode.Write)
-            cs.Write(inputByteArray, 0, inputByteArray.Length)
-            cs.FlushFinalBlock()
-            Dim enc As Encoding = Encoding.UTF8
-            Return enc.GetString(ms.ToArray)
+                Dim ms As New MemoryStream()
+                Using cs As New CryptoStream(ms, des.CreateDecryptor(byKey, IV), CryptoStreamMode.Write)
+                    cs.Write(inputByteArray, 0, inputByteArray.Length)
+                    cs.FlushFinalBlock()
+                    Dim enc As Encoding = Encoding.UTF8
+                    Return enc.GetString(ms.ToArray)
+                End Using
+            End Using
         Catch ex As Exception
-            Return ex.Message
+            ' Text that isn't Base64 or wasn't made with this key gives Nothing.
+            Return Nothing
         End Try
     End Function
 End Class

@@ -208,24 +208,27 @@ Public Class clsT34Stuff
 
             Dim dataStream As Stream
             dataStream = request.GetRequestStream()
-            dataStream.Write(byteArray, 0, byteArray.Length)
-            ' The body stream must be closed before GetResponse sends the request.
-            dataStream.Close()
+            Try
+                dataStream.Write(byteArray, 0, byteArray.Length)
+            Finally
+                ' The body stream must be closed before GetResponse sends the request.
+                dataStream.Close()
+            End Try
 
-            Dim response As WebResponse
+            Dim serverResponse As String
             ' Throws WebException for non-success status codes instead of returning the error
             ' body.
-            response = request.GetResponse()
+            Using response As WebResponse = request.GetResponse()
 
-            dataStream = response.GetResponseStream()
+                dataStream = response.GetResponseStream()
 
-            Dim reader As New StreamReader(dataStream)
-            Dim serverResponse As String
-            serverResponse = reader.ReadToEnd()
+                Dim reader As New StreamReader(dataStream)
+                serverResponse = reader.ReadToEnd()
 
-            reader.Close()
-            dataStream.Close()
-            response.Close()
+                reader.Close()
+                dataStream.Close()
+                response.Close()
+            End Using
 
 
             Return serverResponse
@@ -447,17 +450,19 @@ Public Class clsT34Stuff
                 Return Nothing
             End Function
             Public Sub Copy(strSource As String, strDest As String)
-                Dim fsSource As New FileStream(strSource, FileMode.Open)
-                ' FileMode.Create overwrites an existing destination. The copy runs byte by byte
-                ' over the source length.
-                Dim fsDest As New FileStream(strDest, FileMode.Create)
-                Dim k As Long
-                For k = 0 To fsSource.Length - 1
+                Using fsSource As New FileStream(strSource, FileMode.Open)
+                    ' FileMode.Create overwrites an existing destination. The copy runs byte by byte
+                    ' over the source length.
+                    Using fsDest As New FileStream(strDest, FileMode.Create)
+                        Dim k As Long
+                        For k = 0 To fsSource.Length - 1
 
-                    fsDest.WriteByte(fsSource.ReadByte)
-                Next
-                fsSource.Close()
-                fsDest.Close()
+                            fsDest.WriteByte(fsSource.ReadByte)
+                        Next
+                        fsSource.Close()
+                        fsDest.Close()
+                    End Using
+                End Using
 
             End Sub
 
@@ -486,10 +491,10 @@ Public Class clsT34Stuff
                         Case 1024 To 1048575
                             Return Format(_size / 1024, "###0.00") & " KB"
 
-                        Case 1048576 To 1043741824
+                        Case 1048576 To 1073741823
                             Return Format(_size / 1048576.0, "###0.00") & " MB"
 
-                        Case Is > 1043741824
+                        Case Is > 1073741823
                             Return Format(_size / 1073741824.0, "###0.00") & " GB"
 
                     End Select
@@ -561,7 +566,7 @@ Public Class clsT34Stuff
 
             End Function
             Public Function ColorToHex(colColor As System.Drawing.Color) As String
-                Dim formatter As Math.FormatNumber.FillAfter = New Math.FormatNumber.FillAfter()
+                Dim formatter As Math.FormatNumber.FillBefore = New Math.FormatNumber.FillBefore()
                 Return formatter.GetString(Hex(colColor.R), "0", 2) & formatter.GetString(Hex(colColor.G), "0", 2) & formatter.GetString(Hex(colColor.B), "0", 2)
             End Function
         End Class

@@ -227,6 +227,7 @@ Public Class clsW3S
                 End If
             End If
         End While
+        reader.Close()
 
     End Sub
 
@@ -234,11 +235,11 @@ Public Class clsW3S
 
         Dim reader As New StreamReader(strPath, Encoding.UTF8)
         Dim objTemp As New clsW3SObject
+        Dim bolFound As Boolean = False
 
         'LOOPS LINE BY LINE IN THE STRINGS.WTS-FILE
         While reader.EndOfStream = False
             Dim a As String = reader.ReadLine
-            Dim bolFound As Boolean = False
             Dim sbContent As New System.Text.StringBuilder
             Dim braceCount As Integer = 0
 
@@ -250,7 +251,7 @@ Public Class clsW3S
                 objTemp = New clsW3SObject
                 bolFound = True
 
-                objTemp._value = a
+                objTemp._var = a
             Else
 
                 'WCS = STRING KEY
@@ -269,13 +270,16 @@ Public Class clsW3S
                             sbContent.Append(b)
                         End If
                     End While
+
+                    ' One entry is stored for each value, once its closing brace is read.
+                    objTemp._value = sbContent.ToString
+                    _items.Add(objTemp)
+                    bolFound = False
                 End If
             End If
 
-            objTemp._value = sbContent.ToString
-            _items.Add(objTemp)
-
         End While
+        reader.Close()
 
     End Sub
 

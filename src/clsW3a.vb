@@ -6,14 +6,14 @@ Imports MpqLib
 Public Class clsW3aTable
     Public numberOfObjects As Integer
 
-    Public objectDefinition As New List(Of clsW3tObject)
+    Public objectDefinition As New List(Of clsW3aObject)
 End Class
 Public Class clsW3aObject
     Public originalObjectId As String
     Public newObjectId As String
     Public modificationsAmount As Integer
 
-    Public modificationStruct As New List(Of clsW3tMod)
+    Public modificationStruct As New List(Of clsW3aMod)
 End Class
 Public Class clsW3aMod
     Public modificationId As String

@@ -23,7 +23,8 @@ Public Class frmAutoComplete
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
-        _isbestkeyword = ListBox1.Items(ListBox1.SelectedIndex).ToString
+        ' Clearing the list raises this with no selection (-1), which keeps the last best keyword.
+        If ListBox1.SelectedIndex >= 0 Then _isbestkeyword = ListBox1.Items(ListBox1.SelectedIndex).ToString
     End Sub
 
     Protected Overrides ReadOnly Property ShowWithoutActivation() As Boolean

@@ -29,7 +29,7 @@ Partial Public Class frmMainWindow
     Public bolOneTimeSpam1 As Boolean = False
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveQuality.Click
-        If lstQuality.Items.Count < intSavedQualityLimit Then
+        If lstQuality.Items.Count < intSavedQualityLimit Or GroupBoxConfig1Add.Text.Substring(0, 6) = "Edit #" Then
             bolSaved = False
             If GroupBoxConfig1Add.Text.Substring(0, 6) = "Edit #" Then
                 'Edit
@@ -75,10 +75,9 @@ Partial Public Class frmMainWindow
             If bolDeleteConfig = True Then
                 Try
                     IO.Directory.Delete(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\"), True)
+                    MsgBox("Deleted all config files and item/skill data")
                 Catch ex As Exception
                     MsgBox(myLanguage.GetText("UnhandledExceptionNotSoBad"))
-                Finally
-                    MsgBox("Deleted all config files and item/skill data")
                 End Try
             End If
             MsgBox(myLanguage.GetText("ErrorLimitsExceeded."))
@@ -263,8 +262,12 @@ Partial Public Class frmMainWindow
         If Not IO.File.Exists(pathblpconv) Then
             If MsgBox(myLanguage.GetText("MissingPlugin").Replace("$plugin", "BLPConv") & vbNewLine & myLanguage.GetText("DownloadNowQ"), MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
                 If Not IO.Directory.Exists(IO.Path.GetDirectoryName(pathblpconv)) Then IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(pathblpconv))
-                My.Computer.Network.DownloadFile("http://www.update-server.example/wc3itemskilldesigner/download/version/0.4.5.0/BLPconv.exe", pathblpconv)
-                MsgBox(myLanguage.GetText("DownloadComplete"))
+                Try
+                    My.Computer.Network.DownloadFile("http://www.update-server.example/wc3itemskilldesigner/download/version/0.4.5.0/BLPconv.exe", pathblpconv)
+                    MsgBox(myLanguage.GetText("DownloadComplete"))
+                Catch ex As Exception
+                    MsgBox(myLanguage.GetText("Error") & ": " & vbNewLine & ex.Message)
+                End Try
             Else
                 MsgBox(myLanguage.GetText("NoBLPConv"))
             End If

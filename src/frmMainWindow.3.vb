@@ -13,7 +13,8 @@ Partial Public Class frmMainWindow
     Inherits Form
 
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveTyp.Click
-        If lstTyp.Items.Count < intSavedTypLimit Then
+        ' Editing adds no row, so it is allowed at the limit too.
+        If lstTyp.Items.Count < intSavedTypLimit Or GroupBoxConfig2Add.Text.Substring(0, 6) = "Edit #" Then
             bolSaved = False
             If GroupBoxConfig2Add.Text.Substring(0, 6) = "Edit #" Then
                 Try
@@ -114,12 +115,12 @@ Partial Public Class frmMainWindow
         Try
             Cursor = Cursors.WaitCursor
             SaveSettings("default")
+            bolSaved = True
+            tsbSave.Enabled = False
         Catch ex As Exception
             MsgBox(myLanguage.GetText("ErrorSCantSaveSettings") & vbNewLine & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
-        bolSaved = True
         Cursor = Cursors.Default
-        tsbSave.Enabled = False
         tActivateSaveButton.Enabled = True
         UpdateStatistics()
     End Sub
@@ -418,6 +419,7 @@ Partial Public Class frmMainWindow
     Sub RestoreFromBackup()
         Dim s As BinaryReader = New BinaryReader(New StreamReader("t:/daten.versuchs_doch").BaseStream)
         Dim formatter As BinaryFormatter = New BinaryFormatter
+        s.Close()
         Dim openFileDialog1 As New SaveFileDialog
         Dim tmpSettings As New ctmpSettings(lstQuality, lstTyp, lstSaveItems)
         lstQuality.Items.AddRange(CType(formatter.Deserialize(s.BaseStream), ListViewItem()))
@@ -430,7 +432,7 @@ Partial Public Class frmMainWindow
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveClass.Click
 
-        If lstClass.Items.Count < intSavedClassLimit Then
+        If lstClass.Items.Count < intSavedClassLimit Or GroupBoxConfig3Add.Text.Substring(0, 6) = "Edit #" Then
             bolSaved = False
             If GroupBoxConfig3Add.Text.Substring(0, 6) = "Edit #" Then
                 Try

@@ -139,9 +139,16 @@ Partial Public Class frmMainWindow
         Dim strSavecontent As String
         Dim myenc As New clsEncrypt
         Dim objStreamReader As StreamReader
-        objStreamReader = File.OpenText(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\data\default"))
-        strSavecontent = objStreamReader.ReadToEnd()
-        objStreamReader.Close()
+        Try
+            objStreamReader = File.OpenText(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\data\default"))
+            Using objStreamReader
+                strSavecontent = objStreamReader.ReadToEnd()
+                objStreamReader.Close()
+            End Using
+        Catch ex As Exception
+            MsgBox(myLanguage.GetText("Error") & ": " & vbNewLine & ex.Message)
+            Exit Sub
+        End Try
         ' The message only appears if the default settings file could be opened and read to the
         ' end.
         MsgBox("OK" & vbCrLf & "<>< <>< ><> ><>")
@@ -202,7 +209,7 @@ Partial Public Class frmMainWindow
     End Sub
 
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveBoost.Click
-        If lstBoosts.Items.Count < intSavedBoostsLimit Then
+        If lstBoosts.Items.Count < intSavedBoostsLimit Or GroupBoxConfig4Add.Text.Substring(0, 6) = "Edit #" Then
             bolSaved = False
             ' Same "Edit #n" convention as the colour list; the caption is set by a double click
             ' on lstBoosts.
@@ -415,14 +422,14 @@ Partial Public Class frmMainWindow
 
             SaveSettings("default")
             ToolStripStatusLabel1.Text = myLanguage.GetText("ConfigFileSaved")
+            bolSaved = True
+            tsbSave.Enabled = False
         Catch ex As Exception
             MsgBox(myLanguage.GetText("CantSaveSettings") & vbCrLf & ex.Message, MsgBoxStyle.Critical, myLanguage.GetText("Error"))
 
         End Try
         ' These lines run whether or not SaveSettings threw, so the wait cursor is always cleared.
-        bolSaved = True
         Cursor = Cursors.Default
-        tsbSave.Enabled = False
         ' Restarting this timer lets tActivateSaveButton_Tick enable the save button again once
         ' bolSaved goes back to False.
         tActivateSaveButton.Enabled = True

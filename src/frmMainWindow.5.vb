@@ -33,9 +33,6 @@ Partial Public Class frmMainWindow
         ' The length check above cleans with an empty replacement, while the stored name uses "_".
         ' Invalid characters therefore count as nothing toward the two-character minimum but still
         ' appear in the name.
-        strProjectName = CleanStringForFilename(TextBox6.Text, "_")
-        Me.Text = "WC3 Item & Skill Designer [default] [" & strProjectName & "] - " & strVersionString
-
         Dim openFileDialog1 As New OpenFileDialog()
         Dim strTextCache As New System.Text.StringBuilder
         Dim strMapNameCache As New System.Text.StringBuilder
@@ -52,7 +49,8 @@ Partial Public Class frmMainWindow
         openFileDialog1.FilterIndex = 1
         openFileDialog1.RestoreDirectory = True
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
-            If (openFileDialog1.OpenFile() IsNot Nothing) Then
+            Dim fsMap As Stream = openFileDialog1.OpenFile()
+            If (fsMap IsNot Nothing) Then
                 Dim strLoadFilePath As String = openFileDialog1.FileName
                 ' The trailing backslash lets the file names below be appended by plain
                 ' concatenation. The folder uses the same "_" cleaning as strProjectName, so the
@@ -64,7 +62,7 @@ Partial Public Class frmMainWindow
                     ' NUL-terminated name, one skipped Int32 and the Int32 player count.
                     ' Encoding.Default is the system ANSI code page, so on a multi-byte code page
                     ' one ReadChar can consume more than one byte.
-                    myReader = New System.IO.BinaryReader(openFileDialog1.OpenFile(), System.Text.Encoding.Default)
+                    myReader = New System.IO.BinaryReader(fsMap, System.Text.Encoding.Default)
                     Dim strFileTypeIdentifier As String = New String(myReader.ReadChars(4))
                     TextBox20.Text &= strFileTypeIdentifier & vbNewLine
                     Dim intMapfileVersion As Int32 = myReader.ReadInt32
@@ -89,6 +87,8 @@ Partial Public Class frmMainWindow
                     myReader.Close()
                 Catch ex As Exception
                     MsgBox(Me.myLanguage.GetText("CantReadMapfile") & vbNewLine & ex.Message)
+                Finally
+                    fsMap.Close()
                 End Try
                 ' File.Copy does not create missing directories, so the project folder must exist
                 ' before the copy.
@@ -115,6 +115,9 @@ Partial Public Class frmMainWindow
                     MsgBox(Me.myLanguage.GetText("ErrorOpenArchive") & vbNewLine & ex.Message)
                     Exit Sub
                 End Try
+                ' The name and the title change only once the project's archive is open.
+                strProjectName = CleanStringForFilename(TextBox6.Text, "_")
+                Me.Text = "WC3 Item & Skill Designer [default] [" & strProjectName & "] - " & strVersionString
 
 
                 Dim strTmpW3Til As String = strTmpdir & "war3map.w3t"
@@ -354,16 +357,23 @@ Partial Public Class frmMainWindow
 
         Try
             If openFileDialog1.ShowDialog() = DialogResult.OK Then
-                If (openFileDialog1.OpenFile() IsNot Nothing) Then
-                    Dim myReader As New System.IO.BinaryReader(openFileDialog1.OpenFile(), System.Text.Encoding.Default)
+                Dim fsMap As Stream = openFileDialog1.OpenFile()
+                If (fsMap IsNot Nothing) Then
+                    Dim myReader As New System.IO.BinaryReader(fsMap, System.Text.Encoding.Default)
                     strMapNameCache.Append(myReader.ReadChars(4))
                     strMapNameCache.Append(vbNewLine)
                     strMapNameCache.Append(myReader.ReadInt32)
 
                     strMapNameCache.Append(vbNewLine)
-                    strTmpMapname = myReader.ReadString
+                    ' The name ends at its first NUL, as in the project's map header.
+                    Dim chrMapName As Char = myReader.ReadChar
+                    While chrMapName <> Chr(0)
+                        strTmpMapname &= chrMapName
+                        chrMapName = myReader.ReadChar
+                    End While
                     strMapNameCache.Append(strTmpMapname)
                     lblMapLoaded.Text = Me.myLanguage.GetText("LoadedMap") & strTmpMapname
+                    myReader.Close()
 
                 End If
             End If
@@ -384,7 +394,7 @@ Partial Public Class frmMainWindow
     End Sub
 
     Private Sub ListBox1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox1.MouseDoubleClick
-        Clipboard.SetText(Me.ListBox1.SelectedItem.ToString)
+        If Me.ListBox1.SelectedItem IsNot Nothing Then Clipboard.SetText(Me.ListBox1.SelectedItem.ToString)
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged

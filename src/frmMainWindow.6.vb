@@ -22,9 +22,12 @@ Partial Public Class frmMainWindow
                 MsgBox(strX3MpqPath)
                 Try
                     MsgBox(strX3MpqPath)
+                    ' Archives opened before are closed first, so their files are let go.
+                    If objWar3XData IsNot Nothing Then objWar3XData.Close()
                     objWar3XData = New MpqLib.Mpq.CArchive(strX3MpqPath, False, MpqLib.Mpq.EArchiveFormat.[ReadOnly])
                 Catch ex As Exception
                     MsgBox(myLanguage.GetText("Error") & ": " & vbNewLine & ex.Message)
+                    orgiiinst.Close()
                     Exit Sub
                 End Try
             End If
@@ -33,9 +36,12 @@ Partial Public Class frmMainWindow
             Application.DoEvents()
             'now lets open the War3.mpq
             Try
+                If objWar3Data IsNot Nothing Then objWar3Data.Close()
                 objWar3Data = New MpqLib.Mpq.CArchive(orgiiinst.GetValue("InstallPath", "").ToString & "\War3.mpq", False, MpqLib.Mpq.EArchiveFormat.[ReadOnly])
             Catch ex As Exception
                 MsgBox(myLanguage.GetText("ErrorCantLoadWar3MPQ") & vbNewLine & ex.Message)
+                orgiiinst.Close()
+                Exit Sub
             End Try
             Button40.Text = "Close"
         Else
@@ -45,14 +51,14 @@ Partial Public Class frmMainWindow
         orgiiinst.Close()
 
         ' An icon already on disk is never exported again. War3x.mpq is checked before War3.mpq,
-        ' so the expansion copy wins when both hold the path. Export errors are swallowed, which
-        ' leaves no file behind.
+        ' so the expansion copy wins when both hold the path; without an expansion path only
+        ' War3.mpq is searched. Export errors are swallowed, which leaves no file behind.
         If File.Exists(strImageDestinationPath) = False Then
             If Directory.Exists(Path.GetDirectoryName(strImageDestinationPath)) = False Then
                 Directory.CreateDirectory(Path.GetDirectoryName(strImageDestinationPath))
             End If
             'now lets check if file exitst in the patch...
-            If objWar3XData.FileExists(strPath) = True Then
+            If objWar3XData IsNot Nothing AndAlso objWar3XData.FileExists(strPath) = True Then
                 Try
                     objWar3XData.ExportFile(strPath, strImageDestinationPath)
                 Catch ex As Exception
@@ -78,6 +84,7 @@ Partial Public Class frmMainWindow
         Application.DoEvents()
         Try
             Dim my2blp As New FileStream(strImageDestinationPath, FileMode.Open)
+            my2blp.Close()
             PictureBox4.Refresh()
         Catch exc As Exception
             MsgBox(exc.Message)
@@ -311,11 +318,12 @@ Partial Public Class frmMainWindow
     End Sub
 
     Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
-        ' The button caption doubles as the open/closed state. "Close" means both archives were
-        ' opened, and clicking then closes them instead of reopening.
+        ' The button caption doubles as the open/closed state. "Close" means the archives were
+        ' opened, and clicking then closes them instead of reopening. Without an expansion path
+        ' only War3.mpq was opened.
         If Button40.Text = "Close" Then
             Try
-                objWar3XData.Close()
+                If objWar3XData IsNot Nothing Then objWar3XData.Close()
                 objWar3Data.Close()
                 Button40.Text = "Load WarIII Data"
             Catch ex As Exception
@@ -336,11 +344,18 @@ Partial Public Class frmMainWindow
                     objWar3XData = New MpqLib.Mpq.CArchive(strX3MpqPath, True, MpqLib.Mpq.EArchiveFormat.ReadWrite)
                 Catch ex As Exception
                     MsgBox("Error War3x.mpq.. " & vbNewLine & ex.Message)
+                    orgiiinst.Close()
                     Exit Sub
                 End Try
             End If
             'now lets open the War3.mpq
-            objWar3Data = New MpqLib.Mpq.CArchive(orgiiinst.GetValue("InstallPath", "").ToString & "\War3.mpq", True, MpqLib.Mpq.EArchiveFormat.ReadWrite)
+            Try
+                objWar3Data = New MpqLib.Mpq.CArchive(orgiiinst.GetValue("InstallPath", "").ToString & "\War3.mpq", True, MpqLib.Mpq.EArchiveFormat.ReadWrite)
+            Catch ex As Exception
+                MsgBox(myLanguage.GetText("ErrorCantLoadWar3MPQ") & vbNewLine & ex.Message)
+                orgiiinst.Close()
+                Exit Sub
+            End Try
             Button40.Text = "Close"
         Else
             MsgBox("War3 Path not found!")
@@ -353,7 +368,7 @@ Partial Public Class frmMainWindow
         If txtTextbox.Enabled = True Then
             Return strText
         Else
-            Return strText
+            Return txtTextbox.Text
         End If
     End Function
 

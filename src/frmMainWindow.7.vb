@@ -40,38 +40,39 @@ Partial Public Class frmMainWindow
                     frmLoadProject.Close()
                     Return
                 End If
-                Dim objStream As New IO.FileStream(strProjectFolder & "map.wc3", IO.FileMode.Open)
-                Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
+                Using objStream As New IO.FileStream(strProjectFolder & "map.wc3", IO.FileMode.Open)
+                    Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
 
-                Dim strMagic As String = New String(objReader.ReadChars(4))
-                Dim intUnknown As Integer = objReader.ReadInt32
+                    Dim strMagic As String = New String(objReader.ReadChars(4))
+                    Dim intUnknown As Integer = objReader.ReadInt32
 
-                'Read the zero terminated string:
-                Dim strMapName As New System.Text.StringBuilder
-                Dim charTester As Char = objReader.ReadChar
-                While charTester <> Chr(0)
-                    strMapName.Append(charTester)
-                    charTester = objReader.ReadChar
-                End While
-                lblMapLoaded.Text = strMapName.ToString
+                    'Read the zero terminated string:
+                    Dim strMapName As New System.Text.StringBuilder
+                    Dim charTester As Char = objReader.ReadChar
+                    While charTester <> Chr(0)
+                        strMapName.Append(charTester)
+                        charTester = objReader.ReadChar
+                    End While
+                    lblMapLoaded.Text = strMapName.ToString
 
-                TextBox20.Text &= myLanguage.GetText("MapName") & strMapName.ToString & vbNewLine
+                    TextBox20.Text &= myLanguage.GetText("MapName") & strMapName.ToString & vbNewLine
 
-                Dim intUnknown2 As Integer = objReader.ReadInt32
+                    Dim intUnknown2 As Integer = objReader.ReadInt32
 
-                Dim WC3MapFlag As New clsT34Stuff.WC3MapFlags
-                Dim bolTest1 As Boolean = WC3MapFlag.IsOn(4)
-                Try
-                    Dim _x As Integer = intUnknown2
-                Catch ex As Exception
-                    MsgBox(ex.Message)
-                End Try
+                    Dim WC3MapFlag As New clsT34Stuff.WC3MapFlags
+                    Dim bolTest1 As Boolean = WC3MapFlag.IsOn(4)
+                    Try
+                        Dim _x As Integer = intUnknown2
+                    Catch ex As Exception
+                        MsgBox(ex.Message)
+                    End Try
 
-                Dim intPlayerCount As Integer = objReader.ReadInt32 'Number of players in the map.
-                TextBox20.Text &= "Number of Players: " & intPlayerCount.ToString & vbNewLine
+                    Dim intPlayerCount As Integer = objReader.ReadInt32 'Number of players in the map.
+                    TextBox20.Text &= "Number of Players: " & intPlayerCount.ToString & vbNewLine
 
 
-                objReader.Close()
+                    objReader.Close()
+                End Using
             Catch ex As Exception
                 MsgBox(myLanguage.GetText("Error") & ": " & vbNewLine & ex.Message)
 
@@ -87,12 +88,12 @@ Partial Public Class frmMainWindow
             UpdateLoadingProgress(myLanguage.GetText("ReadingW3T"), 33)
             If IO.File.Exists(strW3T) Then
                 LogToListbox(ListBox1, myLanguage.GetText("ReadingW3T"))
-                Dim objStream As IO.Stream
-                objStream = New IO.FileStream(strW3T, IO.FileMode.Open)
-                Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
-                iVersions(0) = objReader.ReadInt32
-                w3t.readW3T(objReader)
-                objReader.Close()
+                Using objStream As IO.Stream = New IO.FileStream(strW3T, IO.FileMode.Open)
+                    Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
+                    iVersions(0) = objReader.ReadInt32
+                    w3t.readW3T(objReader)
+                    objReader.Close()
+                End Using
             End If
 
             UpdateLoadingProgress(myLanguage.GetText("ReadingWTS"), 35)
@@ -104,38 +105,38 @@ Partial Public Class frmMainWindow
             UpdateLoadingProgress(myLanguage.GetText("ReadingW3A"), 40)
             If IO.File.Exists(strW3A) Then
                 LogToListbox(ListBox1, myLanguage.GetText("ReadingW3A"))
-                Dim objStream As IO.Stream
-                objStream = New IO.FileStream(strW3A, IO.FileMode.Open)
-                Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
-                iVersions(0) = objReader.ReadInt32
-                w3a.read(objReader)
-                objReader.Close()
+                Using objStream As IO.Stream = New IO.FileStream(strW3A, IO.FileMode.Open)
+                    Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
+                    iVersions(0) = objReader.ReadInt32
+                    w3a.read(objReader)
+                    objReader.Close()
+                End Using
             End If
 
             UpdateLoadingProgress(myLanguage.GetText("ReadingW3U"), 45)
             If IO.File.Exists(strW3U) Then
                 LogToListbox(ListBox1, myLanguage.GetText("ReadingW3U"))
-                Dim objStream As IO.Stream
-                objStream = New IO.FileStream(strW3U, IO.FileMode.Open)
-                Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
-                iVersions(0) = objReader.ReadInt32
+                Using objStream As IO.Stream = New IO.FileStream(strW3U, IO.FileMode.Open)
+                    Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
+                    iVersions(0) = objReader.ReadInt32
 
-                If bolDebug Then
-                    LogToListbox(ListBox1, "w3u version: " & iVersions(0))
-                End If
+                    If bolDebug Then
+                        LogToListbox(ListBox1, "w3u version: " & iVersions(0))
+                    End If
 
-                w3u.read(objReader)
-                objReader.Close()
+                    w3u.read(objReader)
+                    objReader.Close()
+                End Using
             End If
 
             UpdateLoadingProgress(myLanguage.GetText("ReadingW3I"), 45)
             If IO.File.Exists(strW3I) Then
                 LogToListbox(ListBox1, myLanguage.GetText("ReadingW3I"))
-                Dim objStream As IO.Stream
-                objStream = New IO.FileStream(strW3I, IO.FileMode.Open)
-                Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
-                w3i.read(objReader)
-                objReader.Close()
+                Using objStream As IO.Stream = New IO.FileStream(strW3I, IO.FileMode.Open)
+                    Dim objReader As New IO.BinaryReader(objStream, System.Text.Encoding.Default)
+                    w3i.read(objReader)
+                    objReader.Close()
+                End Using
 
                 TextBox20.Text &= myLanguage.GetText("MapAuthor") & w3s.GetString(w3i._MapAuthor)
                 TextBox20.Text &= myLanguage.GetText("MapDescription") & w3s.GetString(w3i._MapDescription) & vbNewLine
@@ -152,6 +153,11 @@ Partial Public Class frmMainWindow
             If IO.File.Exists(strMapPreview) = False Then
                 UpdateLoadingProgress(myLanguage.GetText("NoMapPreviewFound"), 47)
 
+            End If
+            ' The previous project's preview is let go before a new one is shown.
+            If Not Me.PictureBox9.BackgroundImage Is Nothing Then
+                Me.PictureBox9.BackgroundImage.Dispose()
+                Me.PictureBox9.BackgroundImage = Nothing
             End If
             If IO.File.Exists(strMapPreviewTGA) Then
                 Dim clsTGA As New clsTGA
@@ -179,7 +185,6 @@ Partial Public Class frmMainWindow
                         Do While Not process_blpConv.HasExited
                             System.Windows.Forms.Application.DoEvents()
                         Loop
-                        If Not Me.PictureBox9.Image Is Nothing Then Me.PictureBox9.Image.Dispose()
                         Dim clsTGA As New clsTGA
                         LogToListbox(ListBox1, myLanguage.GetText("LoadWar3Map"))
                         Me.PictureBox9.BackgroundImage = clsTGA.ConvertTga2Bmp(strMapPreviewTGA)
@@ -235,8 +240,12 @@ Partial Public Class frmMainWindow
                 If Not IO.Directory.Exists(System.IO.Path.GetDirectoryName(strBlpConv)) Then
                     IO.Directory.CreateDirectory(System.IO.Path.GetDirectoryName(strBlpConv))
                 End If
-                My.Computer.Network.DownloadFile("http://www.mapdesigner-downloads.example/wc3itemskilldesigner/download/version/0.4.5.0/BLPconv.exe", strBlpConv)
-                MsgBox(myLanguage.GetText("DownloadComplete"))
+                Try
+                    My.Computer.Network.DownloadFile("http://www.mapdesigner-downloads.example/wc3itemskilldesigner/download/version/0.4.5.0/BLPconv.exe", strBlpConv)
+                    MsgBox(myLanguage.GetText("DownloadComplete"))
+                Catch ex As Exception
+                    MsgBox(myLanguage.GetText("Error") & ": " & vbNewLine & ex.Message)
+                End Try
             Else
                 MsgBox(myLanguage.GetText("NoBLPConv"))
             End If
@@ -257,6 +266,7 @@ Partial Public Class frmMainWindow
         Dim strBlpConv As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\plugins\BLPconv.exe")
         If IO.File.Exists(strImage) = False Then
             MsgBox(myLanguage.GetText("FileNotFoundButShouldBeSaved"))
+            Exit Sub
         End If
         If IO.File.Exists(strBlpConv) = False Then
             MsgBox(myLanguage.GetText("NeedToDownloadPlugin"))

@@ -74,7 +74,7 @@ Partial Public Class frmMainWindow
     ' <para>LoadToolStripMenuItem</para>
     '</summary>
     Private Sub LoadToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadToolStripMenuItem.Click
-        LoadSelectedItem()
+        If lstSaveItems.SelectedItems.Count = 1 Then LoadSelectedItem()
     End Sub
 
     ' <summary>
@@ -158,24 +158,24 @@ Partial Public Class frmMainWindow
         'set up first color
         strFinalText.Append("|c00" & FillTill(Hex(clr1.R), 2, "0") & FillTill(Hex(clr1.G), 2, "0") & FillTill(Hex(clr1.B), 2, "0") & Mid(str, 1, 1) & "|r")
         ' Only the inner characters are interpolated. Character i+1 gets clr1 + CInt(i * (clr2 -
-        ' clr1) / (Length - 2)) per channel, so the last inner character already reaches clr2.
-        ' Example: "ABCDE" from R=0 to R=255 steps by 85, giving B=55, C=AA and D=FF, while A=00
-        ' and E=FF are set outside the loop. Texts of two or fewer characters skip the loop, so
-        ' the division by Length - 2 never runs with zero.
+        ' clr1) / (Length - 1)) per channel, so the steps are even up to the last character.
+        ' Example: "ABCDE" from R=0 to R=255 steps by 63.75, giving B=40, C=80 and D=BF, while A=00
+        ' and E=FF are set outside the loop. Texts of two or fewer characters skip the loop.
         For i As Integer = 1 To str.Length - 2
-            Dim x As Double = CDbl(CInt(clr2.R) - clr1.R) / CDbl(str.Length - 2)
+            Dim x As Double = CDbl(CInt(clr2.R) - clr1.R) / CDbl(str.Length - 1)
             ' CInt rounds halves to even, so a channel offset of 127.5 becomes 128 and 126.5
             ' becomes 126.
             Dim strHex1 As String = FillTill(Hex(clr1.R + CInt(x * i)), 2, "0")
-            Dim y As Double = CDbl(CInt(clr2.G) - clr1.G) / CDbl(str.Length - 2)
+            Dim y As Double = CDbl(CInt(clr2.G) - clr1.G) / CDbl(str.Length - 1)
             Dim strHex2 As String = FillTill(Hex(clr1.G + CInt(y * i)), 2, "0")
-            Dim z As Double = CDbl(CInt(clr2.B) - clr1.B) / CDbl(str.Length - 2)
+            Dim z As Double = CDbl(CInt(clr2.B) - clr1.B) / CDbl(str.Length - 1)
             Dim strHex3 As String = FillTill(Hex(clr1.B + CInt(z * i)), 2, "0")
             Dim curChar As String = Mid(str, i + 1, 1)
             strFinalText.Append("|c00" & strHex1 & strHex2 & strHex3 & curChar & "|r")
         Next
-        ' The last character always takes clr2 exactly, read from position Length.
-        strFinalText.Append("|c00" & FillTill(Hex(clr2.R), 2, "0") & FillTill(Hex(clr2.G), 2, "0") & FillTill(Hex(clr2.B), 2, "0") & Mid(str, str.Length, 1) & "|r")
+        ' The last character always takes clr2 exactly, read from position Length; a single
+        ' character is the first one only.
+        If str.Length > 1 Then strFinalText.Append("|c00" & FillTill(Hex(clr2.R), 2, "0") & FillTill(Hex(clr2.G), 2, "0") & FillTill(Hex(clr2.B), 2, "0") & Mid(str, str.Length, 1) & "|r")
 
         Clipboard.SetText(strFinalText.ToString())
     End Sub
@@ -347,11 +347,14 @@ Partial Public Class frmMainWindow
             Dim mpqWAr3Map As New MpqLib.Mpq.CArchive(strMapfolder & "map.wc3", True, MpqLib.Mpq.EArchiveFormat.ArchiveHashedAndExtended)
             ' The archive map.wc3 in the project folder is changed in place, and the exported file
             ' is a copy of it.
-            mpqWAr3Map.ImportFile("war3map.wts", strT34ProfileArchivePath, CType(0, MpqLib.Mpq.ECompression))
             ' Flush and Close come before the copy so that the copied file holds the imported
-            ' strings and the archive is no longer open.
-            mpqWAr3Map.Flush()
-            mpqWAr3Map.Close()
+            ' strings and the archive is no longer open; a failed import still closes it.
+            Try
+                mpqWAr3Map.ImportFile("war3map.wts", strT34ProfileArchivePath, CType(0, MpqLib.Mpq.ECompression))
+                mpqWAr3Map.Flush()
+            Finally
+                mpqWAr3Map.Close()
+            End Try
             ' The dialog has already asked before an existing file is overwritten.
             IO.File.Copy(strMapfolder & "map.wc3", SaveFileDialog1.FileName, True)
             MsgBox(myLanguage.GetText("MapExportDone"))
@@ -377,6 +380,8 @@ Partial Public Class frmMainWindow
                     My.Computer.Network.DownloadFile("http://www.designer-home.example/wc3itemskilldesigner/download/lang/" & strNewLang, strtmpFile)
                 Catch ex As Exception
                     MsgBox("Error downloading Lang File")
+                    ' The list goes back to the language in use, so the choice can be applied again.
+                    cboxLanguage.Text = strLanguage
                     Exit Sub
                 End Try
                 MsgBox("Download complete.")
@@ -472,6 +477,8 @@ Partial Public Class frmMainWindow
         Catch ex As Exception
             MsgBox("Fatal Error:" & vbNewLine & ex.Message)
             If Not ex.InnerException Is Nothing Then MsgBox(ex.InnerException.ToString)
+        Finally
+            rdr.Close()
         End Try
         TextBox30.Text = "Language File by " & strLangAuthor & vbNewLine & "Info: " & strLangInfo & vbNewLine & "Web: " & strLangLink
     End Sub
@@ -522,18 +529,20 @@ Partial Public Class frmMainWindow
         ' Each character's span colour and game colour code come from the same three hex strings,
         ' so both outputs match colour for colour.
         For i As Integer = 1 To str.Length - 2
-            Dim x As Double = CDbl(CInt(clr2.R) - clr1.R) / CDbl(str.Length - 2)
+            Dim x As Double = CDbl(CInt(clr2.R) - clr1.R) / CDbl(str.Length - 1)
             Dim strHex1 As String = FillTill(Hex(clr1.R + CInt(x * i)), 2, "0")
-            Dim y As Double = CDbl(CInt(clr2.G) - clr1.G) / CDbl(str.Length - 2)
+            Dim y As Double = CDbl(CInt(clr2.G) - clr1.G) / CDbl(str.Length - 1)
             Dim strHex2 As String = FillTill(Hex(clr1.G + CInt(y * i)), 2, "0")
-            Dim z As Double = CDbl(CInt(clr2.B) - clr1.B) / CDbl(str.Length - 2)
+            Dim z As Double = CDbl(CInt(clr2.B) - clr1.B) / CDbl(str.Length - 1)
             Dim strHex3 As String = FillTill(Hex(clr1.B + CInt(z * i)), 2, "0")
             Dim curChar As String = Mid(str, i + 1, 1)
             strFinalText_BBCodeColor.Append("<span style=""color:#" & strHex1 & strHex2 & strHex3 & ";"">" & curChar & "</span>")
             strFinalText_WC3Color.Append("|c00" & strHex1 & strHex2 & strHex3 & curChar & "|r")
         Next
-        strFinalText_WC3Color.Append("|c00" & FillTill(Hex(clr2.R), 2, "0") & FillTill(Hex(clr2.G), 2, "0") & FillTill(Hex(clr2.B), 2, "0") & Mid(str, str.Length, 1) & "|r")
-        strFinalText_BBCodeColor.Append("<span style=""color:#" & FillTill(Hex(clr2.R), 2, "0") & FillTill(Hex(clr2.G), 2, "0") & FillTill(Hex(clr2.B), 2, "0") & ";"">" & Mid(str, str.Length, 1) & "</span>")
+        If str.Length > 1 Then
+            strFinalText_WC3Color.Append("|c00" & FillTill(Hex(clr2.R), 2, "0") & FillTill(Hex(clr2.G), 2, "0") & FillTill(Hex(clr2.B), 2, "0") & Mid(str, str.Length, 1) & "|r")
+            strFinalText_BBCodeColor.Append("<span style=""color:#" & FillTill(Hex(clr2.R), 2, "0") & FillTill(Hex(clr2.G), 2, "0") & FillTill(Hex(clr2.B), 2, "0") & ";"">" & Mid(str, str.Length, 1) & "</span>")
+        End If
         ' Both outputs are appended to what the boxes already hold, so repeated clicks chain
         ' gradient segments together.
         textboxTextbuilderHTML.Text &= strFinalText_BBCodeColor.ToString()

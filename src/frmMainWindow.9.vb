@@ -20,11 +20,12 @@ Partial Public Class frmMainWindow
         ProgressBar1.Maximum = Me.ListView5.Items.Count
         ListBox3.Items.Add("Items found: " & Me.ListView5.Items.Count)
 
-        ' Every custom object writes into the same controls, so the values left on screen are
-        ' those of the last object that sets each field.
+        ' Only the custom object of the item selected in ListView5 is shown; with none selected,
+        ' nothing is filled.
         For Each xCustomObject As clsW3tObject In w3t._CustomDataTable.objectDefinition
-            ' Needs an item selected in ListView5; with none selected, Item(0) throws before any
-            ' field is filled.
+            If Me.ListView5.SelectedItems.Count = 0 OrElse xCustomObject.newObjectId <> Me.ListView5.SelectedItems.Item(0).Tag.ToString Then Continue For
+            ListView7.Items.Clear()
+            ListView8.Items.Clear()
             Label129.Text = xCustomObject.originalObjectId & "(" & Me.ListView5.SelectedItems.Item(0).Tag.ToString & ")"
             Dim xModificationsAmount As Integer = xCustomObject.modificationsAmount
             For xGetModGol As Integer = 0 To xModificationsAmount - 1
@@ -95,7 +96,7 @@ Partial Public Class frmMainWindow
                 End If
 
                 ' Every modification is listed here, whether or not it matched one of the ids
-                ' above, and rows are appended rather than replaced.
+                ' above.
                 Dim _lvi As New ListViewItem(xModStru.modificationId)
                 _lvi.SubItems.Add(xModStru.modificationValue)
                 _lvi.Tag = xModStru.modificationId
@@ -141,8 +142,8 @@ Partial Public Class frmMainWindow
     End Sub
 
     Private Sub btnCopyTB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCopyTB.Click
-        ' Clipboard.SetText throws when given an empty string, so this needs text in TextBox7.
-        Clipboard.SetText(TextBox7.Text)
+        ' Clipboard.SetText throws when given an empty string, so an empty builder copies nothing.
+        If TextBox7.Text.Length > 0 Then Clipboard.SetText(TextBox7.Text)
     End Sub
 
     Private Sub btnClearTB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClearTB.Click

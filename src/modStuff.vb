@@ -56,19 +56,23 @@ Module modStuff
     ''' strSource must exist; an existing strDest is overwritten because of FileMode.Create.
     ''' </summary>
     Sub CopyFile(ByVal strSource As String, ByVal strDest As String)
-        Dim FS As New IO.FileStream(strSource, IO.FileMode.Open)
-        Dim FD As New IO.FileStream(strDest, IO.FileMode.Create)
-        Dim index As Long
-        For index = 0 To FS.Length - 1
-            FD.WriteByte(CByte(FS.ReadByte))
-        Next
-        FS.Close()
-        FD.Close()
+        Using FS As New IO.FileStream(strSource, IO.FileMode.Open)
+            Using FD As New IO.FileStream(strDest, IO.FileMode.Create)
+                Dim index As Long
+                For index = 0 To FS.Length - 1
+                    FD.WriteByte(CByte(FS.ReadByte))
+                Next
+                FS.Close()
+                FD.Close()
+            End Using
+        End Using
     End Sub
+
+    ' One generator for every call: new ones made in the same clock tick give the same letters.
+    Private random As New Random
 
     Function RandomString(ByVal size As Integer, ByVal lowerCase As Boolean) As String
         Dim builder As New StringBuilder
-        Dim random As New Random
         Dim ch As Char
         Dim i As Integer = 0
         For i = 0 To size - 1
@@ -122,7 +126,7 @@ Module modStuff
     ''' </summary>
     Function GetTempDataSize() As String
         Dim myDir As String = IO.Path.Combine(GetFolderPath(SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\proj\temp\images\")
-        Dim iSize As Integer = 0
+        Dim iSize As Long = 0
 
         If Directory.Exists(myDir) Then
             For Each strProjDir1 As String In Directory.GetDirectories(myDir)
@@ -130,19 +134,17 @@ Module modStuff
                     For Each strProjDir3 As String In Directory.GetDirectories(strProjDir2)
                         For Each sFile As String In Directory.GetFiles(strProjDir3)
                             Dim mySize As New FileInfo(sFile)
-                            ' A total above Integer.MaxValue makes CInt throw an
-                            ' OverflowException.
-                            iSize += CInt(mySize.Length)
+                            iSize += mySize.Length
                         Next
                     Next
                     For Each sFile As String In Directory.GetFiles(strProjDir2)
                         Dim mySize As New FileInfo(sFile)
-                        iSize += CInt(mySize.Length)
+                        iSize += mySize.Length
                     Next
                 Next
                 For Each sFile As String In Directory.GetFiles(strProjDir1)
                     Dim mySize As New FileInfo(sFile)
-                    iSize += CInt(mySize.Length)
+                    iSize += mySize.Length
                 Next
             Next
 
@@ -156,9 +158,9 @@ Module modStuff
                 Case Kbyte To Mbyte - 1
                     ' The / operator returns a Double, e.g. 1536 bytes gives "1.50 KB".
                     Return Format(iSize / Kbyte, "###0.00") & " KB"
-                Case Mbyte To 1043741824
+                Case Mbyte To Gbyte - 1
                     Return Format(iSize / Mbyte, "###0.00") & " MB"
-                Case Is > 1043741824
+                Case Is >= Gbyte
                     Return Format(iSize / Gbyte, "###0.00") & " GB"
                 Case Else
                     Return "0 bytes"

@@ -871,20 +871,23 @@ Module modXML
             .WriteStartElement("Boosts")
 
             'Boosts
-            For Each lviItem As ListViewItem In frmMainWindow.lstBoost.Items
-                .WriteStartElement("Boost")
-                ' Each lstBoost row needs a second subitem. A Boost loaded without a Text
-                ' attribute has none, and saving it throws.
-                .WriteAttributeString("Int", lviItem.SubItems(0).Text)
-                .WriteAttributeString("Text", lviItem.SubItems(1).Text)
+            Try
+                For Each lviItem As ListViewItem In frmMainWindow.lstBoost.Items
+                    .WriteStartElement("Boost")
+                    ' Each lstBoost row needs a second subitem. A Boost loaded without a Text
+                    ' attribute has none, and saving it throws; the file is closed all the same.
+                    .WriteAttributeString("Int", lviItem.SubItems(0).Text)
+                    .WriteAttributeString("Text", lviItem.SubItems(1).Text)
+                    .WriteEndElement()
+                Next
+
+                ' Close "Boosts" node, aka root node!
                 .WriteEndElement()
-            Next
 
-            ' Close "Boosts" node, aka root node!
-            .WriteEndElement()
-
-            .Flush()
-            .Close()
+                .Flush()
+            Finally
+                .Close()
+            End Try
         End With
     End Sub
 

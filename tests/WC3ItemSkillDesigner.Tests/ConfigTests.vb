@@ -65,6 +65,20 @@ Public Class ConfigTests
         f.ListView4.Items(3).ForeColor = saved
         f.txtIntLongname.Text = "Intelligence"
         Harness.Click(f.tsbSave)
+        ' A save that fails leaves the changes unsaved.
+        Dim settings As String = Path.Combine(Harness.Data, "data", "default")
+        File.Move(settings, settings & ".bak")
+        Directory.CreateDirectory(settings)
+        f.bolSaved = False
+        f.tsbSave.Enabled = True
+        Using a As New Answers()
+            Harness.Click(f.tsbSave)
+            StringAssert.StartsWith("The settings can't be saved.", a.Texts.Single())
+        End Using
+        Assert.IsFalse(f.bolSaved)
+        Assert.IsTrue(f.tsbSave.Enabled)
+        Directory.Delete(settings)
+        File.Move(settings & ".bak", settings)
     End Sub
 
     <Test>
@@ -244,6 +258,34 @@ Public Class ToolsTests
         Assert.IsTrue(File.Exists(Path.Combine(Harness.Data, "lang", "German")))
         Assert.IsTrue(File.Exists(Path.Combine(Harness.Data, "plugins", "BLPconv.exe")))
         downloader.Close()
+    End Sub
+
+    <Test>
+    Public Sub DownloadWithoutALengthIsSaved()
+        ' A reply that is chunked carries no length.
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim server As New Threading.Thread(Sub()
+                                               Using client As Net.Sockets.TcpClient = listener.AcceptTcpClient()
+                                                   Dim stream As Net.Sockets.NetworkStream = client.GetStream()
+                                                   stream.Read(New Byte(4095) {}, 0, 4096)
+                                                   Dim reply() As Byte = Text.Encoding.ASCII.GetBytes("HTTP/1.1 200 OK" & vbCrLf & "Transfer-Encoding: chunked" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf & "5" & vbCrLf & "hello" & vbCrLf & "0" & vbCrLf & vbCrLf)
+                                                   stream.Write(reply, 0, reply.Length)
+                                               End Using
+                                           End Sub)
+        server.Start()
+        Dim target As String = Path.Combine(Harness.AppData, "chunked.txt")
+        Dim downloader As New cDownloader
+        downloader.addLink("http://127.0.0.1:" & CType(listener.LocalEndpoint, Net.IPEndPoint).Port & "/file", target)
+        Dim status As New Label
+        Using a As New Answers()
+            downloader.DownloadAll(status, New ProgressBar)
+            CollectionAssert.IsEmpty(a.Texts)
+        End Using
+        server.Join()
+        listener.Stop()
+        Assert.AreEqual("Finish...", status.Text)
+        Assert.AreEqual("hello", File.ReadAllText(target))
     End Sub
 
     <Test>

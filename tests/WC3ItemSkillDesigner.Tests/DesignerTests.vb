@@ -50,6 +50,11 @@ Public Class DesignerTests
         StringAssert.DoesNotContain("Rare", html)
         StringAssert.DoesNotContain("Requires", html)
         StringAssert.DoesNotContain("+5 Strength", html)
+        Dim layout As String = f.txtItemTextLayout.Text
+        f.txtItemTextLayout.Text = "Made by hand" & vbCrLf & layout
+        Harness.Invoke(f, "GeneratePreview", True)
+        StringAssert.Contains("Made by hand<br />", f.objTooltip.GeneratePreview(True))
+        f.txtItemTextLayout.Text = layout
     End Sub
 
     <Test>
@@ -65,6 +70,9 @@ Public Class DesignerTests
         Assert.AreEqual("Rare", f.cboxItemQuality.Text)
         Assert.AreEqual(1, f.lstBoost.Items.Count)
         Assert.AreEqual("+$int Strength", f.lstBoost.Items(0).SubItems(1).Text)
+        f.lstSaveItems.SelectedItems.Clear()
+        Harness.Click(f.LoadToolStripMenuItem)
+        Assert.AreEqual("Ice Blade", f.txtItemName.Text, "Load with no row selected loads nothing")
         Using a As New Answers(DialogResult.Yes)
             Harness.PressDelete(f.lstSaveItems, row)
         End Using

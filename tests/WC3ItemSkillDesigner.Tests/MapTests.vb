@@ -16,8 +16,8 @@ Public Class MapTests
         If map Is Nothing Then map = New MapBuilder()
         map.Objects("war3map.w3t", False,
             {MapBuilder.Obj("afac", vbNullChar & vbNullChar & vbNullChar & vbNullChar, "unam", "TRIGSTR_1", "igol", 500)},
-            {MapBuilder.Obj("ratc", "I000", "unam", "TRIGSTR_2", "utub", "TRIGSTR_3", "ides", "TRIGSTR_4", "igol", 100, "iico", Icon)})
-        map.Strings("Alleria's Flute", "Claws of Fire", "Extended: burns", "Description: claws", "Map Author")
+            {MapBuilder.Obj("ratc", "I000", "unam", "TRIGSTR_2", "utub", "TRIGSTR_3", "ides", "TRIGSTR_4", "igol", 100, "iico", Icon, "ibuy", "TRIGSTR_6")})
+        map.Strings("Alleria's Flute", "Claws of Fire", "Extended: burns", "Description: claws", "Map Author", "Buy claws")
         map.Objects("war3map.w3a", True, {MapBuilder.Obj("AHbz", vbNullChar & vbNullChar & vbNullChar & vbNullChar, "anam", "Blizzard")}, {MapBuilder.Obj("AHbz", "A000", "anam", "Ice Storm")})
         map.Objects("war3map.w3u", False, {MapBuilder.Obj("hfoo", vbNullChar & vbNullChar & vbNullChar & vbNullChar, "unam", "Footman")}, {MapBuilder.Obj("hfoo", "h000", "unam", "Guard")})
         map.Info("Test Map", "TRIGSTR_5")
@@ -73,9 +73,31 @@ Public Class MapTests
     End Sub
 
     <Test>
+    Public Sub MapHeaderShowsTheMapsName()
+        CreateProject()
+        Answers.FileToPick = Path.Combine(map.Dir, "Test.w3x")
+        Using New Answers()
+            Harness.Click(f.Button13)
+        End Using
+        Answers.FileToPick = Nothing
+        f.btnCreateNewW3XProject.Enabled = True
+        Assert.AreEqual("Loaded map: Test Map", f.lblMapLoaded.Text)
+    End Sub
+
+    <Test>
     Public Sub SelectingAProjectDownloadsTheMissingPlugin()
         CreateProject()
         Dim plugin As String = Path.Combine(Harness.Data, "plugins", "BLPconv.exe")
+        File.Delete(plugin)
+        Dim served As String = Path.Combine(TestContext.CurrentContext.TestDirectory, "BLPconv.exe")
+        File.Move(served, served & ".off")
+        Using a As New Answers(DialogResult.OK)
+            f.ListView6.SelectedItems.Clear()
+            f.ListView6.Items(0).Selected = True
+            Application.DoEvents()
+            StringAssert.StartsWith("Error: ", a.Texts.Last(), "a failed download is reported")
+        End Using
+        File.Move(served & ".off", served)
         File.Delete(plugin)
         Using a As New Answers(DialogResult.OK)
             f.ListView6.SelectedItems.Clear()
@@ -96,7 +118,7 @@ Public Class MapTests
         CollectionAssert.AreEquivalent({"Alleria's Flute", "Claws of Fire"}, f.ListView5.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         Assert.AreEqual("Custom Abilitys (1)", f.ListView11.Groups(1).Header)
         Assert.AreEqual(2, f.ListView12.Items.Count)
-        Assert.AreEqual(5, f.ListView17.Items.Count)
+        Assert.AreEqual(6, f.ListView17.Items.Count)
         Dim preview As Bitmap = CType(f.PictureBox9.BackgroundImage, Bitmap)
         Assert.AreEqual(Color.Red.ToArgb, preview.GetPixel(0, 0).ToArgb)
         Assert.AreEqual(Color.Lime.ToArgb, preview.GetPixel(1, 0).ToArgb)
@@ -135,6 +157,9 @@ Public Class MapTests
         StringAssert.Contains("Sharp.", f.TextBox17.Text)
         Assert.AreEqual(f.objTooltip.ItemBuyText, f.TextBox19.Text)
         StringAssert.Contains("Claws", f.TextBox19.Text)
+        SelectItem("Alleria's Flute")
+        Harness.Click(f.btnW3X3GetFromItemDesigner)
+        Assert.AreEqual("", f.TextBox19.Text, "an item without a buy text keeps none")
         Harness.Invoke(f, "ResetAllFiels", "Item")
     End Sub
 
@@ -176,6 +201,11 @@ Public Class MapTests
         Dim saved As New clsW3S
         saved.LoadW3S(Path.Combine(Project, "war3map.wts"))
         CollectionAssert.AreEqual(values, saved._items.Select(Function(o) o._value))
+        File.Open(Path.Combine(Project, "war3map.wts"), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+        Dim older As New clsW3S
+        older.LoadW3S123(Path.Combine(Project, "war3map.wts"))
+        CollectionAssert.AreEqual(saved._items.Select(Function(o) o._var), older._items.Select(Function(o) o._var))
+        File.Open(Path.Combine(Project, "war3map.wts"), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
         Assert.AreEqual("Claws of Fire", values(1))
     End Sub
 
@@ -272,6 +302,32 @@ Public Class MapTests
     End Sub
 
     <Test>
+    Public Sub GameArchivesMissingAreReported()
+        LoadProject()
+        Dim game As String = GameFolder()
+        Dim key As String = "HKEY_CURRENT_USER\Software\Blizzard Entertainment\Warcraft III"
+        Microsoft.Win32.Registry.SetValue(key, "InstallPathX", "")
+        f.objWar3XData = Nothing
+        f.TextBox21.Text = "ReplaceableTextures\CommandButtons\BTNNone.blp"
+        Using New Answers()
+            Harness.Click(f.Button36)
+        End Using
+        Assert.AreEqual("Close", f.Button40.Text, "without the expansion the game archive alone is opened")
+        Harness.Click(f.Button40)
+        Assert.AreEqual("Load WarIII Data", f.Button40.Text)
+        Microsoft.Win32.Registry.SetValue(key, "InstallPath", Path.Combine(game, "missing"))
+        For Each b As Button In {f.Button40, f.Button36}
+            Using a As New Answers()
+                Harness.Click(b)
+                Assert.That(a.Texts, Has.Some.StartsWith("The game archives can't be loaded."))
+            End Using
+            Assert.AreEqual("Load WarIII Data", f.Button40.Text)
+        Next
+        Microsoft.Win32.Registry.SetValue(key, "InstallPath", game)
+        Microsoft.Win32.Registry.SetValue(key, "InstallPathX", game)
+    End Sub
+
+    <Test>
     Public Sub ConverterTurnsEachListedBlpIntoATga()
         CreateProject()
         Harness.Reveal(f.ListView18)
@@ -333,9 +389,17 @@ Public Class MapTests
         SelectItem("Claws of Fire")
         f.TextBox17.Clear()
         f.TextBox18.Clear()
+        Dim rows As Integer = f.ListView7.Items.Count
         Harness.Click(f.btnW3XExportItemData)
         Assert.AreEqual(f.w3s.GetString("TRIGSTR_4"), f.TextBox17.Text)
         Assert.AreEqual(f.w3s.GetString("TRIGSTR_3"), f.TextBox18.Text)
+        Harness.Click(f.btnW3XExportItemData)
+        Assert.AreEqual(rows, f.ListView7.Items.Count, "each export lists the item's data once")
+        SelectItem("Alleria's Flute")
+        Harness.Click(f.btnW3XExportItemData)
+        Assert.AreEqual("Alleria's Flute", f.TextBox12.Text, "only the selected item is shown")
+        f.ListView5.SelectedItems.Clear()
+        Harness.Click(f.btnW3XExportItemData)
     End Sub
 
     <Test>
@@ -346,6 +410,13 @@ Public Class MapTests
         File.WriteAllBytes(junk, New Byte(2047) {})
         Harness.LinkClick(f.LinkLabelW3X1TempDataRefresh)
         Assert.AreNotEqual("0 byte", f.Label117.Text)
+        Dim big As String = Path.Combine(Harness.Data, "proj", "temp", "images", "big", "big.bin")
+        Directory.CreateDirectory(Path.GetDirectoryName(big))
+        Using sparse As FileStream = File.Create(big)
+            sparse.SetLength(3L * 1024 * 1024 * 1024)
+        End Using
+        Harness.LinkClick(f.LinkLabelW3X1TempDataRefresh)
+        StringAssert.EndsWith(" GB", f.Label117.Text)
         Using New Answers(DialogResult.Yes)
             Harness.LinkClick(f.LinkLabelW3X1TempDataCleanAll)
         End Using

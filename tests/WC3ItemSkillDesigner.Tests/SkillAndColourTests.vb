@@ -71,6 +71,7 @@ Public Class SkillAndColourTests
         f.ListView4.Items(4).ForeColor = Color.FromArgb(255, 204, 0)
         Harness.Click(f.btnCopySkillLearnSkill)
         Assert.AreEqual("|c000A00FFLearn|r |c00FFCC00Fireball|r", Clipboard.GetText())
+        Assert.AreEqual("0A0B0C", New clsT34Stuff.Color.RGB().ColorToHex(Color.FromArgb(10, 11, 12)))
     End Sub
 
     <Test>
@@ -135,6 +136,8 @@ Public Class SkillAndColourTests
         Assert.AreEqual("|c00050505Dark|r", Clipboard.GetText())
         Harness.Click(f.btnClearTB)
         Assert.AreEqual("", f.TextBox7.Text & f.textboxTextbuilderHTML.Text)
+        Harness.Click(f.btnCopyTB)
+        Assert.AreEqual("|c00050505Dark|r", Clipboard.GetText(), "an empty builder copies nothing")
     End Sub
 
     <Test>
@@ -145,10 +148,18 @@ Public Class SkillAndColourTests
         f.PictureBox1.BackColor = Color.FromArgb(1, 2, 3)
         f.PictureBox3.BackColor = Color.FromArgb(201, 202, 203)
         Harness.Click(f.btnCopyGTextGenText)
-        Assert.AreEqual("|c00010203a|r|c00C9CACBb|r|c00C9CACBc|r", Clipboard.GetText())
+        Assert.AreEqual("|c00010203a|r|c00656667b|r|c00C9CACBc|r", Clipboard.GetText())
         Harness.Click(f.btnAddGTextToSB)
-        Assert.AreEqual("|c00010203a|r|c00C9CACBb|r|c00C9CACBc|r", f.TextBox7.Text)
-        StringAssert.StartsWith("<span style=""color:#010203;"">a</span>", f.textboxTextbuilderHTML.Text)
+        Assert.AreEqual("|c00010203a|r|c00656667b|r|c00C9CACBc|r", f.TextBox7.Text)
+        StringAssert.StartsWith("<span style=""color:#010203;"">a</span><span style=""color:#656667;"">b</span>", f.textboxTextbuilderHTML.Text)
+        Harness.Click(f.btnClearTB)
+        f.TextBox8.Text = "a"
+        Harness.Click(f.btnCopyGTextGenText)
+        Assert.AreEqual("|c00010203a|r", Clipboard.GetText())
+        f.TextBox8.Text = ""
+        Harness.Click(f.btnCopyGTextGenText)
+        Harness.Click(f.btnAddGTextToSB)
+        Assert.AreEqual("|c00010203|r", f.TextBox7.Text)
         Harness.Click(f.btnClearTB)
     End Sub
 End Class

@@ -13,6 +13,13 @@ Public Class StartTests
     End Sub
 
     <Test>
+    Public Sub EncryptedTextComesBackAndOtherTextGivesNothing()
+        Dim crypt As New clsEncrypt
+        Assert.AreEqual("Frostmourne", crypt.decryptString(crypt.encryptString("Frostmourne")))
+        Assert.IsNull(crypt.decryptString("not base64"))
+    End Sub
+
+    <Test>
     Public Sub MachineIdIsTheMd5OfThisMachinesIds()
         Dim f = Harness.MainWindow()
         Dim mac As String = ""
