@@ -419,10 +419,13 @@ Partial Public Class frmMainWindow
     Sub RestoreFromBackup()
         Dim s As BinaryReader = New BinaryReader(New StreamReader("t:/daten.versuchs_doch").BaseStream)
         Dim formatter As BinaryFormatter = New BinaryFormatter
-        s.Close()
         Dim openFileDialog1 As New SaveFileDialog
         Dim tmpSettings As New ctmpSettings(lstQuality, lstTyp, lstSaveItems)
-        lstQuality.Items.AddRange(CType(formatter.Deserialize(s.BaseStream), ListViewItem()))
+        Try
+            lstQuality.Items.AddRange(CType(formatter.Deserialize(s.BaseStream), ListViewItem()))
+        Finally
+            s.Close()
+        End Try
     End Sub
 
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbProfileWizard.Click

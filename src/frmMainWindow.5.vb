@@ -240,8 +240,8 @@ Partial Public Class frmMainWindow
 
             End If
         End If
-        ' These three steps also run when the dialog is cancelled. strProjectName was already set
-        ' from the new name, so the disk usage label refers to it.
+        ' These three steps also run when the dialog is cancelled. The project was closed at the
+        ' start, and again once one is created, so strProjectName is empty here.
         Call RefreshProjectlist(Me, Nothing)
         TextBox6.Clear()
         Label135.Text = GetProjectDiskUsage(Me.strProjectName)

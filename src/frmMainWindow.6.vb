@@ -278,6 +278,8 @@ Partial Public Class frmMainWindow
             LogToListbox(ListBox1, myLanguage.GetText("CloseProject"))
         End If
 
+        ' The map preview is let go here; loading a project closes the one before it first.
+        If PictureBox9.BackgroundImage IsNot Nothing Then PictureBox9.BackgroundImage.Dispose()
         PictureBox9.BackgroundImage = Nothing
         PictureBox4.BackgroundImage = Nothing
         Label129.Text = "-"

@@ -154,11 +154,6 @@ Partial Public Class frmMainWindow
                 UpdateLoadingProgress(myLanguage.GetText("NoMapPreviewFound"), 47)
 
             End If
-            ' The previous project's preview is let go before a new one is shown.
-            If Not Me.PictureBox9.BackgroundImage Is Nothing Then
-                Me.PictureBox9.BackgroundImage.Dispose()
-                Me.PictureBox9.BackgroundImage = Nothing
-            End If
             If IO.File.Exists(strMapPreviewTGA) Then
                 Dim clsTGA As New clsTGA
                 LogToListbox(ListBox1, myLanguage.GetText("LoadWar3Map"))
@@ -185,6 +180,7 @@ Partial Public Class frmMainWindow
                         Do While Not process_blpConv.HasExited
                             System.Windows.Forms.Application.DoEvents()
                         Loop
+                        If Not Me.PictureBox9.Image Is Nothing Then Me.PictureBox9.Image.Dispose()
                         Dim clsTGA As New clsTGA
                         LogToListbox(ListBox1, myLanguage.GetText("LoadWar3Map"))
                         Me.PictureBox9.BackgroundImage = clsTGA.ConvertTga2Bmp(strMapPreviewTGA)
