@@ -98,7 +98,7 @@ Public Class MapTests
             StringAssert.StartsWith("Error: ", a.Texts.Last(), "a failed download is reported")
         End Using
         File.Move(served & ".off", served)
-        File.Delete(plugin)
+        Assert.IsFalse(File.Exists(plugin), "a failed download leaves no plugin")
         Using a As New Answers(DialogResult.OK)
             f.ListView6.SelectedItems.Clear()
             f.ListView6.Items(0).Selected = True
