@@ -366,11 +366,7 @@ Partial Public Class frmMainWindow
 
                     strMapNameCache.Append(vbNewLine)
                     ' The name ends at its first NUL, as in the project's map header.
-                    Dim chrMapName As Char = myReader.ReadChar
-                    While chrMapName <> Chr(0)
-                        strTmpMapname &= chrMapName
-                        chrMapName = myReader.ReadChar
-                    End While
+                    strTmpMapname = w3i.ReadString(myReader)
                     strMapNameCache.Append(strTmpMapname)
                     lblMapLoaded.Text = Me.myLanguage.GetText("LoadedMap") & strTmpMapname
                     myReader.Close()
