@@ -30,19 +30,19 @@ Partial Public Class frmMainWindow
                 bolSaved = False
                 ' The subitems below go in column order: name, description, quality, level, str,
                 ' agi, int, class, type, save time and a "-" placeholder.
-                Dim test3 As New ListViewItem(txtItemName.Text)
-                test3.SubItems.Add(txtDescription.Text)
-                test3.SubItems.Add(cboxItemQuality.Text)
-                test3.SubItems.Add(numLevel.Value.ToString)
-                test3.SubItems.Add(numStr.Value.ToString)
-                test3.SubItems.Add(numAgi.Value.ToString)
-                test3.SubItems.Add(numInt.Value.ToString)
-                test3.SubItems.Add(cboxReqClass.Text)
-                test3.SubItems.Add(cboxItemTyp.Text)
-                test3.SubItems.Add(Now.ToString)
-                test3.SubItems.Add("-")
+                Dim lviItem As New ListViewItem(txtItemName.Text)
+                lviItem.SubItems.Add(txtDescription.Text)
+                lviItem.SubItems.Add(cboxItemQuality.Text)
+                lviItem.SubItems.Add(numLevel.Value.ToString)
+                lviItem.SubItems.Add(numStr.Value.ToString)
+                lviItem.SubItems.Add(numAgi.Value.ToString)
+                lviItem.SubItems.Add(numInt.Value.ToString)
+                lviItem.SubItems.Add(cboxReqClass.Text)
+                lviItem.SubItems.Add(cboxItemTyp.Text)
+                lviItem.SubItems.Add(Now.ToString)
+                lviItem.SubItems.Add("-")
 
-                lstSaveItems.Items.Add(test3)
+                lstSaveItems.Items.Add(lviItem)
                 ' The input fields are only cleared after a successful add; at the limit they keep
                 ' their values.
                 ResetAllFiels("Item")
@@ -306,9 +306,9 @@ Partial Public Class frmMainWindow
                     End If
                     ' The row is value first, boost name second, e.g. 5 and "Strength" gives the
                     ' columns "5" and "Strength".
-                    Dim test3 As New ListViewItem(numBoostInt.Value.ToString)
-                    test3.SubItems.Add(cBoxAddBoost.Text)
-                    lstBoost.Items.Add(test3)
+                    Dim lviBoost As New ListViewItem(numBoostInt.Value.ToString)
+                    lviBoost.SubItems.Add(cBoxAddBoost.Text)
+                    lstBoost.Items.Add(lviBoost)
                 End If
                 ' Setting SelectedIndex back to -1 raises this handler again; the "Not < 0" check
                 ' above makes that second call do nothing, so each pick adds one row.

@@ -68,17 +68,17 @@ Partial Public Class frmMainWindow
                     Dim intMapfileVersion As Int32 = myReader.ReadInt32
                     TextBox20.Text &= Me.myLanguage.GetText("MapVersion") & intMapfileVersion.ToString() & vbNewLine
 
-                    Dim intNextMapByte As Char
-                    Dim txtMapName As New System.Text.StringBuilder
-                    intNextMapByte = myReader.ReadChar
+                    Dim chrNextMapByte As Char
+                    Dim strMapName As New System.Text.StringBuilder
+                    chrNextMapByte = myReader.ReadChar
                     ' Stops at the first NUL. If the stream ends first, ReadChar throws
                     ' EndOfStreamException, which is handled by the Catch below.
-                    While intNextMapByte <> Chr(0)
-                        txtMapName.Append(intNextMapByte)
-                        intNextMapByte = myReader.ReadChar
+                    While chrNextMapByte <> Chr(0)
+                        strMapName.Append(chrNextMapByte)
+                        chrNextMapByte = myReader.ReadChar
                     End While
-                    lblMapLoaded.Text = txtMapName.ToString
-                    TextBox20.Text &= Me.myLanguage.GetText("MapName") & txtMapName.ToString() & vbNewLine
+                    lblMapLoaded.Text = strMapName.ToString
+                    TextBox20.Text &= Me.myLanguage.GetText("MapName") & strMapName.ToString() & vbNewLine
 
                     ' intRemaining is read only to step past this field, so that the next Int32 is
                     ' the player count.
@@ -106,11 +106,11 @@ Partial Public Class frmMainWindow
                 ' picked.
                 File.Copy(strLoadFilePath, strTmpWarmapFilePath, True)
                 Application.DoEvents()
-                Dim dragon As MpqLib.Mpq.CArchive
+                Dim mpqWar3Map As MpqLib.Mpq.CArchive
                 Try
                     ' On failure Exit Sub skips the project list refresh and the name clear at the
                     ' end. The project folder and map.wc3 stay on disk.
-                    dragon = New Mpq.CArchive(strTmpWarmapFilePath, True, Mpq.EArchiveFormat.Mpq2)
+                    mpqWar3Map = New Mpq.CArchive(strTmpWarmapFilePath, True, Mpq.EArchiveFormat.Mpq2)
                 Catch ex As Exception
                     MsgBox(Me.myLanguage.GetText("ErrorOpenArchive") & vbNewLine & ex.Message)
                     Exit Sub
@@ -120,19 +120,19 @@ Partial Public Class frmMainWindow
                 Me.Text = "WC3 Item & Skill Designer [default] [" & strProjectName & "] - " & strVersionString
 
 
-                Dim strTmpW3Til As String = strTmpdir & "war3map.w3t"
-                Dim strTmpWTSfil As String = strTmpdir & "war3map.wts"
-                Dim strTmpW3Afil As String = strTmpdir & "war3map.w3a"
+                Dim strTmpW3TFile As String = strTmpdir & "war3map.w3t"
+                Dim strTmpWTSFile As String = strTmpdir & "war3map.wts"
+                Dim strTmpW3AFile As String = strTmpdir & "war3map.w3a"
 
-                LogToListbox(ListBox1, Me.myLanguage.GetText("LogFilesInArchive") & dragon.FileCount)
+                LogToListbox(ListBox1, Me.myLanguage.GetText("LogFilesInArchive") & mpqWar3Map.FileCount)
 
                 If bolDebug Then LogToListbox(ListBox1, "extract files...")
                 ' Each export is independent. A failed export shows a message and the next file is
                 ' still tried. w3t, wts, w3a, j, w3i and w3u are logged whether found or missing.
                 ' The .h, minimap and preview files are skipped silently when absent.
-                If dragon.FileExists("war3map.w3t") Then
+                If mpqWar3Map.FileExists("war3map.w3t") Then
                     Try
-                        dragon.ExportFile("war3map.w3t", strTmpW3Til)
+                        mpqWar3Map.ExportFile("war3map.w3t", strTmpW3TFile)
                         LogToListbox(ListBox1, Me.myLanguage.GetText("W3TFound"))
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
@@ -141,9 +141,9 @@ Partial Public Class frmMainWindow
                     LogToListbox(ListBox1, Me.myLanguage.GetText("W3TNotFound"))
                 End If
 
-                If dragon.FileExists("war3map.wts") Then
+                If mpqWar3Map.FileExists("war3map.wts") Then
                     Try
-                        dragon.ExportFile("war3map.wts", strTmpWTSfil)
+                        mpqWar3Map.ExportFile("war3map.wts", strTmpWTSFile)
                         LogToListbox(ListBox1, Me.myLanguage.GetText("WTSFound"))
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
@@ -152,9 +152,9 @@ Partial Public Class frmMainWindow
                     LogToListbox(ListBox1, Me.myLanguage.GetText("WTSNotFound"))
                 End If
 
-                If dragon.FileExists("war3map.w3a") Then
+                If mpqWar3Map.FileExists("war3map.w3a") Then
                     Try
-                        dragon.ExportFile("war3map.w3a", strTmpW3Afil)
+                        mpqWar3Map.ExportFile("war3map.w3a", strTmpW3AFile)
                         LogToListbox(ListBox1, Me.myLanguage.GetText("W3AFound"))
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
@@ -163,9 +163,9 @@ Partial Public Class frmMainWindow
                     LogToListbox(ListBox1, Me.myLanguage.GetText("W3ANotFound"))
                 End If
 
-                If dragon.FileExists("war3map.j") Then
+                If mpqWar3Map.FileExists("war3map.j") Then
                     Try
-                        dragon.ExportFile("war3map.j", strTmpdir & "war3map.j")
+                        mpqWar3Map.ExportFile("war3map.j", strTmpdir & "war3map.j")
                         LogToListbox(ListBox1, Me.myLanguage.GetText("JFound"))
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
@@ -174,9 +174,9 @@ Partial Public Class frmMainWindow
                     LogToListbox(ListBox1, Me.myLanguage.GetText("JNotFound"))
                 End If
 
-                If dragon.FileExists("war3map.w3i") Then
+                If mpqWar3Map.FileExists("war3map.w3i") Then
                     Try
-                        dragon.ExportFile("war3map.w3i", strTmpdir & "war3map.w3i")
+                        mpqWar3Map.ExportFile("war3map.w3i", strTmpdir & "war3map.w3i")
                         LogToListbox(ListBox1, Me.myLanguage.GetText("W3IFound"))
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
@@ -185,9 +185,9 @@ Partial Public Class frmMainWindow
                     LogToListbox(ListBox1, Me.myLanguage.GetText("W3INotFound"))
                 End If
 
-                If dragon.FileExists("war3map.w3u") Then
+                If mpqWar3Map.FileExists("war3map.w3u") Then
                     Try
-                        dragon.ExportFile("war3map.w3u", strTmpdir & "war3map.w3u")
+                        mpqWar3Map.ExportFile("war3map.w3u", strTmpdir & "war3map.w3u")
                         LogToListbox(ListBox1, Me.myLanguage.GetText("W3UFound"))
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
@@ -197,9 +197,9 @@ Partial Public Class frmMainWindow
                 End If
 
 
-                If dragon.FileExists("war3map.h") Then
+                If mpqWar3Map.FileExists("war3map.h") Then
                     Try
-                        dragon.ExportFile("war3map.h", strTmpdir & "war3map.h")
+                        mpqWar3Map.ExportFile("war3map.h", strTmpdir & "war3map.h")
                         LogToListbox(ListBox1, Me.myLanguage.GetText("HFound"))
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
@@ -208,9 +208,9 @@ Partial Public Class frmMainWindow
 
                 End If
 
-                If dragon.FileExists("war3mapMap.blp") Then
+                If mpqWar3Map.FileExists("war3mapMap.blp") Then
                     Try
-                        dragon.ExportFile("war3mapMap.blp", strTmpdir & "war3mapMap.blp")
+                        mpqWar3Map.ExportFile("war3mapMap.blp", strTmpdir & "war3mapMap.blp")
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
                     End Try
@@ -218,9 +218,9 @@ Partial Public Class frmMainWindow
 
                 End If
 
-                If dragon.FileExists("war3mapPreview.tga") Then
+                If mpqWar3Map.FileExists("war3mapPreview.tga") Then
                     Try
-                        dragon.ExportFile("war3mapPreview.tga", strTmpdir & "war3mapPreview.tga")
+                        mpqWar3Map.ExportFile("war3mapPreview.tga", strTmpdir & "war3mapPreview.tga")
                     Catch ex As Exception
                         MsgBox(Me.myLanguage.GetText("Error") & ": " & ex.Message)
                     End Try
@@ -228,8 +228,8 @@ Partial Public Class frmMainWindow
 
                 End If
 
-                ' This is the last use of dragon. Every export above must happen before this call.
-                dragon.Close()
+                ' This is the last use of mpqWar3Map. Every export above must happen before this call.
+                mpqWar3Map.Close()
 
                 If bolDebug Then LogToListbox(ListBox1, "done")
                 Me.Refresh()

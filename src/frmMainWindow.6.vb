@@ -12,10 +12,10 @@ Partial Public Class frmMainWindow
         MsgBox(strImageDestinationPath)
         'default wc3 inst path if we need it War3.mpq = for .blp files... 
 
-        Dim orgiiinst As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Blizzard Entertainment\Warcraft III", True)
+        Dim war3reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Blizzard Entertainment\Warcraft III", True)
         Dim strGamePath As String = ""
-        If Not orgiiinst Is Nothing Then
-            strGamePath = orgiiinst.GetValue("InstallPathX", "").ToString
+        If Not war3reg Is Nothing Then
+            strGamePath = war3reg.GetValue("InstallPathX", "").ToString
             '30% extra stuff in war3.mpq...
             If strGamePath.Length > 0 Then
                 Dim strX3MpqPath As String = strGamePath & "\War3x.mpq"
@@ -27,7 +27,7 @@ Partial Public Class frmMainWindow
                     objWar3XData = New MpqLib.Mpq.CArchive(strX3MpqPath, False, MpqLib.Mpq.EArchiveFormat.[ReadOnly])
                 Catch ex As Exception
                     MsgBox(myLanguage.GetText("Error") & ": " & vbNewLine & ex.Message)
-                    orgiiinst.Close()
+                    war3reg.Close()
                     Exit Sub
                 End Try
             End If
@@ -37,10 +37,10 @@ Partial Public Class frmMainWindow
             'now lets open the War3.mpq
             Try
                 If objWar3Data IsNot Nothing Then objWar3Data.Close()
-                objWar3Data = New MpqLib.Mpq.CArchive(orgiiinst.GetValue("InstallPath", "").ToString & "\War3.mpq", False, MpqLib.Mpq.EArchiveFormat.[ReadOnly])
+                objWar3Data = New MpqLib.Mpq.CArchive(war3reg.GetValue("InstallPath", "").ToString & "\War3.mpq", False, MpqLib.Mpq.EArchiveFormat.[ReadOnly])
             Catch ex As Exception
                 MsgBox(myLanguage.GetText("ErrorCantLoadWar3MPQ") & vbNewLine & ex.Message)
-                orgiiinst.Close()
+                war3reg.Close()
                 Exit Sub
             End Try
             Button40.Text = "Close"
@@ -48,7 +48,7 @@ Partial Public Class frmMainWindow
             MsgBox(myLanguage.GetText("War3PathNotFound"))
             Exit Sub
         End If
-        orgiiinst.Close()
+        war3reg.Close()
 
         ' An icon already on disk is never exported again. War3x.mpq is checked before War3.mpq,
         ' so the expansion copy wins when both hold the path; without an expansion path only
@@ -333,10 +333,10 @@ Partial Public Class frmMainWindow
             Exit Sub
         End If
         'default wc3 inst path if we need it War3.mpq = for .blp files... 
-        Dim orgiiinst As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Blizzard Entertainment\Warcraft III", True)
+        Dim war3reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Blizzard Entertainment\Warcraft III", True)
         Dim strGamePath As String = ""
-        If Not orgiiinst Is Nothing Then
-            strGamePath = orgiiinst.GetValue("InstallPathX", "").ToString
+        If Not war3reg Is Nothing Then
+            strGamePath = war3reg.GetValue("InstallPathX", "").ToString
             '30% extra stuff in war3.mpq...
             If strGamePath.Length > 0 Then
                 Dim strX3MpqPath As String = strGamePath & "\War3x.mpq"
@@ -346,16 +346,16 @@ Partial Public Class frmMainWindow
                     objWar3XData = New MpqLib.Mpq.CArchive(strX3MpqPath, True, MpqLib.Mpq.EArchiveFormat.ReadWrite)
                 Catch ex As Exception
                     MsgBox("Error War3x.mpq.. " & vbNewLine & ex.Message)
-                    orgiiinst.Close()
+                    war3reg.Close()
                     Exit Sub
                 End Try
             End If
             'now lets open the War3.mpq
             Try
-                objWar3Data = New MpqLib.Mpq.CArchive(orgiiinst.GetValue("InstallPath", "").ToString & "\War3.mpq", True, MpqLib.Mpq.EArchiveFormat.ReadWrite)
+                objWar3Data = New MpqLib.Mpq.CArchive(war3reg.GetValue("InstallPath", "").ToString & "\War3.mpq", True, MpqLib.Mpq.EArchiveFormat.ReadWrite)
             Catch ex As Exception
                 MsgBox(myLanguage.GetText("ErrorCantLoadWar3MPQ") & vbNewLine & ex.Message)
-                orgiiinst.Close()
+                war3reg.Close()
                 Exit Sub
             End Try
             Button40.Text = "Close"
@@ -363,7 +363,7 @@ Partial Public Class frmMainWindow
             MsgBox("War3 Path not found!")
             Exit Sub
         End If
-        orgiiinst.Close()
+        war3reg.Close()
     End Sub
 
     Public Function SetTextboxTextIfEnabled(ByVal txtTextbox As TextBox, ByVal strText As String) As String

@@ -60,7 +60,7 @@ Partial Public Class frmMainWindow
                     Dim intUnknown2 As Integer = objReader.ReadInt32
 
                     Dim WC3MapFlag As New clsT34Stuff.WC3MapFlags
-                    Dim bolTest1 As Boolean = WC3MapFlag.IsOn(4)
+                    Dim bolMeleeMap As Boolean = WC3MapFlag.IsOn(clsT34Stuff.WC3MapFlags.MeleeMap)
                     Try
                         Dim _x As Integer = intUnknown2
                     Catch ex As Exception
@@ -338,32 +338,32 @@ Partial Public Class frmMainWindow
             .Groups(0).Header = "Original Abilitys (" & w3a._OriginalDataTable.numberOfObjects.ToString & ")"
             .Groups(1).Header = "Custom Abilitys (" & w3a._CustomDataTable.numberOfObjects.ToString & ")"
             For Each objTempObject As clsW3tObject In w3a._OriginalDataTable.objectDefinition
-                Dim _tempLiStuII As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
-                _tempLiStuII.Group = .Groups(0)
-                _tempLiStuII.Tag = objTempObject.originalObjectId
+                Dim _tempLvi As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
+                _tempLvi.Group = .Groups(0)
+                _tempLvi.Tag = objTempObject.originalObjectId
                 For Each objTempMod As clsW3tMod In objTempObject.modificationStruct
                     If objTempMod.modificationId = "anam" Then
-                        _tempLiStuII.Text = w3s.GetString(objTempMod.modificationValue)
+                        _tempLvi.Text = w3s.GetString(objTempMod.modificationValue)
                     End If
                 Next
 
-                .Items.Add(_tempLiStuII)
+                .Items.Add(_tempLvi)
             Next
 
             For Each objTempObject As clsW3tObject In w3a._CustomDataTable.objectDefinition
-                Dim _tempLiStuII As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
-                _tempLiStuII.Group = .Groups(1)
-                _tempLiStuII.Tag = objTempObject.newObjectId
+                Dim _tempLvi As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
+                _tempLvi.Group = .Groups(1)
+                _tempLvi.Tag = objTempObject.newObjectId
                 For Each objTempMod As clsW3tMod In objTempObject.modificationStruct
                     If objTempMod.modificationId = "anam" Then
-                        _tempLiStuII.Text = w3s.GetString(objTempMod.modificationValue)
+                        _tempLvi.Text = w3s.GetString(objTempMod.modificationValue)
                     End If
                     If objTempMod.modificationId = "ansf" Then
-                        _tempLiStuII.Text &= " " & w3s.GetString(objTempMod.modificationValue)
+                        _tempLvi.Text &= " " & w3s.GetString(objTempMod.modificationValue)
                     End If
                 Next
 
-                .Items.Add(_tempLiStuII)
+                .Items.Add(_tempLvi)
             Next
             .EndUpdate()
         End With
@@ -377,30 +377,30 @@ Partial Public Class frmMainWindow
             .Groups(0).Header = "Original Units (" & w3u._OriginalDataTable.numberOfObjects.ToString & ")"
             .Groups(1).Header = "Custom Units (" & w3u._CustomDataTable.numberOfObjects.ToString & ")"
             For Each objTempObject As clsW3tObject In w3u._OriginalDataTable.objectDefinition
-                Dim _tempLiStuII As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
-                _tempLiStuII.Group = .Groups(0)
-                _tempLiStuII.Tag = objTempObject.originalObjectId
+                Dim _tempLvi As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
+                _tempLvi.Group = .Groups(0)
+                _tempLvi.Tag = objTempObject.originalObjectId
                 For Each objTempMod As clsW3tMod In objTempObject.modificationStruct
                     If objTempMod.modificationId = "unam" Then
-                        _tempLiStuII.Text = w3s.GetString(objTempMod.modificationValue)
+                        _tempLvi.Text = w3s.GetString(objTempMod.modificationValue)
                     End If
                 Next
 
-                .Items.Add(_tempLiStuII)
+                .Items.Add(_tempLvi)
             Next
 
             For Each objTempObject As clsW3tObject In w3u._CustomDataTable.objectDefinition
-                Dim _tempLiStuII As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
-                _tempLiStuII.Group = .Groups(1)
-                _tempLiStuII.Tag = objTempObject.newObjectId
+                Dim _tempLvi As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
+                _tempLvi.Group = .Groups(1)
+                _tempLvi.Tag = objTempObject.newObjectId
 
                 For Each objTempMod As clsW3tMod In objTempObject.modificationStruct
                     If objTempMod.modificationId = "unam" Then
-                        _tempLiStuII.Text = w3s.GetString(objTempMod.modificationValue)
+                        _tempLvi.Text = w3s.GetString(objTempMod.modificationValue)
                     End If
                 Next
 
-                .Items.Add(_tempLiStuII)
+                .Items.Add(_tempLvi)
             Next
             .EndUpdate()
         End With
@@ -501,35 +501,35 @@ Partial Public Class frmMainWindow
         ListView5.Groups(0).Header = "Original items (" & w3t._OriginalDataTable.numberOfObjects.ToString & ")"
         ListView5.Groups(1).Header = "Custom items (" & w3t._CustomDataTable.numberOfObjects.ToString & ")"
         For Each objTempObject As clsW3tObject In w3t._OriginalDataTable.objectDefinition
-            Dim _tempLiStuII As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
-            _tempLiStuII.Group = ListView5.Groups(0)
-            _tempLiStuII.Tag = objTempObject.originalObjectId
+            Dim _tempLvi As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
+            _tempLvi.Group = ListView5.Groups(0)
+            _tempLvi.Tag = objTempObject.originalObjectId
             For Each objTempMod As clsW3tMod In objTempObject.modificationStruct
                 If objTempMod.modificationId = "unam" Then
-                    _tempLiStuII.Text = w3s.GetString(objTempMod.modificationValue)
+                    _tempLvi.Text = w3s.GetString(objTempMod.modificationValue)
                 End If
             Next
             If cboxSearchCS.Checked Then
-                If _tempLiStuII.Text.Contains(TextBox31.Text) Then ListView5.Items.Add(_tempLiStuII)
+                If _tempLvi.Text.Contains(TextBox31.Text) Then ListView5.Items.Add(_tempLvi)
             Else
-                If _tempLiStuII.Text.ToLower.Contains(TextBox31.Text.ToLower) Then ListView5.Items.Add(_tempLiStuII)
+                If _tempLvi.Text.ToLower.Contains(TextBox31.Text.ToLower) Then ListView5.Items.Add(_tempLvi)
             End If
 
         Next
 
         For Each objTempObject As clsW3tObject In w3t._CustomDataTable.objectDefinition
-            Dim _tempLiStuII As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
-            _tempLiStuII.Group = ListView5.Groups(1)
-            _tempLiStuII.Tag = objTempObject.newObjectId
+            Dim _tempLvi As New ListViewItem(objTempObject.originalObjectId & ";" & objTempObject.newObjectId)
+            _tempLvi.Group = ListView5.Groups(1)
+            _tempLvi.Tag = objTempObject.newObjectId
             For Each objTempMod As clsW3tMod In objTempObject.modificationStruct
                 If objTempMod.modificationId = "unam" Then
-                    _tempLiStuII.Text = w3s.GetString(objTempMod.modificationValue)
+                    _tempLvi.Text = w3s.GetString(objTempMod.modificationValue)
                 End If
             Next
             If cboxSearchCS.Checked Then
-                If _tempLiStuII.Text.Contains(TextBox31.Text) Then ListView5.Items.Add(_tempLiStuII)
+                If _tempLvi.Text.Contains(TextBox31.Text) Then ListView5.Items.Add(_tempLvi)
             Else
-                If _tempLiStuII.Text.ToLower.Contains(TextBox31.Text.ToLower) Then ListView5.Items.Add(_tempLiStuII)
+                If _tempLvi.Text.ToLower.Contains(TextBox31.Text.ToLower) Then ListView5.Items.Add(_tempLvi)
             End If
         Next
         ListView5.EndUpdate()

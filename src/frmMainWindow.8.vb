@@ -344,16 +344,16 @@ Partial Public Class frmMainWindow
             Dim strMapfolder As String = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "eltera\wc3itemdesigner\proj\" & strProjectName & "\")
 
             Dim strT34ProfileArchivePath As String = strMapfolder & "war3map.wts"
-            Dim mpqWAr3Map As New MpqLib.Mpq.CArchive(strMapfolder & "map.wc3", True, MpqLib.Mpq.EArchiveFormat.ArchiveHashedAndExtended)
+            Dim mpqWar3Map As New MpqLib.Mpq.CArchive(strMapfolder & "map.wc3", True, MpqLib.Mpq.EArchiveFormat.ArchiveHashedAndExtended)
             ' The archive map.wc3 in the project folder is changed in place, and the exported file
             ' is a copy of it.
             ' Flush and Close come before the copy so that the copied file holds the imported
             ' strings and the archive is no longer open; a failed import still closes it.
             Try
-                mpqWAr3Map.ImportFile("war3map.wts", strT34ProfileArchivePath, CType(0, MpqLib.Mpq.ECompression))
-                mpqWAr3Map.Flush()
+                mpqWar3Map.ImportFile("war3map.wts", strT34ProfileArchivePath, MpqLib.Mpq.ECompression.None)
+                mpqWar3Map.Flush()
             Finally
-                mpqWAr3Map.Close()
+                mpqWar3Map.Close()
             End Try
             ' The dialog has already asked before an existing file is overwritten.
             IO.File.Copy(strMapfolder & "map.wc3", SaveFileDialog1.FileName, True)

@@ -40,13 +40,13 @@ Module modUniqueIDs
     Public Function getMotherboardID() As String
         Dim mc As ManagementClass = New ManagementClass("Win32_BaseBoard")
         Dim moc As ManagementObjectCollection = mc.GetInstances()
-        Dim moborid As String = String.Empty
+        Dim boardId As String = String.Empty
         For Each mo As ManagementObject In moc
-            If moborid = String.Empty Then
-                moborid = mo.Properties("SerialNumber").Value.ToString()
+            If boardId = String.Empty Then
+                boardId = mo.Properties("SerialNumber").Value.ToString()
             End If
         Next
-        Return moborid
+        Return boardId
     End Function
 
     ''' <summary>
