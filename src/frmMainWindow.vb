@@ -29,6 +29,7 @@ Partial Public Class frmMainWindow
 
     Public hw_machineid As String
 
+#Region "Vom Windows Form Designer generierter Code"
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
@@ -142,5 +143,6 @@ Partial Public Class frmMainWindow
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
     Friend WithEvents Button4 As System.Windows.Forms.Button
+#End Region
 
 End Class

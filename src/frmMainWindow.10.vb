@@ -1,7 +1,0 @@
-Partial Class frmMainWindow
-    Inherits System.Windows.Forms.Form
-
-#Region "Vom Windows Form Designer generierter Code"
-
-#End Region
-End Class
