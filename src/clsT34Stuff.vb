@@ -192,7 +192,6 @@ Public Class clsT34Stuff
 
         Public Function WebrequestPost(sendwhat As String, sendwhere As String) As String
 
-            Dim data As String = sendwhat
             Dim request As HttpWebRequest
 
             request = DirectCast(WebRequest.Create(sendwhere), HttpWebRequest)
@@ -200,7 +199,7 @@ Public Class clsT34Stuff
 
             ' Encoding.Default is the system ANSI code page. The caller must pass text that is
             ' already form-url-encoded.
-            Dim byteArray As Byte() = Encoding.Default.GetBytes(data)
+            Dim byteArray As Byte() = Encoding.Default.GetBytes(sendwhat)
             request.ContentType = "application/x-www-form-urlencoded"
             ' Uses the byte count, not the character count, and must be set before
             ' GetRequestStream.
@@ -532,7 +531,7 @@ Public Class clsT34Stuff
                     ' strFileName will be "somefile.docx"
                     Dim strFileName As String = Path.GetFileName(strPath)
 
-                    Return strResults.ToString()
+                    Return strResults
 
                 Else
                     ' A missing file throws here, while GetFileSize returns a size text for it
@@ -583,12 +582,12 @@ Public Class clsT34Stuff
 
             Function String2Location(strString As String) As Point
                 ' Expects "x;y", the form Location2String writes. Fewer than two parts throws.
-                Dim pPoint As New Point(CInt(strString.Split(";")(0).ToString), CInt(strString.Split(";")(1).ToString))
+                Dim pPoint As New Point(CInt(strString.Split(";")(0)), CInt(strString.Split(";")(1)))
                 Return pPoint
             End Function
             Function String2Size(strString As String) As Size
                 ' Expects "width;height", the form Size2String writes.
-                Dim sSize As New Size(CInt(strString.Split(";")(0).ToString), CInt(strString.Split(";")(1).ToString))
+                Dim sSize As New Size(CInt(strString.Split(";")(0)), CInt(strString.Split(";")(1)))
                 Return sSize
             End Function
             Function Size2String(sSize As Size) As String
@@ -629,32 +628,32 @@ Public Class clsT34Stuff
                     ' Pads on the left until the length reaches _FillTill, e.g. "7" becomes "007".
                     ' Longer values come back unchanged. An empty filler never ends the loop. A
                     ' multi-character filler can pass the target: "7" with "ab" to 4 gives
-                    ' "abab7". _val1 must be set first, or ToString throws.
-                    While _val2.ToString.Length < Me._FillTill
+                    ' "abab7". _val1 must be set first, or Length throws.
+                    While _val2.Length < Me._FillTill
                         _val2 = Me._filler & _val2
                     End While
-                    Return _val2.ToString
+                    Return _val2
                 End Function
                 Public Function GetString(_val1 As String) As String
                     Dim _val2 As String = _val1
-                    While _val2.ToString.Length < Me._FillTill
+                    While _val2.Length < Me._FillTill
                         _val2 = Me._filler & _val2
                     End While
-                    Return _val2.ToString
+                    Return _val2
                 End Function
                 Public Function GetString(_val1 As String, _filler As String) As String
                     Dim _val2 As String = _val1
-                    While _val2.ToString.Length < Me._FillTill
+                    While _val2.Length < Me._FillTill
                         _val2 = _filler & _val2
                     End While
-                    Return _val2.ToString
+                    Return _val2
                 End Function
                 Public Function GetString(_val1 As String, _filler As String, _FillTill As Integer) As String
                     Dim _val2 As String = _val1
-                    While _val2.ToString.Length < _FillTill
+                    While _val2.Length < _FillTill
                         _val2 = _filler & _val2
                     End While
-                    Return _val2.ToString
+                    Return _val2
                 End Function
 
             End Class

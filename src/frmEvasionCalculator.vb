@@ -7,10 +7,9 @@ Public Class frmEvasionCalculator
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd2Calc.Click
-        Dim intDummy As Integer = 100
         ' Stores the chance to be hit (100 minus evade) rather than the evade value. For example,
         ' 15% is stored as 85.
-        objCalc.addToCalc(intDummy - CInt(NumericUpDown1.Value))
+        objCalc.addToCalc(100 - CInt(NumericUpDown1.Value))
         ListBox1.Items.Add("Add " & NumericUpDown1.Value.ToString & "% Evasion to calc..")
         ' Calculate cannot throw here, because an entry was just added. Evades of 15% and 15% give
         ' 0.85 × 0.85 = 0.7225, shown as 27.75%.

@@ -283,7 +283,7 @@ Partial Public Class frmMainWindow
                 ' ListView11 row whose Tag equals it. Every ListView11 row needs a Tag, since
                 ' ToString on Nothing throws. Once renamed, a row no longer matches its id on
                 ' later runs.
-                If itmskill.Tag.ToString = itm.Text Then itm.Text = itmskill.Text.ToString
+                If itmskill.Tag.ToString = itm.Text Then itm.Text = itmskill.Text
             Next
         Next
         ' A width of -1 sizes the column to its longest entry.

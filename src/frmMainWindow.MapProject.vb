@@ -61,11 +61,6 @@ Partial Public Class frmMainWindow
 
                     Dim WC3MapFlag As New clsT34Stuff.WC3MapFlags
                     Dim bolMeleeMap As Boolean = WC3MapFlag.IsOn(clsT34Stuff.WC3MapFlags.MeleeMap)
-                    Try
-                        Dim _x As Integer = intUnknown2
-                    Catch ex As Exception
-                        MsgBox(ex.Message)
-                    End Try
 
                     Dim intPlayerCount As Integer = objReader.ReadInt32 'Number of players in the map.
                     TextBox20.Text &= "Number of Players: " & intPlayerCount.ToString & vbNewLine

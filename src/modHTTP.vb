@@ -8,10 +8,9 @@ Module modHTTP
     ''' sendwhat must already be URL-encoded.
     ''' </summary>
     Function WebrequestPost(ByVal sendwhat As String, ByVal sendwhere As String) As String
-        Dim postData As String = sendwhat
         Dim request As HttpWebRequest = CType(WebRequest.Create(sendwhere), HttpWebRequest)
         request.Method = "POST"
-        Dim byteArray() As Byte = Encoding.Default.GetBytes(postData)
+        Dim byteArray() As Byte = Encoding.Default.GetBytes(sendwhat)
         request.ContentType = "application/x-www-form-urlencoded"
         ' The length is counted in encoded bytes, not characters.
         request.ContentLength = byteArray.Length

@@ -32,7 +32,7 @@ Module modStuff
         'Pad all columns
         For i As Integer = 0 To (str1.Count - 1)
             Dim temp As New Text.StringBuilder
-            Dim cntr As Integer = str1(i).ToString.Length
+            Dim cntr As Integer = str1(i).Length
             temp.Append(str1(i))
             While cntr < col1Buffer
                 temp.Append(" ")
@@ -40,7 +40,7 @@ Module modStuff
             End While
             ' The second column is padded the same way, so strCol3 starts at the same position on
             ' every line.
-            cntr = str2(i).ToString.Length
+            cntr = str2(i).Length
             temp.Append(str2(i))
             While cntr < col2Buffer
                 temp.Append(" ")
@@ -98,7 +98,7 @@ Module modStuff
     ''' Expects "x;y", e.g. "120;45"; a missing part or a non-number throws.
     ''' </summary>
     Function String2Location(ByVal strString As String) As Point
-        Dim pPoint As New Point(CInt(strString.Split(";"c)(0).ToString), CInt(strString.Split(";"c)(1).ToString))
+        Dim pPoint As New Point(CInt(strString.Split(";"c)(0)), CInt(strString.Split(";"c)(1)))
         Return pPoint
     End Function
 
@@ -106,7 +106,7 @@ Module modStuff
     ''' Expects "width;height", the format Size2String writes.
     ''' </summary>
     Function String2Size(ByVal strString As String) As Size
-        Dim sSize As New Size(CInt(strString.Split(";"c)(0).ToString), CInt(strString.Split(";"c)(1).ToString))
+        Dim sSize As New Size(CInt(strString.Split(";"c)(0)), CInt(strString.Split(";"c)(1)))
         Return sSize
     End Function
 

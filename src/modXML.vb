@@ -547,7 +547,7 @@ Module modXML
     ''' The description is read from frmMainWindow.txtSkillDescription. Each of its lines gets a
     ''' trailing CRLF before the color is ended.
     ''' </summary>
-    Public Function ColorSillDescString(ByVal strString As String, ByVal int1 As String, ByVal colColor As Color, ByVal colText As Color, ByVal colColorMana As Color, ByVal bolPassive As Boolean, ByVal lstManaLevels As ListView, ByVal strManaLevelsLayout As String, ByVal strPassiveText As String) As String
+    Public Function ColorSillDescString(ByVal strString As String, ByVal strLevel As String, ByVal colColor As Color, ByVal colText As Color, ByVal colColorMana As Color, ByVal bolPassive As Boolean, ByVal lstManaLevels As ListView, ByVal strManaLevelsLayout As String, ByVal strPassiveText As String) As String
         Dim strOut As New System.Text.StringBuilder
 
         Dim R As String = FillTill(Hex(colColor.R), 2, "0")
